@@ -1,0 +1,5 @@
+Imports System.Math
+
+Partial Class ListManagerForm
+
+End Class

@@ -1,0 +1,57 @@
+Partial Class podaciDizalo_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents InputTextBox01 As System.Windows.Forms.TextBox
+    Friend WithEvents InfoLabel01 As System.Windows.Forms.Label
+    Friend WithEvents InputTextBox02 As System.Windows.Forms.TextBox
+    Friend WithEvents InfoLabel02 As System.Windows.Forms.Label
+    Friend WithEvents InfoGroupBox01 As System.Windows.Forms.GroupBox
+    Friend WithEvents InfoLabel03 As System.Windows.Forms.Label
+    Friend WithEvents InputTextBox03 As System.Windows.Forms.TextBox
+    Friend WithEvents InfoLabel04 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel05 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel06 As System.Windows.Forms.Label
+    Friend WithEvents InputTextBox04 As System.Windows.Forms.TextBox
+    Friend WithEvents InfoLabel07 As System.Windows.Forms.Label
+    Friend WithEvents InputTextBox05 As System.Windows.Forms.TextBox
+    Friend WithEvents InfoLabel08 As System.Windows.Forms.Label
+    Friend WithEvents InputTextBox06 As System.Windows.Forms.TextBox
+    Friend WithEvents InfoLabel09 As System.Windows.Forms.Label
+    Friend WithEvents InfoGroupBox02 As System.Windows.Forms.GroupBox
+    Friend WithEvents InputTextBox07 As System.Windows.Forms.TextBox
+    Friend WithEvents InfoLabel10 As System.Windows.Forms.Label
+    Friend WithEvents InputTextBox08 As System.Windows.Forms.TextBox
+    Friend WithEvents InfoLabel11 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel12 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel13 As System.Windows.Forms.Label
+    Friend WithEvents InputTextBox09 As System.Windows.Forms.TextBox
+    Friend WithEvents InfoLabel14 As System.Windows.Forms.Label
+    Friend WithEvents InputTextBox10 As System.Windows.Forms.TextBox
+    Friend WithEvents InfoLabel15 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel16 As System.Windows.Forms.Label
+    Friend WithEvents InputTextBox11 As System.Windows.Forms.TextBox
+    Friend WithEvents InfoLabel17 As System.Windows.Forms.Label
+    Friend WithEvents PreviewPictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents PrintDialogControl As System.Windows.Forms.PrintDialog
+    Friend WithEvents PrintPreviewControl As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents PageSetupControl As System.Windows.Forms.PageSetupDialog
+    Friend WithEvents DocumentToPrint As System.Drawing.Printing.PrintDocument
+    Friend WithEvents OptionCheckBox01 As System.Windows.Forms.CheckBox
+    Friend WithEvents InfoLabel18 As System.Windows.Forms.Label
+    Friend WithEvents SelectionComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents InfoGroupBox03 As System.Windows.Forms.GroupBox
+    Friend WithEvents InfoLabel19 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel20 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel21 As System.Windows.Forms.Label
+    Friend WithEvents InputTextBox12 As System.Windows.Forms.TextBox
+    Friend WithEvents InputTextBox13 As System.Windows.Forms.TextBox
+    Friend WithEvents InfoLabel22 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel23 As System.Windows.Forms.Label
+    Friend WithEvents InputTextBox14 As System.Windows.Forms.TextBox
+    Friend WithEvents InputTextBox15 As System.Windows.Forms.TextBox
+    Friend WithEvents InfoLabel24 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel25 As System.Windows.Forms.Label
+    Friend WithEvents OptionCheckBox02 As System.Windows.Forms.CheckBox
+    Friend WithEvents InputTextBox16 As System.Windows.Forms.TextBox
+    Friend WithEvents InfoLabel26 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,57 @@
+Partial Class podaciDizalo_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents iyyCwrTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents lyyCwrLabel As System.Windows.Forms.Label
+    Friend WithEvents lyyCwrTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents wyyCwrLabel As System.Windows.Forms.Label
+    Friend WithEvents wyyCwrTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents groupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents deltaPermCwrTextbox As System.Windows.Forms.TextBox
+    Friend WithEvents groupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents sigmaPerm1eCwrTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents sigmaPerm1CwrTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents groupBox16 As System.Windows.Forms.GroupBox
+    Friend WithEvents bigECwrUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents bigECwrTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents bigECwrLabel As System.Windows.Forms.Label
+    Friend WithEvents rmCwrUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents rmCwrLabel As System.Windows.Forms.Label
+    Friend WithEvents rmCwrTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents a5CwrUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents a5CwrLabel As System.Windows.Forms.Label
+    Friend WithEvents a5CwrTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ixxCwrUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents ixxCwrLabel As System.Windows.Forms.Label
+    Friend WithEvents ixxCwrTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents wxxCwrUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents wxxCwrLabel As System.Windows.Forms.Label
+    Friend WithEvents wxxCwrTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents lxxCwrLabel As System.Windows.Forms.Label
+    Friend WithEvents lxxCwrTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents label337 As System.Windows.Forms.Label
+    Friend WithEvents label338 As System.Windows.Forms.Label
+    Friend WithEvents eCwrDimvodTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents q1CwrUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents q1CwrLabel As System.Windows.Forms.Label
+    Friend WithEvents q1CwrTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents aCwrUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents aCwrLabel As System.Windows.Forms.Label
+    Friend WithEvents aCwrTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents label343 As System.Windows.Forms.Label
+    Friend WithEvents label344 As System.Windows.Forms.Label
+    Friend WithEvents l3CwrDimvodTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents label345 As System.Windows.Forms.Label
+    Friend WithEvents label346 As System.Windows.Forms.Label
+    Friend WithEvents l2CwrDimvodTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents label347 As System.Windows.Forms.Label
+    Friend WithEvents label348 As System.Windows.Forms.Label
+    Friend WithEvents b3CwrDimvodTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents label349 As System.Windows.Forms.Label
+    Friend WithEvents label350 As System.Windows.Forms.Label
+    Friend WithEvents aguCwrDimvodTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents label351 As System.Windows.Forms.Label
+    Friend WithEvents label352 As System.Windows.Forms.Label
+    Friend WithEvents dCwrDimvodTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents label353 As System.Windows.Forms.Label
+End Class

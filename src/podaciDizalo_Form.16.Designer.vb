@@ -1,0 +1,51 @@
+Partial Class podaciDizalo_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ulaz3CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents y3Label As System.Windows.Forms.Label
+    Friend WithEvents y3UnitLabel As System.Windows.Forms.Label
+    Friend WithEvents y3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents x3Label As System.Windows.Forms.Label
+    Friend WithEvents x3UnitLabel As System.Windows.Forms.Label
+    Friend WithEvents x3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ulaz4Panel As System.Windows.Forms.Panel
+    Friend WithEvents ulaz4CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents y4Label As System.Windows.Forms.Label
+    Friend WithEvents y4UnitLabel As System.Windows.Forms.Label
+    Friend WithEvents y4TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents x4Label As System.Windows.Forms.Label
+    Friend WithEvents x4UnitLabel As System.Windows.Forms.Label
+    Friend WithEvents x4TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ulaz2Panel As System.Windows.Forms.Panel
+    Friend WithEvents ulaz2CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents y2Label As System.Windows.Forms.Label
+    Friend WithEvents y2UnitLabel As System.Windows.Forms.Label
+    Friend WithEvents y2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents x2Label As System.Windows.Forms.Label
+    Friend WithEvents x2UnitLabel As System.Windows.Forms.Label
+    Friend WithEvents x2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ulaz1Panel As System.Windows.Forms.Panel
+    Friend WithEvents ulaz1CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents y1Label As System.Windows.Forms.Label
+    Friend WithEvents y1UnitLabel As System.Windows.Forms.Label
+    Friend WithEvents y1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents x1Label As System.Windows.Forms.Label
+    Friend WithEvents x1UnitLabel As System.Windows.Forms.Label
+    Friend WithEvents x1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents panel7 As System.Windows.Forms.Panel
+    Friend WithEvents label382 As System.Windows.Forms.Label
+    Friend WithEvents yPCwLabel As System.Windows.Forms.Label
+    Friend WithEvents yPCwUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents xPCwLabel As System.Windows.Forms.Label
+    Friend WithEvents xPCwUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents xPCwTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents yPCwTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents nCylTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents prijenosniOmjerTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents biljeskeTabPage As System.Windows.Forms.TabPage
+    Friend WithEvents zabiljeskeCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents label2 As System.Windows.Forms.Label
+    Friend WithEvents naruciPunuVerzijuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents licencaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,639 @@
+Partial Public Class podaciDizalo_Form
+    Inherits Form
+
+    Private Sub OnNbCwValueChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        ' Accepts whole numbers from 1 to 20 only.
+        Dim parsedValue As UInteger = InputValidator.ValidateUIntControl(inputControl, 1UI, 20UI, True)
+        Dim newValue = parsedValue
+        ModelData._nbCw = newValue
+        ' The stored value changes either way, but dependent values are recalculated only while
+        ' ModelData._isMetric is set. Every handler in this form follows the same order: validate,
+        ' store, then recalculate under that test.
+        If ModelData._isMetric Then NotifyNbCw()
+
+    End Sub
+
+
+    Private Sub OnEwValueChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As UInteger = InputValidator.ValidateUIntControl(inputControl, 0UI, 5UI, True)
+        Dim newValue = parsedValue
+        ' This value is stored without any dependent recalculation.
+        ModelData._modeSetting = newValue
+
+    End Sub
+
+    Private Sub OnExValueChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 2000, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ' The first, second and third _dpCw values all feed the single NotifyDpCw recalculation.
+        ' Their upper limits differ: 2000, 300 and 200.
+        ModelData._dpCwFirst = newValue
+
+        If ModelData._isMetric Then NotifyDpCw()
+
+    End Sub
+
+    Private Sub OnEyValueChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 300, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ' Shares NotifyDpCw with the first and third values; the upper limit here is 300.
+        ModelData._dpCwSecond = newValue
+
+        If ModelData._isMetric Then NotifyDpCw()
+
+    End Sub
+
+    Private Sub OnEzValueChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 200, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ' Shares NotifyDpCw with the first and second values; the upper limit here is 200.
+        ModelData._dpCwThird = newValue
+
+        If ModelData._isMetric Then NotifyDpCw()
+
+    End Sub
+
+    Private Sub OnIzValueChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 1000, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._dCyl = newValue
+
+        If ModelData._isMetric Then NotifyDCyl()
+
+    End Sub
+
+    Private Sub OnJbValueChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 20, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._ednCyl = newValue
+        ' The drawing label is updated before the _isMetric test, so the drawing shows the new
+        ' value even when no recalculation runs. My.Forms.DrawingForm is the default instance,
+        ' created on first access if it does not exist yet. The format string comes from
+        ' StringLookup and is the same one used by every drawing label in this form.
+        My.Forms.DrawingForm.EdnCylLabel.Text = ModelData._ednCyl.ToString(StringLookup.GetString(-457088206))
+        If ModelData._isMetric Then NotifyEdnCyl()
+
+    End Sub
+
+    Private Sub OnJaValueChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        ' The upper bound of Double.MaxValue leaves only the lower bound of 0 in effect.
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0, Double.MaxValue, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._dinCyl = newValue
+
+        If ModelData._isMetric Then NotifyDinCyl()
+
+    End Sub
+
+    Private Sub OnJkValueChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 1000, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._rmCyl = newValue
+
+        If ModelData._isMetric Then NotifyRmCyl()
+
+    End Sub
+
+    Private Sub OnJlValueChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 1000, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._rp02Cyl = newValue
+
+        If ModelData._isMetric Then NotifyRp02Cyl()
+
+    End Sub
+
+    Private Sub OnJmValueChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        ' Allows values up to 1000000, a far wider range than the other cylinder inputs; _eR uses
+        ' the same limit.
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 1000000, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._eCyl = newValue
+
+        If ModelData._isMetric Then NotifyECyl()
+
+    End Sub
+
+    Private Sub OnJnValueChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._u1 = newValue
+        ' Same drawing update as for _ednCyl; it runs regardless of _isMetric.
+        My.Forms.DrawingForm.U1Label.Text = ModelData._u1.ToString(StringLookup.GetString(-457088206))
+        If ModelData._isMetric Then NotifyU1()
+
+    End Sub
+
+    Private Sub OnJoValueChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._r1 = newValue
+        My.Forms.DrawingForm.R1Label.Text = ModelData._r1.ToString(StringLookup.GetString(-457088206))
+        If ModelData._isMetric Then NotifyR1()
+
+    End Sub
+
+    Private Sub OnJpValueChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._h1 = newValue
+        My.Forms.DrawingForm.H1Label.Text = ModelData._h1.ToString(StringLookup.GetString(-457088206))
+        If ModelData._isMetric Then NotifyH1()
+
+    End Sub
+
+    Private Sub OnJqValueChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._s1 = newValue
+        My.Forms.DrawingForm.S1Label.Text = ModelData._s1.ToString(StringLookup.GetString(-457088206))
+        If ModelData._isMetric Then NotifyS1()
+
+    End Sub
+
+    Private Sub OnJrValueChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._e1 = newValue
+        My.Forms.DrawingForm.E1Label.Text = ModelData._e1.ToString(StringLookup.GetString(-457088206))
+        If ModelData._isMetric Then NotifyE1()
+
+    End Sub
+
+    Private Sub OnJyValueChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._r2 = newValue
+        My.Forms.DrawingForm.R2Label.Text = ModelData._r2.ToString(StringLookup.GetString(-457088206))
+        If ModelData._isMetric Then NotifyR2()
+
+    End Sub
+
+    Private Sub OnJzValueChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._h2 = newValue
+        My.Forms.DrawingForm.H2Label.Text = ModelData._h2.ToString(StringLookup.GetString(-457088206))
+        If ModelData._isMetric Then NotifyH2()
+
+    End Sub
+
+    Private Sub OnKaValueChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._bigR2 = newValue
+        ' Same label update pattern. The _bigR2 value is shown on its own label, separate from
+        ' _r2.
+        My.Forms.DrawingForm.BigR2Label.Text = ModelData._bigR2.ToString(StringLookup.GetString(-457088206))
+        If ModelData._isMetric Then NotifyBigR2()
+
+    End Sub
+
+    Private Sub OnKbValueChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._e2 = newValue
+        My.Forms.DrawingForm.E2Label.Text = ModelData._e2.ToString(StringLookup.GetString(-457088206))
+        If ModelData._isMetric Then NotifyE2()
+
+    End Sub
+
+    Private Sub OnKhValueChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._u3 = newValue
+        My.Forms.DrawingForm.U3Label.Text = ModelData._u3.ToString(StringLookup.GetString(-457088206))
+        If ModelData._isMetric Then NotifyU3()
+
+    End Sub
+
+    Private Sub OnKiValueChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._r3 = newValue
+        My.Forms.DrawingForm.R3Label.Text = ModelData._r3.ToString(StringLookup.GetString(-457088206))
+        If ModelData._isMetric Then NotifyR3()
+
+    End Sub
+
+    Private Sub OnKjValueChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._e3 = newValue
+        My.Forms.DrawingForm.E3Label.Text = ModelData._e3.ToString(StringLookup.GetString(-457088206))
+        If ModelData._isMetric Then NotifyE3()
+
+    End Sub
+
+    Private Sub OnKpValueChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 1000, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._rmR = newValue
+
+        If ModelData._isMetric Then NotifyRmR()
+
+    End Sub
+
+    Private Sub OnKqValueChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 1000, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._rp02R = newValue
+
+        If ModelData._isMetric Then NotifyRp02R()
+
+    End Sub
+
+    Private Sub OnKrValueChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 1000000, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._eR = newValue
+
+        If ModelData._isMetric Then NotifyER()
+
+    End Sub
+
+    Private Sub OnKsFirstChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 700, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ' Indices 0, 1 and 2 of _dKlip are written by three separate handlers. Each one calls its
+        ' own dep_d*_klip routine, so a change to one element does not trigger recalculation for
+        ' the others.
+        ModelData._dKlip(0) = newValue
+
+        If ModelData._isMetric Then dep_d1_klip()
+
+    End Sub
+
+    Private Sub OnKsSecondChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 700, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._dKlip(1) = newValue
+
+        If ModelData._isMetric Then dep_d2_klip()
+
+    End Sub
+
+    Private Sub OnKsThirdChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 700, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._dKlip(2) = newValue
+
+        If ModelData._isMetric Then dep_d3_klip()
+
+    End Sub
+
+    Private Sub OnKtFirstChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        ' The first _ednKlip element allows up to 350, while the second and third allow only up to
+        ' 20.
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 350, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._ednKlip(0) = newValue
+
+        If ModelData._isMetric Then NotifyEdn1()
+
+    End Sub
+
+    Private Sub OnKtSecondChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 20, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._ednKlip(1) = newValue
+
+        If ModelData._isMetric Then NotifyEdn2()
+
+    End Sub
+
+    Private Sub OnKtThirdChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 20, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._ednKlip(2) = newValue
+
+        If ModelData._isMetric Then NotifyEdn3()
+
+    End Sub
+
+    Private Sub OnKuFirstChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        ' Only the lower bound of 0 applies; the same holds for all three _dinKlip and _lKlip
+        ' elements.
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0, Double.MaxValue, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._dinKlip(0) = newValue
+
+        If ModelData._isMetric Then dep_din1_klip()
+
+    End Sub
+
+    Private Sub OnKuSecondChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0, Double.MaxValue, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._dinKlip(1) = newValue
+
+        If ModelData._isMetric Then dep_din2_klip()
+
+    End Sub
+
+    Private Sub OnKuThirdChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0, Double.MaxValue, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._dinKlip(2) = newValue
+
+        If ModelData._isMetric Then dep_din3_klip()
+
+    End Sub
+
+    Private Sub OnKvFirstChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0, Double.MaxValue, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._lKlip(0) = newValue
+
+        If ModelData._isMetric Then dep_l1_klip()
+
+    End Sub
+
+    Private Sub OnKvSecondChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0, Double.MaxValue, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._lKlip(1) = newValue
+
+        If ModelData._isMetric Then dep_l2_klip()
+
+    End Sub
+
+    Private Sub OnKvThirdChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0, Double.MaxValue, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._lKlip(2) = newValue
+
+        If ModelData._isMetric Then dep_l3_klip()
+
+    End Sub
+
+    Private Sub OnKwFirstChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        ' _mcKlip upper limits rise with the index: 300, 500 and 700.
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 300, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._mcKlip(0) = newValue
+
+        If ModelData._isMetric Then dep_mc1_klip()
+
+    End Sub
+
+    Private Sub OnKwSecondChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 500, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._mcKlip(1) = newValue
+
+        If ModelData._isMetric Then dep_mc2_klip()
+
+    End Sub
+
+    Private Sub OnKwThirdChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 700, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._mcKlip(2) = newValue
+
+        If ModelData._isMetric Then dep_mc3_klip()
+
+    End Sub
+
+    Private Sub OnKzValueChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 1000, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._otu = newValue
+
+        If ModelData._isMetric Then NotifyOtu()
+
+    End Sub
+
+    Private Sub OnLaValueChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 1000, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._otd = newValue
+
+        If ModelData._isMetric Then NotifyOtd()
+
+    End Sub
+
+    Private Sub OnLbValueChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        ' Only the lower bound of 0 applies here.
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0, Double.MaxValue, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._lRt = newValue
+
+        If ModelData._isMetric Then NotifyLRt()
+
+    End Sub
+
+    Private Sub OnJiValueChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        ' The lower bound here is 10, not the 0.01 used for most lengths in this form.
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 10, 2000, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._dph = newValue
+
+        If ModelData._isMetric Then NotifyDph()
+
+    End Sub
+
+    Private Sub OnDqValueChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        ' Accepts values from 0.01 to 4.
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 4, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._ae = newValue
+
+        If ModelData._isMetric Then NotifyAe()
+
+    End Sub
+
+
+    Private Sub OnDsValueChangedWithLimit(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As UInteger = InputValidator.ValidateUIntControl(inputControl, 0UI, UInteger.MaxValue, True)
+        Dim newValue = parsedValue
+        ' The parsed count is stored first and replaced with 7 in the capped branch. So when
+        ' _isMetric is set, ModelData never keeps a count above 7 after this handler returns.
+        ModelData._stationCount = newValue
+        ' The cap applies only while ModelData._isMetric is set. Otherwise any count up to
+        ' UInteger.MaxValue is kept as typed, and no recalculation runs.
+        If ModelData._stationCount > 7UI And ModelData._isMetric Then
+            Dim stationBox As TextBox = GetInputBox55()
+            ' Writes "7" back into the station box so the screen matches the stored count.
+            ' SetInputBox00 then receives the same box.
+            InputValidator.SetTextAndBackColor(stationBox, CStr(7UI))
+            SetInputBox00(stationBox)
+            ModelData._stationCount = 7UI
+            ' The shown text is demoBrojPostajaOgranicen_msg followed directly by the limit, e.g.
+            ' the message text then "7".
+            MsgBox(demoBrojPostajaOgranicen_msg & CStr(7UI))
+        Else
+            ' dep_nst runs only for counts of 7 or less. The capped branch ends after the message.
+            If ModelData._isMetric Then dep_nst()
+
+        End If
+
+    End Sub
+    Private Sub OnDtValueChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        ' The accepted range comes from ModelData._minimumCount and _maximumCount. It therefore
+        ' follows whatever those fields hold at the moment this box changes, not a fixed pair of
+        ' constants.
+        Dim parsedValue As UInteger = InputValidator.ValidateUIntControl(inputControl, ModelData._minimumCount, ModelData._maximumCount, True)
+        Dim newValue = parsedValue
+        ModelData._netc = newValue
+
+        If ModelData._isMetric Then dep_netc()
+
+    End Sub
+
+    Private Sub OnDvValueChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 20000, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._sw = newValue
+
+        If ModelData._isMetric Then NotifySw()
+
+    End Sub
+
+    Private Sub OnDwValueChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 20000, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._sd = newValue
+
+        If ModelData._isMetric Then NotifySd()
+
+    End Sub
+
+    Private Sub OnDxValueChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        ' Zero is accepted here, unlike most inputs in this form, which start at 0.01.
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0, 10000, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._pd = newValue
+
+        If ModelData._isMetric Then NotifyPd()
+
+    End Sub
+
+    Private Sub OnDzValueChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        ' The lower bound is ModelData._ich as it stands when this box changes, so _hh is checked
+        ' against whatever _ich held then. A later change to _ich does not recheck _hh.
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, ModelData._ich, 20000, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ModelData._hh = newValue
+
+        If ModelData._isMetric Then NotifyHh()
+
+    End Sub
+
+    Private Sub OnHdValueChanged2(ByVal sender As System.Object, ByVal e As EventArgs)
+
+        Dim inputControl As Control = CType(sender, Control)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0, Double.MaxValue, True, Double.MinValue)
+        Dim newValue = parsedValue
+        ' This value is also the lower bound that OnDzValueChanged2 applies to _hh.
+        ModelData._ich = newValue
+
+        If ModelData._isMetric Then NotifyIch()
+
+    End Sub
+
+End Class

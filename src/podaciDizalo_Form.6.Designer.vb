@@ -1,0 +1,56 @@
+Partial Class podaciDizalo_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents l3UnitLabel As System.Windows.Forms.Label
+    Friend WithEvents z4MmTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents z4MmLabel As System.Windows.Forms.Label
+    Friend WithEvents z4MmUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents z3MmTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents z3MmLabel As System.Windows.Forms.Label
+    Friend WithEvents z3MmUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents z2MmTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents z2MmLabel As System.Windows.Forms.Label
+    Friend WithEvents z2MmUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents z1MmTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents z1MmLabel As System.Windows.Forms.Label
+    Friend WithEvents z1MmUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents l2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents l2Label As System.Windows.Forms.Label
+    Friend WithEvents l2UnitLabel As System.Windows.Forms.Label
+    Friend WithEvents l1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents l1Label As System.Windows.Forms.Label
+    Friend WithEvents l1UnitLabel As System.Windows.Forms.Label
+    Friend WithEvents z6MmTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents z6MmLabel As System.Windows.Forms.Label
+    Friend WithEvents z6MmUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents z5MmTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents z5MmLabel As System.Windows.Forms.Label
+    Friend WithEvents z5MmUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents vrstaVodenjaProtuutegLabel As System.Windows.Forms.Label
+    Friend WithEvents vrstaVodenjaProtuutegComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents eygUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents eygTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents eygLabel As System.Windows.Forms.Label
+    Friend WithEvents polukrugliBezpodrezaRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents polukrugliSapodrezomRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents vutorSapodrezomNekaljeniRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents aeUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents aeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents aeLabel As System.Windows.Forms.Label
+    Friend WithEvents mtsTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents mtsUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents mssUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents mssLabel As System.Windows.Forms.Label
+    Friend WithEvents mtsLabel As System.Windows.Forms.Label
+    Friend WithEvents mssTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents gamaComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents betaComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents fTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents uTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents uzniceOkrecuCCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents dvostrukoOmotavanjeUtorCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents hidraulicniPogonTabPage As System.Windows.Forms.TabPage
+    Friend WithEvents groupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents nCyl2RadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents nCyl1RadioButton As System.Windows.Forms.RadioButton
+End Class

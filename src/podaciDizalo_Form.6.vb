@@ -1,0 +1,354 @@
+Partial Class podaciDizalo_Form
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' This enables the 32 car rail dimension boxes in the same order that updateDimensions_cr
+    ''' fills them.
+    ''' </summary>
+    Public Sub enableDimvod_cr()
+
+        InputValidator.ApplyEnabledState(EditBox15, True, False)
+        InputValidator.ApplyEnabledState(EditBox14, True, False)
+        InputValidator.ApplyEnabledState(EditBox13, True, False)
+        InputValidator.ApplyEnabledState(EditBox12, True, False)
+        InputValidator.ApplyEnabledState(EditBox11, True, False)
+        InputValidator.ApplyEnabledState(EditBox10, True, False)
+        InputValidator.ApplyEnabledState(TextBox22, True, False)
+        InputValidator.ApplyEnabledState(EditBox9, True, False)
+        InputValidator.ApplyEnabledState(EditBox8, True, False)
+        InputValidator.ApplyEnabledState(EditBox7, True, False)
+        InputValidator.ApplyEnabledState(EditBox6, True, False)
+        InputValidator.ApplyEnabledState(EditBox5, True, False)
+        InputValidator.ApplyEnabledState(EditBox4, True, False)
+        InputValidator.ApplyEnabledState(EditBox3, True, False)
+        InputValidator.ApplyEnabledState(EditBox2, True, False)
+        InputValidator.ApplyEnabledState(EditBox1, True, False)
+        InputValidator.ApplyEnabledState(TextBox20, True, False)
+        InputValidator.ApplyEnabledState(TextBox19, True, False)
+        InputValidator.ApplyEnabledState(TextBox18, True, False)
+        InputValidator.ApplyEnabledState(TextBox17, True, False)
+        InputValidator.ApplyEnabledState(TextBox16, True, False)
+        InputValidator.ApplyEnabledState(TextBox15, True, False)
+        InputValidator.ApplyEnabledState(TextBox14, True, False)
+        InputValidator.ApplyEnabledState(TextBox13, True, False)
+        InputValidator.ApplyEnabledState(TextBox12, True, False)
+        InputValidator.ApplyEnabledState(TextBox11, True, False)
+        InputValidator.ApplyEnabledState(TextBox3, True, False)
+        InputValidator.ApplyEnabledState(TextBox4, True, False)
+        InputValidator.ApplyEnabledState(TextBox2, True, False)
+        InputValidator.ApplyEnabledState(TextBox9, True, False)
+        InputValidator.ApplyEnabledState(TextBox10, True, False)
+        InputValidator.ApplyEnabledState(TextBox8, True, False)
+
+    End Sub
+
+
+    ''' <summary>
+    ''' This enables the 32 counterweight rail dimension boxes in the same order that
+    ''' updateDimensions_cwr fills them.
+    ''' </summary>
+    Public Sub enableDimvod_cwr()
+
+        InputValidator.ApplyEnabledState(DataTextBox14, True, False)
+        InputValidator.ApplyEnabledState(DataTextBox13, True, False)
+        InputValidator.ApplyEnabledState(DataTextBox12, True, False)
+        InputValidator.ApplyEnabledState(DataTextBox11, True, False)
+        InputValidator.ApplyEnabledState(DataTextBox10, True, False)
+        InputValidator.ApplyEnabledState(DataTextBox09, True, False)
+        InputValidator.ApplyEnabledState(TextBox32, True, False)
+        InputValidator.ApplyEnabledState(DataTextBox08, True, False)
+        InputValidator.ApplyEnabledState(DataTextBox07, True, False)
+        InputValidator.ApplyEnabledState(DataTextBox06, True, False)
+        InputValidator.ApplyEnabledState(DataTextBox05, True, False)
+        InputValidator.ApplyEnabledState(DataTextBox04, True, False)
+        InputValidator.ApplyEnabledState(DataTextBox03, True, False)
+        InputValidator.ApplyEnabledState(DataTextBox02, True, False)
+        InputValidator.ApplyEnabledState(DataTextBox01, True, False)
+        InputValidator.ApplyEnabledState(DataBox20, True, False)
+        InputValidator.ApplyEnabledState(DataBox19, True, False)
+        InputValidator.ApplyEnabledState(DataBox18, True, False)
+        InputValidator.ApplyEnabledState(DataBox17, True, False)
+        InputValidator.ApplyEnabledState(DataBox16, True, False)
+        InputValidator.ApplyEnabledState(DataBox15, True, False)
+        InputValidator.ApplyEnabledState(DataBox14, True, False)
+        InputValidator.ApplyEnabledState(DataBox13, True, False)
+        InputValidator.ApplyEnabledState(DataBox12, True, False)
+        InputValidator.ApplyEnabledState(DataBox11, True, False)
+        InputValidator.ApplyEnabledState(DataBox10, True, False)
+        InputValidator.ApplyEnabledState(DataBox2, True, False)
+        InputValidator.ApplyEnabledState(DataBox3, True, False)
+        InputValidator.ApplyEnabledState(DataBox1, True, False)
+        InputValidator.ApplyEnabledState(DataBox8, True, False)
+        InputValidator.ApplyEnabledState(DataBox9, True, False)
+        InputValidator.ApplyEnabledState(DataBox7, True, False)
+
+    End Sub
+
+    Public Sub updateDimensions_cr(vrstaVodilice As Integer, tipVodilice As Integer)
+
+        ' While OptionTwo is checked the boxes are left untouched, so values typed by hand are not
+        ' overwritten by catalogue data.
+        If OptionTwo.Checked = True Then
+            Exit Sub
+        End If
+
+        ' A negative index, such as -1 when nothing is selected, falls back to the first catalogue
+        ' entry. There is no upper bound check, so the index must still be within the chosen
+        ' catalogue.
+        If tipVodilice < 0 Then
+            tipVodilice = 0
+        End If
+
+
+        ' Any rail kind other than 1 reads catalogue 0, so an unexpected value loads a real entry
+        ' instead of failing.
+        If vrstaVodilice = 0 Then
+            ' The entry goes into the form field vod rather than a local, so the last rail loaded
+            ' stays on the form after this returns.
+            vod = My.Application.vodiliceVrsta0(tipVodilice)
+        ElseIf vrstaVodilice = 1 Then
+            vod = My.Application.vodiliceVrsta1(tipVodilice)
+        Else
+            vod = My.Application.vodiliceVrsta0(tipVodilice)
+        End If
+
+        ' The box order here matches enableDimvod_cr, and dimenzija01 to dimenzija32 map one to
+        ' one onto those 32 boxes. If a box is added or moved, both lists must change together.
+        EditBox15.Text = vod.dimenzija01.ToString(X1)
+        EditBox14.Text = vod.dimenzija02.ToString(X1)
+        EditBox13.Text = vod.dimenzija03.ToString(X1)
+        EditBox12.Text = vod.dimenzija04.ToString(X1)
+        EditBox11.Text = vod.dimenzija05.ToString(X1)
+        EditBox10.Text = vod.dimenzija06.ToString(X1)
+        TextBox22.Text = vod.dimenzija07.ToString(X1)
+        EditBox9.Text = vod.dimenzija08.ToString(X1)
+        EditBox8.Text = vod.dimenzija09.ToString(X1)
+        EditBox7.Text = vod.dimenzija10.ToString(X1)
+        EditBox6.Text = vod.dimenzija11.ToString(X1)
+
+        EditBox5.Text = vod.dimenzija12.ToString(X1)
+        EditBox4.Text = vod.dimenzija13.ToString(X1)
+        EditBox3.Text = vod.dimenzija14.ToString(X1)
+        EditBox2.Text = vod.dimenzija15.ToString(X1)
+        EditBox1.Text = vod.dimenzija16.ToString(X1)
+        TextBox20.Text = vod.dimenzija17.ToString(X1)
+        TextBox19.Text = vod.dimenzija18.ToString(X1)
+        TextBox18.Text = vod.dimenzija19.ToString(X1)
+        TextBox17.Text = vod.dimenzija20.ToString(X1)
+        TextBox16.Text = vod.dimenzija21.ToString(X1)
+        TextBox15.Text = vod.dimenzija22.ToString(X1)
+        TextBox14.Text = vod.dimenzija23.ToString(X1)
+        TextBox13.Text = vod.dimenzija24.ToString(X1)
+        TextBox12.Text = vod.dimenzija25.ToString(X1)
+        TextBox11.Text = vod.dimenzija26.ToString(X1)
+        TextBox3.Text = vod.dimenzija27.ToString(X1)
+        TextBox4.Text = vod.dimenzija28.ToString(X1)
+        TextBox2.Text = vod.dimenzija29.ToString(X1)
+        TextBox9.Text = vod.dimenzija30.ToString(X1)
+        TextBox10.Text = vod.dimenzija31.ToString(X1)
+        TextBox8.Text = vod.dimenzija32.ToString(X1)
+
+    End Sub
+
+    ''' <summary>
+    ''' This mirrors updateDimensions_cr for the counterweight rail. OptionFour is the guard, vod_n
+    ''' holds the entry, and the same field-to-box order applies.
+    ''' </summary>
+    Public Sub updateDimensions_cwr(vrstaVodilice As Integer, tipVodilice As Integer)
+
+        If OptionFour.Checked = True Then
+            Exit Sub
+        End If
+
+        If tipVodilice < 0 Then
+            tipVodilice = 0
+        End If
+
+        If vrstaVodilice = 0 Then
+            vod_n = My.Application.vodiliceVrsta0(tipVodilice)
+        ElseIf vrstaVodilice = 1 Then
+            vod_n = My.Application.vodiliceVrsta1(tipVodilice)
+        Else
+            vod_n = My.Application.vodiliceVrsta0(tipVodilice)
+        End If
+
+        DataTextBox14.Text = vod_n.dimenzija01.ToString(X1)
+        DataTextBox13.Text = vod_n.dimenzija02.ToString(X1)
+        DataTextBox12.Text = vod_n.dimenzija03.ToString(X1)
+        DataTextBox11.Text = vod_n.dimenzija04.ToString(X1)
+        DataTextBox10.Text = vod_n.dimenzija05.ToString(X1)
+        DataTextBox09.Text = vod_n.dimenzija06.ToString(X1)
+        TextBox32.Text = vod_n.dimenzija07.ToString(X1)
+        DataTextBox08.Text = vod_n.dimenzija08.ToString(X1)
+        DataTextBox07.Text = vod_n.dimenzija09.ToString(X1)
+        DataTextBox06.Text = vod_n.dimenzija10.ToString(X1)
+        DataTextBox05.Text = vod_n.dimenzija11.ToString(X1)
+        DataTextBox04.Text = vod_n.dimenzija12.ToString(X1)
+        DataTextBox03.Text = vod_n.dimenzija13.ToString(X1)
+        DataTextBox02.Text = vod_n.dimenzija14.ToString(X1)
+        DataTextBox01.Text = vod_n.dimenzija15.ToString(X1)
+        DataBox20.Text = vod_n.dimenzija16.ToString(X1)
+        DataBox19.Text = vod_n.dimenzija17.ToString(X1)
+        DataBox18.Text = vod_n.dimenzija18.ToString(X1)
+        DataBox17.Text = vod_n.dimenzija19.ToString(X1)
+        DataBox16.Text = vod_n.dimenzija20.ToString(X1)
+        DataBox15.Text = vod_n.dimenzija21.ToString(X1)
+        DataBox14.Text = vod_n.dimenzija22.ToString(X1)
+        DataBox13.Text = vod_n.dimenzija23.ToString(X1)
+        DataBox12.Text = vod_n.dimenzija24.ToString(X1)
+        DataBox11.Text = vod_n.dimenzija25.ToString(X1)
+        DataBox10.Text = vod_n.dimenzija26.ToString(X1)
+        DataBox2.Text = vod_n.dimenzija27.ToString(X1)
+        DataBox3.Text = vod_n.dimenzija28.ToString(X1)
+        DataBox1.Text = vod_n.dimenzija29.ToString(X1)
+        DataBox8.Text = vod_n.dimenzija30.ToString(X1)
+        DataBox9.Text = vod_n.dimenzija31.ToString(X1)
+        DataBox7.Text = vod_n.dimenzija32.ToString(X1)
+
+    End Sub
+
+    Public Sub postaviBotune()
+
+        ' Any index other than 0 enables the button, including -1 when nothing is selected.
+        If OptionCombo28.SelectedIndex <> 0 Then
+            FirstButton.Enabled = True
+        Else
+            FirstButton.Enabled = False
+        End If
+
+    End Sub
+
+
+    ''' <summary>
+    ''' The two branches mirror each other. A "-" appended to a Tag in one branch is stripped in the
+    ''' other. Index 1 marks Fcwr, Fbcw, Fmch and the SileProtuuteg group and clears Fcyr, and every
+    ''' other index does the reverse.
+    ''' </summary>
+    Public Sub postaviSlike_opterecenjeGradevina()
+
+        If OptionCombo28.SelectedIndex = 1 Then
+
+            With opterecenjaGradevina_Form
+
+                .FcwrPictureBox.Image = ImageResources.BitmapResource51
+                .FbcwPictureBox.Image = ImageResources.BitmapResource43
+                .FmchPictureBox.Image = ImageResources.BitmapResource47
+                .FcyrPictureBox.Image = ImageResources.BitmapResource46
+
+                ' These appends call Tag.ToString without a null check, so each Tag must already
+                ' be set. Running the branch twice appends a second "-". Replace in the other
+                ' branch removes all of them at once.
+                .FcwrPictureBox.Tag = .FcwrPictureBox.Tag.ToString & "-"
+                .FbcwPictureBox.Tag = .FbcwPictureBox.Tag.ToString & "-"
+                .FmchPictureBox.Tag = .FmchPictureBox.Tag.ToString & "-"
+                .SileProtuutegGroupBox.Tag = .SileProtuutegGroupBox.Tag.ToString & "-"
+
+                ' Only tags that may be Nothing are guarded before stripping. Replace removes
+                ' every "-" in the tag, not only a trailing one.
+                If .FcyrPictureBox.Tag IsNot Nothing Then
+                    .FcyrPictureBox.Tag = .FcyrPictureBox.Tag.ToString.Replace("-", String.Empty)
+                End If
+            End With
+
+        Else
+
+            With opterecenjaGradevina_Form
+
+                .FcwrPictureBox.Image = ImageResources.BitmapResource52
+                .FbcwPictureBox.Image = ImageResources.BitmapResource44
+
+                ' The text is compared with both language versions, so the match holds in either
+                ' UI language. uVoznomOknuNaVodilicama_msg must be assigned before this branch
+                ' runs, or reading item_en fails.
+                If ComboBox16.Text = uVoznomOknuNaVodilicama_msg.item_en Or ComboBox16.Text = uVoznomOknuNaVodilicama_msg.item_hr Then
+                    .FmchPictureBox.Image = ImageResources.BitmapResource47
+                    .FmchPictureBox.Tag = .FmchPictureBox.Tag.ToString & "-"
+                    ' FmchTextBox is marked or cleared only in this branch. Index 1 leaves its Tag
+                    ' as it was.
+                    .FmchTextBox.Tag = .FmchTextBox.Tag.ToString & "-"
+                Else
+                    .FmchPictureBox.Image = ImageResources.BitmapResource48
+                    If .FmchPictureBox.Tag IsNot Nothing Then .FmchPictureBox.Tag = .FmchPictureBox.Tag.ToString.Replace("-", String.Empty)
+                    If .FmchTextBox.Tag IsNot Nothing Then .FmchTextBox.Tag = .FmchTextBox.Tag.ToString.Replace("-", String.Empty)
+                End If
+
+                .FcyrPictureBox.Image = ImageResources.BitmapResource45
+                If .FcwrPictureBox.Tag IsNot Nothing Then
+                    .FcwrPictureBox.Tag = .FcwrPictureBox.Tag.ToString.Replace("-", String.Empty)
+                End If
+                If .FbcwPictureBox.Tag IsNot Nothing Then
+                    .FbcwPictureBox.Tag = .FbcwPictureBox.Tag.ToString.Replace("-", String.Empty)
+                End If
+                .FcyrPictureBox.Tag = .FcyrPictureBox.Tag.ToString & "-"
+                If .SileProtuutegGroupBox.Tag IsNot Nothing Then
+                    .SileProtuutegGroupBox.Tag = .SileProtuutegGroupBox.Tag.ToString.Replace("-", String.Empty)
+                End If
+            End With
+
+        End If
+
+    End Sub
+
+    Public Sub postaviSlikeUtora()
+
+        ' The checks run in priority order: RadioButton19, then OptionButton01, RadioButton18,
+        ' OptionButton02 and OptionButton03. The first checked one decides the image. If none is
+        ' checked, the previous image stays.
+        If RadioButton19.Checked Then
+
+            pb_utoriOkvira.Image = ImageResources.BitmapResource98
+
+        Else
+
+            If OptionButton01.Checked = True Then
+
+                pb_utoriOkvira.Image = ImageResources.BitmapResource97
+
+            Else
+
+                If RadioButton18.Checked = True Then
+
+                    pb_utoriOkvira.Image = ImageResources.BitmapResource109
+                ElseIf OptionButton02.Checked = True Then
+
+                    pb_utoriOkvira.Image = ImageResources.BitmapResource110
+
+                ElseIf OptionButton03.Checked = True Then
+
+                    pb_utoriOkvira.Image = ImageResources.BitmapResource111
+
+                End If
+
+            End If
+
+        End If
+
+
+    End Sub
+
+    Public Sub postaviSlike_bazaCyl()
+
+
+        ' RadioButton3 wins over RadioButton2, which wins over RadioButton1. With none checked,
+        ' PictureBox1 keeps its current image.
+        If RadioButton3.Checked = True Then
+            PictureBox1.Image = ImageResources.BitmapResource99
+        Else
+            If RadioButton2.Checked = True Then
+
+                PictureBox1.Image = ImageResources.BitmapResource100
+            Else
+
+                If RadioButton1.Checked = True Then
+                    PictureBox1.Image = ImageResources.BitmapResource119
+
+                End If
+
+            End If
+
+        End If
+
+    End Sub
+
+
+End Class
