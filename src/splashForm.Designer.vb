@@ -32,7 +32,7 @@ Partial Class splashForm
         Me.PictureBox1.BackColor = System.Drawing.Color.Transparent
         Me.PictureBox1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.PictureBox1.ErrorImage = Nothing
-        Me.PictureBox1.Image = Global.ImageResources.BitmapResource104
+        Me.PictureBox1.Image = Global.Raldevan.ImageResources.BitmapResource104
         Me.PictureBox1.InitialImage = Nothing
         Me.PictureBox1.Location = New System.Drawing.Point(43, 33)
         Me.PictureBox1.Name = "PictureBox1"

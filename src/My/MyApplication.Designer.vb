@@ -9,7 +9,9 @@ Namespace My
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Public Sub New()
             MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
-            Me.IsSingleInstance = true
+            ' Under Mono the single-instance pipe makes starts under X fail at random, so a second
+            ' start is refused only on .NET Framework.
+            Me.IsSingleInstance = Global.System.Type.GetType("Mono.Runtime") Is Nothing
             Me.EnableVisualStyles = true
             Me.SaveMySettingsOnExit = true
             Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterAllFormsClose
