@@ -3,6 +3,8 @@ Imports System.Windows.Forms
 Partial Public Class izracunVodilice_Form
     Inherits System.Windows.Forms.Form
 
+    ' Lines 6 to 23 repeat fields of izracunVodilice_Form.vb (see README): out of the build.
+#If False Then
     Friend WithEvents label19 As System.Windows.Forms.Label
     Friend WithEvents label20 As System.Windows.Forms.Label
     Friend WithEvents deltaPermSc2CwrTextBox As System.Windows.Forms.TextBox
@@ -21,6 +23,7 @@ Partial Public Class izracunVodilice_Form
     Friend WithEvents omegaRCwrTextBox As System.Windows.Forms.TextBox
     Friend WithEvents omegaRCwrLabel As System.Windows.Forms.Label
     Friend WithEvents lambdaCwrLabel As System.Windows.Forms.Label
+#End If
 
     ''' <summary>
     ''' CS_NOCLOSE disables the window's Close command, so the title bar cannot close the form. The
