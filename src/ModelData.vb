@@ -14,17 +14,21 @@ Module ModelData
     Public _value3 As Double
     Public _value4 As Double
     Public _value5 As Double
+    Public dp As Double
+    Public dq As Double
     ''' <summary>
     ''' UInteger holds no negative value, so a subtraction that would drop a count below zero never
     ''' yields a negative result.
     ''' </summary>
-    Public _count1 As UInteger
-    Public _count2 As UInteger
-    Public _value6 As Double
-    Public _value7 As Double
-    Public _value8 As Double
-    Public _value9 As Double
-    Public _value10 As Double
+    Public _stationCount As UInteger
+    Public Nt_kor As UInteger
+    Public Ntp As UInteger
+    Public Nt As UInteger
+    Public du As Double
+    Public dv As Double
+    Public dw As Double
+    Public dx As Double
+    Public dz As Double
     ''' <summary>
     ''' Public field, not Const, so any code may change this starting value at run time. The same
     ''' holds for the other preset limits below.
@@ -47,88 +51,101 @@ Module ModelData
     Public _count13 As UInteger
     Public _value14 As Double
     Public _value15 As Double
-    Public _count14 As UInteger
-    Public _value16 As Double
-    Public _value17 As Double
-    Public _value18 As Double
-    Public _count15 As UInteger
-    Public _value19 As Double
-    Public _value20 As Double
-    Public _value21 As Double
-    Public _count16 As UInteger
-    Public _value22 As Double
-    Public _value23 As Double
-    Public _value24 As Double
-    Public _count17 As UInteger
-    Public _value25 As Double
-    Public _value26 As Double
-    Public _value27 As Double
-    Public _count18 As UInteger
-    Public _value28 As Double
-    Public _value29 As Double
-    Public _value30 As Double
+    Public es As UInteger
+    Public et As Double
+    Public eu As Double
+    Public ev As Double
+    Public Count04 As UInteger
+    Public ex As Double
+    Public ey As Double
+    Public ez As Double
+    Public fa As UInteger
+    Public fb As Double
+    Public fc As Double
+    Public fd As Double
+    Public fe As UInteger
+    Public ff As Double
+    Public fg As Double
+    Public fh As Double
+    Public fi As UInteger
+    Public fj As Double
+    Public fk As Double
+    Public fl As Double
+    Public EgValue As UInteger
+    Public EiValue As UInteger
     Public _value31 As Double
     Public _value32 As Double
     Public _value33 As Double
     Public _value34 As Double
     Public _value35 As Double
-    Public _value36 As Double
+    Public _fp As Double
     Public _value37 As Double
-    Public _value38 As Double
+    Public _lCr As Double
     ''' <summary>
     ''' The starting value 0.01 is the smallest positive preset here. 20000 on the next line is four
     ''' orders of magnitude larger.
     ''' </summary>
     Public _minimumRatio As Double = 0.01
     Public _maximumLoad As Double = 20000
-    Public _count19 As UInteger
-    Public _value39 As Double
+    Public _nCr As UInteger
+    Public _lCrt As UInteger
     ''' <summary>
     ''' LoadRecord is a Structure, so reading this field into a local gives a copy. Change the
-    ''' shared record by writing through _record1 itself.
+    ''' shared record by writing through SecondaryLoad itself.
     ''' </summary>
-    Public _record1 As LoadRecord
+    Public SecondaryLoad As LoadRecord
     Public _value40 As Double
-    Public _value41 As Double
-    Public _value42 As Double
+    Public ga As UInteger
+    Public FrB As Double
     Public _minimumSpeed As Double = 0.01
     Public _maximumSpeed As Double = 20000
-    Public _count20 As UInteger
-    Public _value43 As Double
-    Public _value44 As Double
+    Public _nCwr As UInteger
+    Public _lCwrt As UInteger
+    Public GgValue As Double
     ''' <summary>
-    ''' Copy semantics as for _record1 apply here too.
+    ''' Copy semantics as for SecondaryLoad apply here too.
     ''' </summary>
-    Public _record2 As LoadRecord
+    Public PrimaryLoad As LoadRecord
     Public _value45 As Double
-    Public _value46 As Double
-    Public _count21 As UInteger
-    Public _value47 As Double
-    Public _value48 As Double
-    Public _value49 As Double
+    Public gj As UInteger
+    Public GkValue As UInteger
+    Public GlValue As Double
+    Public gm As Double
+    Public GnValue As Double
     Public _value50 As Double
     Public _value51 As Double
     Public _value52 As Double
     Public _value53 As Double
     Public _value54 As Double
     Public _value55 As Double
-    Public _value56 As Double
-    Public _value57 As Double
-    Public _value58 As Double
-    Public _value59 As Double
-    Public _value60 As Double
-    Public _value61 As Double
-    Public _value62 As Double
-    Public _value63 As Double
+    Public DistanceMm4 As Double
+    Public DistanceMm3 As Double
+    Public DistanceMm2 As Double
+    Public DistanceMm1 As Double
+    Public DistanceMm5 As Double
+    Public DistanceMm6 As Double
+    ''' <summary>
+    ''' Z1 to Z6 in metres (DistanceMm4, 3, 2, 1, 5 and 6 divided by 1000), and l1, l2 and l3 at
+    ''' indexes 0 to 2 of GroupValuesA.
+    ''' </summary>
+    Public Z1 As Double
+    Public Z2 As Double
+    Public Z3 As Double
+    Public Z4 As Double
+    Public Z5 As Double
+    Public Z6 As Double
+    Public GroupValuesA(2) As Double
+    Public HaValue As Double
+    Public HbValue As Double
     Public _value64 As Double
-    Public _value65 As Double
-    Public _value66 As Double
-    Public _value67 As Double
+    Public hd As Double
+    Public HeValue As Double
+    Public C_cL As Double
     ''' <summary>
     ''' (3) is the upper bound, so each of these arrays holds four values, indexes 0 to 3.
     ''' </summary>
-    Public _table1(3) As Double
-    Public _table2(3) As Double
+    Public HgValues(3) As Double
+    Public HhValues(3) As Double
     Public _table3(3) As Double
     Public _value68 As Double
     Public _value69 As Double
@@ -137,19 +154,27 @@ Module ModelData
     Public _value72 As Double
     Public _value73 As Double
     Public _value74 As Double
-    Public _value75 As Double
-    Public _value76 As Double
-    Public _table4(3) As Double
-    Public _value77 As Double
-    Public _count22 As UInteger
-    Public _value78 As Double
-    Public _value79 As Double
-    Public _value80 As Double
-    Public _value81 As Double
-    Public _value82 As Double
-    Public _value83 As Double
-    Public _value84 As Double
-    Public _value85 As Double
+    ''' <summary>
+    ''' hm to hp belong among _value68 to _value74, but which field holds which cannot be told, so
+    ''' they are declared here.
+    ''' </summary>
+    Public hm As Double
+    Public hn As Double
+    Public ho As Double
+    Public hp As Double
+    Public HrValue As Double
+    Public HsValue As Double
+    Public HtValues(3) As Double
+    Public HuValue As Double
+    Public hv As UInteger
+    Public hw As Double
+    Public hx As Double
+    Public hy As Double
+    Public hz As Double
+    Public IaValue As Double
+    Public IbValue As Double
+    Public IcValue As Double
+    Public IdValue As Double
     Public _value86 As Double
     Public _value87 As Double
     Public _value88 As Double
@@ -194,22 +219,60 @@ Module ModelData
     Public _value126 As Double
     Public _value127 As Double
     Public _value128 As Double
-    Public _value129 As Double
-    Public _value130 As Double
-    Public _value131 As Double
     ''' <summary>
-    ''' Four values each, indexes 0 to 3, like the tables above.
+    ''' The values from ig to kj lie among _value86 to _value128, but not at places that can be told
+    ''' apart, so they are declared here. Beta and Gamma are the rope angles in radians.
     ''' </summary>
-    Public _table5(3) As Double
-    Public _table6(3) As Double
-    Public _table7(3) As Double
-    Public _table8(3) As Double
-    Public _table9(3) As Double
+    Public ig As Double
+    Public ih As Double
+    Public ii As Double
+    Public ij As Double
+    Public ik As Double
+    Public im As Double
+    Public io As Double
+    Public ip As Double
+    Public iq As Double
+    Public ir As Double
+    Public iy As Double
+    Public iz As Double
+    Public ja As Double
+    Public jb As Double
+    Public jf As Double
+    Public jg As Double
+    Public ji As Double
+    Public jk As Double
+    Public jl As Double
+    Public jm As Double
+    Public jn As Double
+    Public jo As Double
+    Public jp As Double
+    Public jq As Double
+    Public jr As Double
+    Public jy As Double
+    Public jz As Double
+    Public ka As Double
+    Public kb As Double
+    Public kh As Double
+    Public ki As Double
+    Public kj As Double
+    Public Beta As Double
+    Public Gamma As Double
+    Public kp As Double
+    Public kq As Double
+    Public kr As Double
+    ''' <summary>
+    ''' ks to kw hold the three ram stages, indexes 0 to 2; _table10 and _table11 hold four values.
+    ''' </summary>
+    Public ks(2) As Double
+    Public kt(2) As Double
+    Public ku(2) As Double
+    Public kv(2) As Double
+    Public kw(2) As Double
     Public _table10(3) As Double
     Public _table11(3) As Double
-    Public _value132 As Double
-    Public _value133 As Double
-    Public _value134 As Double
+    Public kz As Double
+    Public la As Double
+    Public lb As Double
     Public _value135 As Double
     Public _value136 As Double
     Public _value137 As Double
@@ -245,6 +308,28 @@ Module ModelData
     Public _value167 As Double
     Public _value168 As Double
     Public _value169 As Double
+    ''' <summary>
+    ''' The values from lr to mv lie among _value135 to _value169, but not at places that can be told
+    ''' apart, so they are declared here. mm and mr are the smallest radii of gyration (imin) of the
+    ''' car and counterweight rail; lambda and omega are the rails' slenderness and buckling factor.
+    ''' </summary>
+    Public LrValue As Double
+    Public ls As Double
+    Public lt As Double
+    Public LuValue As Double
+    Public LvValue As Double
+    Public LzValue As Double
+    Public MaValue As Double
+    Public mm As Double
+    Public _lambdaCr As Double
+    Public _omegaRCr As Double
+    Public SigmaPerm1Cr As Double
+    Public SigmaPerm1eCr As Double
+    Public mr As Double
+    Public _lambdaCwr As Double
+    Public _omegaRCwr As Double
+    Public SigmaPerm1Cwr As Double
+    Public MvValue As Double
     ''' <summary>
     ''' Each table in this run is paired in order with a single Double declared after it. Every
     ''' table holds four values.
@@ -404,6 +489,24 @@ Module ModelData
     ''' </summary>
     Public _speedSteps() As Double = {0.2, 0.5, 1.5, 3, 6}
     Public _pressureSteps() As Double = {0.3, 1, 2, 4.5}
+    ''' <summary>
+    ''' Energy efficiency (energetskaUcinkovitost_Form): trips a year, working days a year, standby
+    ''' power, reference trip energy and running hours a day, as entered.
+    ''' </summary>
+    Public n_proc As Double
+    Public nwd As Double
+    Public Pstb As Double
+    Public Eref As Double
+    Public tw As Double
+    ''' <summary>
+    ''' Reference year for the usage categories: g_dani days, and one trip every g_h / 2000 seconds of
+    ''' running (14.4 s, 250 trips per running hour), so that 7200 * g_dani / (g_h / 1000) trips a year
+    ''' belong to each running hour a day. d_sati is that number, so n_proc may reach d_sati * 24, a
+    ''' lift running all day.
+    ''' </summary>
+    Public g_dani As Double = 365
+    Public g_h As Double = 28800
+    Public d_sati As Double = 91250
     Public _value273 As Double
     Public _value274 As Double
     Public _value275 As Double
@@ -452,8 +555,8 @@ Module ModelData
     Public _value318 As Double
     Public _value319 As Double
     Public _value320 As Double
-    Public _value321 As Double
-    Public _value322 As Double
+    Public uk As Double
+    Public ul As Double
     ''' <summary>
     ''' Seven entries each, indexes 0 to 6, as are the six tables after it.
     ''' </summary>
@@ -473,10 +576,10 @@ Module ModelData
     ''' <summary>
     ''' These four start as all zeros and have the same length of seven as the tables above.
     ''' </summary>
-    Public _table48() As Double = {0, 0, 0, 0, 0, 0, 0}
-    Public _table49() As Double = {0, 0, 0, 0, 0, 0, 0}
-    Public _table50() As Double = {0, 0, 0, 0, 0, 0, 0}
-    Public _table51() As Double = {0, 0, 0, 0, 0, 0, 0}
+    Public _lowerBoundTableNeq() As Double = {0, 0, 0, 0, 0, 0, 0}
+    Public _upperBoundTableNeq() As Double = {0, 0, 0, 0, 0, 0, 0}
+    Public _limitTableNeq() As Double = {0, 0, 0, 0, 0, 0, 0}
+    Public _ratioTableNeq() As Double = {0, 0, 0, 0, 0, 0, 0}
     Public _value323 As Double
     Public _value324 As Double
     Public _value325 As Double
@@ -484,20 +587,74 @@ Module ModelData
     Public _value327 As Double
     Public _value328 As Double
     Public _value329 As Double
-    Public _value330 As Double
+    Public vb As Double
     Public _value331 As Double
     Public _value332 As Double
     Public _value333 As Double
     Public _value334 As Double
     Public _value335 As Double
     Public _value336 As Double
-    Public _value337 As Double
+    Public vi As Double
     Public _value338 As Double
     Public _value339 As Double
     Public _value340 As Double
     Public _value341 As Double
-    Public _count24 As UInteger
-    Public _count25 As UInteger
+    Public vn As UInteger
+    Public vo As UInteger
+    ''' <summary>
+    ''' Values that procitajPolja and the other readers store under no other known name.
+    ''' </summary>
+    Public CategoryValue As UInteger
+    Public Count01 As UInteger
+    Public Count06 As UInteger
+    Public Count10 As UInteger
+    Public Count18 As UInteger
+    Public GuideCount As UInteger
+    Public _dr As UInteger
+    Public Measure01 As Double
+    Public Measure04 As Double
+    Public Measure08 As Double
+    Public Measure20 As Double
+    Public Measure21 As Double
+    Public Measure22 As Double
+    Public Measure23 As Double
+    Public Measure24 As Double
+    Public Measure27 As Double
+    Public Measure28 As Double
+    Public Measure29 As Double
+    Public Measure37 As Double
+    Public Measure39 As Double
+    Public Measure43 As Double
+    Public Measure44 As Double
+    Public Measure55 As Double
+    Public Measure60 As Double
+    Public Measure61 As Double
+    Public Measure66 As Double
+    Public Measure71 As Double
+    Public Measure88 As Double
+    Public Measure89 As Double
+    Public Measure102 As Double
+    Public Measure108 As Double
+    Public Measure109 As Double
+    Public Measurement1 As Double
+    Public Measurement2 As Double
+    Public Measurement3 As Double
+    Public Measurement4 As Double
+    Public Measurement5 As Double
+    Public Measurement6 As Double
+    Public Measurement7 As Double
+    Public Measurement8 As Double
+    Public Measurement9 As Double
+    Public Measurement10 As Double
+    Public Measurement11 As Double
+    Public Measurement12 As Double
+    Public RopingRatio As Double
+    Public IndirectFlag As Double
+    Public AuMaximum As Double
+    ''' <summary>
+    ''' The largest suspension factor the demo version accepts (2:1).
+    ''' </summary>
+    Public DemoMaxFactor As Double = 2
 
     ''' <summary>
     ''' Takes no arguments and returns nothing, so a callback of this type can only pass results
@@ -518,43 +675,448 @@ Module ModelData
 
     ''' <summary>
     ''' Value type with two strings and 32 Doubles, copied whole on every assignment or ByVal pass.
-    ''' Its _value1 to _value32 are its own fields and do not refer to the module fields of the same
-    ''' name.
+    ''' Its Value01 to Value32 are the guide-rail profile's dimensions, section values and material
+    ''' figures, in the order of the rail catalogue (modeldata-names.md).
     ''' </summary>
     Public Structure LoadRecord
         Public _recordName As String
         Public _recordUnit As String
-        Public _value1 As Double
-        Public _value2 As Double
-        Public _value3 As Double
-        Public _value4 As Double
-        Public _value5 As Double
-        Public _value6 As Double
-        Public _value7 As Double
-        Public _value8 As Double
-        Public _value9 As Double
-        Public _value10 As Double
-        Public _value11 As Double
-        Public _value12 As Double
-        Public _value13 As Double
-        Public _value14 As Double
-        Public _value15 As Double
-        Public _value16 As Double
-        Public _value17 As Double
-        Public _value18 As Double
-        Public _value19 As Double
-        Public _value20 As Double
-        Public _value21 As Double
-        Public _value22 As Double
-        Public _value23 As Double
-        Public _value24 As Double
-        Public _value25 As Double
-        Public _value26 As Double
-        Public _value27 As Double
-        Public _value28 As Double
-        Public _value29 As Double
-        Public _value30 As Double
-        Public _value31 As Double
-        Public _value32 As Double
+        Public Value01 As Double
+        Public Value02 As Double
+        Public Value03 As Double
+        Public Value04 As Double
+        Public Value05 As Double
+        Public Value06 As Double
+        Public Value07 As Double
+        Public Value08 As Double
+        Public Value09 As Double
+        Public Value10 As Double
+        Public Value11 As Double
+        Public Value12 As Double
+        Public Value13 As Double
+        Public Value14 As Double
+        Public Value15 As Double
+        Public Value16 As Double
+        Public Value17 As Double
+        Public Value18 As Double
+        Public Value19 As Double
+        Public Value20 As Double
+        Public Value21 As Double
+        Public Value22 As Double
+        Public Value23 As Double
+        Public Value24 As Double
+        Public Value25 As Double
+        Public Value26 As Double
+        Public Value27 As Double
+        Public Value28 As Double
+        Public Value29 As Double
+        Public Value30 As Double
+        Public Value31 As Double
+        Public Value32 As Double
+
+        ''' <summary>
+        ''' A rail catalogue entry: the profile's name and its 32 values in field order.
+        ''' </summary>
+        Public Sub New(ByVal naziv As String, ByVal ParamArray vrijednosti() As Double)
+            _recordName = naziv
+            Value01 = vrijednosti(0)
+            Value02 = vrijednosti(1)
+            Value03 = vrijednosti(2)
+            Value04 = vrijednosti(3)
+            Value05 = vrijednosti(4)
+            Value06 = vrijednosti(5)
+            Value07 = vrijednosti(6)
+            Value08 = vrijednosti(7)
+            Value09 = vrijednosti(8)
+            Value10 = vrijednosti(9)
+            Value11 = vrijednosti(10)
+            Value12 = vrijednosti(11)
+            Value13 = vrijednosti(12)
+            Value14 = vrijednosti(13)
+            Value15 = vrijednosti(14)
+            Value16 = vrijednosti(15)
+            Value17 = vrijednosti(16)
+            Value18 = vrijednosti(17)
+            Value19 = vrijednosti(18)
+            Value20 = vrijednosti(19)
+            Value21 = vrijednosti(20)
+            Value22 = vrijednosti(21)
+            Value23 = vrijednosti(22)
+            Value24 = vrijednosti(23)
+            Value25 = vrijednosti(24)
+            Value26 = vrijednosti(25)
+            Value27 = vrijednosti(26)
+            Value28 = vrijednosti(27)
+            Value29 = vrijednosti(28)
+            Value30 = vrijednosti(29)
+            Value31 = vrijednosti(30)
+            Value32 = vrijednosti(31)
+        End Sub
     End Structure
+
+    ''' <summary>
+    ''' Callbacks waiting to run, in the order they were queued; each one at most once.
+    ''' </summary>
+    Private ReadOnly _pendingCalculations As New List(Of CalculationCallback)
+    Private _runsWhenIdle As Boolean
+
+    ''' <summary>
+    ''' Queues a dependent calculation. It runs once the user's action has been handled, when the
+    ''' program next goes idle, in the order of queueing; a callback already waiting is not queued
+    ''' again.
+    ''' </summary>
+    Public Sub Recalculate(ByVal callback As CalculationCallback)
+        If Not _pendingCalculations.Contains(callback) Then
+            _pendingCalculations.Add(callback)
+        End If
+        If Not _runsWhenIdle Then
+            _runsWhenIdle = True
+            AddHandler Application.Idle, AddressOf RunWhenIdle
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Runs every queued calculation now, in order, including any that they queue in turn, so that
+    ''' nothing queued earlier runs later on changed values.
+    ''' </summary>
+    Public Sub Recalculate()
+        Do While _pendingCalculations.Count > 0
+            Dim callback As CalculationCallback = _pendingCalculations(0)
+            _pendingCalculations.RemoveAt(0)
+            callback()
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' Marks a calculation to run at the end of the current change: the same queue as Recalculate.
+    ''' </summary>
+    Public Sub oznaciDoKraja(ByVal callback As CalculationCallback)
+        Recalculate(callback)
+    End Sub
+
+    ''' <summary>
+    ''' Runs a calculation at once.
+    ''' </summary>
+    Public Sub RunCalculation(ByVal callback As CalculationCallback)
+        callback()
+    End Sub
+
+    ''' <summary>
+    ''' Runs a form's callback at once.
+    ''' </summary>
+    Public Sub RunCallback(ByVal callback As CalculationCallback)
+        callback()
+    End Sub
+
+    Private Sub RunWhenIdle(ByVal sender As Object, ByVal e As EventArgs)
+        RemoveHandler Application.Idle, AddressOf RunWhenIdle
+        _runsWhenIdle = False
+        Recalculate()
+    End Sub
+
+    ''' <summary>
+    ''' An angle in degrees in radians: the wrap angle alfa (ir) as the traction formulas use it (iq).
+    ''' </summary>
+    Public Function vp(ByVal kutStupnjevi As Double) As Double
+        Return kutStupnjevi * PI / 180
+    End Function
+
+    ''' <summary>
+    ''' After a rail profile has been loaded: mm and mr, the smallest radius of gyration of the car and
+    ''' the counterweight rail (the smaller of ixx and iyy), which bound the bracket distances l_cr and
+    ''' l_cwr to slenderness 20 to 250.
+    ''' </summary>
+    Public Sub UpdateRailCount()
+        mm = Min(SecondaryLoad.Value26, SecondaryLoad.Value29)
+        mr = Min(PrimaryLoad.Value26, PrimaryLoad.Value29)
+    End Sub
+
+    Private _datotekaTipovaUzadi As Integer
+
+    ''' <summary>
+    ''' Opens the rope-type catalogue, tipoviUzadi.txt beside the program, and reads its entries into
+    ''' My.Application.tipoviUzadi in file order. A line holds name;rope diameter mm;mass kg/m;minimum
+    ''' breaking load N; lines starting with # are notes. ZatvoriTipoveUzadi closes it again.
+    ''' </summary>
+    Public Sub UcitajTipoveUzadi()
+        _datotekaTipovaUzadi = FreeFile()
+        FileOpen(_datotekaTipovaUzadi, System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "tipoviUzadi.txt"), OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
+        Dim i As Integer = 0
+        Do While Not EOF(_datotekaTipovaUzadi) AndAlso i <= UBound(My.Application.tipoviUzadi)
+            Dim red As String = LineInput(_datotekaTipovaUzadi).Trim()
+            If red.Length > 0 AndAlso Not red.StartsWith("#") Then
+                Dim polja() As String = red.Split(";"c)
+                My.Application.tipoviUzadi(i)._profileName = polja(0).Trim()
+                My.Application.tipoviUzadi(i)._profileWidth = Val(polja(1))
+                My.Application.tipoviUzadi(i)._profileHeight = Val(polja(2))
+                My.Application.tipoviUzadi(i)._profileWeight = Val(polja(3))
+                i += 1
+            End If
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' Closes the rope-type catalogue that UcitajTipoveUzadi opened.
+    ''' </summary>
+    Public Sub ZatvoriTipoveUzadi()
+        FileClose(_datotekaTipovaUzadi)
+    End Sub
+
+
+
+    ' ---- Guide rails (car and counterweight) ----
+
+    Public Sub CalculateCarRail1()
+    End Sub
+
+    Public Sub CalculateCarRail2()
+    End Sub
+
+    Public Sub CalculateCarRail3()
+    End Sub
+
+    Public Sub CalculateCarRail4()
+    End Sub
+
+    Public Sub CalculateCarRail5()
+    End Sub
+
+    Public Sub CalculateCwtRail1()
+    End Sub
+
+    Public Sub CalculateCwtRail2()
+    End Sub
+
+    Public Sub CalculateCwtRail3()
+    End Sub
+
+    Public Sub CalculateCwtRail4()
+    End Sub
+
+    Public Sub CalculateCwtRail5()
+    End Sub
+
+    Public Sub CalculateCar()
+    End Sub
+
+    Public Sub CalculateCounterweight()
+    End Sub
+
+    Public Sub izracunK_DinamickaProraduAzurirajDo37()
+    End Sub
+
+    Public Sub izracunK_DinamickaProraduAzurirajDo38()
+    End Sub
+
+    Public Sub izracunK_DinamickaProraduAzurirajDo43()
+    End Sub
+
+    Public Sub izracunK_DinamickaProraduAzurirajDo44()
+    End Sub
+
+    Public Sub izracunK_DinamickaProraduAzurirajDo45()
+    End Sub
+
+    Public Sub izracunK_DinamickaProraduAzurirajDo46()
+    End Sub
+
+    Public Sub izracunK_DinamickaProraduAzurirajDo47()
+    End Sub
+
+    Public Sub dep_vireneSmice_MM_1()
+    End Sub
+
+    Public Sub dep_vireneSmice_MM_2()
+    End Sub
+
+    Public Sub dep_vireneSmice_MM_4()
+    End Sub
+
+    Public Sub sigmaPgp_ldg_sacr_podaci_fzg()
+    End Sub
+
+    Public Sub ddsigmaPgp_ldg_sacr_podaci_fzg()
+    End Sub
+
+    Public Sub postavi_FDn()
+    End Sub
+
+    Public Sub postavi_FFr()
+    End Sub
+
+
+
+    ' ---- Traction, ropes and sheaves ----
+
+    Public Sub CalculateTraction()
+    End Sub
+
+    Public Sub CalculateRopeLoad()
+    End Sub
+
+    Public Sub CalculateRopeSafety()
+    End Sub
+
+    Public Sub CalculateEfficiency()
+    End Sub
+
+    Public Sub CalculatePressure()
+    End Sub
+
+    Public Sub CalculateSuspension()
+    End Sub
+
+    Public Sub CalculatePtd()
+    End Sub
+
+    Public Sub CalculateSheaveDiameter()
+    End Sub
+
+    Public Sub CalculatePc()
+    End Sub
+
+    Public Sub CalculatePcw()
+    End Sub
+
+    Public Sub CalculateDeflection()
+    End Sub
+
+    Public Sub CalculateRopeForceCwt()
+    End Sub
+
+    Public Sub CalculateRopeSpacing()
+    End Sub
+
+
+
+    ' ---- Hydraulic drive ----
+
+    Public Sub CalculateHydraulics()
+    End Sub
+
+    Public Sub CalculateCylinder()
+    End Sub
+
+    Public Sub CalculatePiston1()
+    End Sub
+
+    Public Sub CalculatePiston2()
+    End Sub
+
+    Public Sub CalculatePiston3()
+    End Sub
+
+    Public Sub CalculateOilTemperature()
+    End Sub
+
+    Public Sub CylinderHeadCalculation1()
+    End Sub
+
+    Public Sub CylinderHeadCalculation2()
+    End Sub
+
+    Public Sub CylinderHeadCalculation3()
+    End Sub
+
+    Public Sub CylinderHeadCalculation4()
+    End Sub
+
+    Public Sub CylinderHeadCalculation5()
+    End Sub
+
+
+
+    ' ---- Building loads, masses, travelling cable ----
+
+    Public Sub CalculateBuffers()
+    End Sub
+
+    Public Sub CalculateMasses()
+    End Sub
+
+    Public Sub CalculateTravellingCable()
+    End Sub
+
+
+
+    ' ---- Energy efficiency ----
+
+    Public Sub osvjeziVarijable()
+    End Sub
+
+    Public Sub provjeriVarijable()
+    End Sub
+
+
+
+    ' ---- Plan, car mounting, machine frame ----
+
+    Public Sub PlanCalculation01()
+    End Sub
+
+    Public Sub PlanCalculation02()
+    End Sub
+
+    Public Sub PlanCalculation03()
+    End Sub
+
+    Public Sub PlanCalculation04()
+    End Sub
+
+    Public Sub PlanCalculation05()
+    End Sub
+
+    Public Sub PlanCalculation06()
+    End Sub
+
+    Public Sub PlanCalculation07()
+    End Sub
+
+    Public Sub PlanCalculation08()
+    End Sub
+
+    Public Sub PlanCalculation09()
+    End Sub
+
+    Public Sub PlanCalculation10()
+    End Sub
+
+    Public Sub PlanCalculation11()
+    End Sub
+
+    Public Sub PlanCalculation12()
+    End Sub
+
+    Public Sub PlanCalculation13()
+    End Sub
+
+    Public Sub PlanCalculation14()
+    End Sub
+
+    Public Sub PlanCalculation15()
+    End Sub
+
+    Public Sub PlanCalculation16()
+    End Sub
+
+    Public Sub PlanCalculation17()
+    End Sub
+
+    Public Sub PlanCalculation18()
+    End Sub
+
+    Public Sub PlanCalculation19()
+    End Sub
+
+    Public Sub PlanCalculation20()
+    End Sub
+
+    Public Sub CarMountingCalculation()
+    End Sub
+
+    Public Sub MachineFrameCalculation1()
+    End Sub
+
+    Public Sub MachineFrameCalculation2()
+    End Sub
 End Module

@@ -67,14 +67,14 @@ Partial Public Class podaciDizalo_Form
     End Sub
 
     Private Sub ApplyHmValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.HmValue = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
-        InputBox23.Text = ModelData.HmValue.ToString(c.lokalizacija)
+        ModelData.hm = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+        InputBox23.Text = ModelData.hm.ToString(c.lokalizacija)
         dep_xC()
     End Sub
 
     Private Sub ApplyHnValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.HnValue = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
-        InputBox22.Text = ModelData.HnValue.ToString(c.lokalizacija)
+        ModelData.hn = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+        InputBox22.Text = ModelData.hn.ToString(c.lokalizacija)
         dep_yC()
     End Sub
 
@@ -129,10 +129,10 @@ Partial Public Class podaciDizalo_Form
     End Sub
 
     Private Sub ApplyFwValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.FwValue = InputValidator.ValidateUIntControl(sender, 2, 10, True)
+        ModelData._nCr = InputValidator.ValidateUIntControl(sender, 2, 10, True)
         ' Whole numbers are shown with plain ToString and without c.lokalizacija, because they
         ' have no decimal separator to localize. FwValue is limited to 2 through 10.
-        FieldTwo.Text = ModelData.FwValue.ToString
+        FieldTwo.Text = ModelData._nCr.ToString
         u_kraj.FwValueTextBox.Text = FieldTwo.Text
         NotifyNCr()
     End Sub
@@ -141,8 +141,8 @@ Partial Public Class podaciDizalo_Form
         ' Unlike most handlers, the fifth argument here is ModelData._maximumLoad, the same as the
         ' upper bound, not Double.MinValue. Both ends of the range come from ModelData fields, so
         ' changing _minimumRatio or _maximumLoad moves the accepted range.
-        ModelData.FtValue = InputValidator.ValidateNumericControl(sender, ModelData._minimumRatio, ModelData._maximumLoad, True, ModelData._maximumLoad)
-        FieldFour.Text = ModelData.FtValue.ToString(c.lokalizacija)
+        ModelData._lCr = InputValidator.ValidateNumericControl(sender, ModelData._minimumRatio, ModelData._maximumLoad, True, ModelData._maximumLoad)
+        FieldFour.Text = ModelData._lCr.ToString(c.lokalizacija)
         u_kraj.FtValueTextBox.Text = FieldFour.Text
         NotifyLCr()
     End Sub
@@ -150,23 +150,23 @@ Partial Public Class podaciDizalo_Form
     Private Sub ApplyFxValue(ByVal sender As Object, ByVal e As System.EventArgs)
         ' FxValue is a whole count from 1 to 1000000. The summary copy on u_kraj is taken from
         ' FieldThree after formatting.
-        ModelData.FxValue = InputValidator.ValidateUIntControl(sender, 1, 1000000, True)
-        FieldThree.Text = ModelData.FxValue.ToString
+        ModelData._lCrt = InputValidator.ValidateUIntControl(sender, 1, 1000000, True)
+        FieldThree.Text = ModelData._lCrt.ToString
         u_kraj.FxValueTextBox.Text = FieldThree.Text
         NotifyLCrt()
     End Sub
 
     Private Sub ApplyGeValue(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Same 2 to 10 range as FwValue. The value is mirrored to u_kraj before NotifyNCwr runs.
-        ModelData.GeValue = InputValidator.ValidateUIntControl(sender, 2, 10, True)
-        FieldEight.Text = ModelData.GeValue.ToString
+        ModelData._nCwr = InputValidator.ValidateUIntControl(sender, 2, 10, True)
+        FieldEight.Text = ModelData._nCwr.ToString
         u_kraj.GeValueTextBox.Text = FieldEight.Text
         NotifyNCwr()
     End Sub
 
     Private Sub ApplyGfValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.GfValue = InputValidator.ValidateUIntControl(sender, 1, 1000000, True)
-        FieldNine.Text = ModelData.GfValue.ToString
+        ModelData._lCwrt = InputValidator.ValidateUIntControl(sender, 1, 1000000, True)
+        FieldNine.Text = ModelData._lCwrt.ToString
         u_kraj.GfValueTextBox.Text = FieldNine.Text
         NotifyLCwrt()
     End Sub
@@ -175,8 +175,8 @@ Partial Public Class podaciDizalo_Form
         ' Like the FtValue handler, this passes the upper bound (_maximumSpeed) again as the fifth
         ' argument instead of Double.MinValue. The range follows ModelData._minimumSpeed and
         ' _maximumSpeed.
-        ModelData.GbValue = InputValidator.ValidateNumericControl(sender, ModelData._minimumSpeed, ModelData._maximumSpeed, True, ModelData._maximumSpeed)
-        FieldFive.Text = ModelData.GbValue.ToString(c.lokalizacija)
+        ModelData.FrB = InputValidator.ValidateNumericControl(sender, ModelData._minimumSpeed, ModelData._maximumSpeed, True, ModelData._maximumSpeed)
+        FieldFive.Text = ModelData.FrB.ToString(c.lokalizacija)
         u_kraj.GbValueTextBox.Text = FieldFive.Text
         NotifyLCwr()
     End Sub
@@ -188,8 +188,8 @@ Partial Public Class podaciDizalo_Form
     End Sub
 
     Private Sub ApplyFrValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.FrValue = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
-        GetDataTextBox15.Text = ModelData.FrValue.ToString(c.lokalizacija)
+        ModelData._fp = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+        GetDataTextBox15.Text = ModelData._fp.ToString(c.lokalizacija)
         u_kraj.FrValueTextBox.Text = GetDataTextBox15.Text
         NotifyFp()
     End Sub
@@ -213,7 +213,7 @@ Partial Public Class podaciDizalo_Form
         ' The upper bound is EsValue + FaValue as they stand when this handler runs. Changing
         ' either of them later does not recheck the stored EgValue here. If both are zero, the
         ' only value in range is 0.
-        ModelData.EgValue = InputValidator.ValidateUIntControl(sender, 0, ModelData.EsValue + ModelData.FaValue, True)
+        ModelData.EgValue = InputValidator.ValidateUIntControl(sender, 0, ModelData.es + ModelData.fa, True)
         GetTextBox82.Text = ModelData.EgValue.ToString
         NotifyNprC()
     End Sub
@@ -222,7 +222,7 @@ Partial Public Class podaciDizalo_Form
         ' The upper bound is EwValue + FeValue, read at the time of this event. Changing those
         ' values later leaves EiValue as it is until this handler runs again. If their sum is
         ' zero, only 0 fits.
-        ModelData.EiValue = InputValidator.ValidateUIntControl(sender, 0, ModelData.EwValue + ModelData.FeValue, True)
+        ModelData.EiValue = InputValidator.ValidateUIntControl(sender, 0, ModelData.Count04 + ModelData.fe, True)
         GetTextBox62.Text = ModelData.EiValue.ToString
         NotifyNprCw()
     End Sub
@@ -289,46 +289,46 @@ Partial Public Class podaciDizalo_Form
     Private Sub ApplyGuValue(ByVal sender As Object, ByVal e As System.EventArgs)
         ' GuValue through GxValue share the range 0.01 to 1000000. Each one feeds its own
         ' ConvertZ*Mm step.
-        ModelData.GuValue = InputValidator.ValidateNumericControl(sender, 1 / 100, 1000000, True, Double.MinValue)
-        rastojanje_od_kraja_do_betona_TextBox.Text = ModelData.GuValue.ToString(c.lokalizacija)
+        ModelData.DistanceMm4 = InputValidator.ValidateNumericControl(sender, 1 / 100, 1000000, True, Double.MinValue)
+        rastojanje_od_kraja_do_betona_TextBox.Text = ModelData.DistanceMm4.ToString(c.lokalizacija)
         ConvertZ1Mm()
     End Sub
 
     Private Sub ApplyGvValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.GvValue = InputValidator.ValidateNumericControl(sender, 1 / 100, 1000000, True, Double.MinValue)
-        GetValueBox03.Text = ModelData.GvValue.ToString(c.lokalizacija)
+        ModelData.DistanceMm3 = InputValidator.ValidateNumericControl(sender, 1 / 100, 1000000, True, Double.MinValue)
+        GetValueBox03.Text = ModelData.DistanceMm3.ToString(c.lokalizacija)
         ConvertZ2Mm()
     End Sub
 
     Private Sub ApplyGwValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.GwValue = InputValidator.ValidateNumericControl(sender, 1 / 100, 1000000, True, Double.MinValue)
-        GetValueBox02.Text = ModelData.GwValue.ToString(c.lokalizacija)
+        ModelData.DistanceMm2 = InputValidator.ValidateNumericControl(sender, 1 / 100, 1000000, True, Double.MinValue)
+        GetValueBox02.Text = ModelData.DistanceMm2.ToString(c.lokalizacija)
         ConvertZ3Mm()
     End Sub
 
     Private Sub ApplyGxValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.GxValue = InputValidator.ValidateNumericControl(sender, 1 / 100, 1000000, True, Double.MinValue)
-        GetValueBox01.Text = ModelData.GxValue.ToString(c.lokalizacija)
+        ModelData.DistanceMm1 = InputValidator.ValidateNumericControl(sender, 1 / 100, 1000000, True, Double.MinValue)
+        GetValueBox01.Text = ModelData.DistanceMm1.ToString(c.lokalizacija)
         ConvertZ4Mm()
     End Sub
 
     Private Sub ApplyGyValue(ByVal sender As Object, ByVal e As System.EventArgs)
         ' The upper bound here is 300000, below the 1000000 allowed for GuValue through GxValue.
         ' The same limit applies to GzValue.
-        ModelData.GyValue = InputValidator.ValidateNumericControl(sender, 1 / 100, 300000, True, Double.MinValue)
-        GetValueBox08.Text = ModelData.GyValue.ToString(c.lokalizacija)
+        ModelData.DistanceMm5 = InputValidator.ValidateNumericControl(sender, 1 / 100, 300000, True, Double.MinValue)
+        GetValueBox08.Text = ModelData.DistanceMm5.ToString(c.lokalizacija)
         ConvertZ5Mm()
     End Sub
 
     Private Sub ApplyGzValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.GzValue = InputValidator.ValidateNumericControl(sender, 1 / 100, 300000, True, Double.MinValue)
-        GetValueBox07.Text = ModelData.GzValue.ToString(c.lokalizacija)
+        ModelData.DistanceMm6 = InputValidator.ValidateNumericControl(sender, 1 / 100, 300000, True, Double.MinValue)
+        GetValueBox07.Text = ModelData.DistanceMm6.ToString(c.lokalizacija)
         ConvertZ6Mm()
     End Sub
 
     Private Sub ApplyHfValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.HfValue = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
-        GetTextBox12.Text = ModelData.HfValue.ToString(c.lokalizacija)
+        ModelData.C_cL = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+        GetTextBox12.Text = ModelData.C_cL.ToString(c.lokalizacija)
         NotifyCC()
     End Sub
 

@@ -94,8 +94,8 @@ Partial Public Class izracunVodilice_Form
     End Sub
 
     Private Sub UpdateLoadDistance(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ModelData._lCwr = InputValidator.ValidateNumericControl(sender, ModelData._minimumSpeed, ModelData._maximumSpeed, True, ModelData._maximumSpeed)
-        GetLoadDistanceBox().Text = ModelData._lCwr.ToString()
+        ModelData.FrB = InputValidator.ValidateNumericControl(sender, ModelData._minimumSpeed, ModelData._maximumSpeed, True, ModelData._maximumSpeed)
+        GetLoadDistanceBox().Text = ModelData.FrB.ToString()
         MyServices.GetForms().GetMainForm().GetLCwrTextBox().Text = GetLoadDistanceBox().Text
         MyServices.GetForms().GetMainForm().dep_l_cwr()
     End Sub
@@ -148,7 +148,7 @@ Partial Public Class izracunVodilice_Form
     End Sub
 
     Private Sub RefreshLoadDistanceText(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ModelData._lCwr = InputValidator.ValidateNumericControl(sender, ModelData._minimumSpeed, ModelData._maximumSpeed, True, ModelData._maximumSpeed)
+        ModelData.FrB = InputValidator.ValidateNumericControl(sender, ModelData._minimumSpeed, ModelData._maximumSpeed, True, ModelData._maximumSpeed)
         MyServices.GetForms().GetMainForm().GetLCwrTextBox().Text = GetLoadDistanceBox().Text
         MyServices.GetForms().GetMainForm().dep_l_cwr()
     End Sub

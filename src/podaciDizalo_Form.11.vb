@@ -35,15 +35,15 @@ Partial Public Class podaciDizalo_Form
         Else
             ' A zero model value is seeded as 0.01 before the box is enabled, so the Apply
             ' handlers below read a non-zero value.
-            If ModelData.cp = 0 Then
+            If ModelData.et = 0 Then
                 InputValidator.SetTextAndBackColor(InputBox05, (0.01).ToString(StringLookup.GetString(-457088206)))
             End If
 
-            If ModelData.cs = 0 Then
+            If ModelData.eu = 0 Then
                 InputValidator.SetTextAndBackColor(InputBox06, (0.01).ToString(StringLookup.GetString(-457088206)))
             End If
 
-            If ModelData.ct = 0 Then
+            If ModelData.ev = 0 Then
                 InputValidator.SetTextAndBackColor(InputBox07, (0.01).ToString(StringLookup.GetString(-457088206)))
             End If
 
@@ -117,15 +117,15 @@ Partial Public Class podaciDizalo_Form
         Else
             ' Same seeding as for the car: a zero becomes 0.01 so the Apply handlers below never
             ' read zero.
-            If ModelData.ccp = 0 Then
+            If ModelData.ex = 0 Then
                 InputValidator.SetTextAndBackColor(GetTextBox112, (0.01).ToString(StringLookup.GetString(-457088206)))
             End If
 
-            If ModelData.ccs = 0 Then
+            If ModelData.ey = 0 Then
                 InputValidator.SetTextAndBackColor(InputBox01, (0.01).ToString(StringLookup.GetString(-457088206)))
             End If
 
-            If ModelData.cct = 0 Then
+            If ModelData.ez = 0 Then
                 InputValidator.SetTextAndBackColor(InputBox022, (0.01).ToString(StringLookup.GetString(-457088206)))
             End If
 
@@ -270,7 +270,7 @@ Partial Public Class podaciDizalo_Form
 
             InputValidator.SetTextAndBackColor(GetTextBox82, StringLookup.GetString(-457119959))
 
-            ModelData.value82 = 0UI
+            ModelData.EgValue = 0UI
 
             GetTextBox82.Tag = GetTextBox82.Tag.ToString & StringLookup.GetString(-457109450)
         End If
@@ -284,7 +284,7 @@ Partial Public Class podaciDizalo_Form
 
             InputValidator.SetTextAndBackColor(GetTextBox62, StringLookup.GetString(-457119959))
 
-            ModelData.value62 = 0UI
+            ModelData.EiValue = 0UI
 
             GetTextBox62.Tag = GetTextBox62.Tag.ToString & StringLookup.GetString(-457109450)
         End If

@@ -53,7 +53,7 @@ Partial Public Class podaciDizalo_Form
                 ' A default is written only when the stored guide value is exactly 0, so a value
                 ' the user already entered is never overwritten. Index 1 feeds the first box of
                 ' each pair and index 2 feeds the second.
-                If ModelData.GuideValuesA(1) = 0 Then
+                If ModelData.ks(1) = 0 Then
                     ' ToString uses the current culture. The text becomes "0.01" or "0,01"
                     ' depending on the machine's decimal separator, and anything parsing this box
                     ' back must use the same culture.
@@ -65,14 +65,14 @@ Partial Public Class podaciDizalo_Form
                 InputBox06.BackColor = SystemColors.Window
                 InputValidator.ApplyEnabledState(InputBox05, False, True)
 
-                If ModelData.GuideValuesB(1) = 0 Then
+                If ModelData.kt(1) = 0 Then
                     InputValidator.SetTextAndBackColor(InputBox09, (0.01).ToString())
                 End If
                 InputValidator.ApplyEnabledState(InputBox09, True, False)
                 InputBox09.BackColor = SystemColors.Window
                 InputValidator.ApplyEnabledState(InputBox08, False, True)
 
-                If ModelData.GuideValuesC(1) = 0 Then
+                If ModelData.ku(1) = 0 Then
                     ' The InputBox12 and InputBox11 defaults are negative (-0.01), unlike the
                     ' positive 0.01 used for every other guide value.
                     InputValidator.SetTextAndBackColor(InputBox12, (-0.01).ToString())
@@ -85,7 +85,7 @@ Partial Public Class podaciDizalo_Form
                 GetValueLabel12.Enabled = True
                 GetValueLabel13.Enabled = True
 
-                If ModelData.GuideValuesD(1) = 0 Then
+                If ModelData.kv(1) = 0 Then
                     InputValidator.SetTextAndBackColor(InputBox17, (0.01).ToString())
                 End If
                 InputValidator.ApplyEnabledState(InputBox17, False, False)
@@ -101,7 +101,7 @@ Partial Public Class podaciDizalo_Form
                 OutputForm.cbdop1.Enabled = True
                 OutputForm.cbdop2.Enabled = False
 
-                If ModelData.GuideValuesE(1) = 0 Then
+                If ModelData.kw(1) = 0 Then
                     InputValidator.SetTextAndBackColor(InputBox16, (0.01).ToString())
                 End If
                 InputValidator.ApplyEnabledState(InputBox16, True, False)
@@ -118,41 +118,41 @@ Partial Public Class podaciDizalo_Form
                 OutputForm.tcbalo_dop.Tag = OutputForm.tcbalo_dop.Tag.ToString() & StringLookup.GetString(-457109450)
                 OutputForm.cbalo_dop.Tag = OutputForm.cbalo_dop.Tag.ToString() & StringLookup.GetString(-457109450)
             Else
-                If ModelData.GuideValuesA(1) = 0 Then
+                If ModelData.ks(1) = 0 Then
                     InputValidator.SetTextAndBackColor(InputBox06, (0.01).ToString())
                 End If
                 InputValidator.ApplyEnabledState(InputBox06, True, False)
                 InputBox06.BackColor = SystemColors.Window
 
-                If ModelData.GuideValuesA(2) = 0 Then
+                If ModelData.ks(2) = 0 Then
                     InputValidator.SetTextAndBackColor(InputBox05, (0.01).ToString())
                 End If
                 InputValidator.ApplyEnabledState(InputBox05, True, False)
                 InputBox05.BackColor = SystemColors.Window
 
-                If ModelData.GuideValuesB(1) = 0 Then
+                If ModelData.kt(1) = 0 Then
                     InputValidator.SetTextAndBackColor(InputBox09, (0.01).ToString())
                 End If
                 InputValidator.ApplyEnabledState(InputBox09, True, False)
                 InputBox09.BackColor = SystemColors.Window
 
-                If ModelData.GuideValuesB(2) = 0 Then
+                If ModelData.kt(2) = 0 Then
                     InputValidator.SetTextAndBackColor(InputBox08, (0.01).ToString())
                 End If
                 InputValidator.ApplyEnabledState(InputBox08, True, False)
                 InputBox08.BackColor = SystemColors.Window
 
-                If ModelData.GuideValuesC(1) = 0 Then
+                If ModelData.ku(1) = 0 Then
                     InputValidator.SetTextAndBackColor(InputBox12, (-0.01).ToString())
                 End If
                 InputBox12.BackColor = SystemColors.Window
 
-                If ModelData.GuideValuesC(2) = 0 Then
+                If ModelData.ku(2) = 0 Then
                     InputValidator.SetTextAndBackColor(InputBox11, (-0.01).ToString())
                 End If
                 InputBox11.BackColor = SystemColors.Window
 
-                If ModelData.GuideValuesD(1) = 0 Then
+                If ModelData.kv(1) = 0 Then
                     InputValidator.SetTextAndBackColor(InputBox17, (0.01).ToString())
                 End If
                 InputValidator.ApplyEnabledState(InputBox17, False, False)
@@ -160,7 +160,7 @@ Partial Public Class podaciDizalo_Form
                 GetValueLabel10.Enabled = True
                 GetValueLabel11.Enabled = True
 
-                If ModelData.GuideValuesD(2) = 0 Then
+                If ModelData.kv(2) = 0 Then
                     InputValidator.SetTextAndBackColor(InputBox15, (0.01).ToString())
                 End If
                 InputValidator.ApplyEnabledState(InputBox15, False, False)
@@ -172,13 +172,13 @@ Partial Public Class podaciDizalo_Form
                 OutputForm.cbdop1.Enabled = True
                 OutputForm.cbdop2.Enabled = True
 
-                If ModelData.GuideValuesE(1) = 0 Then
+                If ModelData.kw(1) = 0 Then
                     InputValidator.SetTextAndBackColor(InputBox16, (0.01).ToString())
                 End If
                 InputValidator.ApplyEnabledState(InputBox16, True, False)
                 InputBox16.BackColor = SystemColors.Window
 
-                If ModelData.GuideValuesE(2) = 0 Then
+                If ModelData.kw(2) = 0 Then
                     InputValidator.SetTextAndBackColor(InputBox14, (0.01).ToString())
                 End If
                 InputValidator.ApplyEnabledState(InputBox14, True, False)

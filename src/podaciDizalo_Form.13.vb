@@ -87,10 +87,10 @@ Partial Public Class podaciDizalo_Form
 
         ' Out-of-range values go to the maximum, not to the nearest bound. With mm = 4, Fg = 50
         ' becomes 1000, not 80.
-        If (ModelData.Fg < ModelData._minimumRatio) Or (ModelData.Fg > ModelData._maximumLoad) Then
-            ModelData.Fg = ModelData._maximumLoad
+        If (ModelData._lCr < ModelData._minimumRatio) Or (ModelData._lCr > ModelData._maximumLoad) Then
+            ModelData._lCr = ModelData._maximumLoad
         End If
-        FieldFour.Text = ModelData.Fg.ToString(pogled)
+        FieldFour.Text = ModelData._lCr.ToString(pogled)
     End Sub
 
     ''' <summary>
@@ -205,7 +205,7 @@ Partial Public Class podaciDizalo_Form
     ''' Pgp equal to 2 gives 16; any other Pgp, including 0, gives 12.
     ''' </summary>
     Private Sub UpdateDjValue()
-        If ModelData.Pgp = 2 Then
+        If ModelData.GkValue = 2 Then
             ModelData._baseFactor = 16
         Else
             ModelData._baseFactor = 12
@@ -220,11 +220,11 @@ Partial Public Class podaciDizalo_Form
     Private Sub UpdateIxValue()
         ' ix is 1 only when GetOptionButton05 is checked; every other state gives 2.
         If GetOptionButton05.Checked Then
-            ModelData.ix = 1
+            ModelData.Ntp = 1
         Else
-            ModelData.ix = 2
+            ModelData.Ntp = 2
         End If
-        Call InputValidator.SetTextAndBackColor(ix_TextBox, ModelData.ix.ToString)
+        Call InputValidator.SetTextAndBackColor(ix_TextBox, ModelData.Ntp.ToString)
     End Sub
 
     Private Sub UpdateMessageCheckboxes()
@@ -331,7 +331,7 @@ Partial Public Class podaciDizalo_Form
 
     Public Sub postavi_Fp()
         ' Fp is always reset to 0, whatever options are set.
-        ModelData.Fp = 0
+        ModelData._fp = 0
     End Sub
 
     Public Sub postavi_beta()

@@ -232,7 +232,7 @@ Partial Public Class podaciDizalo_Form
     Sub ConvertZ1Mm()
         ' Z1Mm is held in millimetres and Z1 in metres, so 1500 mm gives 1.5. The conversion has
         ' to come before the queued calculations so that they read the new Z1.
-        ModelData.Z1 = ModelData.Z1Mm / 1000
+        ModelData.Z1 = ModelData.DistanceMm4 / 1000
         ModelData.Recalculate(AddressOf ModelData.CalculateCar)
         ModelData.Recalculate(AddressOf ModelData.CalculateSuspension)
         ModelData.Recalculate(AddressOf ModelData.CalculateTraction)
@@ -244,7 +244,7 @@ Partial Public Class podaciDizalo_Form
     Sub ConvertZ2Mm()
         ' Same conversion as Z1; for example, 250 mm gives 0.25. Z2 also queues the counterweight,
         ' which Z1 does not.
-        ModelData.Z2 = ModelData.Z2Mm / 1000
+        ModelData.Z2 = ModelData.DistanceMm3 / 1000
         ModelData.Recalculate(AddressOf ModelData.CalculateCar)
         ModelData.Recalculate(AddressOf ModelData.CalculateCounterweight)
         ModelData.Recalculate(AddressOf ModelData.CalculateSuspension)
@@ -252,26 +252,26 @@ Partial Public Class podaciDizalo_Form
     End Sub
     Sub ConvertZ3Mm()
         ' Same millimetre-to-metre conversion; Z3 queues car, suspension and traction only.
-        ModelData.Z3 = ModelData.Z3Mm / 1000
+        ModelData.Z3 = ModelData.DistanceMm2 / 1000
         ModelData.Recalculate(AddressOf ModelData.CalculateCar)
         ModelData.Recalculate(AddressOf ModelData.CalculateSuspension)
         ModelData.Recalculate(AddressOf ModelData.CalculateTraction)
     End Sub
     Sub ConvertZ4Mm()
         ' Same millimetre-to-metre conversion; Z4 queues car, suspension and traction only.
-        ModelData.Z4 = ModelData.Z4Mm / 1000
+        ModelData.Z4 = ModelData.DistanceMm1 / 1000
         ModelData.Recalculate(AddressOf ModelData.CalculateCar)
         ModelData.Recalculate(AddressOf ModelData.CalculateSuspension)
         ModelData.Recalculate(AddressOf ModelData.CalculateTraction)
     End Sub
     Sub ConvertZ5Mm()
         ' Same millimetre-to-metre conversion; Z5 queues only the car calculation.
-        ModelData.Z5 = ModelData.Z5Mm / 1000
+        ModelData.Z5 = ModelData.DistanceMm5 / 1000
         ModelData.Recalculate(AddressOf ModelData.CalculateCar)
     End Sub
     Sub ConvertZ6Mm()
         ' Same millimetre-to-metre conversion; Z6 queues only the pressure calculation.
-        ModelData.Z6 = ModelData.Z6Mm / 1000
+        ModelData.Z6 = ModelData.DistanceMm6 / 1000
         ModelData.Recalculate(AddressOf ModelData.CalculatePressure)
     End Sub
     Sub NotifyCC()
@@ -664,56 +664,56 @@ Partial Public Class podaciDizalo_Form
         ' any other sender, so these handlers only work when attached to control events.
         ctrl = a
         ' The accepted range starts at 0 and goes up to Double.MaxValue.
-        ModelData.CarRail.Ixx = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.SecondaryLoad.Value26 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
         a = ctrl
         ' The box is rewritten from the stored value using the shared format string. The text
         ' shown therefore matches what was stored, not what was typed.
-        TextBox11.Text = ModelData.CarRail.Ixx.ToString(StringLookup.GetString(-457088206))
+        TextBox11.Text = ModelData.SecondaryLoad.Value26.ToString(StringLookup.GetString(-457088206))
         dep_ixx_cr()
     End Sub
 
     Private Sub OnValueChangedIxxCwr(ByVal a As Object, ByVal e As System.EventArgs)
         Dim ctrl As Control
         ctrl = a
-        ModelData.CounterweightRail.Ixx = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.PrimaryLoad.Value26 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
         a = ctrl
-        DataBox10.Text = ModelData.CounterweightRail.Ixx.ToString(StringLookup.GetString(-457088206))
+        DataBox10.Text = ModelData.PrimaryLoad.Value26.ToString(StringLookup.GetString(-457088206))
         dep_ixx_cwr()
     End Sub
 
     Private Sub OnValueChangedIyyCr(ByVal a As Object, ByVal e As System.EventArgs)
         Dim ctrl As Control
         ctrl = a
-        ModelData.CarRail.Iyy = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.SecondaryLoad.Value29 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
         a = ctrl
-        TextBox2.Text = ModelData.CarRail.Iyy.ToString(StringLookup.GetString(-457088206))
+        TextBox2.Text = ModelData.SecondaryLoad.Value29.ToString(StringLookup.GetString(-457088206))
         dep_iyy_cr()
     End Sub
 
     Private Sub OnValueChangedIyyCwr(ByVal a As Object, ByVal e As System.EventArgs)
         Dim ctrl As Control
         ctrl = a
-        ModelData.CounterweightRail.Iyy = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.PrimaryLoad.Value29 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
         a = ctrl
-        txt_iyy_cwr.Text = ModelData.CounterweightRail.Iyy.ToString(StringLookup.GetString(-457088206))
+        txt_iyy_cwr.Text = ModelData.PrimaryLoad.Value29.ToString(StringLookup.GetString(-457088206))
         dep_iyy_cwr()
     End Sub
 
     Private Sub OnValueChangedRmCr(ByVal a As Object, ByVal e As System.EventArgs)
         Dim ctrl As Control
         ctrl = a
-        ModelData.CarRail.Rm = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.SecondaryLoad.Value30 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
         a = ctrl
-        txt_Rm_cr.Text = ModelData.CarRail.Rm.ToString(StringLookup.GetString(-457088206))
+        txt_Rm_cr.Text = ModelData.SecondaryLoad.Value30.ToString(StringLookup.GetString(-457088206))
         NotifyRmCr()
     End Sub
 
     Private Sub OnValueChangedRmCwr(ByVal a As Object, ByVal e As System.EventArgs)
         Dim ctrl As Control
         ctrl = a
-        ModelData.CounterweightRail.Rm = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.PrimaryLoad.Value30 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
         a = ctrl
-        txt_Rm_cwr.Text = ModelData.CounterweightRail.Rm.ToString(StringLookup.GetString(-457088206))
+        txt_Rm_cwr.Text = ModelData.PrimaryLoad.Value30.ToString(StringLookup.GetString(-457088206))
         NotifyRmCwr()
     End Sub
 
@@ -721,9 +721,9 @@ Partial Public Class podaciDizalo_Form
         Dim ctrl As Control
         ctrl = a
         ' A5 has a lower bound of 8.0, unlike the other rail inputs here, which start at 0.
-        ModelData.CarRail.A5 = InputValidator.ValidateNumericControl(ctrl, 8.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.SecondaryLoad.Value31 = InputValidator.ValidateNumericControl(ctrl, 8.0, Double.MaxValue, True, Double.MinValue)
         a = ctrl
-        TextBox10.Text = ModelData.CarRail.A5.ToString(StringLookup.GetString(-457088206))
+        TextBox10.Text = ModelData.SecondaryLoad.Value31.ToString(StringLookup.GetString(-457088206))
         dep_A5_cr()
     End Sub
 
@@ -731,9 +731,9 @@ Partial Public Class podaciDizalo_Form
         Dim ctrl As Control
         ctrl = a
         ' The counterweight rail A5 has the same 8.0 lower bound as the car rail.
-        ModelData.CounterweightRail.A5 = InputValidator.ValidateNumericControl(ctrl, 8.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.PrimaryLoad.Value31 = InputValidator.ValidateNumericControl(ctrl, 8.0, Double.MaxValue, True, Double.MinValue)
         a = ctrl
-        DataBox9.Text = ModelData.CounterweightRail.A5.ToString(StringLookup.GetString(-457088206))
+        DataBox9.Text = ModelData.PrimaryLoad.Value31.ToString(StringLookup.GetString(-457088206))
         dep_A5_cwr()
     End Sub
 
@@ -742,36 +742,36 @@ Partial Public Class podaciDizalo_Form
         ctrl = a
         ' Guide load, guide force, rotation and safety gear mass all lead to the same
         ' dep_vodilica_cr follow-up.
-        ModelData.CarRail.GuideLoad = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.SecondaryLoad.Value25 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
         a = ctrl
-        TextBox12.Text = ModelData.CarRail.GuideLoad.ToString(StringLookup.GetString(-457088206))
+        TextBox12.Text = ModelData.SecondaryLoad.Value25.ToString(StringLookup.GetString(-457088206))
         dep_vodilica_cr()
     End Sub
 
     Private Sub OnValueChangedVodilicaCrF(ByVal a As Object, ByVal e As System.EventArgs)
         Dim ctrl As Control
         ctrl = a
-        ModelData.CarRail.GuideForce = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.SecondaryLoad.Value28 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
         a = ctrl
-        TextBox4.Text = ModelData.CarRail.GuideForce.ToString(StringLookup.GetString(-457088206))
+        TextBox4.Text = ModelData.SecondaryLoad.Value28.ToString(StringLookup.GetString(-457088206))
         dep_vodilica_cr()
     End Sub
 
     Private Sub OnValueChangedAgzCr(ByVal a As Object, ByVal e As System.EventArgs)
         Dim ctrl As Control
         ctrl = a
-        ModelData.CarRail.Rotation = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.SecondaryLoad.Value22 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
         a = ctrl
-        TextBox15.Text = ModelData.CarRail.Rotation.ToString(StringLookup.GetString(-457088206))
+        TextBox15.Text = ModelData.SecondaryLoad.Value22.ToString(StringLookup.GetString(-457088206))
         dep_vodilica_cr()
     End Sub
 
     Private Sub OnValueChangedAjCr(ByVal a As Object, ByVal e As System.EventArgs)
         Dim ctrl As Control
         ctrl = a
-        ModelData.CarRail.SafetyGearMass = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.SecondaryLoad.Value32 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
         a = ctrl
-        txt_m_Osigurac_cr.Text = ModelData.CarRail.SafetyGearMass.ToString(StringLookup.GetString(-457088206))
+        txt_m_Osigurac_cr.Text = ModelData.SecondaryLoad.Value32.ToString(StringLookup.GetString(-457088206))
         dep_vodilica_cr()
     End Sub
     Private Sub OnSigmaPerm1Cr(ByVal a As Object, ByVal e As System.EventArgs)

@@ -513,8 +513,8 @@ Partial Public Class podaciDizalo_Form
         Dim b As UInt32
         ' ew accepts 0 to 5 as a whole number, the same range as es.
         b = InputValidator.ValidateUIntControl(a, 0UI, 5UI, True)
-        ModelData.ew = b
-        Me.GetTextBox102().Text = ModelData.ew.ToString()
+        ModelData.Count04 = b
+        Me.GetTextBox102().Text = ModelData.Count04.ToString()
 
     End Sub
 

@@ -281,9 +281,9 @@ Partial Public Class podaciDizalo_Form
         ' This is an integer field with a range of 2 to 1000. It is shown with plain ToString
         ' rather than nfBroj, so no decimal format applies.
         Dim vrij = InputValidator.ValidateUIntControl(sender, 2UI, 1000UI, True)
-        ModelData.ds = vrij
+        ModelData._stationCount = vrij
 
-        GetInputBox55.Text = ModelData.ds.ToString()
+        GetInputBox55.Text = ModelData._stationCount.ToString()
         dep_nst()
     End Sub
 
@@ -292,9 +292,9 @@ Partial Public Class podaciDizalo_Form
         ' The bounds come from ModelData._minimumCount and _maximumCount rather than literals, so
         ' changing those limits changes what this field accepts.
         Dim vrij = InputValidator.ValidateUIntControl(sender, ModelData._minimumCount, ModelData._maximumCount, True)
-        ModelData.dt = vrij
+        ModelData.Nt_kor = vrij
 
-        GetInputBox02.Text = ModelData.dt.ToString()
+        GetInputBox02.Text = ModelData.Nt_kor.ToString()
         dep_netc()
     End Sub
 
@@ -443,12 +443,12 @@ Partial Public Class podaciDizalo_Form
 
     Private Sub OnDnValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim vrij = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
-        ModelData.dn = vrij
+        ModelData.vb = vrij
 
         ' This writes back to whichever control raised the event, through late binding on the
         ' Object sender. Every control wired to this handler must therefore expose a Text
         ' property.
-        sender.Text = ModelData.dn.ToString(nfBroj)
+        sender.Text = ModelData.vb.ToString(nfBroj)
         dep_v()
     End Sub
 
@@ -457,27 +457,27 @@ Partial Public Class podaciDizalo_Form
         Dim vrij = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         ' The three vodilica1 coordinates each call dep_vodilica_cr, so the update runs after
         ' every single coordinate change.
-        ModelData.vodilica1.xy1 = vrij
+        ModelData.SecondaryLoad.Value21 = vrij
 
-        tbVodY.Text = ModelData.vodilica1.xy1.ToString(nfBroj)
+        tbVodY.Text = ModelData.SecondaryLoad.Value21.ToString(nfBroj)
         dep_vodilica_cr()
     End Sub
 
 
     Private Sub OnFyAhbChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim vrij = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
-        ModelData.vodilica1.xz1 = vrij
+        ModelData.SecondaryLoad.Value24 = vrij
 
-        TextBox13.Text = ModelData.vodilica1.xz1.ToString(nfBroj)
+        TextBox13.Text = ModelData.SecondaryLoad.Value24.ToString(nfBroj)
         dep_vodilica_cr()
     End Sub
 
 
     Private Sub OnFyAheChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim vrij = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
-        ModelData.vodilica1.xz2 = vrij
+        ModelData.SecondaryLoad.Value27 = vrij
 
-        TextBox3.Text = ModelData.vodilica1.xz2.ToString(nfBroj)
+        TextBox3.Text = ModelData.SecondaryLoad.Value27.ToString(nfBroj)
         dep_vodilica_cr()
     End Sub
 

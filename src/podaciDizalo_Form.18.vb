@@ -8,7 +8,7 @@ Partial Public Class podaciDizalo_Form
   ''' entry after the store.
   ''' </summary>
   Private Sub ApplyFyAge(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.fy
+    With ModelData.SecondaryLoad
       ' The sender must be a Control. CType throws InvalidCastException for any other object type,
       ' so wire this handler only to control events.
       Dim z As Control = CType(a, Control)
@@ -17,11 +17,11 @@ Partial Public Class podaciDizalo_Form
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       ' The validated number goes into the model first; later steps depend on it.
-      .age = b
+      .Value01 = b
       ' The text is rebuilt from ModelData.fy.age, not copied from the input, so this field always
       ' shows the stored value in the format returned by StringLookup.aeo for this key. The same
       ' key is used in every handler, so all fields on this screen share one format.
-      GetEditBox15().Text = ModelData.fy.age.ToString(StringLookup.aeo(-457088206))
+      GetEditBox15().Text = ModelData.SecondaryLoad.Value01.ToString(StringLookup.aeo(-457088206))
       ' Runs after the store so the calculation uses the value just entered.
       dep_vodilica_cr()
     End With
@@ -31,12 +31,12 @@ Partial Public Class podaciDizalo_Form
   ''' Same sequence as ApplyFyAge; writes agf and shows it in GetDeltOsBox.
   ''' </summary>
   Private Sub ApplyFyAgf(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.fy
+    With ModelData.SecondaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agf = b
-      GetDeltOsBox().Text = ModelData.fy.agf.ToString(StringLookup.aeo(-457088206))
+      .Value02 = b
+      GetDeltOsBox().Text = ModelData.SecondaryLoad.Value02.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -46,12 +46,12 @@ Partial Public Class podaciDizalo_Form
   ''' is not derivable from the names.
   ''' </summary>
   Private Sub ApplyFyAgg(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.fy
+    With ModelData.SecondaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agg = b
-      GetEditBox13().Text = ModelData.fy.agg.ToString(StringLookup.aeo(-457088206))
+      .Value03 = b
+      GetEditBox13().Text = ModelData.SecondaryLoad.Value03.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -60,12 +60,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agh and shows it in GetEditBox12.
   ''' </summary>
   Private Sub ApplyFyAgh(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.fy
+    With ModelData.SecondaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agh = b
-      GetEditBox12().Text = ModelData.fy.agh.ToString(StringLookup.aeo(-457088206))
+      .Value04 = b
+      GetEditBox12().Text = ModelData.SecondaryLoad.Value04.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -74,12 +74,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agi and shows it in GetEditBox11.
   ''' </summary>
   Private Sub ApplyFyAgi(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.fy
+    With ModelData.SecondaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agi = b
-      GetEditBox11().Text = ModelData.fy.agi.ToString(StringLookup.aeo(-457088206))
+      .Value05 = b
+      GetEditBox11().Text = ModelData.SecondaryLoad.Value05.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -88,12 +88,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agj and shows it in GetEditBox10.
   ''' </summary>
   Private Sub ApplyFyAgj(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.fy
+    With ModelData.SecondaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agj = b
-      GetEditBox10().Text = ModelData.fy.agj.ToString(StringLookup.aeo(-457088206))
+      .Value06 = b
+      GetEditBox10().Text = ModelData.SecondaryLoad.Value06.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -103,12 +103,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agk and shows it in GetDyzOsBox.
   ''' </summary>
   Private Sub ApplyFyAgk(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.fy
+    With ModelData.SecondaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agk = b
-      GetDyzOsBox().Text = ModelData.fy.agk.ToString(StringLookup.aeo(-457088206))
+      .Value07 = b
+      GetDyzOsBox().Text = ModelData.SecondaryLoad.Value07.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -117,12 +117,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agl and shows it in GetEditBox9.
   ''' </summary>
   Private Sub ApplyFyAgl(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.fy
+    With ModelData.SecondaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agl = b
-      GetEditBox9().Text = ModelData.fy.agl.ToString(StringLookup.aeo(-457088206))
+      .Value08 = b
+      GetEditBox9().Text = ModelData.SecondaryLoad.Value08.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -131,12 +131,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agm and shows it in GetStatikaOsBox.
   ''' </summary>
   Private Sub ApplyFyAgm(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.fy
+    With ModelData.SecondaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agm = b
-      GetStatikaOsBox().Text = ModelData.fy.agm.ToString(StringLookup.aeo(-457088206))
+      .Value09 = b
+      GetStatikaOsBox().Text = ModelData.SecondaryLoad.Value09.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -146,12 +146,12 @@ Partial Public Class podaciDizalo_Form
   ''' sequence.
   ''' </summary>
   Private Sub ApplyFyAha(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.fy
+    With ModelData.SecondaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .aha = b
-      TextBox14().Text = ModelData.fy.aha.ToString(StringLookup.aeo(-457088206))
+      .Value23 = b
+      TextBox14().Text = ModelData.SecondaryLoad.Value23.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -160,12 +160,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agn and shows it in GetEditBox7.
   ''' </summary>
   Private Sub ApplyFyAgn(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.fy
+    With ModelData.SecondaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agn = b
-      GetEditBox7().Text = ModelData.fy.agn.ToString(StringLookup.aeo(-457088206))
+      .Value10 = b
+      GetEditBox7().Text = ModelData.SecondaryLoad.Value10.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -174,12 +174,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes ago and shows it in GetZrnOsBox.
   ''' </summary>
   Private Sub ApplyFyAgo(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.fy
+    With ModelData.SecondaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .ago = b
-      GetZrnOsBox().Text = ModelData.fy.ago.ToString(StringLookup.aeo(-457088206))
+      .Value11 = b
+      GetZrnOsBox().Text = ModelData.SecondaryLoad.Value11.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -188,12 +188,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agp and shows it in GetEditBox5.
   ''' </summary>
   Private Sub ApplyFyAgp(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.fy
+    With ModelData.SecondaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agp = b
-      GetEditBox5().Text = ModelData.fy.agp.ToString(StringLookup.aeo(-457088206))
+      .Value12 = b
+      GetEditBox5().Text = ModelData.SecondaryLoad.Value12.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -202,12 +202,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agq and shows it in GetEditBox4.
   ''' </summary>
   Private Sub ApplyFyAgq(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.fy
+    With ModelData.SecondaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agq = b
-      GetEditBox4().Text = ModelData.fy.agq.ToString(StringLookup.aeo(-457088206))
+      .Value13 = b
+      GetEditBox4().Text = ModelData.SecondaryLoad.Value13.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -216,12 +216,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agr and shows it in GetBufzzBox.
   ''' </summary>
   Private Sub ApplyFyAgr(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.fy
+    With ModelData.SecondaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agr = b
-      GetBufzzBox().Text = ModelData.fy.agr.ToString(StringLookup.aeo(-457088206))
+      .Value14 = b
+      GetBufzzBox().Text = ModelData.SecondaryLoad.Value14.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -230,12 +230,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes ags and shows it in GetFrdsOsBox.
   ''' </summary>
   Private Sub ApplyFyAgs(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.fy
+    With ModelData.SecondaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .ags = b
-      GetFrdsOsBox().Text = ModelData.fy.ags.ToString(StringLookup.aeo(-457088206))
+      .Value15 = b
+      GetFrdsOsBox().Text = ModelData.SecondaryLoad.Value15.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -244,12 +244,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agt and shows it in GetK0Box.
   ''' </summary>
   Private Sub ApplyFyAgt(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.fy
+    With ModelData.SecondaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agt = b
-      GetK0Box().Text = ModelData.fy.agt.ToString(StringLookup.aeo(-457088206))
+      .Value16 = b
+      GetK0Box().Text = ModelData.SecondaryLoad.Value16.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -258,12 +258,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agu and shows it in TextBox20.
   ''' </summary>
   Private Sub ApplyFyAgu(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.fy
+    With ModelData.SecondaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agu = b
-      TextBox20().Text = ModelData.fy.agu.ToString(StringLookup.aeo(-457088206))
+      .Value17 = b
+      TextBox20().Text = ModelData.SecondaryLoad.Value17.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -272,12 +272,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agv and shows it in TextBox19.
   ''' </summary>
   Private Sub ApplyFyAgv(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.fy
+    With ModelData.SecondaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agv = b
-      TextBox19().Text = ModelData.fy.agv.ToString(StringLookup.aeo(-457088206))
+      .Value18 = b
+      TextBox19().Text = ModelData.SecondaryLoad.Value18.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -286,12 +286,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agw and shows it in TextBox18.
   ''' </summary>
   Private Sub ApplyFyAgw(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.fy
+    With ModelData.SecondaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agw = b
-      TextBox18().Text = ModelData.fy.agw.ToString(StringLookup.aeo(-457088206))
+      .Value19 = b
+      TextBox18().Text = ModelData.SecondaryLoad.Value19.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -300,12 +300,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agx and shows it in TextBox17.
   ''' </summary>
   Private Sub ApplyFyAgx(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.fy
+    With ModelData.SecondaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agx = b
-      TextBox17().Text = ModelData.fy.agx.ToString(StringLookup.aeo(-457088206))
+      .Value20 = b
+      TextBox17().Text = ModelData.SecondaryLoad.Value20.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -316,14 +316,14 @@ Partial Public Class podaciDizalo_Form
   ''' the model object and the recalculation call, or the wrong calculation reruns.
   ''' </summary>
   Private Sub ApplyGhAgy(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.gh
+    With ModelData.PrimaryLoad
       Dim z As Control = CType(a, Control)
       ' Same bounds as the fy handlers: 0 to Double.MaxValue.
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agy = b
+      .Value21 = b
       ' Redisplayed from ModelData.gh.agy after the store, with the shared format key.
-      DataBox15().Text = ModelData.gh.agy.ToString(StringLookup.aeo(-457088206))
+      DataBox15().Text = ModelData.PrimaryLoad.Value21.ToString(StringLookup.aeo(-457088206))
       ' Runs after the store so it sees the new agy.
       dep_vodilica_cwr()
     End With
@@ -333,12 +333,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes ahb and shows it in DataBox12.
   ''' </summary>
   Private Sub ApplyGhAhb(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.gh
+    With ModelData.PrimaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .ahb = b
-      DataBox12().Text = ModelData.gh.ahb.ToString(StringLookup.aeo(-457088206))
+      .Value24 = b
+      DataBox12().Text = ModelData.PrimaryLoad.Value24.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -347,12 +347,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes ahe and shows it in DataBox2.
   ''' </summary>
   Private Sub ApplyGhAhe(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.gh
+    With ModelData.PrimaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .ahe = b
-      DataBox2().Text = ModelData.gh.ahe.ToString(StringLookup.aeo(-457088206))
+      .Value27 = b
+      DataBox2().Text = ModelData.PrimaryLoad.Value27.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -362,12 +362,12 @@ Partial Public Class podaciDizalo_Form
   ''' different box.
   ''' </summary>
   Private Sub ApplyGhAge(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.gh
+    With ModelData.PrimaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .age = b
-      GetDataTextBox14().Text = ModelData.gh.age.ToString(StringLookup.aeo(-457088206))
+      .Value01 = b
+      GetDataTextBox14().Text = ModelData.PrimaryLoad.Value01.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -376,12 +376,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agf and shows it in GetDataTextBox13.
   ''' </summary>
   Private Sub ApplyGhAgf(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.gh
+    With ModelData.PrimaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agf = b
-      GetDataTextBox13().Text = ModelData.gh.agf.ToString(StringLookup.aeo(-457088206))
+      .Value02 = b
+      GetDataTextBox13().Text = ModelData.PrimaryLoad.Value02.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -390,12 +390,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agg and shows it in GetKx7Box.
   ''' </summary>
   Private Sub ApplyGhAgg(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.gh
+    With ModelData.PrimaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agg = b
-      GetKx7Box().Text = ModelData.gh.agg.ToString(StringLookup.aeo(-457088206))
+      .Value03 = b
+      GetKx7Box().Text = ModelData.PrimaryLoad.Value03.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -404,12 +404,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agh and shows it in GetDataTextBox11.
   ''' </summary>
   Private Sub ApplyGhAgh(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.gh
+    With ModelData.PrimaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agh = b
-      GetDataTextBox11().Text = ModelData.gh.agh.ToString(StringLookup.aeo(-457088206))
+      .Value04 = b
+      GetDataTextBox11().Text = ModelData.PrimaryLoad.Value04.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -418,12 +418,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agi and shows it in GetDataTextBox10.
   ''' </summary>
   Private Sub ApplyGhAgi(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.gh
+    With ModelData.PrimaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agi = b
-      GetDataTextBox10().Text = ModelData.gh.agi.ToString(StringLookup.aeo(-457088206))
+      .Value05 = b
+      GetDataTextBox10().Text = ModelData.PrimaryLoad.Value05.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -432,12 +432,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agj and shows it in GetDataTextBox09.
   ''' </summary>
   Private Sub ApplyGhAgj(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.gh
+    With ModelData.PrimaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agj = b
-      GetDataTextBox09().Text = ModelData.gh.agj.ToString(StringLookup.aeo(-457088206))
+      .Value06 = b
+      GetDataTextBox09().Text = ModelData.PrimaryLoad.Value06.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -446,12 +446,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agk and shows it in GetDyzWr1Box.
   ''' </summary>
   Private Sub ApplyGhAgk(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.gh
+    With ModelData.PrimaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agk = b
-      GetDyzWr1Box().Text = ModelData.gh.agk.ToString(StringLookup.aeo(-457088206))
+      .Value07 = b
+      GetDyzWr1Box().Text = ModelData.PrimaryLoad.Value07.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -460,12 +460,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agl and shows it in GetDataTextBox08.
   ''' </summary>
   Private Sub ApplyGhAgl(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.gh
+    With ModelData.PrimaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agl = b
-      GetDataTextBox08().Text = ModelData.gh.agl.ToString(StringLookup.aeo(-457088206))
+      .Value08 = b
+      GetDataTextBox08().Text = ModelData.PrimaryLoad.Value08.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -474,12 +474,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agm and shows it in GetDataTextBox07.
   ''' </summary>
   Private Sub ApplyGhAgm(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.gh
+    With ModelData.PrimaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agm = b
-      GetDataTextBox07().Text = ModelData.gh.agm.ToString(StringLookup.aeo(-457088206))
+      .Value09 = b
+      GetDataTextBox07().Text = ModelData.PrimaryLoad.Value09.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -488,12 +488,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes aha and shows it in GetGlobStat1Box.
   ''' </summary>
   Private Sub ApplyGhAha(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.gh
+    With ModelData.PrimaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .aha = b
-      GetGlobStat1Box().Text = ModelData.gh.aha.ToString(StringLookup.aeo(-457088206))
+      .Value23 = b
+      GetGlobStat1Box().Text = ModelData.PrimaryLoad.Value23.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -502,12 +502,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agn and shows it in GetDataTextBox06.
   ''' </summary>
   Private Sub ApplyGhAgn(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.gh
+    With ModelData.PrimaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agn = b
-      GetDataTextBox06().Text = ModelData.gh.agn.ToString(StringLookup.aeo(-457088206))
+      .Value10 = b
+      GetDataTextBox06().Text = ModelData.PrimaryLoad.Value10.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -516,12 +516,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes ago and shows it in GetDataTextBox05.
   ''' </summary>
   Private Sub ApplyGhAgo(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.gh
+    With ModelData.PrimaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .ago = b
-      GetDataTextBox05().Text = ModelData.gh.ago.ToString(StringLookup.aeo(-457088206))
+      .Value11 = b
+      GetDataTextBox05().Text = ModelData.PrimaryLoad.Value11.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -530,12 +530,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agp and shows it in GetDataTextBox04.
   ''' </summary>
   Private Sub ApplyGhAgp(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.gh
+    With ModelData.PrimaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agp = b
-      GetDataTextBox04().Text = ModelData.gh.agp.ToString(StringLookup.aeo(-457088206))
+      .Value12 = b
+      GetDataTextBox04().Text = ModelData.PrimaryLoad.Value12.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -544,12 +544,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agq and shows it in GetDataTextBox03.
   ''' </summary>
   Private Sub ApplyGhAgq(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.gh
+    With ModelData.PrimaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agq = b
-      GetDataTextBox03().Text = ModelData.gh.agq.ToString(StringLookup.aeo(-457088206))
+      .Value13 = b
+      GetDataTextBox03().Text = ModelData.PrimaryLoad.Value13.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -558,12 +558,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agr and shows it in GetDataTextBox02.
   ''' </summary>
   Private Sub ApplyGhAgr(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.gh
+    With ModelData.PrimaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .agr = b
-      GetDataTextBox02().Text = ModelData.gh.agr.ToString(StringLookup.aeo(-457088206))
+      .Value14 = b
+      GetDataTextBox02().Text = ModelData.PrimaryLoad.Value14.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -572,12 +572,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes ags and shows it in GetDataTextBox01.
   ''' </summary>
   Private Sub ApplyGhAgs(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.gh
+    With ModelData.PrimaryLoad
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
-      .ags = b
-      GetDataTextBox01().Text = ModelData.gh.ags.ToString(StringLookup.aeo(-457088206))
+      .Value15 = b
+      GetDataTextBox01().Text = ModelData.PrimaryLoad.Value15.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub

@@ -11,60 +11,60 @@ Partial Public Class podaciDizalo_Form
     ''' 12.34568 and 2.50 as 2.5.
     ''' </summary>
     Private Sub ApplyAgtValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.gh.agt = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.PrimaryLoad.Value16 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         ' The DataBox receives the stored value, not the raw entry, so it always shows the value
         ' that was kept in ModelData.gh.
-        DataBox20.Text = ModelData.gh.agt.ToString("0.#####")
+        DataBox20.Text = ModelData.PrimaryLoad.Value16.ToString("0.#####")
         ' This recalculation runs whatever _isMetric is. The handlers further down recompute only
         ' in metric mode.
         dep_vodilica_cwr()
     End Sub
 
     Private Sub ApplyAguValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.gh.agu = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
-        DataBox19.Text = ModelData.gh.agu.ToString("0.#####")
+        ModelData.PrimaryLoad.Value17 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        DataBox19.Text = ModelData.PrimaryLoad.Value17.ToString("0.#####")
         dep_vodilica_cwr()
     End Sub
 
     Private Sub ApplyAgvValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.gh.agv = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
-        DataBox18.Text = ModelData.gh.agv.ToString("0.#####")
+        ModelData.PrimaryLoad.Value18 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        DataBox18.Text = ModelData.PrimaryLoad.Value18.ToString("0.#####")
         dep_vodilica_cwr()
     End Sub
 
     Private Sub ApplyAgwValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.gh.agw = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
-        DataBox17.Text = ModelData.gh.agw.ToString("0.#####")
+        ModelData.PrimaryLoad.Value19 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        DataBox17.Text = ModelData.PrimaryLoad.Value19.ToString("0.#####")
         dep_vodilica_cwr()
     End Sub
 
     Private Sub ApplyAgxValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.gh.agx = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
-        DataBox16.Text = ModelData.gh.agx.ToString("0.#####")
+        ModelData.PrimaryLoad.Value20 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        DataBox16.Text = ModelData.PrimaryLoad.Value20.ToString("0.#####")
         dep_vodilica_cwr()
     End Sub
 
     Private Sub ApplyAhjValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.gh.ahj = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
-        DataBox7.Text = ModelData.gh.ahj.ToString("0.#####")
+        ModelData.PrimaryLoad.Value32 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        DataBox7.Text = ModelData.PrimaryLoad.Value32.ToString("0.#####")
         dep_vodilica_cwr()
     End Sub
 
     Private Sub ApplyAgzValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.gh.agz = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
-        DataBox14.Text = ModelData.gh.agz.ToString("0.#####")
+        ModelData.PrimaryLoad.Value22 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        DataBox14.Text = ModelData.PrimaryLoad.Value22.ToString("0.#####")
         dep_vodilica_cwr()
     End Sub
 
     Private Sub ApplyAhcValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.gh.ahc = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
-        DataBox11.Text = ModelData.gh.ahc.ToString("0.#####")
+        ModelData.PrimaryLoad.Value25 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        DataBox11.Text = ModelData.PrimaryLoad.Value25.ToString("0.#####")
         dep_vodilica_cwr()
     End Sub
 
     Private Sub ApplyAhfValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.gh.ahf = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
-        DataBox3.Text = ModelData.gh.ahf.ToString("0.#####")
+        ModelData.PrimaryLoad.Value28 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        DataBox3.Text = ModelData.PrimaryLoad.Value28.ToString("0.#####")
         dep_vodilica_cwr()
     End Sub
 
@@ -74,7 +74,7 @@ Partial Public Class podaciDizalo_Form
     ''' adding a field.
     ''' </summary>
     Private Sub ApplyAhdFyAndRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.fy.ahd = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.SecondaryLoad.Value26 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         ' When _isMetric is False the value is still stored, but no dependent result is
         ' recomputed. Those results keep their previous values until another refresh runs.
         If ModelData._isMetric = True Then
@@ -83,35 +83,35 @@ Partial Public Class podaciDizalo_Form
     End Sub
 
     Private Sub ApplyAhdAndRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.gh.ahd = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.PrimaryLoad.Value26 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_ixx_cwr()
         End If
     End Sub
 
     Private Sub ApplyAhgFyAndRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.fy.ahg = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.SecondaryLoad.Value29 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_iyy_cr()
         End If
     End Sub
 
     Private Sub ApplyAhgAndRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.gh.ahg = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.PrimaryLoad.Value29 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_iyy_cwr()
         End If
     End Sub
 
     Private Sub ApplyAhhFyAndRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.fy.ahh = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.SecondaryLoad.Value30 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             NotifyRmCr()
         End If
     End Sub
 
     Private Sub ApplyAhhAndRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.gh.ahh = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.PrimaryLoad.Value30 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             NotifyRmCwr()
         End If
@@ -120,14 +120,14 @@ Partial Public Class podaciDizalo_Form
     Private Sub ApplyAhiFyAndRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
         ' The lower bound here is 8.0 rather than the 0.0 used for the other section values. The
         ' gh handler for ahi uses the same bound.
-        ModelData.fy.ahi = InputValidator.ValidateNumericControl(sender, 8.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.SecondaryLoad.Value31 = InputValidator.ValidateNumericControl(sender, 8.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_A5_cr()
         End If
     End Sub
 
     Private Sub ApplyAhiAndRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.gh.ahi = InputValidator.ValidateNumericControl(sender, 8.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.PrimaryLoad.Value31 = InputValidator.ValidateNumericControl(sender, 8.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_A5_cwr()
         End If
@@ -138,28 +138,28 @@ Partial Public Class podaciDizalo_Form
     ''' reruns the same calculation.
     ''' </summary>
     Private Sub ApplyAhcFyAndRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.fy.ahc = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.SecondaryLoad.Value25 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_vodilica_cr()
         End If
     End Sub
 
     Private Sub ApplyAhfFyAndRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.fy.ahf = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.SecondaryLoad.Value28 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_vodilica_cr()
         End If
     End Sub
 
     Private Sub ApplyAgzFyAndRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.fy.agz = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.SecondaryLoad.Value22 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_vodilica_cr()
         End If
     End Sub
 
     Private Sub ApplyAhjFyAndRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.fy.ahj = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.SecondaryLoad.Value32 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_vodilica_cr()
         End If
@@ -171,7 +171,7 @@ Partial Public Class podaciDizalo_Form
     ''' reformatted mp.
     ''' </summary>
     Private Sub ApplyMpFromControl(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.mp = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.SigmaPerm1Cr = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         podaci_Form.__neb831fd7addd292897f34ad1.Text = TextBox7.Text
         podaci_Form.__ne070e509448b4f0a0aae9498.Text = TextBox7.Text
         If ModelData._isMetric = True Then
@@ -180,7 +180,7 @@ Partial Public Class podaciDizalo_Form
     End Sub
 
     Private Sub ApplyMuFromControl(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.mu = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.SigmaPerm1Cwr = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         ' The text of DataBox6 is mirrored into two fields on podaci_Form, both of which must stay
         ' in step with mu.
         podaci_Form.__n67358ca30adc95109b942a26.Text = DataBox6.Text
@@ -192,7 +192,7 @@ Partial Public Class podaciDizalo_Form
     End Sub
 
     Private Sub ApplyMqFromControl(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.mq = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.SigmaPerm1eCr = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         ' Only one field on podaci_Form mirrors mq. The same holds for mv below.
         podaci_Form.__n5663c59f70a4f14a660f1060.Text = __n038459fddaedadd99403c798.Text
 
@@ -203,7 +203,7 @@ Partial Public Class podaciDizalo_Form
     End Sub
 
     Private Sub ApplyMvFromControl(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.mv = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.MvValue = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         podaci_Form.__n417863299e9e44153a180002.Text = DataBox5.Text
 
         If ModelData._isMetric = True Then
@@ -215,7 +215,7 @@ Partial Public Class podaciDizalo_Form
     Private Sub ApplyHsFromControl(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Dimension entries such as hs, hr, ha and hb are limited to the range 0.01 to 20000. The
         ' lower bound of 0.01 keeps zero out of them.
-        ModelData.hs = InputValidator.ValidateNumericControl(sender, 0.01, 20000.0, True, Double.MinValue)
+        ModelData.HsValue = InputValidator.ValidateNumericControl(sender, 0.01, 20000.0, True, Double.MinValue)
 
         If ModelData._isMetric = True Then
             dep_FFr()
@@ -227,7 +227,7 @@ Partial Public Class podaciDizalo_Form
     ''' at least four elements. Each element is limited to 0.01 to 5000.
     ''' </summary>
     Private Sub ApplyHtElement0(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.ht(0) = InputValidator.ValidateNumericControl(sender, 0.01, 5000.0, True, Double.MinValue)
+        ModelData.HtValues(0) = InputValidator.ValidateNumericControl(sender, 0.01, 5000.0, True, Double.MinValue)
 
         If ModelData._isMetric = True Then
             dep_FDn()
@@ -235,7 +235,7 @@ Partial Public Class podaciDizalo_Form
     End Sub
 
     Private Sub ApplyHtElement1(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.ht(1) = InputValidator.ValidateNumericControl(sender, 0.01, 5000.0, True, Double.MinValue)
+        ModelData.HtValues(1) = InputValidator.ValidateNumericControl(sender, 0.01, 5000.0, True, Double.MinValue)
 
         If ModelData._isMetric = True Then
             dep_FDn()
@@ -243,7 +243,7 @@ Partial Public Class podaciDizalo_Form
     End Sub
 
     Private Sub ApplyHtElement2(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.ht(2) = InputValidator.ValidateNumericControl(sender, 0.01, 5000.0, True, Double.MinValue)
+        ModelData.HtValues(2) = InputValidator.ValidateNumericControl(sender, 0.01, 5000.0, True, Double.MinValue)
 
         If ModelData._isMetric = True Then
             dep_FDn()
@@ -251,7 +251,7 @@ Partial Public Class podaciDizalo_Form
     End Sub
 
     Private Sub ApplyHtElement3(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.ht(3) = InputValidator.ValidateNumericControl(sender, 0.01, 5000.0, True, Double.MinValue)
+        ModelData.HtValues(3) = InputValidator.ValidateNumericControl(sender, 0.01, 5000.0, True, Double.MinValue)
 
         If ModelData._isMetric = True Then
             dep_FDn()
@@ -259,21 +259,21 @@ Partial Public Class podaciDizalo_Form
     End Sub
 
     Private Sub ApplyHrFromControl(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.hr = InputValidator.ValidateNumericControl(sender, 0.01, 20000.0, True, Double.MinValue)
+        ModelData.HrValue = InputValidator.ValidateNumericControl(sender, 0.01, 20000.0, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_FC()
         End If
     End Sub
 
     Private Sub ApplyHaFromControl(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.ha = InputValidator.ValidateNumericControl(sender, 0.01, 20000.0, True, Double.MinValue)
+        ModelData.HaValue = InputValidator.ValidateNumericControl(sender, 0.01, 20000.0, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_Dx()
         End If
     End Sub
 
     Private Sub ApplyHbFromControl(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.hb = InputValidator.ValidateNumericControl(sender, 0.01, 20000.0, True, Double.MinValue)
+        ModelData.HbValue = InputValidator.ValidateNumericControl(sender, 0.01, 20000.0, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_Dy()
         End If
@@ -299,56 +299,56 @@ Partial Public Class podaciDizalo_Form
     ''' least four elements, and a change to any element reruns the whole calculation.
     ''' </summary>
     Private Sub ApplyHgElement0(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.hg(0) = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HgValues(0) = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_xn_yn()
         End If
     End Sub
 
     Private Sub ApplyHgElement1(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.hg(1) = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HgValues(1) = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_xn_yn()
         End If
     End Sub
 
     Private Sub ApplyHgElement2(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.hg(2) = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HgValues(2) = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_xn_yn()
         End If
     End Sub
 
     Private Sub ApplyHgElement3(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.hg(3) = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HgValues(3) = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_xn_yn()
         End If
     End Sub
 
     Private Sub ApplyHhElement0(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.hh(0) = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HhValues(0) = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_xn_yn()
         End If
     End Sub
 
     Private Sub ApplyHhElement1(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.hh(1) = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HhValues(1) = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_xn_yn()
         End If
     End Sub
 
     Private Sub ApplyHhElement2(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.hh(2) = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HhValues(2) = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_xn_yn()
         End If
     End Sub
 
     Private Sub ApplyHhElement3(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.hh(3) = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HhValues(3) = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_xn_yn()
         End If
@@ -357,7 +357,7 @@ Partial Public Class podaciDizalo_Form
     Private Sub ApplyFwFromControl(ByVal sender As Object, ByVal e As System.EventArgs)
         ' fw is read through ValidateUIntControl as a whole count from 2 to 10, unlike the
         ' floating-point entries above.
-        ModelData.fw = InputValidator.ValidateUIntControl(sender, 2, 10, True)
+        ModelData._nCr = InputValidator.ValidateUIntControl(sender, 2, 10, True)
 
         ' After fw is stored, the text of FieldTwo is mirrored to podaci_Form.
         podaci_Form.__n1595f7658b23bf08c6fa78c9.Text = FieldTwo.Text
@@ -370,7 +370,7 @@ Partial Public Class podaciDizalo_Form
         ' The bounds for ft come from ModelData._minimumRatio and ModelData._maximumLoad, so they
         ' change whenever those model values change. _maximumLoad is also passed as the last
         ' argument, where the other handlers pass Double.MinValue.
-        ModelData.ft = InputValidator.ValidateNumericControl(sender, ModelData._minimumRatio, ModelData._maximumLoad, True, ModelData._maximumLoad)
+        ModelData._lCr = InputValidator.ValidateNumericControl(sender, ModelData._minimumRatio, ModelData._maximumLoad, True, ModelData._maximumLoad)
         ' After ft is stored, the text of FieldFour is mirrored to podaci_Form.
         podaci_Form.__n0e1d73bc6bb9393c51bceb54.Text = FieldFour.Text
         If ModelData._isMetric = True Then

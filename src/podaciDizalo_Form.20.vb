@@ -10,7 +10,7 @@ Partial Public Class podaciDizalo_Form
         ' CType throws InvalidCastException when sender is not a Control, so these handlers must
         ' only be attached to control events.
         Dim insertControl = CType(sender, Control)
-        ModelData.fx = InputValidator.ValidateUIntControl(insertControl, 1, 1000000, True)
+        ModelData._lCrt = InputValidator.ValidateUIntControl(insertControl, 1, 1000000, True)
         ' The copy takes FieldThree.Text as it stands after validation, not ModelData.fx. The
         ' second form therefore receives the control's text, and the copy runs whether or not
         ' recalculation follows.
@@ -26,7 +26,7 @@ Partial Public Class podaciDizalo_Form
     ''' </summary>
     Private Sub ReadUIntTwoToTen(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.ge = InputValidator.ValidateUIntControl(insertControl, 2, 10, True)
+        ModelData._nCwr = InputValidator.ValidateUIntControl(insertControl, 2, 10, True)
         ' As in the other copying handlers, the text comes from a named field (FieldEight) rather
         ' than from sender. Rewiring this handler to another control still copies FieldEight.
         MyServices.fdk.fep.__n1158ab6c68fe7be8c169b6a8.Text = FieldEight.Text
@@ -35,7 +35,7 @@ Partial Public Class podaciDizalo_Form
 
     Private Sub ReadUIntOneToMillionSecond(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.gf = InputValidator.ValidateUIntControl(insertControl, 1, 1000000, True)
+        ModelData._lCwrt = InputValidator.ValidateUIntControl(insertControl, 1, 1000000, True)
         MyServices.fdk.fep.__neef6a1a808376892a1a0ec3b.Text = FieldNine.Text
         If ModelData._isMetric Then NotifyLCwrt()
     End Sub
@@ -49,7 +49,7 @@ Partial Public Class podaciDizalo_Form
         ' Changing _minimumSpeed or _maximumSpeed later does not recheck gb, because only this
         ' handler applies them. This is the only handler that passes _maximumSpeed as the last
         ' argument; the others pass Double.MinValue.
-        ModelData.gb = InputValidator.ValidateNumericControl(insertControl, ModelData._minimumSpeed, ModelData._maximumSpeed, True, ModelData._maximumSpeed)
+        ModelData.FrB = InputValidator.ValidateNumericControl(insertControl, ModelData._minimumSpeed, ModelData._maximumSpeed, True, ModelData._maximumSpeed)
         ' Copies FieldFive's text after gb is stored, in the same order as the other copying
         ' handlers.
         MyServices.fdk.fep.__na92abefa44ddb2e56d4ea30d.Text = FieldFive.Text
@@ -60,13 +60,13 @@ Partial Public Class podaciDizalo_Form
         Dim insertControl = CType(sender, Control)
         ' The upper bound Double.MaxValue leaves only the lower bound of 0 in effect, and 0 itself
         ' is inside the range.
-        ModelData.hu = InputValidator.ValidateNumericControl(insertControl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HuValue = InputValidator.ValidateNumericControl(insertControl, 0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric Then NotifyP()
     End Sub
 
     Private Sub ReadNonNegativeDoubleWithText(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.fr = InputValidator.ValidateNumericControl(insertControl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData._fp = InputValidator.ValidateNumericControl(insertControl, 0, Double.MaxValue, True, Double.MinValue)
         ' Copies GetDataTextBox15.Text, not the sender's text.
         MyServices.fdk.fep.__n2393b1e91bad77b552759884.Text = GetDataTextBox15.Text
         If ModelData._isMetric Then NotifyFp()
@@ -74,70 +74,70 @@ Partial Public Class podaciDizalo_Form
 
     Private Sub ReadNonNegativeDoubleAlt(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.id = InputValidator.ValidateNumericControl(insertControl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.IdValue = InputValidator.ValidateNumericControl(insertControl, 0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric Then dep_Maet()
     End Sub
 
     Private Sub ReadDoubleZeroPointOneToThirty(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
         ' The accepted range is 0.01 to 30.
-        ModelData.gl = InputValidator.ValidateNumericControl(insertControl, 0.01, 30, True, Double.MinValue)
+        ModelData.GlValue = InputValidator.ValidateNumericControl(insertControl, 0.01, 30, True, Double.MinValue)
         If ModelData._isMetric Then NotifyDr()
     End Sub
 
     Private Sub ReadNonNegativeDoubleRangeG(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.lv = InputValidator.ValidateNumericControl(insertControl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.LvValue = InputValidator.ValidateNumericControl(insertControl, 0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric Then NotifyG()
     End Sub
 
     Private Sub ReadDoubleHundredthToTwentyThousand(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.lz = InputValidator.ValidateNumericControl(insertControl, 0.01, 20000, True, Double.MinValue)
+        ModelData.LzValue = InputValidator.ValidateNumericControl(insertControl, 0.01, 20000, True, Double.MinValue)
         If ModelData._isMetric Then NotifyGkr()
     End Sub
 
     Private Sub ReadDoubleHundredthToTenThousand(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.lu = InputValidator.ValidateNumericControl(insertControl, 0.01, 10000, True, Double.MinValue)
+        ModelData.LuValue = InputValidator.ValidateNumericControl(insertControl, 0.01, 10000, True, Double.MinValue)
         If ModelData._isMetric Then NotifyHCw()
     End Sub
 
 
     Private Sub ReadDoubleHundredthToThreeThousand(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.ia = InputValidator.ValidateNumericControl(insertControl, 0.01, 3000, True, Double.MinValue)
+        ModelData.IaValue = InputValidator.ValidateNumericControl(insertControl, 0.01, 3000, True, Double.MinValue)
         If ModelData._isMetric Then NotifyMMch()
     End Sub
 
     Private Sub ReadDoubleHundredthToThousand(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.ib = InputValidator.ValidateNumericControl(insertControl, 0.01, 1000, True, Double.MinValue)
+        ModelData.IbValue = InputValidator.ValidateNumericControl(insertControl, 0.01, 1000, True, Double.MinValue)
         If ModelData._isMetric Then NotifyMMbp()
     End Sub
 
     Private Sub ReadDoubleZeroToFiveThousand(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.ic = InputValidator.ValidateNumericControl(insertControl, 0, 5000, True, Double.MinValue)
+        ModelData.IcValue = InputValidator.ValidateNumericControl(insertControl, 0, 5000, True, Double.MinValue)
         If ModelData._isMetric Then NotifyMAe()
     End Sub
 
     Private Sub ReadDoubleHundredthToTwentyThousandAlt(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.ma = InputValidator.ValidateNumericControl(insertControl, 0.01, 20000, True, Double.MinValue)
+        ModelData.MaValue = InputValidator.ValidateNumericControl(insertControl, 0.01, 20000, True, Double.MinValue)
         If ModelData._isMetric Then NotifyGk()
     End Sub
 
 
     Private Sub ReadUIntTwoToFifty(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.gk = InputValidator.ValidateUIntControl(insertControl, 2, 50, True)
+        ModelData.GkValue = InputValidator.ValidateUIntControl(insertControl, 2, 50, True)
         If ModelData._isMetric Then dep_nr()
     End Sub
 
     Private Sub ReadDoubleHundredthToTen(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.gn = InputValidator.ValidateNumericControl(insertControl, 0.01, 10, True, Double.MinValue)
+        ModelData.GnValue = InputValidator.ValidateNumericControl(insertControl, 0.01, 10, True, Double.MinValue)
         If ModelData._isMetric Then NotifyQs()
     End Sub
 
@@ -148,56 +148,56 @@ Partial Public Class podaciDizalo_Form
     ''' </summary>
     Private Sub ReadDoubleHundredthToMillion(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.gu = InputValidator.ValidateNumericControl(insertControl, 0.01, 1000000, True, Double.MinValue)
+        ModelData.DistanceMm4 = InputValidator.ValidateNumericControl(insertControl, 0.01, 1000000, True, Double.MinValue)
         If ModelData._isMetric Then ConvertZ1Mm()
     End Sub
     Private Sub ReadDoubleHundredthToMillionSecond(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.gv = InputValidator.ValidateNumericControl(insertControl, 0.01, 1000000, True, Double.MinValue)
+        ModelData.DistanceMm3 = InputValidator.ValidateNumericControl(insertControl, 0.01, 1000000, True, Double.MinValue)
         If ModelData._isMetric Then ConvertZ2Mm()
     End Sub
     Private Sub ReadDoubleHundredthToMillionThird(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.gw = InputValidator.ValidateNumericControl(insertControl, 0.01, 1000000, True, Double.MinValue)
+        ModelData.DistanceMm2 = InputValidator.ValidateNumericControl(insertControl, 0.01, 1000000, True, Double.MinValue)
         If ModelData._isMetric Then ConvertZ3Mm()
     End Sub
     Private Sub ReadDoubleHundredthToMillionFourth(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.gx = InputValidator.ValidateNumericControl(insertControl, 0.01, 1000000, True, Double.MinValue)
+        ModelData.DistanceMm1 = InputValidator.ValidateNumericControl(insertControl, 0.01, 1000000, True, Double.MinValue)
         If ModelData._isMetric Then ConvertZ4Mm()
     End Sub
     Private Sub ReadDoubleHundredthToThreeHundredThousand(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.gy = InputValidator.ValidateNumericControl(insertControl, 0.01, 300000, True, Double.MinValue)
+        ModelData.DistanceMm5 = InputValidator.ValidateNumericControl(insertControl, 0.01, 300000, True, Double.MinValue)
         If ModelData._isMetric Then ConvertZ5Mm()
     End Sub
     Private Sub ReadDoubleHundredthToThreeHundredThousandAlt(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.gz = InputValidator.ValidateNumericControl(insertControl, 0.01, 300000, True, Double.MinValue)
+        ModelData.DistanceMm6 = InputValidator.ValidateNumericControl(insertControl, 0.01, 300000, True, Double.MinValue)
         If ModelData._isMetric Then ConvertZ6Mm()
     End Sub
 
     Private Sub ReadNonNegativeDoubleHf(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.hf = InputValidator.ValidateNumericControl(insertControl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.C_cL = InputValidator.ValidateNumericControl(insertControl, 0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric Then NotifyCC()
     End Sub
 
     Private Sub ReadDoubleHundredthToTenThousandAlt(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.he = InputValidator.ValidateNumericControl(insertControl, 0.01, 10000, True, Double.MinValue)
+        ModelData.HeValue = InputValidator.ValidateNumericControl(insertControl, 0.01, 10000, True, Double.MinValue)
         If ModelData._isMetric Then NotifyHC()
     End Sub
 
     Private Sub ReadDoubleHundredthToFive(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.gg = InputValidator.ValidateNumericControl(insertControl, 0.01, 5, True, Double.MinValue)
+        ModelData.GgValue = InputValidator.ValidateNumericControl(insertControl, 0.01, 5, True, Double.MinValue)
         If ModelData._isMetric Then NotifyK3Cw()
     End Sub
 
     Private Sub ReadDoubleHundredthToHundred(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.lr = InputValidator.ValidateNumericControl(insertControl, 0.01, 100, True, Double.MinValue)
+        ModelData.LrValue = InputValidator.ValidateNumericControl(insertControl, 0.01, 100, True, Double.MinValue)
         If ModelData._isMetric Then NotifyBf()
     End Sub
 

@@ -7,7 +7,7 @@ Partial Public Class podaciDizalo_Form
         ' Accepts whole numbers from 1 to 20 only.
         Dim parsedValue As UInteger = InputValidator.ValidateUIntControl(inputControl, 1UI, 20UI, True)
         Dim newValue = parsedValue
-        ModelData._nbCw = newValue
+        ModelData.gj = newValue
         ' The stored value changes either way, but dependent values are recalculated only while
         ' ModelData._isMetric is set. Every handler in this form follows the same order: validate,
         ' store, then recalculate under that test.
@@ -22,7 +22,7 @@ Partial Public Class podaciDizalo_Form
         Dim parsedValue As UInteger = InputValidator.ValidateUIntControl(inputControl, 0UI, 5UI, True)
         Dim newValue = parsedValue
         ' This value is stored without any dependent recalculation.
-        ModelData._modeSetting = newValue
+        ModelData.Count04 = newValue
 
     End Sub
 
@@ -33,7 +33,7 @@ Partial Public Class podaciDizalo_Form
         Dim newValue = parsedValue
         ' The first, second and third _dpCw values all feed the single NotifyDpCw recalculation.
         ' Their upper limits differ: 2000, 300 and 200.
-        ModelData._dpCwFirst = newValue
+        ModelData.ex = newValue
 
         If ModelData._isMetric Then NotifyDpCw()
 
@@ -45,7 +45,7 @@ Partial Public Class podaciDizalo_Form
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 300, True, Double.MinValue)
         Dim newValue = parsedValue
         ' Shares NotifyDpCw with the first and third values; the upper limit here is 300.
-        ModelData._dpCwSecond = newValue
+        ModelData.ey = newValue
 
         If ModelData._isMetric Then NotifyDpCw()
 
@@ -57,7 +57,7 @@ Partial Public Class podaciDizalo_Form
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 200, True, Double.MinValue)
         Dim newValue = parsedValue
         ' Shares NotifyDpCw with the first and second values; the upper limit here is 200.
-        ModelData._dpCwThird = newValue
+        ModelData.ez = newValue
 
         If ModelData._isMetric Then NotifyDpCw()
 
@@ -68,7 +68,7 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 1000, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._dCyl = newValue
+        ModelData.iz = newValue
 
         If ModelData._isMetric Then NotifyDCyl()
 
@@ -79,12 +79,12 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 20, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._ednCyl = newValue
+        ModelData.jb = newValue
         ' The drawing label is updated before the _isMetric test, so the drawing shows the new
         ' value even when no recalculation runs. My.Forms.DrawingForm is the default instance,
         ' created on first access if it does not exist yet. The format string comes from
         ' StringLookup and is the same one used by every drawing label in this form.
-        My.Forms.DrawingForm.EdnCylLabel.Text = ModelData._ednCyl.ToString(StringLookup.GetString(-457088206))
+        My.Forms.DrawingForm.EdnCylLabel.Text = ModelData.jb.ToString(StringLookup.GetString(-457088206))
         If ModelData._isMetric Then NotifyEdnCyl()
 
     End Sub
@@ -95,7 +95,7 @@ Partial Public Class podaciDizalo_Form
         ' The upper bound of Double.MaxValue leaves only the lower bound of 0 in effect.
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0, Double.MaxValue, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._dinCyl = newValue
+        ModelData.ja = newValue
 
         If ModelData._isMetric Then NotifyDinCyl()
 
@@ -106,7 +106,7 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 1000, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._rmCyl = newValue
+        ModelData.jk = newValue
 
         If ModelData._isMetric Then NotifyRmCyl()
 
@@ -117,7 +117,7 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 1000, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._rp02Cyl = newValue
+        ModelData.jl = newValue
 
         If ModelData._isMetric Then NotifyRp02Cyl()
 
@@ -130,7 +130,7 @@ Partial Public Class podaciDizalo_Form
         ' the same limit.
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 1000000, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._eCyl = newValue
+        ModelData.jm = newValue
 
         If ModelData._isMetric Then NotifyECyl()
 
@@ -141,9 +141,9 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._u1 = newValue
+        ModelData.jn = newValue
         ' Same drawing update as for _ednCyl; it runs regardless of _isMetric.
-        My.Forms.DrawingForm.U1Label.Text = ModelData._u1.ToString(StringLookup.GetString(-457088206))
+        My.Forms.DrawingForm.U1Label.Text = ModelData.jn.ToString(StringLookup.GetString(-457088206))
         If ModelData._isMetric Then NotifyU1()
 
     End Sub
@@ -153,8 +153,8 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._r1 = newValue
-        My.Forms.DrawingForm.R1Label.Text = ModelData._r1.ToString(StringLookup.GetString(-457088206))
+        ModelData.jo = newValue
+        My.Forms.DrawingForm.R1Label.Text = ModelData.jo.ToString(StringLookup.GetString(-457088206))
         If ModelData._isMetric Then NotifyR1()
 
     End Sub
@@ -164,8 +164,8 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._h1 = newValue
-        My.Forms.DrawingForm.H1Label.Text = ModelData._h1.ToString(StringLookup.GetString(-457088206))
+        ModelData.jp = newValue
+        My.Forms.DrawingForm.H1Label.Text = ModelData.jp.ToString(StringLookup.GetString(-457088206))
         If ModelData._isMetric Then NotifyH1()
 
     End Sub
@@ -175,8 +175,8 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._s1 = newValue
-        My.Forms.DrawingForm.S1Label.Text = ModelData._s1.ToString(StringLookup.GetString(-457088206))
+        ModelData.jq = newValue
+        My.Forms.DrawingForm.S1Label.Text = ModelData.jq.ToString(StringLookup.GetString(-457088206))
         If ModelData._isMetric Then NotifyS1()
 
     End Sub
@@ -186,8 +186,8 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._e1 = newValue
-        My.Forms.DrawingForm.E1Label.Text = ModelData._e1.ToString(StringLookup.GetString(-457088206))
+        ModelData.jr = newValue
+        My.Forms.DrawingForm.E1Label.Text = ModelData.jr.ToString(StringLookup.GetString(-457088206))
         If ModelData._isMetric Then NotifyE1()
 
     End Sub
@@ -197,8 +197,8 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._r2 = newValue
-        My.Forms.DrawingForm.R2Label.Text = ModelData._r2.ToString(StringLookup.GetString(-457088206))
+        ModelData.jy = newValue
+        My.Forms.DrawingForm.R2Label.Text = ModelData.jy.ToString(StringLookup.GetString(-457088206))
         If ModelData._isMetric Then NotifyR2()
 
     End Sub
@@ -208,8 +208,8 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._h2 = newValue
-        My.Forms.DrawingForm.H2Label.Text = ModelData._h2.ToString(StringLookup.GetString(-457088206))
+        ModelData.jz = newValue
+        My.Forms.DrawingForm.H2Label.Text = ModelData.jz.ToString(StringLookup.GetString(-457088206))
         If ModelData._isMetric Then NotifyH2()
 
     End Sub
@@ -219,10 +219,10 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._bigR2 = newValue
+        ModelData.ka = newValue
         ' Same label update pattern. The _bigR2 value is shown on its own label, separate from
         ' _r2.
-        My.Forms.DrawingForm.BigR2Label.Text = ModelData._bigR2.ToString(StringLookup.GetString(-457088206))
+        My.Forms.DrawingForm.BigR2Label.Text = ModelData.ka.ToString(StringLookup.GetString(-457088206))
         If ModelData._isMetric Then NotifyBigR2()
 
     End Sub
@@ -232,8 +232,8 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._e2 = newValue
-        My.Forms.DrawingForm.E2Label.Text = ModelData._e2.ToString(StringLookup.GetString(-457088206))
+        ModelData.kb = newValue
+        My.Forms.DrawingForm.E2Label.Text = ModelData.kb.ToString(StringLookup.GetString(-457088206))
         If ModelData._isMetric Then NotifyE2()
 
     End Sub
@@ -243,8 +243,8 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._u3 = newValue
-        My.Forms.DrawingForm.U3Label.Text = ModelData._u3.ToString(StringLookup.GetString(-457088206))
+        ModelData.kh = newValue
+        My.Forms.DrawingForm.U3Label.Text = ModelData.kh.ToString(StringLookup.GetString(-457088206))
         If ModelData._isMetric Then NotifyU3()
 
     End Sub
@@ -254,8 +254,8 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._r3 = newValue
-        My.Forms.DrawingForm.R3Label.Text = ModelData._r3.ToString(StringLookup.GetString(-457088206))
+        ModelData.ki = newValue
+        My.Forms.DrawingForm.R3Label.Text = ModelData.ki.ToString(StringLookup.GetString(-457088206))
         If ModelData._isMetric Then NotifyR3()
 
     End Sub
@@ -265,8 +265,8 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._e3 = newValue
-        My.Forms.DrawingForm.E3Label.Text = ModelData._e3.ToString(StringLookup.GetString(-457088206))
+        ModelData.kj = newValue
+        My.Forms.DrawingForm.E3Label.Text = ModelData.kj.ToString(StringLookup.GetString(-457088206))
         If ModelData._isMetric Then NotifyE3()
 
     End Sub
@@ -276,7 +276,7 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 1000, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._rmR = newValue
+        ModelData.kp = newValue
 
         If ModelData._isMetric Then NotifyRmR()
 
@@ -287,7 +287,7 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 1000, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._rp02R = newValue
+        ModelData.kq = newValue
 
         If ModelData._isMetric Then NotifyRp02R()
 
@@ -298,7 +298,7 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 1000000, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._eR = newValue
+        ModelData.kr = newValue
 
         If ModelData._isMetric Then NotifyER()
 
@@ -312,7 +312,7 @@ Partial Public Class podaciDizalo_Form
         ' Indices 0, 1 and 2 of _dKlip are written by three separate handlers. Each one calls its
         ' own dep_d*_klip routine, so a change to one element does not trigger recalculation for
         ' the others.
-        ModelData._dKlip(0) = newValue
+        ModelData.ks(0) = newValue
 
         If ModelData._isMetric Then dep_d1_klip()
 
@@ -323,7 +323,7 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 700, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._dKlip(1) = newValue
+        ModelData.ks(1) = newValue
 
         If ModelData._isMetric Then dep_d2_klip()
 
@@ -334,7 +334,7 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 700, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._dKlip(2) = newValue
+        ModelData.ks(2) = newValue
 
         If ModelData._isMetric Then dep_d3_klip()
 
@@ -347,7 +347,7 @@ Partial Public Class podaciDizalo_Form
         ' 20.
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 350, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._ednKlip(0) = newValue
+        ModelData.kt(0) = newValue
 
         If ModelData._isMetric Then NotifyEdn1()
 
@@ -358,7 +358,7 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 20, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._ednKlip(1) = newValue
+        ModelData.kt(1) = newValue
 
         If ModelData._isMetric Then NotifyEdn2()
 
@@ -369,7 +369,7 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 20, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._ednKlip(2) = newValue
+        ModelData.kt(2) = newValue
 
         If ModelData._isMetric Then NotifyEdn3()
 
@@ -382,7 +382,7 @@ Partial Public Class podaciDizalo_Form
         ' elements.
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0, Double.MaxValue, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._dinKlip(0) = newValue
+        ModelData.ku(0) = newValue
 
         If ModelData._isMetric Then dep_din1_klip()
 
@@ -393,7 +393,7 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0, Double.MaxValue, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._dinKlip(1) = newValue
+        ModelData.ku(1) = newValue
 
         If ModelData._isMetric Then dep_din2_klip()
 
@@ -404,7 +404,7 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0, Double.MaxValue, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._dinKlip(2) = newValue
+        ModelData.ku(2) = newValue
 
         If ModelData._isMetric Then dep_din3_klip()
 
@@ -415,7 +415,7 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0, Double.MaxValue, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._lKlip(0) = newValue
+        ModelData.kv(0) = newValue
 
         If ModelData._isMetric Then dep_l1_klip()
 
@@ -426,7 +426,7 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0, Double.MaxValue, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._lKlip(1) = newValue
+        ModelData.kv(1) = newValue
 
         If ModelData._isMetric Then dep_l2_klip()
 
@@ -437,7 +437,7 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0, Double.MaxValue, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._lKlip(2) = newValue
+        ModelData.kv(2) = newValue
 
         If ModelData._isMetric Then dep_l3_klip()
 
@@ -449,7 +449,7 @@ Partial Public Class podaciDizalo_Form
         ' _mcKlip upper limits rise with the index: 300, 500 and 700.
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 300, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._mcKlip(0) = newValue
+        ModelData.kw(0) = newValue
 
         If ModelData._isMetric Then dep_mc1_klip()
 
@@ -460,7 +460,7 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 500, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._mcKlip(1) = newValue
+        ModelData.kw(1) = newValue
 
         If ModelData._isMetric Then dep_mc2_klip()
 
@@ -471,7 +471,7 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 700, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._mcKlip(2) = newValue
+        ModelData.kw(2) = newValue
 
         If ModelData._isMetric Then dep_mc3_klip()
 
@@ -482,7 +482,7 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 1000, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._otu = newValue
+        ModelData.kz = newValue
 
         If ModelData._isMetric Then NotifyOtu()
 
@@ -493,7 +493,7 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 1000, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._otd = newValue
+        ModelData.la = newValue
 
         If ModelData._isMetric Then NotifyOtd()
 
@@ -505,7 +505,7 @@ Partial Public Class podaciDizalo_Form
         ' Only the lower bound of 0 applies here.
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0, Double.MaxValue, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._lRt = newValue
+        ModelData.lb = newValue
 
         If ModelData._isMetric Then NotifyLRt()
 
@@ -517,7 +517,7 @@ Partial Public Class podaciDizalo_Form
         ' The lower bound here is 10, not the 0.01 used for most lengths in this form.
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 10, 2000, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._dph = newValue
+        ModelData.ji = newValue
 
         If ModelData._isMetric Then NotifyDph()
 
@@ -529,7 +529,7 @@ Partial Public Class podaciDizalo_Form
         ' Accepts values from 0.01 to 4.
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 4, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._ae = newValue
+        ModelData.dq = newValue
 
         If ModelData._isMetric Then NotifyAe()
 
@@ -571,7 +571,7 @@ Partial Public Class podaciDizalo_Form
         ' constants.
         Dim parsedValue As UInteger = InputValidator.ValidateUIntControl(inputControl, ModelData._minimumCount, ModelData._maximumCount, True)
         Dim newValue = parsedValue
-        ModelData._netc = newValue
+        ModelData.Nt_kor = newValue
 
         If ModelData._isMetric Then dep_netc()
 
@@ -582,7 +582,7 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 20000, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._sw = newValue
+        ModelData.dv = newValue
 
         If ModelData._isMetric Then NotifySw()
 
@@ -593,7 +593,7 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 20000, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._sd = newValue
+        ModelData.dw = newValue
 
         If ModelData._isMetric Then NotifySd()
 
@@ -605,7 +605,7 @@ Partial Public Class podaciDizalo_Form
         ' Zero is accepted here, unlike most inputs in this form, which start at 0.01.
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0, 10000, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._pd = newValue
+        ModelData.dx = newValue
 
         If ModelData._isMetric Then NotifyPd()
 
@@ -616,9 +616,9 @@ Partial Public Class podaciDizalo_Form
         Dim inputControl As Control = CType(sender, Control)
         ' The lower bound is ModelData._ich as it stands when this box changes, so _hh is checked
         ' against whatever _ich held then. A later change to _ich does not recheck _hh.
-        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, ModelData._ich, 20000, True, Double.MinValue)
+        Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, ModelData.hd, 20000, True, Double.MinValue)
         Dim newValue = parsedValue
-        ModelData._hh = newValue
+        ModelData.dz = newValue
 
         If ModelData._isMetric Then NotifyHh()
 
@@ -630,7 +630,7 @@ Partial Public Class podaciDizalo_Form
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0, Double.MaxValue, True, Double.MinValue)
         Dim newValue = parsedValue
         ' This value is also the lower bound that OnDzValueChanged2 applies to _hh.
-        ModelData._ich = newValue
+        ModelData.hd = newValue
 
         If ModelData._isMetric Then NotifyIch()
 

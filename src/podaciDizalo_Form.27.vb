@@ -538,7 +538,7 @@ Partial Public Class podaciDizalo_Form
     ''' ModelData._isMetric is set.
     ''' </summary>
     Private Sub OnMinCurrentChanged(ByVal a As Object, ByVal e As System.EventArgs)
-        ModelData._iMinCr = InputValidator.ValidateNumericControl(a, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.mm = InputValidator.ValidateNumericControl(a, 0, Double.MaxValue, True, Double.MinValue)
 
         If ModelData._isMetric Then
             dep_imin_cr()
@@ -571,7 +571,7 @@ Partial Public Class podaciDizalo_Form
     End Sub
 
     Private Sub OnMinCurrentWrChanged(ByVal a As Object, ByVal e As System.EventArgs)
-        ModelData._iMinCwr = InputValidator.ValidateNumericControl(a, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.mr = InputValidator.ValidateNumericControl(a, 0, Double.MaxValue, True, Double.MinValue)
 
         If ModelData._isMetric Then
             dep_imin_cwr()

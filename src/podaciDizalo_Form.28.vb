@@ -13,7 +13,7 @@ Partial Public Class podaciDizalo_Form
         ' but NotifyMAe runs only in metric mode.
         v = InputValidator.ValidateNumericControl(txtR, 0, 5000, True, Double.MinValue)
         a = txtR
-        ModelData.MaeValue = v
+        ModelData.IcValue = v
         If ModelData._isMetric Then NotifyMAe()
 
     End Sub
@@ -38,9 +38,9 @@ Partial Public Class podaciDizalo_Form
         Dim v As UInteger
         ' The upper bound is NprCMax plus NprCReserve, so the reserve raises the count allowed
         ' above the maximum.
-        v = InputValidator.ValidateUIntControl(txtR, 0, ModelData.NprCMax + ModelData.NprCReserve, True)
+        v = InputValidator.ValidateUIntControl(txtR, 0, ModelData.es + ModelData.fa, True)
         a = txtR
-        ModelData.NprC = v
+        ModelData.EgValue = v
         If ModelData._isMetric Then NotifyNprC()
     End Sub
 
@@ -49,9 +49,9 @@ Partial Public Class podaciDizalo_Form
         txtR = a
         Dim v As UInteger
         ' Same rule as the NprC handler, using NprCwMax plus NprCwReserve.
-        v = InputValidator.ValidateUIntControl(txtR, 0, ModelData.NprCwMax + ModelData.NprCwReserve, True)
+        v = InputValidator.ValidateUIntControl(txtR, 0, ModelData.Count04 + ModelData.fe, True)
         a = txtR
-        ModelData.NprCw = v
+        ModelData.EiValue = v
         If ModelData._isMetric Then NotifyNprCw()
     End Sub
 

@@ -20,7 +20,7 @@ Partial Public Class podaciDizalo_Form
         ' BaseValues(0) to (3) come from NinthTextBox, SeventhTextBox, SixthTextBox and
         ' FifthTextBox, in that order. The box names do not follow the index. Keep this
         ' pairing if controls are renamed. All four accept 0 up to Double.MaxValue.
-        ModelData.BaseValues(0) = InputValidator.ValidateNumericControl(Me.NinthTextBox, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HtValues(0) = InputValidator.ValidateNumericControl(Me.NinthTextBox, 0, Double.MaxValue, True, Double.MinValue)
         ' Only enabled controls get their text rewritten. A disabled control keeps whatever it
         ' showed, but the model still receives the validator's result for it. Every field
         ' below uses this same Enabled check.
@@ -29,70 +29,70 @@ Partial Public Class podaciDizalo_Form
             ' form display one way. Changing the key for a single field would make that field
             ' look different from the rest. Because the text is replaced, the next call starts
             ' from the formatted text, not what was originally typed.
-            Me.NinthTextBox.Text = ModelData.BaseValues(0).ToString(StringLookup.GetString(-457088206))
+            Me.NinthTextBox.Text = ModelData.HtValues(0).ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.BaseValues(1) = InputValidator.ValidateNumericControl(Me.SeventhTextBox, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HtValues(1) = InputValidator.ValidateNumericControl(Me.SeventhTextBox, 0, Double.MaxValue, True, Double.MinValue)
         If Me.SeventhTextBox.Enabled Then
-            Me.SeventhTextBox.Text = ModelData.BaseValues(1).ToString(StringLookup.GetString(-457088206))
+            Me.SeventhTextBox.Text = ModelData.HtValues(1).ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.BaseValues(2) = InputValidator.ValidateNumericControl(Me.SixthTextBox, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HtValues(2) = InputValidator.ValidateNumericControl(Me.SixthTextBox, 0, Double.MaxValue, True, Double.MinValue)
         If Me.SixthTextBox.Enabled Then
-            Me.SixthTextBox.Text = ModelData.BaseValues(2).ToString(StringLookup.GetString(-457088206))
+            Me.SixthTextBox.Text = ModelData.HtValues(2).ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.BaseValues(3) = InputValidator.ValidateNumericControl(Me.FifthTextBox, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HtValues(3) = InputValidator.ValidateNumericControl(Me.FifthTextBox, 0, Double.MaxValue, True, Double.MinValue)
         If Me.FifthTextBox.Enabled Then
-            Me.FifthTextBox.Text = ModelData.BaseValues(3).ToString(StringLookup.GetString(-457088206))
+            Me.FifthTextBox.Text = ModelData.HtValues(3).ToString(StringLookup.GetString(-457088206))
         End If
 
         ' UpperValues(0) to (3) come from AuxTextBox01 to 04, and LowerValues(0) to (3) come
         ' from AuxTextBox05 to 08. The index follows the box suffix within each group of four.
-        ModelData.UpperValues(0) = InputValidator.ValidateNumericControl(Me.AuxTextBox01, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HgValues(0) = InputValidator.ValidateNumericControl(Me.AuxTextBox01, 0, Double.MaxValue, True, Double.MinValue)
         If Me.AuxTextBox01.Enabled Then
-            Me.AuxTextBox01.Text = ModelData.UpperValues(0).ToString(StringLookup.GetString(-457088206))
+            Me.AuxTextBox01.Text = ModelData.HgValues(0).ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.UpperValues(1) = InputValidator.ValidateNumericControl(Me.AuxTextBox02, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HgValues(1) = InputValidator.ValidateNumericControl(Me.AuxTextBox02, 0, Double.MaxValue, True, Double.MinValue)
         If Me.AuxTextBox02.Enabled Then
-            Me.AuxTextBox02.Text = ModelData.UpperValues(1).ToString(StringLookup.GetString(-457088206))
+            Me.AuxTextBox02.Text = ModelData.HgValues(1).ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.UpperValues(2) = InputValidator.ValidateNumericControl(Me.AuxTextBox03, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HgValues(2) = InputValidator.ValidateNumericControl(Me.AuxTextBox03, 0, Double.MaxValue, True, Double.MinValue)
         If Me.AuxTextBox03.Enabled Then
-            Me.AuxTextBox03.Text = ModelData.UpperValues(2).ToString(StringLookup.GetString(-457088206))
+            Me.AuxTextBox03.Text = ModelData.HgValues(2).ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.UpperValues(3) = InputValidator.ValidateNumericControl(Me.AuxTextBox04, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HgValues(3) = InputValidator.ValidateNumericControl(Me.AuxTextBox04, 0, Double.MaxValue, True, Double.MinValue)
         If Me.AuxTextBox04.Enabled Then
-            Me.AuxTextBox04.Text = ModelData.UpperValues(3).ToString(StringLookup.GetString(-457088206))
+            Me.AuxTextBox04.Text = ModelData.HgValues(3).ToString(StringLookup.GetString(-457088206))
         End If
 
         ' LowerValues(0) to (3) pair with AuxTextBox05 to 08. Index 0 is box 05, not box 01.
-        ModelData.LowerValues(0) = InputValidator.ValidateNumericControl(Me.AuxTextBox05, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HhValues(0) = InputValidator.ValidateNumericControl(Me.AuxTextBox05, 0, Double.MaxValue, True, Double.MinValue)
         If Me.AuxTextBox05.Enabled Then
-            Me.AuxTextBox05.Text = ModelData.LowerValues(0).ToString(StringLookup.GetString(-457088206))
+            Me.AuxTextBox05.Text = ModelData.HhValues(0).ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.LowerValues(1) = InputValidator.ValidateNumericControl(Me.AuxTextBox06, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HhValues(1) = InputValidator.ValidateNumericControl(Me.AuxTextBox06, 0, Double.MaxValue, True, Double.MinValue)
         If Me.AuxTextBox06.Enabled Then
-            Me.AuxTextBox06.Text = ModelData.LowerValues(1).ToString(StringLookup.GetString(-457088206))
+            Me.AuxTextBox06.Text = ModelData.HhValues(1).ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.LowerValues(2) = InputValidator.ValidateNumericControl(Me.AuxTextBox07, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HhValues(2) = InputValidator.ValidateNumericControl(Me.AuxTextBox07, 0, Double.MaxValue, True, Double.MinValue)
         If Me.AuxTextBox07.Enabled Then
-            Me.AuxTextBox07.Text = ModelData.LowerValues(2).ToString(StringLookup.GetString(-457088206))
+            Me.AuxTextBox07.Text = ModelData.HhValues(2).ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.LowerValues(3) = InputValidator.ValidateNumericControl(Me.AuxTextBox08, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HhValues(3) = InputValidator.ValidateNumericControl(Me.AuxTextBox08, 0, Double.MaxValue, True, Double.MinValue)
         If Me.AuxTextBox08.Enabled Then
-            Me.AuxTextBox08.Text = ModelData.LowerValues(3).ToString(StringLookup.GetString(-457088206))
+            Me.AuxTextBox08.Text = ModelData.HhValues(3).ToString(StringLookup.GetString(-457088206))
         End If
 
-        ' GroupValuesA is filled in the order index 1, 0, 2, from GetValueBox05, GetValueBox06
-        ' and InputTextBox16. All three indices are overwritten later from InputBox17,
-        ' AuxTextBox14 and InputBox15. Only UpdateDerivedFields sees the values read here.
+        ' GroupValuesA holds l1, l2 and l3, filled in the order index 1, 0, 2, from GetValueBox05,
+        ' GetValueBox06 and InputTextBox16. The ram lengths read later from InputBox17,
+        ' AuxTextBox14 and InputBox15 are a different value, kv.
         ModelData.GroupValuesA(1) = InputValidator.ValidateNumericControl(Me.GetValueBox05, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetValueBox05.Enabled Then
             Me.GetValueBox05.Text = ModelData.GroupValuesA(1).ToString(StringLookup.GetString(-457088206))
@@ -457,7 +457,7 @@ Partial Public Class podaciDizalo_Form
         End If
 
         ' UpdateDerivedFields runs at this point, after CategoryValue, BaseValues,
-        ' UpperValues, LowerValues, the first GroupValuesA reads, the first Measure01 read and
+        ' UpperValues, LowerValues, the GroupValuesA reads, the first Measure01 read and
         ' both load tables. Every field below still holds its previous pass's value while it
         ' runs. Moving this call up or down changes which inputs it sees from the current
         ' pass.
@@ -471,14 +471,14 @@ Partial Public Class podaciDizalo_Form
             Me.GetInputBox24.Text = ModelData.Count01.ToString()
         End If
 
-        ModelData.Measure02 = InputValidator.ValidateNumericControl(Me.GetValueBox10, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.dq = InputValidator.ValidateNumericControl(Me.GetValueBox10, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetValueBox10.Enabled Then
-            Me.GetValueBox10.Text = ModelData.Measure02.ToString(StringLookup.GetString(-457088206))
+            Me.GetValueBox10.Text = ModelData.dq.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure03 = InputValidator.ValidateNumericControl(Me.GetInputBox34, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.dp = InputValidator.ValidateNumericControl(Me.GetInputBox34, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetInputBox34.Enabled Then
-            Me.GetInputBox34.Text = ModelData.Measure03.ToString(StringLookup.GetString(-457088206))
+            Me.GetInputBox34.Text = ModelData.dp.ToString(StringLookup.GetString(-457088206))
         End If
 
         ModelData.Measure04 = InputValidator.ValidateNumericControl(Me.GetInputBox37, 0, Double.MaxValue, True, Double.MinValue)
@@ -486,19 +486,19 @@ Partial Public Class podaciDizalo_Form
             Me.GetInputBox37.Text = ModelData.Measure04.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure05 = InputValidator.ValidateNumericControl(Me.GetInputBox482, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.dz = InputValidator.ValidateNumericControl(Me.GetInputBox482, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetInputBox482.Enabled Then
-            Me.GetInputBox482.Text = ModelData.Measure05.ToString(StringLookup.GetString(-457088206))
+            Me.GetInputBox482.Text = ModelData.dz.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure06 = InputValidator.ValidateNumericControl(Me.GetInputBox49, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.dx = InputValidator.ValidateNumericControl(Me.GetInputBox49, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetInputBox49.Enabled Then
-            Me.GetInputBox49.Text = ModelData.Measure06.ToString(StringLookup.GetString(-457088206))
+            Me.GetInputBox49.Text = ModelData.dx.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure07 = InputValidator.ValidateNumericControl(Me.GetInputBox51, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.dw = InputValidator.ValidateNumericControl(Me.GetInputBox51, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetInputBox51.Enabled Then
-            Me.GetInputBox51.Text = ModelData.Measure07.ToString(StringLookup.GetString(-457088206))
+            Me.GetInputBox51.Text = ModelData.dw.ToString(StringLookup.GetString(-457088206))
         End If
 
         ModelData.Measure08 = InputValidator.ValidateNumericControl(Me.SetInputBox52, 0, Double.MaxValue, True, Double.MinValue)
@@ -506,14 +506,14 @@ Partial Public Class podaciDizalo_Form
             Me.SetInputBox52.Text = ModelData.Measure08.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Count02 = InputValidator.ValidateUIntControl(Me.GetInputBox55, 0, UInteger.MaxValue, True)
+        ModelData._stationCount = InputValidator.ValidateUIntControl(Me.GetInputBox55, 0, UInteger.MaxValue, True)
         If Me.GetInputBox55.Enabled Then
-            Me.GetInputBox55.Text = ModelData.Count02.ToString()
+            Me.GetInputBox55.Text = ModelData._stationCount.ToString()
         End If
 
-        ModelData.Count03 = InputValidator.ValidateUIntControl(Me.GetInputBox02, 0, UInteger.MaxValue, True)
+        ModelData.Nt_kor = InputValidator.ValidateUIntControl(Me.GetInputBox02, 0, UInteger.MaxValue, True)
         If Me.GetInputBox02.Enabled Then
-            Me.GetInputBox02.Text = ModelData.Count03.ToString()
+            Me.GetInputBox02.Text = ModelData.Nt_kor.ToString()
         End If
 
         ' SetInputBox04 is read into Measure01 a second time, and this result replaces the
@@ -532,21 +532,21 @@ Partial Public Class podaciDizalo_Form
         ' Distance1 is DistanceMm1 divided by 1000. For example, 2500 gives 2.5. The division
         ' uses the stored model value, so Distance1 is updated even when the box is disabled
         ' and its text is left alone. No control is read for Distance1 itself.
-        ModelData.Distance1 = ModelData.DistanceMm1 / 1000
+        ModelData.Z4 = ModelData.DistanceMm1 / 1000
 
         ModelData.DistanceMm2 = InputValidator.ValidateNumericControl(Me.GetValueBox02, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetValueBox02.Enabled Then
             Me.GetValueBox02.Text = ModelData.DistanceMm2.ToString(StringLookup.GetString(-457088206))
         End If
         ' Distance2 is DistanceMm2 / 1000. For example, 750 gives 0.75.
-        ModelData.Distance2 = ModelData.DistanceMm2 / 1000
+        ModelData.Z3 = ModelData.DistanceMm2 / 1000
 
         ModelData.DistanceMm3 = InputValidator.ValidateNumericControl(Me.GetValueBox03, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetValueBox03.Enabled Then
             Me.GetValueBox03.Text = ModelData.DistanceMm3.ToString(StringLookup.GetString(-457088206))
         End If
         ' Distance3 is DistanceMm3 / 1000, computed straight after its source is stored.
-        ModelData.Distance3 = ModelData.DistanceMm3 / 1000
+        ModelData.Z2 = ModelData.DistanceMm3 / 1000
 
         ModelData.DistanceMm4 = InputValidator.ValidateNumericControl(Me.SetValueBox04, 0, Double.MaxValue, True, Double.MinValue)
         If Me.SetValueBox04.Enabled Then
@@ -554,7 +554,7 @@ Partial Public Class podaciDizalo_Form
         End If
         ' Distance4 is DistanceMm4 / 1000. Its source box is SetValueBox04, the only
         ' Set-prefixed box among the six distances.
-        ModelData.Distance4 = ModelData.DistanceMm4 / 1000
+        ModelData.Z1 = ModelData.DistanceMm4 / 1000
 
         ' DistanceMm5 comes from GetValueBox08 and DistanceMm6 from GetValueBox07. The box
         ' numbers run opposite to the value numbers.
@@ -563,14 +563,14 @@ Partial Public Class podaciDizalo_Form
             Me.GetValueBox08.Text = ModelData.DistanceMm5.ToString(StringLookup.GetString(-457088206))
         End If
         ' Distance5 is DistanceMm5 / 1000. For example, 1200 gives 1.2.
-        ModelData.Distance5 = ModelData.DistanceMm5 / 1000
+        ModelData.Z5 = ModelData.DistanceMm5 / 1000
 
         ModelData.DistanceMm6 = InputValidator.ValidateNumericControl(Me.GetValueBox07, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetValueBox07.Enabled Then
             Me.GetValueBox07.Text = ModelData.DistanceMm6.ToString(StringLookup.GetString(-457088206))
         End If
         ' Distance6 is DistanceMm6 / 1000. A value of 0 is allowed and gives 0.
-        ModelData.Distance6 = ModelData.DistanceMm6 / 1000
+        ModelData.Z6 = ModelData.DistanceMm6 / 1000
 
         ' Count04 is part of Count20's upper bound near the end of this method. It must be
         ' read before that block.
@@ -579,61 +579,61 @@ Partial Public Class podaciDizalo_Form
             Me.GetTextBox102.Text = ModelData.Count04.ToString()
         End If
 
-        ModelData.Measure09 = InputValidator.ValidateNumericControl(Me.InputBox022, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.ez = InputValidator.ValidateNumericControl(Me.InputBox022, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputBox022.Enabled Then
-            Me.InputBox022.Text = ModelData.Measure09.ToString(StringLookup.GetString(-457088206))
+            Me.InputBox022.Text = ModelData.ez.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure10 = InputValidator.ValidateNumericControl(Me.GetTextBox112, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.ex = InputValidator.ValidateNumericControl(Me.GetTextBox112, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetTextBox112.Enabled Then
-            Me.GetTextBox112.Text = ModelData.Measure10.ToString(StringLookup.GetString(-457088206))
+            Me.GetTextBox112.Text = ModelData.ex.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure11 = InputValidator.ValidateNumericControl(Me.InputBox01, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.ey = InputValidator.ValidateNumericControl(Me.InputBox01, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputBox01.Enabled Then
-            Me.InputBox01.Text = ModelData.Measure11.ToString(StringLookup.GetString(-457088206))
+            Me.InputBox01.Text = ModelData.ey.ToString(StringLookup.GetString(-457088206))
         End If
 
         ' Count05 is part of Count19's upper bound near the end of this method. It must be
         ' read before that block.
-        ModelData.Count05 = InputValidator.ValidateUIntControl(Me.InputBox04, 0, UInteger.MaxValue, True)
+        ModelData.es = InputValidator.ValidateUIntControl(Me.InputBox04, 0, UInteger.MaxValue, True)
         If Me.InputBox04.Enabled Then
-            Me.InputBox04.Text = ModelData.Count05.ToString()
+            Me.InputBox04.Text = ModelData.es.ToString()
         End If
 
-        ModelData.Measure12 = InputValidator.ValidateNumericControl(Me.InputBox07, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.ev = InputValidator.ValidateNumericControl(Me.InputBox07, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputBox07.Enabled Then
-            Me.InputBox07.Text = ModelData.Measure12.ToString(StringLookup.GetString(-457088206))
+            Me.InputBox07.Text = ModelData.ev.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure13 = InputValidator.ValidateNumericControl(Me.InputBox05, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.et = InputValidator.ValidateNumericControl(Me.InputBox05, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputBox05.Enabled Then
-            Me.InputBox05.Text = ModelData.Measure13.ToString(StringLookup.GetString(-457088206))
+            Me.InputBox05.Text = ModelData.et.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure14 = InputValidator.ValidateNumericControl(Me.InputBox06, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.eu = InputValidator.ValidateNumericControl(Me.InputBox06, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputBox06.Enabled Then
-            Me.InputBox06.Text = ModelData.Measure14.ToString(StringLookup.GetString(-457088206))
+            Me.InputBox06.Text = ModelData.eu.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure15 = InputValidator.ValidateNumericControl(Me.GetValueBox09, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.vi = InputValidator.ValidateNumericControl(Me.GetValueBox09, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetValueBox09.Enabled Then
-            Me.GetValueBox09.Text = ModelData.Measure15.ToString(StringLookup.GetString(-457088206))
+            Me.GetValueBox09.Text = ModelData.vi.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure16 = InputValidator.ValidateNumericControl(Me.GetTextBox47, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.gm = InputValidator.ValidateNumericControl(Me.GetTextBox47, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetTextBox47.Enabled Then
-            Me.GetTextBox47.Text = ModelData.Measure16.ToString(StringLookup.GetString(-457088206))
+            Me.GetTextBox47.Text = ModelData.gm.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure17 = InputValidator.ValidateNumericControl(Me.SetTextBox54, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.GnValue = InputValidator.ValidateNumericControl(Me.SetTextBox54, 0, Double.MaxValue, True, Double.MinValue)
         If Me.SetTextBox54.Enabled Then
-            Me.SetTextBox54.Text = ModelData.Measure17.ToString(StringLookup.GetString(-457088206))
+            Me.SetTextBox54.Text = ModelData.GnValue.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure18 = InputValidator.ValidateNumericControl(Me.GetTextBox55, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.GlValue = InputValidator.ValidateNumericControl(Me.GetTextBox55, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetTextBox55.Enabled Then
-            Me.GetTextBox55.Text = ModelData.Measure18.ToString(StringLookup.GetString(-457088206))
+            Me.GetTextBox55.Text = ModelData.GlValue.ToString(StringLookup.GetString(-457088206))
         End If
 
         ModelData.Count06 = InputValidator.ValidateUIntControl(Me.SetInputBox3, 0, UInteger.MaxValue, True)
@@ -641,14 +641,14 @@ Partial Public Class podaciDizalo_Form
             Me.SetInputBox3.Text = ModelData.Count06.ToString()
         End If
 
-        ModelData.Count07 = InputValidator.ValidateUIntControl(Me.GetDataTextBox17, 0, UInteger.MaxValue, True)
+        ModelData.ga = InputValidator.ValidateUIntControl(Me.GetDataTextBox17, 0, UInteger.MaxValue, True)
         If Me.GetDataTextBox17.Enabled Then
-            Me.GetDataTextBox17.Text = ModelData.Count07.ToString()
+            Me.GetDataTextBox17.Text = ModelData.ga.ToString()
         End If
 
-        ModelData.Measure19 = InputValidator.ValidateNumericControl(Me.GetDataTextBox15, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData._fp = InputValidator.ValidateNumericControl(Me.GetDataTextBox15, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetDataTextBox15.Enabled Then
-            Me.GetDataTextBox15.Text = ModelData.Measure19.ToString(StringLookup.GetString(-457088206))
+            Me.GetDataTextBox15.Text = ModelData._fp.ToString(StringLookup.GetString(-457088206))
         End If
 
         ModelData.Measure20 = InputValidator.ValidateNumericControl(Me.SetDataTextBox16, 0, Double.MaxValue, True, Double.MinValue)
@@ -676,33 +676,33 @@ Partial Public Class podaciDizalo_Form
             Me.TextBox6.Text = ModelData.Measure24.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure25 = InputValidator.ValidateNumericControl(Me.TextBox7, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.SigmaPerm1Cr = InputValidator.ValidateNumericControl(Me.TextBox7, 0, Double.MaxValue, True, Double.MinValue)
         If Me.TextBox7.Enabled Then
-            Me.TextBox7.Text = ModelData.Measure25.ToString(StringLookup.GetString(-457088206))
+            Me.TextBox7.Text = ModelData.SigmaPerm1Cr.ToString(StringLookup.GetString(-457088206))
         End If
 
         ' RatedLoad and RatedSpeed are the only fields here that pass a model value instead of
         ' Double.MinValue as the last argument. This one passes ModelData._maximumLoad.
         ' Nothing in this method assigns _maximumLoad, so it must already be set when the
         ' method runs.
-        ModelData.RatedLoad = InputValidator.ValidateNumericControl(Me.FieldFour, 0, Double.MaxValue, True, ModelData._maximumLoad)
+        ModelData._lCr = InputValidator.ValidateNumericControl(Me.FieldFour, 0, Double.MaxValue, True, ModelData._maximumLoad)
         If Me.FieldFour.Enabled Then
-            Me.FieldFour.Text = ModelData.RatedLoad.ToString(StringLookup.GetString(-457088206))
+            Me.FieldFour.Text = ModelData._lCr.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure26 = InputValidator.ValidateNumericControl(Me.FieldOne, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.uk = InputValidator.ValidateNumericControl(Me.FieldOne, 0, Double.MaxValue, True, Double.MinValue)
         If Me.FieldOne.Enabled Then
-            Me.FieldOne.Text = ModelData.Measure26.ToString(StringLookup.GetString(-457088206))
+            Me.FieldOne.Text = ModelData.uk.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Count08 = InputValidator.ValidateUIntControl(Me.FieldTwo, 0, UInteger.MaxValue, True)
+        ModelData._nCr = InputValidator.ValidateUIntControl(Me.FieldTwo, 0, UInteger.MaxValue, True)
         If Me.FieldTwo.Enabled Then
-            Me.FieldTwo.Text = ModelData.Count08.ToString()
+            Me.FieldTwo.Text = ModelData._nCr.ToString()
         End If
 
-        ModelData.Count09 = InputValidator.ValidateUIntControl(Me.FieldThree, 0, UInteger.MaxValue, True)
+        ModelData._lCrt = InputValidator.ValidateUIntControl(Me.FieldThree, 0, UInteger.MaxValue, True)
         If Me.FieldThree.Enabled Then
-            Me.FieldThree.Text = ModelData.Count09.ToString()
+            Me.FieldThree.Text = ModelData._lCrt.ToString()
         End If
 
         ModelData.Count10 = InputValidator.ValidateUIntControl(Me.SetTextBox17, 0, UInteger.MaxValue, True)
@@ -725,63 +725,63 @@ Partial Public Class podaciDizalo_Form
             Me.GetEditBox18.Text = ModelData.Measure29.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure30 = InputValidator.ValidateNumericControl(Me.DataBox5, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.MvValue = InputValidator.ValidateNumericControl(Me.DataBox5, 0, Double.MaxValue, True, Double.MinValue)
         If Me.DataBox5.Enabled Then
-            Me.DataBox5.Text = ModelData.Measure30.ToString(StringLookup.GetString(-457088206))
+            Me.DataBox5.Text = ModelData.MvValue.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure31 = InputValidator.ValidateNumericControl(Me.DataBox6, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.SigmaPerm1Cwr = InputValidator.ValidateNumericControl(Me.DataBox6, 0, Double.MaxValue, True, Double.MinValue)
         If Me.DataBox6.Enabled Then
-            Me.DataBox6.Text = ModelData.Measure31.ToString(StringLookup.GetString(-457088206))
+            Me.DataBox6.Text = ModelData.SigmaPerm1Cwr.ToString(StringLookup.GetString(-457088206))
         End If
 
         ' Like RatedLoad, this passes ModelData._maximumSpeed as the last argument instead of
         ' Double.MinValue. _maximumSpeed is not assigned in this method and must already hold
         ' its value.
-        ModelData.RatedSpeed = InputValidator.ValidateNumericControl(Me.FieldFive, 0, Double.MaxValue, True, ModelData._maximumSpeed)
+        ModelData.FrB = InputValidator.ValidateNumericControl(Me.FieldFive, 0, Double.MaxValue, True, ModelData._maximumSpeed)
         If Me.FieldFive.Enabled Then
-            Me.FieldFive.Text = ModelData.RatedSpeed.ToString(StringLookup.GetString(-457088206))
+            Me.FieldFive.Text = ModelData.FrB.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure32 = InputValidator.ValidateNumericControl(Me.FieldSix, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.ul = InputValidator.ValidateNumericControl(Me.FieldSix, 0, Double.MaxValue, True, Double.MinValue)
         If Me.FieldSix.Enabled Then
-            Me.FieldSix.Text = ModelData.Measure32.ToString(StringLookup.GetString(-457088206))
+            Me.FieldSix.Text = ModelData.ul.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure33 = InputValidator.ValidateNumericControl(Me.FieldSeven, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.GgValue = InputValidator.ValidateNumericControl(Me.FieldSeven, 0, Double.MaxValue, True, Double.MinValue)
         If Me.FieldSeven.Enabled Then
-            Me.FieldSeven.Text = ModelData.Measure33.ToString(StringLookup.GetString(-457088206))
+            Me.FieldSeven.Text = ModelData.GgValue.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Count11 = InputValidator.ValidateUIntControl(Me.FieldEight, 0, UInteger.MaxValue, True)
+        ModelData._nCwr = InputValidator.ValidateUIntControl(Me.FieldEight, 0, UInteger.MaxValue, True)
         If Me.FieldEight.Enabled Then
-            Me.FieldEight.Text = ModelData.Count11.ToString()
+            Me.FieldEight.Text = ModelData._nCwr.ToString()
         End If
 
-        ModelData.Count12 = InputValidator.ValidateUIntControl(Me.FieldNine, 0, UInteger.MaxValue, True)
+        ModelData._lCwrt = InputValidator.ValidateUIntControl(Me.FieldNine, 0, UInteger.MaxValue, True)
         If Me.FieldNine.Enabled Then
-            Me.FieldNine.Text = ModelData.Count12.ToString()
+            Me.FieldNine.Text = ModelData._lCwrt.ToString()
         End If
 
-        ModelData.Measure34 = InputValidator.ValidateNumericControl(Me.InputTextBox03, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.fd = InputValidator.ValidateNumericControl(Me.InputTextBox03, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputTextBox03.Enabled Then
-            Me.InputTextBox03.Text = ModelData.Measure34.ToString(StringLookup.GetString(-457088206))
+            Me.InputTextBox03.Text = ModelData.fd.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure35 = InputValidator.ValidateNumericControl(Me.InputTextBox04, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.fb = InputValidator.ValidateNumericControl(Me.InputTextBox04, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputTextBox04.Enabled Then
-            Me.InputTextBox04.Text = ModelData.Measure35.ToString(StringLookup.GetString(-457088206))
+            Me.InputTextBox04.Text = ModelData.fb.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure36 = InputValidator.ValidateNumericControl(Me.InputTextBox05, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.fc = InputValidator.ValidateNumericControl(Me.InputTextBox05, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputTextBox05.Enabled Then
-            Me.InputTextBox05.Text = ModelData.Measure36.ToString(StringLookup.GetString(-457088206))
+            Me.InputTextBox05.Text = ModelData.fc.ToString(StringLookup.GetString(-457088206))
         End If
 
         ' Count13 is the second part of Count19's upper bound.
-        ModelData.Count13 = InputValidator.ValidateUIntControl(Me.InputTextBox06, 0, UInteger.MaxValue, True)
+        ModelData.fa = InputValidator.ValidateUIntControl(Me.InputTextBox06, 0, UInteger.MaxValue, True)
         If Me.InputTextBox06.Enabled Then
-            Me.InputTextBox06.Text = ModelData.Count13.ToString()
+            Me.InputTextBox06.Text = ModelData.fa.ToString()
         End If
 
         ModelData.Measure37 = InputValidator.ValidateNumericControl(Me.GetTextBox72, 0, Double.MaxValue, True, Double.MinValue)
@@ -789,9 +789,9 @@ Partial Public Class podaciDizalo_Form
             Me.GetTextBox72.Text = ModelData.Measure37.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure38 = InputValidator.ValidateNumericControl(Me.GetTextBox12, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.C_cL = InputValidator.ValidateNumericControl(Me.GetTextBox12, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetTextBox12.Enabled Then
-            Me.GetTextBox12.Text = ModelData.Measure38.ToString(StringLookup.GetString(-457088206))
+            Me.GetTextBox12.Text = ModelData.C_cL.ToString(StringLookup.GetString(-457088206))
         End If
 
         ModelData.Measure39 = InputValidator.ValidateNumericControl(Me.InputBox202, 0, Double.MaxValue, True, Double.MinValue)
@@ -799,19 +799,19 @@ Partial Public Class podaciDizalo_Form
             Me.InputBox202.Text = ModelData.Measure39.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure40 = InputValidator.ValidateNumericControl(Me.InputBox212, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.ho = InputValidator.ValidateNumericControl(Me.InputBox212, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputBox212.Enabled Then
-            Me.InputBox212.Text = ModelData.Measure40.ToString(StringLookup.GetString(-457088206))
+            Me.InputBox212.Text = ModelData.ho.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure41 = InputValidator.ValidateNumericControl(Me.InputBox22, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.hn = InputValidator.ValidateNumericControl(Me.InputBox22, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputBox22.Enabled Then
-            Me.InputBox22.Text = ModelData.Measure41.ToString(StringLookup.GetString(-457088206))
+            Me.InputBox22.Text = ModelData.hn.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure42 = InputValidator.ValidateNumericControl(Me.InputBox23, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.hm = InputValidator.ValidateNumericControl(Me.InputBox23, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputBox23.Enabled Then
-            Me.InputBox23.Text = ModelData.Measure42.ToString(StringLookup.GetString(-457088206))
+            Me.InputBox23.Text = ModelData.hm.ToString(StringLookup.GetString(-457088206))
         End If
 
         ModelData.Measure43 = InputValidator.ValidateNumericControl(Me.InputBox182, 0, Double.MaxValue, True, Double.MinValue)
@@ -824,59 +824,59 @@ Partial Public Class podaciDizalo_Form
             Me.InputBox19.Text = ModelData.Measure44.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure45 = InputValidator.ValidateNumericControl(Me.EleventhTextBox, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HeValue = InputValidator.ValidateNumericControl(Me.EleventhTextBox, 0, Double.MaxValue, True, Double.MinValue)
         If Me.EleventhTextBox.Enabled Then
-            Me.EleventhTextBox.Text = ModelData.Measure45.ToString(StringLookup.GetString(-457088206))
+            Me.EleventhTextBox.Text = ModelData.HeValue.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure46 = InputValidator.ValidateNumericControl(Me.FirstTextBox, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.hd = InputValidator.ValidateNumericControl(Me.FirstTextBox, 0, Double.MaxValue, True, Double.MinValue)
         If Me.FirstTextBox.Enabled Then
-            Me.FirstTextBox.Text = ModelData.Measure46.ToString(StringLookup.GetString(-457088206))
+            Me.FirstTextBox.Text = ModelData.hd.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure47 = InputValidator.ValidateNumericControl(Me.SecondTextBox, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HbValue = InputValidator.ValidateNumericControl(Me.SecondTextBox, 0, Double.MaxValue, True, Double.MinValue)
         If Me.SecondTextBox.Enabled Then
-            Me.SecondTextBox.Text = ModelData.Measure47.ToString(StringLookup.GetString(-457088206))
+            Me.SecondTextBox.Text = ModelData.HbValue.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure48 = InputValidator.ValidateNumericControl(Me.ThirdTextBox, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HaValue = InputValidator.ValidateNumericControl(Me.ThirdTextBox, 0, Double.MaxValue, True, Double.MinValue)
         If Me.ThirdTextBox.Enabled Then
-            Me.ThirdTextBox.Text = ModelData.Measure48.ToString(StringLookup.GetString(-457088206))
+            Me.ThirdTextBox.Text = ModelData.HaValue.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure49 = InputValidator.ValidateNumericControl(Me.InputTextBox12, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.hy = InputValidator.ValidateNumericControl(Me.InputTextBox12, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputTextBox12.Enabled Then
-            Me.InputTextBox12.Text = ModelData.Measure49.ToString(StringLookup.GetString(-457088206))
+            Me.InputTextBox12.Text = ModelData.hy.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Count14 = InputValidator.ValidateUIntControl(Me.InputTextBox13, 0, UInteger.MaxValue, True)
+        ModelData.hv = InputValidator.ValidateUIntControl(Me.InputTextBox13, 0, UInteger.MaxValue, True)
         If Me.InputTextBox13.Enabled Then
-            Me.InputTextBox13.Text = ModelData.Count14.ToString()
+            Me.InputTextBox13.Text = ModelData.hv.ToString()
         End If
 
-        ModelData.Measure50 = InputValidator.ValidateNumericControl(Me.InputTextBox14, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.hx = InputValidator.ValidateNumericControl(Me.InputTextBox14, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputTextBox14.Enabled Then
-            Me.InputTextBox14.Text = ModelData.Measure50.ToString(StringLookup.GetString(-457088206))
+            Me.InputTextBox14.Text = ModelData.hx.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure51 = InputValidator.ValidateNumericControl(Me.InputTextBox15, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.hw = InputValidator.ValidateNumericControl(Me.InputTextBox15, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputTextBox15.Enabled Then
-            Me.InputTextBox15.Text = ModelData.Measure51.ToString(StringLookup.GetString(-457088206))
+            Me.InputTextBox15.Text = ModelData.hw.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure52 = InputValidator.ValidateNumericControl(Me.FourthTextBox, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HuValue = InputValidator.ValidateNumericControl(Me.FourthTextBox, 0, Double.MaxValue, True, Double.MinValue)
         If Me.FourthTextBox.Enabled Then
-            Me.FourthTextBox.Text = ModelData.Measure52.ToString(StringLookup.GetString(-457088206))
+            Me.FourthTextBox.Text = ModelData.HuValue.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure53 = InputValidator.ValidateNumericControl(Me.EighthTextBox, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HrValue = InputValidator.ValidateNumericControl(Me.EighthTextBox, 0, Double.MaxValue, True, Double.MinValue)
         If Me.EighthTextBox.Enabled Then
-            Me.EighthTextBox.Text = ModelData.Measure53.ToString(StringLookup.GetString(-457088206))
+            Me.EighthTextBox.Text = ModelData.HrValue.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure54 = InputValidator.ValidateNumericControl(Me.TenthTextBox, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.HsValue = InputValidator.ValidateNumericControl(Me.TenthTextBox, 0, Double.MaxValue, True, Double.MinValue)
         If Me.TenthTextBox.Enabled Then
-            Me.TenthTextBox.Text = ModelData.Measure54.ToString(StringLookup.GetString(-457088206))
+            Me.TenthTextBox.Text = ModelData.HsValue.ToString(StringLookup.GetString(-457088206))
         End If
 
         ModelData.Measure55 = InputValidator.ValidateNumericControl(Me.InputTextBox11, 0, Double.MaxValue, True, Double.MinValue)
@@ -884,29 +884,29 @@ Partial Public Class podaciDizalo_Form
             Me.InputTextBox11.Text = ModelData.Measure55.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure56 = InputValidator.ValidateNumericControl(Me.GetInputBox48, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.fl = InputValidator.ValidateNumericControl(Me.GetInputBox48, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetInputBox48.Enabled Then
-            Me.GetInputBox48.Text = ModelData.Measure56.ToString(StringLookup.GetString(-457088206))
+            Me.GetInputBox48.Text = ModelData.fl.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure57 = InputValidator.ValidateNumericControl(Me.GetInputBox52, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.fj = InputValidator.ValidateNumericControl(Me.GetInputBox52, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetInputBox52.Enabled Then
-            Me.GetInputBox52.Text = ModelData.Measure57.ToString(StringLookup.GetString(-457088206))
+            Me.GetInputBox52.Text = ModelData.fj.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure58 = InputValidator.ValidateNumericControl(Me.GetInputBox54, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.fk = InputValidator.ValidateNumericControl(Me.GetInputBox54, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetInputBox54.Enabled Then
-            Me.GetInputBox54.Text = ModelData.Measure58.ToString(StringLookup.GetString(-457088206))
+            Me.GetInputBox54.Text = ModelData.fk.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Count15 = InputValidator.ValidateUIntControl(Me.InputTextBox02, 0, UInteger.MaxValue, True)
+        ModelData.fi = InputValidator.ValidateUIntControl(Me.InputTextBox02, 0, UInteger.MaxValue, True)
         If Me.InputTextBox02.Enabled Then
-            Me.InputTextBox02.Text = ModelData.Count15.ToString()
+            Me.InputTextBox02.Text = ModelData.fi.ToString()
         End If
 
-        ModelData.Measure59 = InputValidator.ValidateNumericControl(Me.GetInputBox21, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.LzValue = InputValidator.ValidateNumericControl(Me.GetInputBox21, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetInputBox21.Enabled Then
-            Me.GetInputBox21.Text = ModelData.Measure59.ToString(StringLookup.GetString(-457088206))
+            Me.GetInputBox21.Text = ModelData.LzValue.ToString(StringLookup.GetString(-457088206))
         End If
 
         ModelData.Measure60 = InputValidator.ValidateNumericControl(Me.AuxTextBox09, 0, Double.MaxValue, True, Double.MinValue)
@@ -920,29 +920,29 @@ Partial Public Class podaciDizalo_Form
         End If
 
         ' Count16 is the second part of Count20's upper bound.
-        ModelData.Count16 = InputValidator.ValidateUIntControl(Me.InputTextBox07, 0, UInteger.MaxValue, True)
+        ModelData.fe = InputValidator.ValidateUIntControl(Me.InputTextBox07, 0, UInteger.MaxValue, True)
         If Me.InputTextBox07.Enabled Then
-            Me.InputTextBox07.Text = ModelData.Count16.ToString()
+            Me.InputTextBox07.Text = ModelData.fe.ToString()
         End If
 
-        ModelData.Measure62 = InputValidator.ValidateNumericControl(Me.InputTextBox08, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.fh = InputValidator.ValidateNumericControl(Me.InputTextBox08, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputTextBox08.Enabled Then
-            Me.InputTextBox08.Text = ModelData.Measure62.ToString(StringLookup.GetString(-457088206))
+            Me.InputTextBox08.Text = ModelData.fh.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure63 = InputValidator.ValidateNumericControl(Me.InputTextBox09, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.ff = InputValidator.ValidateNumericControl(Me.InputTextBox09, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputTextBox09.Enabled Then
-            Me.InputTextBox09.Text = ModelData.Measure63.ToString(StringLookup.GetString(-457088206))
+            Me.InputTextBox09.Text = ModelData.ff.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure64 = InputValidator.ValidateNumericControl(Me.InputTextBox10, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.fg = InputValidator.ValidateNumericControl(Me.InputTextBox10, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputTextBox10.Enabled Then
-            Me.InputTextBox10.Text = ModelData.Measure64.ToString(StringLookup.GetString(-457088206))
+            Me.InputTextBox10.Text = ModelData.fg.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure65 = InputValidator.ValidateNumericControl(Me.GetInputBox28, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.lt = InputValidator.ValidateNumericControl(Me.GetInputBox28, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetInputBox28.Enabled Then
-            Me.GetInputBox28.Text = ModelData.Measure65.ToString(StringLookup.GetString(-457088206))
+            Me.GetInputBox28.Text = ModelData.lt.ToString(StringLookup.GetString(-457088206))
         End If
 
         ModelData.Measure66 = InputValidator.ValidateNumericControl(Me.SetInputBox31, 0, Double.MaxValue, True, Double.MinValue)
@@ -950,24 +950,24 @@ Partial Public Class podaciDizalo_Form
             Me.SetInputBox31.Text = ModelData.Measure66.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure67 = InputValidator.ValidateNumericControl(Me.GetInputBox33, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.ls = InputValidator.ValidateNumericControl(Me.GetInputBox33, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetInputBox33.Enabled Then
-            Me.GetInputBox33.Text = ModelData.Measure67.ToString(StringLookup.GetString(-457088206))
+            Me.GetInputBox33.Text = ModelData.ls.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure68 = InputValidator.ValidateNumericControl(Me.GetInputBox38, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.LuValue = InputValidator.ValidateNumericControl(Me.GetInputBox38, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetInputBox38.Enabled Then
-            Me.GetInputBox38.Text = ModelData.Measure68.ToString(StringLookup.GetString(-457088206))
+            Me.GetInputBox38.Text = ModelData.LuValue.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure69 = InputValidator.ValidateNumericControl(Me.GetInputBox43, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.LrValue = InputValidator.ValidateNumericControl(Me.GetInputBox43, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetInputBox43.Enabled Then
-            Me.GetInputBox43.Text = ModelData.Measure69.ToString(StringLookup.GetString(-457088206))
+            Me.GetInputBox43.Text = ModelData.LrValue.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure70 = InputValidator.ValidateNumericControl(Me.GetValueBox11, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.io = InputValidator.ValidateNumericControl(Me.GetValueBox11, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetValueBox11.Enabled Then
-            Me.GetValueBox11.Text = ModelData.Measure70.ToString(StringLookup.GetString(-457088206))
+            Me.GetValueBox11.Text = ModelData.io.ToString(StringLookup.GetString(-457088206))
         End If
 
         ModelData.Measure71 = InputValidator.ValidateNumericControl(Me.SetTextBox40, 0, Double.MaxValue, True, Double.MinValue)
@@ -976,35 +976,35 @@ Partial Public Class podaciDizalo_Form
         End If
 
         ' SourceValue feeds DerivedValue immediately after it is stored.
-        ModelData.SourceValue = InputValidator.ValidateNumericControl(Me.GetInputBox15, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.ir = InputValidator.ValidateNumericControl(Me.GetInputBox15, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetInputBox15.Enabled Then
-            Me.GetInputBox15.Text = ModelData.SourceValue.ToString(StringLookup.GetString(-457088206))
+            Me.GetInputBox15.Text = ModelData.ir.ToString(StringLookup.GetString(-457088206))
         End If
         ' DerivedValue is recomputed right after SourceValue is stored, so the two always come
         ' from the same pass. DeriveValue receives the validated model value, not the control
         ' text.
-        ModelData.DerivedValue = ModelData.DeriveValue(ModelData.SourceValue)
+        ModelData.iq = ModelData.vp(ModelData.ir)
 
         ' The two combo values use their own validator methods and take no range arguments.
         ' Nothing is written back to GetComboBox03 or GetComboBox02.
-        ModelData.ComboValue1 = InputValidator.ValidateComboValue(Me.GetComboBox03)
+        ModelData.Beta = InputValidator.ValidateComboValue(Me.GetComboBox03)
         ' ComboValue2 uses ValidateSecondComboValue, not the method used for ComboValue1.
         ' Swapping them would apply the other combo's validation.
-        ModelData.ComboValue2 = InputValidator.ValidateSecondComboValue(Me.GetComboBox02)
+        ModelData.Gamma = InputValidator.ValidateSecondComboValue(Me.GetComboBox02)
 
-        ModelData.Measure72 = InputValidator.ValidateNumericControl(Me.GetTextBox21, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.ip = InputValidator.ValidateNumericControl(Me.GetTextBox21, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetTextBox21.Enabled Then
-            Me.GetTextBox21.Text = ModelData.Measure72.ToString(StringLookup.GetString(-457088206))
+            Me.GetTextBox21.Text = ModelData.ip.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure73 = InputValidator.ValidateNumericControl(Me.GetInputBox14, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.IaValue = InputValidator.ValidateNumericControl(Me.GetInputBox14, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetInputBox14.Enabled Then
-            Me.GetInputBox14.Text = ModelData.Measure73.ToString(StringLookup.GetString(-457088206))
+            Me.GetInputBox14.Text = ModelData.IaValue.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Count17 = InputValidator.ValidateUIntControl(Me.GetTextBox25, 0, UInteger.MaxValue, True)
+        ModelData.vo = InputValidator.ValidateUIntControl(Me.GetTextBox25, 0, UInteger.MaxValue, True)
         If Me.GetTextBox25.Enabled Then
-            Me.GetTextBox25.Text = ModelData.Count17.ToString()
+            Me.GetTextBox25.Text = ModelData.vo.ToString()
         End If
 
         ModelData.Count18 = InputValidator.ValidateUIntControl(Me.SetTextBox27, 0, UInteger.MaxValue, True)
@@ -1012,74 +1012,74 @@ Partial Public Class podaciDizalo_Form
             Me.SetTextBox27.Text = ModelData.Count18.ToString()
         End If
 
-        ModelData.Measure74 = InputValidator.ValidateNumericControl(Me.GetValueBox13, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.ii = InputValidator.ValidateNumericControl(Me.GetValueBox13, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetValueBox13.Enabled Then
-            Me.GetValueBox13.Text = ModelData.Measure74.ToString(StringLookup.GetString(-457088206))
+            Me.GetValueBox13.Text = ModelData.ii.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure75 = InputValidator.ValidateNumericControl(Me.GetValueBox14, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.ih = InputValidator.ValidateNumericControl(Me.GetValueBox14, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetValueBox14.Enabled Then
-            Me.GetValueBox14.Text = ModelData.Measure75.ToString(StringLookup.GetString(-457088206))
+            Me.GetValueBox14.Text = ModelData.ih.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure76 = InputValidator.ValidateNumericControl(Me.GetTextBox31, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.ik = InputValidator.ValidateNumericControl(Me.GetTextBox31, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetTextBox31.Enabled Then
-            Me.GetTextBox31.Text = ModelData.Measure76.ToString(StringLookup.GetString(-457088206))
+            Me.GetTextBox31.Text = ModelData.ik.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure77 = InputValidator.ValidateNumericControl(Me.GetTextBox34, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.ij = InputValidator.ValidateNumericControl(Me.GetTextBox34, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetTextBox34.Enabled Then
-            Me.GetTextBox34.Text = ModelData.Measure77.ToString(StringLookup.GetString(-457088206))
+            Me.GetTextBox34.Text = ModelData.ij.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure78 = InputValidator.ValidateNumericControl(Me.GetValueBox12, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.im = InputValidator.ValidateNumericControl(Me.GetValueBox12, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetValueBox12.Enabled Then
-            Me.GetValueBox12.Text = ModelData.Measure78.ToString(StringLookup.GetString(-457088206))
+            Me.GetValueBox12.Text = ModelData.im.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure79 = InputValidator.ValidateNumericControl(Me.GetInputBox12, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.IbValue = InputValidator.ValidateNumericControl(Me.GetInputBox12, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetInputBox12.Enabled Then
-            Me.GetInputBox12.Text = ModelData.Measure79.ToString(StringLookup.GetString(-457088206))
+            Me.GetInputBox12.Text = ModelData.IbValue.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure80 = InputValidator.ValidateNumericControl(Me.GetTextBox4, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.IcValue = InputValidator.ValidateNumericControl(Me.GetTextBox4, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetTextBox4.Enabled Then
-            Me.GetTextBox4.Text = ModelData.Measure80.ToString(StringLookup.GetString(-457088206))
+            Me.GetTextBox4.Text = ModelData.IcValue.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure81 = InputValidator.ValidateNumericControl(Me.GetTextBox5, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.IdValue = InputValidator.ValidateNumericControl(Me.GetTextBox5, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetTextBox5.Enabled Then
-            Me.GetTextBox5.Text = ModelData.Measure81.ToString(StringLookup.GetString(-457088206))
+            Me.GetTextBox5.Text = ModelData.IdValue.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure82 = InputValidator.ValidateNumericControl(Me.GetTextBox1, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.jm = InputValidator.ValidateNumericControl(Me.GetTextBox1, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetTextBox1.Enabled Then
-            Me.GetTextBox1.Text = ModelData.Measure82.ToString(StringLookup.GetString(-457088206))
+            Me.GetTextBox1.Text = ModelData.jm.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure83 = InputValidator.ValidateNumericControl(Me.GetTextBox2, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.jl = InputValidator.ValidateNumericControl(Me.GetTextBox2, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetTextBox2.Enabled Then
-            Me.GetTextBox2.Text = ModelData.Measure83.ToString(StringLookup.GetString(-457088206))
+            Me.GetTextBox2.Text = ModelData.jl.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure84 = InputValidator.ValidateNumericControl(Me.GetTextBox3, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.jk = InputValidator.ValidateNumericControl(Me.GetTextBox3, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetTextBox3.Enabled Then
-            Me.GetTextBox3.Text = ModelData.Measure84.ToString(StringLookup.GetString(-457088206))
+            Me.GetTextBox3.Text = ModelData.jk.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure85 = InputValidator.ValidateNumericControl(Me.DataTextBox6, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.jf = InputValidator.ValidateNumericControl(Me.DataTextBox6, 0, Double.MaxValue, True, Double.MinValue)
         If Me.DataTextBox6.Enabled Then
-            Me.DataTextBox6.Text = ModelData.Measure85.ToString(StringLookup.GetString(-457088206))
+            Me.DataTextBox6.Text = ModelData.jf.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure86 = InputValidator.ValidateNumericControl(Me.GetTextBox42, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.kj = InputValidator.ValidateNumericControl(Me.GetTextBox42, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetTextBox42.Enabled Then
-            Me.GetTextBox42.Text = ModelData.Measure86.ToString(StringLookup.GetString(-457088206))
+            Me.GetTextBox42.Text = ModelData.kj.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure87 = InputValidator.ValidateNumericControl(Me.GetTextBox6, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.jr = InputValidator.ValidateNumericControl(Me.GetTextBox6, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetTextBox6.Enabled Then
-            Me.GetTextBox6.Text = ModelData.Measure87.ToString(StringLookup.GetString(-457088206))
+            Me.GetTextBox6.Text = ModelData.jr.ToString(StringLookup.GetString(-457088206))
         End If
 
         ModelData.Measure88 = InputValidator.ValidateNumericControl(Me.SetTextBox5, 0, Double.MaxValue, True, Double.MinValue)
@@ -1092,64 +1092,64 @@ Partial Public Class podaciDizalo_Form
             Me.SetTextBox72.Text = ModelData.Measure89.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure90 = InputValidator.ValidateNumericControl(Me.GetTextBox8, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.kh = InputValidator.ValidateNumericControl(Me.GetTextBox8, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetTextBox8.Enabled Then
-            Me.GetTextBox8.Text = ModelData.Measure90.ToString(StringLookup.GetString(-457088206))
+            Me.GetTextBox8.Text = ModelData.kh.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure91 = InputValidator.ValidateNumericControl(Me.GetTextBox122, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.jq = InputValidator.ValidateNumericControl(Me.GetTextBox122, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetTextBox122.Enabled Then
-            Me.GetTextBox122.Text = ModelData.Measure91.ToString(StringLookup.GetString(-457088206))
+            Me.GetTextBox122.Text = ModelData.jq.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure92 = InputValidator.ValidateNumericControl(Me.GetTextBox13, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.jp = InputValidator.ValidateNumericControl(Me.GetTextBox13, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetTextBox13.Enabled Then
-            Me.GetTextBox13.Text = ModelData.Measure92.ToString(StringLookup.GetString(-457088206))
+            Me.GetTextBox13.Text = ModelData.jp.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure93 = InputValidator.ValidateNumericControl(Me.GetTextBox14, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.jo = InputValidator.ValidateNumericControl(Me.GetTextBox14, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetTextBox14.Enabled Then
-            Me.GetTextBox14.Text = ModelData.Measure93.ToString(StringLookup.GetString(-457088206))
+            Me.GetTextBox14.Text = ModelData.jo.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure94 = InputValidator.ValidateNumericControl(Me.GetTextBox9, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.ka = InputValidator.ValidateNumericControl(Me.GetTextBox9, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetTextBox9.Enabled Then
-            Me.GetTextBox9.Text = ModelData.Measure94.ToString(StringLookup.GetString(-457088206))
+            Me.GetTextBox9.Text = ModelData.ka.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure95 = InputValidator.ValidateNumericControl(Me.GetTextBox10, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.jz = InputValidator.ValidateNumericControl(Me.GetTextBox10, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetTextBox10.Enabled Then
-            Me.GetTextBox10.Text = ModelData.Measure95.ToString(StringLookup.GetString(-457088206))
+            Me.GetTextBox10.Text = ModelData.jz.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure96 = InputValidator.ValidateNumericControl(Me.GetTextBox15, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.jn = InputValidator.ValidateNumericControl(Me.GetTextBox15, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetTextBox15.Enabled Then
-            Me.GetTextBox15.Text = ModelData.Measure96.ToString(StringLookup.GetString(-457088206))
+            Me.GetTextBox15.Text = ModelData.jn.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure97 = InputValidator.ValidateNumericControl(Me.GetTextBox11, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.jy = InputValidator.ValidateNumericControl(Me.GetTextBox11, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetTextBox11.Enabled Then
-            Me.GetTextBox11.Text = ModelData.Measure97.ToString(StringLookup.GetString(-457088206))
+            Me.GetTextBox11.Text = ModelData.jy.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure98 = InputValidator.ValidateNumericControl(Me.GetTextBox16, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.ja = InputValidator.ValidateNumericControl(Me.GetTextBox16, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetTextBox16.Enabled Then
-            Me.GetTextBox16.Text = ModelData.Measure98.ToString(StringLookup.GetString(-457088206))
+            Me.GetTextBox16.Text = ModelData.ja.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure99 = InputValidator.ValidateNumericControl(Me.InputBox012, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.jb = InputValidator.ValidateNumericControl(Me.InputBox012, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputBox012.Enabled Then
-            Me.InputBox012.Text = ModelData.Measure99.ToString(StringLookup.GetString(-457088206))
+            Me.InputBox012.Text = ModelData.jb.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure100 = InputValidator.ValidateNumericControl(Me.InputBox02, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.iz = InputValidator.ValidateNumericControl(Me.InputBox02, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputBox02.Enabled Then
-            Me.InputBox02.Text = ModelData.Measure100.ToString(StringLookup.GetString(-457088206))
+            Me.InputBox02.Text = ModelData.iz.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure101 = InputValidator.ValidateNumericControl(Me.InputBox03, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.ji = InputValidator.ValidateNumericControl(Me.InputBox03, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputBox03.Enabled Then
-            Me.InputBox03.Text = ModelData.Measure101.ToString(StringLookup.GetString(-457088206))
+            Me.InputBox03.Text = ModelData.ji.ToString(StringLookup.GetString(-457088206))
         End If
 
         ModelData.Measure102 = InputValidator.ValidateNumericControl(Me.AuxTextBox11, 0, Double.MaxValue, True, Double.MinValue)
@@ -1159,121 +1159,111 @@ Partial Public Class podaciDizalo_Form
 
         ' GroupValuesB, C, D and E are filled from index 2 down to 0. The box names again do
         ' not follow the index. Check each pairing when moving controls.
-        ModelData.GroupValuesB(2) = InputValidator.ValidateNumericControl(Me.AuxTextBox12, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.ks(2) = InputValidator.ValidateNumericControl(Me.AuxTextBox12, 0, Double.MaxValue, True, Double.MinValue)
         If Me.AuxTextBox12.Enabled Then
-            Me.AuxTextBox12.Text = ModelData.GroupValuesB(2).ToString(StringLookup.GetString(-457088206))
+            Me.AuxTextBox12.Text = ModelData.ks(2).ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.GroupValuesB(1) = InputValidator.ValidateNumericControl(Me.InputBox062, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.ks(1) = InputValidator.ValidateNumericControl(Me.InputBox062, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputBox062.Enabled Then
-            Me.InputBox062.Text = ModelData.GroupValuesB(1).ToString(StringLookup.GetString(-457088206))
+            Me.InputBox062.Text = ModelData.ks(1).ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.GroupValuesB(0) = InputValidator.ValidateNumericControl(Me.AuxTextBox13, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.ks(0) = InputValidator.ValidateNumericControl(Me.AuxTextBox13, 0, Double.MaxValue, True, Double.MinValue)
         If Me.AuxTextBox13.Enabled Then
-            Me.AuxTextBox13.Text = ModelData.GroupValuesB(0).ToString(StringLookup.GetString(-457088206))
+            Me.AuxTextBox13.Text = ModelData.ks(0).ToString(StringLookup.GetString(-457088206))
         End If
 
         ' GroupValuesC(2), (1) and (0) come from InputBox082, 092 and 102 in that order.
-        ModelData.GroupValuesC(2) = InputValidator.ValidateNumericControl(Me.InputBox082, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.kt(2) = InputValidator.ValidateNumericControl(Me.InputBox082, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputBox082.Enabled Then
-            Me.InputBox082.Text = ModelData.GroupValuesC(2).ToString(StringLookup.GetString(-457088206))
+            Me.InputBox082.Text = ModelData.kt(2).ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.GroupValuesC(1) = InputValidator.ValidateNumericControl(Me.InputBox092, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.kt(1) = InputValidator.ValidateNumericControl(Me.InputBox092, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputBox092.Enabled Then
-            Me.InputBox092.Text = ModelData.GroupValuesC(1).ToString(StringLookup.GetString(-457088206))
+            Me.InputBox092.Text = ModelData.kt(1).ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.GroupValuesC(0) = InputValidator.ValidateNumericControl(Me.InputBox102, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.kt(0) = InputValidator.ValidateNumericControl(Me.InputBox102, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputBox102.Enabled Then
-            Me.InputBox102.Text = ModelData.GroupValuesC(0).ToString(StringLookup.GetString(-457088206))
+            Me.InputBox102.Text = ModelData.kt(0).ToString(StringLookup.GetString(-457088206))
         End If
 
         ' GroupValuesD(2), (1) and (0) come from InputBox11, InputBox122 and InputBox13.
-        ModelData.GroupValuesD(2) = InputValidator.ValidateNumericControl(Me.InputBox11, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.ku(2) = InputValidator.ValidateNumericControl(Me.InputBox11, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputBox11.Enabled Then
-            Me.InputBox11.Text = ModelData.GroupValuesD(2).ToString(StringLookup.GetString(-457088206))
+            Me.InputBox11.Text = ModelData.ku(2).ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.GroupValuesD(1) = InputValidator.ValidateNumericControl(Me.InputBox122, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.ku(1) = InputValidator.ValidateNumericControl(Me.InputBox122, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputBox122.Enabled Then
-            Me.InputBox122.Text = ModelData.GroupValuesD(1).ToString(StringLookup.GetString(-457088206))
+            Me.InputBox122.Text = ModelData.ku(1).ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.GroupValuesD(0) = InputValidator.ValidateNumericControl(Me.InputBox13, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.ku(0) = InputValidator.ValidateNumericControl(Me.InputBox13, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputBox13.Enabled Then
-            Me.InputBox13.Text = ModelData.GroupValuesD(0).ToString(StringLookup.GetString(-457088206))
+            Me.InputBox13.Text = ModelData.ku(0).ToString(StringLookup.GetString(-457088206))
         End If
 
-        ' The reads of GroupValuesE interleave with the second reads of GroupValuesA. The
-        ' order is E(2), A(2), E(1), A(1), E(0), A(0).
-        ModelData.GroupValuesE(2) = InputValidator.ValidateNumericControl(Me.InputBox142, 0, Double.MaxValue, True, Double.MinValue)
+        ' The reads of GroupValuesE interleave with the reads of kv, the ram lengths. The
+        ' order is E(2), kv(2), E(1), kv(1), E(0), kv(0).
+        ModelData.kw(2) = InputValidator.ValidateNumericControl(Me.InputBox142, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputBox142.Enabled Then
-            Me.InputBox142.Text = ModelData.GroupValuesE(2).ToString(StringLookup.GetString(-457088206))
+            Me.InputBox142.Text = ModelData.kw(2).ToString(StringLookup.GetString(-457088206))
         End If
 
-        ' GroupValuesA(2) was already set from InputTextBox16 before UpdateDerivedFields ran.
-        ' This read from InputBox15 overwrites it, so the last write wins. The recalculation
-        ' calls at the end see the InputBox15 value. UpdateDerivedFields saw the
-        ' InputTextBox16 value.
-        ModelData.GroupValuesA(2) = InputValidator.ValidateNumericControl(Me.InputBox15, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.kv(2) = InputValidator.ValidateNumericControl(Me.InputBox15, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputBox15.Enabled Then
-            Me.InputBox15.Text = ModelData.GroupValuesA(2).ToString(StringLookup.GetString(-457088206))
+            Me.InputBox15.Text = ModelData.kv(2).ToString(StringLookup.GetString(-457088206))
         End If
 
         ' GroupValuesE(1) comes from InputBox16. This is a different control from
-        ' InputTextBox16, which supplied the first GroupValuesA(2).
-        ModelData.GroupValuesE(1) = InputValidator.ValidateNumericControl(Me.InputBox16, 0, Double.MaxValue, True, Double.MinValue)
+        ' InputTextBox16, which supplied GroupValuesA(2).
+        ModelData.kw(1) = InputValidator.ValidateNumericControl(Me.InputBox16, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputBox16.Enabled Then
-            Me.InputBox16.Text = ModelData.GroupValuesE(1).ToString(StringLookup.GetString(-457088206))
+            Me.InputBox16.Text = ModelData.kw(1).ToString(StringLookup.GetString(-457088206))
         End If
 
-        ' GroupValuesA(1) works the same way. It was first set from GetValueBox05 and is now
-        ' replaced by InputBox17. UpdateDerivedFields saw the earlier value, and the closing
-        ' calls see this one.
-        ModelData.GroupValuesA(1) = InputValidator.ValidateNumericControl(Me.InputBox17, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.kv(1) = InputValidator.ValidateNumericControl(Me.InputBox17, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputBox17.Enabled Then
-            Me.InputBox17.Text = ModelData.GroupValuesA(1).ToString(StringLookup.GetString(-457088206))
+            Me.InputBox17.Text = ModelData.kv(1).ToString(StringLookup.GetString(-457088206))
         End If
 
         ' GroupValuesE(0) comes from InputBox18, the last of the E group.
-        ModelData.GroupValuesE(0) = InputValidator.ValidateNumericControl(Me.InputBox18, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.kw(0) = InputValidator.ValidateNumericControl(Me.InputBox18, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputBox18.Enabled Then
-            Me.InputBox18.Text = ModelData.GroupValuesE(0).ToString(StringLookup.GetString(-457088206))
+            Me.InputBox18.Text = ModelData.kw(0).ToString(StringLookup.GetString(-457088206))
         End If
 
-        ' GroupValuesA(0) was first set from GetValueBox06 and is replaced here by
-        ' AuxTextBox14. As with indices 1 and 2, the store that survives is the one in this
-        ' later block.
-        ModelData.GroupValuesA(0) = InputValidator.ValidateNumericControl(Me.AuxTextBox14, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.kv(0) = InputValidator.ValidateNumericControl(Me.AuxTextBox14, 0, Double.MaxValue, True, Double.MinValue)
         If Me.AuxTextBox14.Enabled Then
-            Me.AuxTextBox14.Text = ModelData.GroupValuesA(0).ToString(StringLookup.GetString(-457088206))
+            Me.AuxTextBox14.Text = ModelData.kv(0).ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure103 = InputValidator.ValidateNumericControl(Me.InputBox20, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.kz = InputValidator.ValidateNumericControl(Me.InputBox20, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputBox20.Enabled Then
-            Me.InputBox20.Text = ModelData.Measure103.ToString(StringLookup.GetString(-457088206))
+            Me.InputBox20.Text = ModelData.kz.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure104 = InputValidator.ValidateNumericControl(Me.InputBox21, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.la = InputValidator.ValidateNumericControl(Me.InputBox21, 0, Double.MaxValue, True, Double.MinValue)
         If Me.InputBox21.Enabled Then
-            Me.InputBox21.Text = ModelData.Measure104.ToString(StringLookup.GetString(-457088206))
+            Me.InputBox21.Text = ModelData.la.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure105 = InputValidator.ValidateNumericControl(Me.DataTextBox1, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.kr = InputValidator.ValidateNumericControl(Me.DataTextBox1, 0, Double.MaxValue, True, Double.MinValue)
         If Me.DataTextBox1.Enabled Then
-            Me.DataTextBox1.Text = ModelData.Measure105.ToString(StringLookup.GetString(-457088206))
+            Me.DataTextBox1.Text = ModelData.kr.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure106 = InputValidator.ValidateNumericControl(Me.DataTextBox2, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.kq = InputValidator.ValidateNumericControl(Me.DataTextBox2, 0, Double.MaxValue, True, Double.MinValue)
         If Me.DataTextBox2.Enabled Then
-            Me.DataTextBox2.Text = ModelData.Measure106.ToString(StringLookup.GetString(-457088206))
+            Me.DataTextBox2.Text = ModelData.kq.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure107 = InputValidator.ValidateNumericControl(Me.DataTextBox3, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.kp = InputValidator.ValidateNumericControl(Me.DataTextBox3, 0, Double.MaxValue, True, Double.MinValue)
         If Me.DataTextBox3.Enabled Then
-            Me.DataTextBox3.Text = ModelData.Measure107.ToString(StringLookup.GetString(-457088206))
+            Me.DataTextBox3.Text = ModelData.kp.ToString(StringLookup.GetString(-457088206))
         End If
 
         ModelData.Measure108 = InputValidator.ValidateNumericControl(Me.DataTextBox4, 0, Double.MaxValue, True, Double.MinValue)
@@ -1286,26 +1276,26 @@ Partial Public Class podaciDizalo_Form
             Me.DataTextBox5.Text = ModelData.Measure109.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.Measure110 = InputValidator.ValidateNumericControl(Me.DataTextBox7, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.iy = InputValidator.ValidateNumericControl(Me.DataTextBox7, 0, Double.MaxValue, True, Double.MinValue)
         If Me.DataTextBox7.Enabled Then
-            Me.DataTextBox7.Text = ModelData.Measure110.ToString(StringLookup.GetString(-457088206))
+            Me.DataTextBox7.Text = ModelData.iy.ToString(StringLookup.GetString(-457088206))
         End If
 
         ' The upper bound is Count05 + Count13, so both must already hold this pass's values.
         ' Both are read further up. For example, Count05 = 4 and Count13 = 2 allow 0 to 6. If
         ' this block moved above either of those reads, the bound would come from the previous
         ' pass's counts. The sum is UInteger arithmetic.
-        ModelData.Count19 = InputValidator.ValidateUIntControl(Me.GetTextBox82, 0, ModelData.Count05 + ModelData.Count13, True)
+        ModelData.EgValue = InputValidator.ValidateUIntControl(Me.GetTextBox82, 0, ModelData.es + ModelData.fa, True)
         If Me.GetTextBox82.Enabled Then
-            Me.GetTextBox82.Text = ModelData.Count19.ToString()
+            Me.GetTextBox82.Text = ModelData.EgValue.ToString()
         End If
 
         ' The upper bound is Count04 + Count16, and both are read earlier in this method. For
         ' example, Count04 = 3 and Count16 = 5 allow 0 to 8. This block and the one above must
         ' stay after the reads of the four counts they depend on.
-        ModelData.Count20 = InputValidator.ValidateUIntControl(Me.GetTextBox62, 0, ModelData.Count04 + ModelData.Count16, True)
+        ModelData.EiValue = InputValidator.ValidateUIntControl(Me.GetTextBox62, 0, ModelData.Count04 + ModelData.fe, True)
         If Me.GetTextBox62.Enabled Then
-            Me.GetTextBox62.Text = ModelData.Count20.ToString()
+            Me.GetTextBox62.Text = ModelData.EiValue.ToString()
         End If
 
         ' The calls from here on run only after every field, including the two bounded counts,

@@ -113,16 +113,16 @@ Partial Public Class podaciDizalo_Form
     Private Sub ResetFaGroup()
 
         InputValidator.SetTextAndBackColor(InputTextBox06, String.Empty)
-        ModelData.FaGroupNumber = 0
+        ModelData.fa = 0
 
         InputValidator.SetTextAndBackColor(InputTextBox04, String.Empty)
-        ModelData.FaGroupValue1 = 0
+        ModelData.fb = 0
 
         InputValidator.SetTextAndBackColor(InputTextBox05, String.Empty)
-        ModelData.FaGroupValue2 = 0
+        ModelData.fc = 0
 
         InputValidator.SetTextAndBackColor(InputTextBox03, String.Empty)
-        ModelData.FaGroupValue3 = 0
+        ModelData.fd = 0
 
         NotifyPC()
     End Sub
@@ -132,16 +132,16 @@ Partial Public Class podaciDizalo_Form
     Private Sub ResetFeGroup()
 
         InputValidator.SetTextAndBackColor(InputTextBox07, String.Empty)
-        ModelData.FeGroupNumber = 0
+        ModelData.fe = 0
 
         InputValidator.SetTextAndBackColor(InputTextBox09, String.Empty)
-        ModelData.FeGroupValue1 = 0
+        ModelData.ff = 0
 
         InputValidator.SetTextAndBackColor(InputTextBox10, String.Empty)
-        ModelData.FeGroupValue2 = 0
+        ModelData.fg = 0
 
         InputValidator.SetTextAndBackColor(InputTextBox08, String.Empty)
-        ModelData.FeGroupValue3 = 0
+        ModelData.fh = 0
 
         NotifyPCw()
     End Sub
@@ -152,16 +152,16 @@ Partial Public Class podaciDizalo_Form
     Private Sub ResetFiGroup()
 
         InputValidator.SetTextAndBackColor(InputTextBox02, String.Empty)
-        ModelData.FiGroupNumber = 0
+        ModelData.fi = 0
 
         InputValidator.SetTextAndBackColor(InputBox522, String.Empty)
-        ModelData.FiGroupValue1 = 0
+        ModelData.fj = 0
 
         InputValidator.SetTextAndBackColor(InputTextBox01, String.Empty)
-        ModelData.FiGroupValue2 = 0
+        ModelData.fk = 0
 
         InputValidator.SetTextAndBackColor(InputBox482, String.Empty)
-        ModelData.FiGroupValue3 = 0
+        ModelData.fl = 0
 
     End Sub
     ''' <summary>
@@ -170,16 +170,16 @@ Partial Public Class podaciDizalo_Form
     Private Sub ResetEsGroup()
 
         InputValidator.SetTextAndBackColor(InputBox042, String.Empty)
-        ModelData.EsGroupNumber = 0
+        ModelData.es = 0
 
         InputValidator.SetTextAndBackColor(InputBox052, String.Empty)
-        ModelData.EsGroupValue1 = 0
+        ModelData.et = 0
 
         InputValidator.SetTextAndBackColor(InputBox062, String.Empty)
-        ModelData.EsGroupValue2 = 0
+        ModelData.eu = 0
 
         InputValidator.SetTextAndBackColor(InputBox072, String.Empty)
-        ModelData.EsGroupValue3 = 0
+        ModelData.ev = 0
 
     End Sub
     ''' <summary>
@@ -188,16 +188,16 @@ Partial Public Class podaciDizalo_Form
     Private Sub ResetEwGroup()
 
         InputValidator.SetTextAndBackColor(TextBox102, String.Empty)
-        ModelData.EwGroupNumber = 0
+        ModelData.Count04 = 0
 
         InputValidator.SetTextAndBackColor(InputBox012, String.Empty)
-        ModelData.EwGroupValue1 = 0
+        ModelData.ex = 0
 
         InputValidator.SetTextAndBackColor(InputBox022, String.Empty)
-        ModelData.EwGroupValue2 = 0
+        ModelData.ey = 0
 
         InputValidator.SetTextAndBackColor(InputBox032, String.Empty)
-        ModelData.EwGroupValue3 = 0
+        ModelData.ez = 0
 
     End Sub
 
