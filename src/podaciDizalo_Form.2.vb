@@ -3,8 +3,8 @@ Partial Public Class podaciDizalo_Form
 
     'Required by the Windows Form Designer
 
-    Private _currentCalculation As New ElevatorCalculation
-    Private _previousCalculation As New ElevatorCalculation
+    Private _currentCalculation As New PrintableRichTextBox
+    Private _previousCalculation As New PrintableRichTextBox
     Private _cachedState As Object = 0
 
     ''' <summary>

@@ -50,6 +50,33 @@ Namespace My
                 Me("LoadFinished") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("localhost")>  _
+        Public ReadOnly Property SmtpHost() As String
+            Get
+                Return CType(Me("SmtpHost"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("2525")>  _
+        Public ReadOnly Property SmtpPort() As Integer
+            Get
+                Return CType(Me("SmtpPort"),Integer)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("raldevan@localhost")>  _
+        Public ReadOnly Property MailSender() As String
+            Get
+                Return CType(Me("MailSender"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
