@@ -66,7 +66,7 @@ Partial Public Class izracunVodilice_Form
         ModelData._lCr = InputValidator.ValidateNumericControl(sender, ModelData._minimumRatio, ModelData._maximumLoad, True, ModelData._maximumLoad)
         GetWidthBox().Text = ModelData._lCr.ToString()
         MyServices.GetForms().GetMainForm().GetLCrTextBox().Text = GetWidthBox().Text
-        MyServices.GetForms().GetMainForm().dep_l_cr()
+        MyServices.GetForms().GetMainForm().NotifyLCr()
     End Sub
 
     Private Sub UpdateFrontLength(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -74,7 +74,7 @@ Partial Public Class izracunVodilice_Form
         ModelData._lCrt = InputValidator.ValidateUIntControl(sender, 1UI, 1000000UI, True)
         GetDepthBox().Text = ModelData._lCrt.ToString()
         MyServices.GetForms().GetMainForm().GetLCrtTextBox().Text = GetDepthBox().Text
-        MyServices.GetForms().GetMainForm().dep_l_crt()
+        MyServices.GetForms().GetMainForm().NotifyLCrt()
     End Sub
 
     Private Sub UpdateRearCount(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -82,7 +82,7 @@ Partial Public Class izracunVodilice_Form
         ModelData._nCr = InputValidator.ValidateUIntControl(sender, 2UI, 10UI, True)
         GetHeightBox().Text = ModelData._nCr.ToString()
         MyServices.GetForms().GetMainForm().GetNCrTextBox().Text = GetHeightBox().Text
-        MyServices.GetForms().GetMainForm().dep_n_cr()
+        MyServices.GetForms().GetMainForm().NotifyNCr()
     End Sub
 
     Private Sub UpdateLoadCount(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -90,21 +90,21 @@ Partial Public Class izracunVodilice_Form
         ModelData._nCwr = InputValidator.ValidateUIntControl(sender, 2UI, 10UI, True)
         GetLoadBox().Text = ModelData._nCwr.ToString()
         MyServices.GetForms().GetMainForm().GetNCwrTextBox().Text = GetLoadBox().Text
-        MyServices.GetForms().GetMainForm().dep_n_cwr()
+        MyServices.GetForms().GetMainForm().NotifyNCwr()
     End Sub
 
     Private Sub UpdateLoadDistance(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ModelData._lCwr = InputValidator.ValidateNumericControl(sender, ModelData._minimumSpeed, ModelData._maximumSpeed, True, ModelData._maximumSpeed)
         GetLoadDistanceBox().Text = ModelData._lCwr.ToString()
         MyServices.GetForms().GetMainForm().GetLCwrTextBox().Text = GetLoadDistanceBox().Text
-        MyServices.GetForms().GetMainForm().dep_l_cwr()
+        MyServices.GetForms().GetMainForm().NotifyLCwr()
     End Sub
 
     Private Sub UpdateLoadLength(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ModelData._lCwrt = InputValidator.ValidateUIntControl(sender, 1UI, 1000000UI, True)
         GetLoadLengthBox().Text = ModelData._lCwrt.ToString()
         MyServices.GetForms().GetMainForm().GetLCwrtTextBox().Text = GetLoadLengthBox().Text
-        MyServices.GetForms().GetMainForm().dep_l_cwrt()
+        MyServices.GetForms().GetMainForm().NotifyLCwrt()
     End Sub
 
     Private Sub UpdateFpValue(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -113,7 +113,7 @@ Partial Public Class izracunVodilice_Form
         ModelData._fp = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         GetModulusBox().Text = ModelData._fp.ToString(StringLookup.GetString(-457088206))
         MyServices.GetForms().GetMainForm().GetFpTextBox().Text = GetModulusBox().Text
-        MyServices.GetForms().GetMainForm().dep_Fp()
+        MyServices.GetForms().GetMainForm().NotifyFp()
     End Sub
 
     ''' <summary>
@@ -123,7 +123,7 @@ Partial Public Class izracunVodilice_Form
     Private Sub RefreshFrontDistanceText(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ModelData._lCr = InputValidator.ValidateNumericControl(sender, ModelData._minimumRatio, ModelData._maximumLoad, True, ModelData._maximumLoad)
         MyServices.GetForms().GetMainForm().GetLCrTextBox().Text = GetWidthBox().Text
-        MyServices.GetForms().GetMainForm().dep_l_cr()
+        MyServices.GetForms().GetMainForm().NotifyLCr()
     End Sub
 
     ''' <summary>
@@ -132,31 +132,31 @@ Partial Public Class izracunVodilice_Form
     Private Sub RefreshFrontLengthText(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ModelData._lCrt = InputValidator.ValidateUIntControl(sender, 1UI, 1000000UI, True)
         MyServices.GetForms().GetMainForm().GetLCrtTextBox().Text = GetDepthBox().Text
-        MyServices.GetForms().GetMainForm().dep_l_crt()
+        MyServices.GetForms().GetMainForm().NotifyLCrt()
     End Sub
 
     Private Sub RefreshRearCountText(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ModelData._nCr = InputValidator.ValidateUIntControl(sender, 2UI, 10UI, True)
         MyServices.GetForms().GetMainForm().GetNCrTextBox().Text = GetHeightBox().Text
-        MyServices.GetForms().GetMainForm().dep_n_cr()
+        MyServices.GetForms().GetMainForm().NotifyNCr()
     End Sub
 
     Private Sub RefreshLoadCountText(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ModelData._nCwr = InputValidator.ValidateUIntControl(sender, 2UI, 10UI, True)
         MyServices.GetForms().GetMainForm().GetNCwrTextBox().Text = GetLoadBox().Text
-        MyServices.GetForms().GetMainForm().dep_n_cwr()
+        MyServices.GetForms().GetMainForm().NotifyNCwr()
     End Sub
 
     Private Sub RefreshLoadDistanceText(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ModelData._lCwr = InputValidator.ValidateNumericControl(sender, ModelData._minimumSpeed, ModelData._maximumSpeed, True, ModelData._maximumSpeed)
         MyServices.GetForms().GetMainForm().GetLCwrTextBox().Text = GetLoadDistanceBox().Text
-        MyServices.GetForms().GetMainForm().dep_l_cwr()
+        MyServices.GetForms().GetMainForm().NotifyLCwr()
     End Sub
 
     Private Sub RefreshLoadLengthText(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ModelData._lCwrt = InputValidator.ValidateUIntControl(sender, 1UI, 1000000UI, True)
         MyServices.GetForms().GetMainForm().GetLCwrtTextBox().Text = GetLoadLengthBox().Text
-        MyServices.GetForms().GetMainForm().dep_l_cwrt()
+        MyServices.GetForms().GetMainForm().NotifyLCwrt()
     End Sub
 
     ''' <summary>
@@ -166,7 +166,7 @@ Partial Public Class izracunVodilice_Form
     Private Sub RefreshFpText(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ModelData._fp = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         MyServices.GetForms().GetMainForm().GetFpTextBox().Text = GetModulusBox().Text
-        MyServices.GetForms().GetMainForm().dep_Fp()
+        MyServices.GetForms().GetMainForm().NotifyFp()
     End Sub
 
     Private Sub HideForm(ByVal sender As System.Object, ByVal e As System.EventArgs)

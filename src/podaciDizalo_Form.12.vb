@@ -245,12 +245,12 @@ Partial Public Class podaciDizalo_Form
 
     ''' <summary>
     ''' Switches SelectorOne between preset sizes (DropDownList) and free text (Simple). In
-    ''' free-text mode ncrdima in ReportForm is disabled.
+    ''' free-text mode the guide-rail form's car guide type combo is disabled.
     ''' </summary>
     Public Sub postaviKorDefVodilice_cr()
 
         If OptionTwo.Checked = True Then
-            ReportForm.ncrdima.Enabled = False
+            izracunVodilice_Form.GetModeCombo.Enabled = False
 
             SelectorOne.DropDownStyle = ComboBoxStyle.Simple
             ' The index must be saved before it is reset to -1, otherwise the preset choice is
@@ -259,15 +259,15 @@ Partial Public Class podaciDizalo_Form
             SelectorOne.SelectedIndex = -1
             SelectorOne.Text = String.Empty
 
-            ReportForm.ncrdima.DropDownStyle = ComboBoxStyle.DropDown
-            ReportForm.ncrdima.Text = String.Empty
+            izracunVodilice_Form.GetModeCombo.DropDownStyle = ComboBoxStyle.DropDown
+            izracunVodilice_Form.GetModeCombo.Text = String.Empty
 
             enableDimvod_cr()
         Else
             SelectorOne.Enabled = True
             SelectorOne.DropDownStyle = ComboBoxStyle.DropDownList
-            ReportForm.ncrdima.DropDownStyle = ComboBoxStyle.DropDownList
-            ReportForm.ncrdima.Enabled = True
+            izracunVodilice_Form.GetModeCombo.DropDownStyle = ComboBoxStyle.DropDownList
+            izracunVodilice_Form.GetModeCombo.Enabled = True
 
             ' The saved index is restored only when nothing is selected. If user-defined mode is
             ' left without ever being entered, _activeMode still holds its default 0.
@@ -284,7 +284,7 @@ Partial Public Class podaciDizalo_Form
     Public Sub postaviKorDefVodilice_cwr()
 
         If OptionFour.Checked = True Then
-            ReportForm.ncrdimb.Enabled = False
+            izracunVodilice_Form.GetMaterialCombo.Enabled = False
 
             SelectorFour.DropDownStyle = ComboBoxStyle.Simple
             ' Same save-then-clear order as _activeMode above, kept separately for the
@@ -293,15 +293,15 @@ Partial Public Class podaciDizalo_Form
             SelectorFour.SelectedIndex = -1
             SelectorFour.Text = String.Empty
 
-            ReportForm.ncrdimb.DropDownStyle = ComboBoxStyle.DropDown
-            ReportForm.ncrdimb.Text = String.Empty
+            izracunVodilice_Form.GetMaterialCombo.DropDownStyle = ComboBoxStyle.DropDown
+            izracunVodilice_Form.GetMaterialCombo.Text = String.Empty
 
             enableDimvod_cwr()
         Else
             SelectorFour.Enabled = True
             SelectorFour.DropDownStyle = ComboBoxStyle.DropDownList
-            ReportForm.ncrdimb.DropDownStyle = ComboBoxStyle.DropDownList
-            ReportForm.ncrdimb.Enabled = True
+            izracunVodilice_Form.GetMaterialCombo.DropDownStyle = ComboBoxStyle.DropDownList
+            izracunVodilice_Form.GetMaterialCombo.Enabled = True
 
             If SelectorFour.SelectedIndex < 0 Then SelectorFour.SelectedIndex = _lastMode
             updateDimensions_cwr(SelectorThree.SelectedIndex, SelectorFour.SelectedIndex)
@@ -335,7 +335,7 @@ Partial Public Class podaciDizalo_Form
                 pnlVi180.Tag = pnlVi180.Tag.ToString.Replace(StringLookup.GetString(-457109450), String.Empty)
             End If
 
-            ReportForm.makniSlucajIzReporta(0)
+            izracunVodilice_Form.makniSlucajIzReporta(0)
             ' The handlers are called directly with the text boxes as sender so their values are
             ' recalculated now that the fields are enabled again, without waiting for user input.
             ApplyHtFirst(NinthTextBox, New System.EventArgs)
@@ -350,7 +350,7 @@ Partial Public Class podaciDizalo_Form
             ' This path calls ToString on Tag directly, so pnlVi180.Tag must already hold a value
             ' when bezVi180 is off.
             pnlVi180.Tag = pnlVi180.Tag.ToString() & StringLookup.GetString(-457109450)
-            ReportForm.postaviSlucajUReport(0)
+            izracunVodilice_Form.postaviSlucajUReport(0)
         End If
     End Sub
 
@@ -370,7 +370,7 @@ Partial Public Class podaciDizalo_Form
                 pnlVi360.Tag = pnlVi360.Tag.ToString.Replace(StringLookup.GetString(-457109450), String.Empty)
             End If
 
-            ReportForm.makniSlucajIzReporta(1)
+            izracunVodilice_Form.makniSlucajIzReporta(1)
             ' Recalculates slot 1 fields directly, as for slot 0.
             ApplyHtSecond(SeventhTextBox, New System.EventArgs)
             ApplyHgSecond(dim360va, New System.EventArgs)
@@ -383,7 +383,7 @@ Partial Public Class podaciDizalo_Form
             ' pnlVi360.Tag must be set here; unlike the removal path, this line has no Nothing
             ' check.
             pnlVi360.Tag = pnlVi360.Tag.ToString() & StringLookup.GetString(-457109450)
-            ReportForm.postaviSlucajUReport(1)
+            izracunVodilice_Form.postaviSlucajUReport(1)
         End If
     End Sub
 
@@ -403,7 +403,7 @@ Partial Public Class podaciDizalo_Form
                 Section05.Tag = Section05.Tag.ToString.Replace(StringLookup.GetString(-457109450), String.Empty)
             End If
 
-            ReportForm.makniSlucajIzReporta(2)
+            izracunVodilice_Form.makniSlucajIzReporta(2)
             ' Recalculates slot 2 fields directly, as for slot 0.
             ApplyHtThird(SixthTextBox, New System.EventArgs)
             ApplyHgThird(dimhrva360, New System.EventArgs)
@@ -416,7 +416,7 @@ Partial Public Class podaciDizalo_Form
             ' Section05.Tag must be set here; unlike the removal path, this line has no Nothing
             ' check.
             Section05.Tag = Section05.Tag.ToString() & StringLookup.GetString(-457109450)
-            ReportForm.postaviSlucajUReport(2)
+            izracunVodilice_Form.postaviSlucajUReport(2)
         End If
     End Sub
 

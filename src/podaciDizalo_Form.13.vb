@@ -23,7 +23,7 @@ Partial Public Class podaciDizalo_Form
                 ' times the other branch appended it.
                 Me.nazivReport_TextBox.Tag = Me.nazivReport_TextBox.Tag.ToString.Replace(uzTag, String.Empty)
             End If
-            Call podaci_fzg.makniSlucajIzReporta(3)
+            Call izracunVodilice_Form.makniSlucajIzReporta(3)
             ' The handlers are re-run on the boxes just enabled so their stored values are checked
             ' again. The box itself is passed as sender.
             Call ApplyHtFourth(FifthTextBox, New EventArgs())
@@ -38,7 +38,7 @@ Partial Public Class podaciDizalo_Form
             Me.nazivReport_TextBox.Tag = Me.nazivReport_TextBox.Tag.ToString & uzTag
             ' Case 3 follows the mode: it is removed from the report in jedinicni mode and added
             ' otherwise.
-            Call podaci_fzg.postaviSlucajUReport(3)
+            Call izracunVodilice_Form.postaviSlucajUReport(3)
         End If
     End Sub
 
