@@ -255,7 +255,7 @@ Partial Public Class izracunVodilice_Form
             nazivniPrednji_msg = "Prednji nazivni radni raspon:"
             nazivniDesni_msg = "Desni nazivni radni raspon:"
             nazivniStraznji_msg = "Straznji nazivni radni raspon:"
-            nazivniLijevi_msg = "Desni nazivni radni raspon:"
+            nazivniLijevi_msg = "Lijevi nazivni radni raspon:"
             djelovanjeSigurnosnog_msg = "Djelovanje sigurnosnog udara"
             normalanRad_msg = "Normalan rad"
             normalanRadUkrcavanje_msg = "Normalan rad-čekanje na ukrcavanje"
