@@ -9,8 +9,8 @@ Partial Public Class podaciDizalo_Form
         ModelData.MvValue = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         DataBox5.Text = ModelData.MvValue.ToString(c.lokalizacija)
         ' This copies the already formatted text of DataBox5, so the summary form shows the same
-        ' string. It must come after the line above, or u_kraj would receive the previous text.
-        u_kraj.MvValueTextBox.Text = DataBox5.Text
+        ' string. It must come after the line above, or ResultsForm would receive the previous text.
+        MyServices.Screens.ResultsForm.txt_sigmaPerm_re_Cwr.Text = DataBox5.Text
         dep_sigmaPerm1e_cwr()
     End Sub
 
@@ -133,7 +133,7 @@ Partial Public Class podaciDizalo_Form
         ' Whole numbers are shown with plain ToString and without c.lokalizacija, because they
         ' have no decimal separator to localize. FwValue is limited to 2 through 10.
         FieldTwo.Text = ModelData.FwValue.ToString
-        u_kraj.FwValueTextBox.Text = FieldTwo.Text
+        izracunVodilice_Form.GetHeightBox().Text = FieldTwo.Text
         NotifyNCr()
     End Sub
 
@@ -143,31 +143,31 @@ Partial Public Class podaciDizalo_Form
         ' changing _minimumRatio or _maximumLoad moves the accepted range.
         ModelData.FtValue = InputValidator.ValidateNumericControl(sender, ModelData._minimumRatio, ModelData._maximumLoad, True, ModelData._maximumLoad)
         FieldFour.Text = ModelData.FtValue.ToString(c.lokalizacija)
-        u_kraj.FtValueTextBox.Text = FieldFour.Text
+        izracunVodilice_Form.GetWidthBox().Text = FieldFour.Text
         NotifyLCr()
     End Sub
 
     Private Sub ApplyFxValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ' FxValue is a whole count from 1 to 1000000. The summary copy on u_kraj is taken from
+        ' FxValue is a whole count from 1 to 1000000. The copy on izracunVodilice_Form is taken from
         ' FieldThree after formatting.
         ModelData.FxValue = InputValidator.ValidateUIntControl(sender, 1, 1000000, True)
         FieldThree.Text = ModelData.FxValue.ToString
-        u_kraj.FxValueTextBox.Text = FieldThree.Text
+        izracunVodilice_Form.GetDepthBox().Text = FieldThree.Text
         NotifyLCrt()
     End Sub
 
     Private Sub ApplyGeValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ' Same 2 to 10 range as FwValue. The value is mirrored to u_kraj before NotifyNCwr runs.
+        ' Same 2 to 10 range as FwValue. It is mirrored to the guide-rail form before NotifyNCwr runs.
         ModelData.GeValue = InputValidator.ValidateUIntControl(sender, 2, 10, True)
         FieldEight.Text = ModelData.GeValue.ToString
-        u_kraj.GeValueTextBox.Text = FieldEight.Text
+        izracunVodilice_Form.GetLoadBox().Text = FieldEight.Text
         NotifyNCwr()
     End Sub
 
     Private Sub ApplyGfValue(ByVal sender As Object, ByVal e As System.EventArgs)
         ModelData.GfValue = InputValidator.ValidateUIntControl(sender, 1, 1000000, True)
         FieldNine.Text = ModelData.GfValue.ToString
-        u_kraj.GfValueTextBox.Text = FieldNine.Text
+        izracunVodilice_Form.GetLoadLengthBox().Text = FieldNine.Text
         NotifyLCwrt()
     End Sub
 
@@ -177,7 +177,7 @@ Partial Public Class podaciDizalo_Form
         ' _maximumSpeed.
         ModelData.GbValue = InputValidator.ValidateNumericControl(sender, ModelData._minimumSpeed, ModelData._maximumSpeed, True, ModelData._maximumSpeed)
         FieldFive.Text = ModelData.GbValue.ToString(c.lokalizacija)
-        u_kraj.GbValueTextBox.Text = FieldFive.Text
+        izracunVodilice_Form.GetLoadDistanceBox().Text = FieldFive.Text
         NotifyLCwr()
     End Sub
 
@@ -190,7 +190,7 @@ Partial Public Class podaciDizalo_Form
     Private Sub ApplyFrValue(ByVal sender As Object, ByVal e As System.EventArgs)
         ModelData.FrValue = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         GetDataTextBox15.Text = ModelData.FrValue.ToString(c.lokalizacija)
-        u_kraj.FrValueTextBox.Text = GetDataTextBox15.Text
+        izracunVodilice_Form.GetModulusBox().Text = GetDataTextBox15.Text
         NotifyFp()
     End Sub
 

@@ -10,6 +10,23 @@ Public Class energetskaUcinkovitost_Form
 	''' </summary>
 	Private poruke(4) As String
 
+	Public Sub New()
+
+		' This call is required by the designer.
+		InitializeComponent()
+
+		' Add any initialization after the InitializeComponent() call.
+		initLanguage()
+
+	End Sub
+
+	''' <summary>
+	''' The usage category list; the main window fills it with the categories "0" to "4".
+	''' </summary>
+	Friend Function GetUsageCategoryComboBox() As ComboBox
+		Return kategorijaUpotrebe_ComboBox
+	End Function
+
 	'inicijalizacija jezičnog sučelja
 	Public Sub initLanguage()
 		' Any language code other than "cro" or "Cro" falls back to English. This must run before

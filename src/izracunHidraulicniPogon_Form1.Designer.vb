@@ -156,6 +156,8 @@ Partial Class izracunHidraulicniPogon_Form
         Me.Label1 = New System.Windows.Forms.Label
         Me.GroupBox5 = New System.Windows.Forms.GroupBox
         Me.OkButton = New System.Windows.Forms.Button
+        Me.tbBrojCijevi = New System.Windows.Forms.TextBox
+        Me.cbLokacijaPrikljucka1 = New System.Windows.Forms.ComboBox
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox10.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
@@ -1063,8 +1065,20 @@ Partial Class izracunHidraulicniPogon_Form
         Me.GroupBox5.BackColor = System.Drawing.Color.Transparent
         Me.GroupBox5.Controls.Add(Me.FaktorSigurnostiGroupBox)
         Me.GroupBox5.Controls.Add(Me.NosivaUzadGroupBox)
+        Me.GroupBox5.Controls.Add(Me.tbBrojCijevi)
+        Me.GroupBox5.Controls.Add(Me.cbLokacijaPrikljucka1)
         Me.GroupBox5.Name = "GroupBox5"
         Me.GroupBox5.TabStop = False
+        '
+        'tbBrojCijevi
+        '
+        resources.ApplyResources(Me.tbBrojCijevi, "tbBrojCijevi")
+        Me.tbBrojCijevi.Name = "tbBrojCijevi"
+        '
+        'cbLokacijaPrikljucka1
+        '
+        resources.ApplyResources(Me.cbLokacijaPrikljucka1, "cbLokacijaPrikljucka1")
+        Me.cbLokacijaPrikljucka1.Name = "cbLokacijaPrikljucka1"
         '
         'OkButton
         '
@@ -1243,4 +1257,6 @@ Partial Class izracunHidraulicniPogon_Form
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents tbBrojCijevi As System.Windows.Forms.TextBox
+    Friend WithEvents cbLokacijaPrikljucka1 As System.Windows.Forms.ComboBox
 End Class

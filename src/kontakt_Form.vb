@@ -7,6 +7,16 @@ Public Class kontakt_Form
     Dim sSendMailF As String
     Dim sSendMailT As String
 
+    Public Sub New()
+
+        ' This call is required by the designer.
+        InitializeComponent()
+
+        ' Add any initialization after the InitializeComponent() call.
+        initLanguage()
+
+    End Sub
+
     ''' <summary>
     ''' Call before the first submit, else the warning and mail texts are Nothing.
     ''' </summary>

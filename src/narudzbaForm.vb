@@ -8,6 +8,16 @@ Public Class narudzbaForm
     Dim sendMailName As String
     Dim sendMailLastName As String
 
+    Public Sub New()
+
+        ' This call is required by the designer.
+        InitializeComponent()
+
+        ' Add any initialization after the InitializeComponent() call.
+        initLanguage()
+
+    End Sub
+
     ''' <summary>
     ''' The message and label strings stay Nothing until this runs. Clearing the items first
     ''' replaces the two entries the designer loads from resources.
@@ -116,6 +126,6 @@ Public Class narudzbaForm
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        termsCond_userForm.ShowDialog()
+        Licenca.ShowDialog()
     End Sub
 End Class

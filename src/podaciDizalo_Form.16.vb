@@ -579,11 +579,11 @@ Partial Public Class podaciDizalo_Form
         b = InputValidator.ValidateNumericControl(a, 0.01, 20.0, True, Double.MinValue)
         ModelData.jb = b
         Me.InputBox012().Text = ModelData.jb.ToString(l)
-        ' The value is copied to the matching field on podaciDizalo_Form_Limit8PRef. My.Forms
+        ' The value is copied to the matching field on izracunHidraulicniPogon_Form. My.Forms
         ' creates that form's default instance if none exists yet, so this works even when the
         ' second form was never opened. The copy happens before NotifyEdnCyl, so both forms
         ' already show the new value when recalculation starts.
-        My.Forms.podaciDizalo_Form_Limit8PRef.D1_c_Ctrl_Limit8PRef.Text = ModelData.jb.ToString(l)
+        My.Forms.izracunHidraulicniPogon_Form.EdnCylTextBox.Text = ModelData.jb.ToString(l)
         NotifyEdnCyl()
 
     End Sub
@@ -646,9 +646,9 @@ Partial Public Class podaciDizalo_Form
         b = InputValidator.ValidateNumericControl(a, 0.01, 50.0, True, Double.MinValue)
         ModelData.jn = b
         Me.GetTextBox15().Text = ModelData.jn.ToString(l)
-        ' Mirrored to u1_Ctrl_Limit8PRef on the second form before NotifyU1 runs, the same way as
+        ' Mirrored to U1TextBox on the second form before NotifyU1 runs, the same way as
         ' jb.
-        My.Forms.podaciDizalo_Form_Limit8PRef.u1_Ctrl_Limit8PRef.Text = ModelData.jn.ToString(l)
+        My.Forms.izracunHidraulicniPogon_Form.U1TextBox.Text = ModelData.jn.ToString(l)
         NotifyU1() '--- da se pokrene sve vezano za proracun          ------------------- 
 
     End Sub
@@ -661,8 +661,8 @@ Partial Public Class podaciDizalo_Form
         b = InputValidator.ValidateNumericControl(a, 0.01, 50.0, True, Double.MinValue)
         ModelData.jo = b
         Me.GetTextBox14().Text = ModelData.jo.ToString(l)
-        ' Mirrored to r1_Ctrl_Limit8PRef before NotifyR1 runs, the same way as jb.
-        My.Forms.podaciDizalo_Form_Limit8PRef.r1_Ctrl_Limit8PRef.Text = ModelData.jo.ToString(l)
+        ' Mirrored to R1TextBox before NotifyR1 runs, the same way as jb.
+        My.Forms.izracunHidraulicniPogon_Form.R1TextBox.Text = ModelData.jo.ToString(l)
         NotifyR1()
 
     End Sub
@@ -675,8 +675,8 @@ Partial Public Class podaciDizalo_Form
         b = InputValidator.ValidateNumericControl(a, 0.01, 50.0, True, Double.MinValue)
         ModelData.jp = b
         Me.GetTextBox13().Text = ModelData.jp.ToString(l)
-        ' Mirrored to h1_Ctrl_Limit8PRef before NotifyH1 runs, the same way as jb.
-        My.Forms.podaciDizalo_Form_Limit8PRef.h1_Ctrl_Limit8PRef.Text = ModelData.jp.ToString(l)
+        ' Mirrored to H1TextBox before NotifyH1 runs, the same way as jb.
+        My.Forms.izracunHidraulicniPogon_Form.H1TextBox.Text = ModelData.jp.ToString(l)
         NotifyH1()
 
     End Sub
@@ -689,8 +689,8 @@ Partial Public Class podaciDizalo_Form
         b = InputValidator.ValidateNumericControl(a, 0.01, 50.0, True, Double.MinValue)
         ModelData.jq = b
         Me.GetTextBox122().Text = ModelData.jq.ToString(l)
-        ' Mirrored to s1_Ctrl_Limit8PRef before NotifyS1 runs, the same way as jb.
-        My.Forms.podaciDizalo_Form_Limit8PRef.s1_Ctrl_Limit8PRef.Text = ModelData.jq.ToString(l)
+        ' Mirrored to S1TextBox before NotifyS1 runs, the same way as jb.
+        My.Forms.izracunHidraulicniPogon_Form.S1TextBox.Text = ModelData.jq.ToString(l)
         NotifyS1()
 
     End Sub
@@ -703,8 +703,8 @@ Partial Public Class podaciDizalo_Form
         b = InputValidator.ValidateNumericControl(a, 0.01, 50.0, True, Double.MinValue)
         ModelData.jr = b
         Me.GetTextBox6().Text = ModelData.jr.ToString(l)
-        ' Mirrored to e1_Ctrl_Limit8PRef before NotifyE1 runs, the same way as jb.
-        My.Forms.podaciDizalo_Form_Limit8PRef.e1_Ctrl_Limit8PRef.Text = ModelData.jr.ToString(l)
+        ' Mirrored to E1TextBox before NotifyE1 runs, the same way as jb.
+        My.Forms.izracunHidraulicniPogon_Form.E1TextBox.Text = ModelData.jr.ToString(l)
         NotifyE1()
 
     End Sub
@@ -717,8 +717,8 @@ Partial Public Class podaciDizalo_Form
         b = InputValidator.ValidateNumericControl(a, 0.01, 50.0, True, Double.MinValue)
         ModelData.jy = b
         Me.GetTextBox11().Text = ModelData.jy.ToString(l)
-        ' Mirrored to r2_Ctrl_Limit8PRef before NotifyR2 runs, the same way as jb.
-        My.Forms.podaciDizalo_Form_Limit8PRef.r2_Ctrl_Limit8PRef.Text = ModelData.jy.ToString(l)
+        ' Mirrored to R2TextBox before NotifyR2 runs, the same way as jb.
+        My.Forms.izracunHidraulicniPogon_Form.R2TextBox.Text = ModelData.jy.ToString(l)
         NotifyR2()
 
     End Sub
@@ -731,8 +731,8 @@ Partial Public Class podaciDizalo_Form
         b = InputValidator.ValidateNumericControl(a, 0.01, 50.0, True, Double.MinValue)
         ModelData.jz = b
         Me.GetTextBox10().Text = ModelData.jz.ToString(l)
-        ' Mirrored to h2_Ctrl_Limit8PRef before NotifyH2 runs, the same way as jb.
-        My.Forms.podaciDizalo_Form_Limit8PRef.h2_Ctrl_Limit8PRef.Text = ModelData.jz.ToString(l)
+        ' Mirrored to H2TextBox before NotifyH2 runs, the same way as jb.
+        My.Forms.izracunHidraulicniPogon_Form.H2TextBox.Text = ModelData.jz.ToString(l)
         NotifyH2()
 
     End Sub

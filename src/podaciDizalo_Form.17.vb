@@ -11,10 +11,10 @@ Partial Public Class podaciDizalo_Form
         ModelData.ka = vrij
 
         GetTextBox9.Text = ModelData.ka.ToString(nfBroj)
-        ' My.Forms.pod_di3 is the default instance, and touching it creates that form if it does
+        ' The hydraulic form is the default instance, and touching it creates that form if it does
         ' not exist yet. This line therefore also runs when the second screen has never been
         ' shown.
-        My.Forms.pod_di3.tbMk1.Text = ModelData.ka.ToString(nfBroj)
+        My.Forms.izracunHidraulicniPogon_Form.BigR2TextBox.Text = ModelData.ka.ToString(nfBroj)
         NotifyBigR2()
     End Sub
 
@@ -24,9 +24,9 @@ Partial Public Class podaciDizalo_Form
         ModelData.kb = vrij
 
         tbMk2.Text = ModelData.kb.ToString(nfBroj)
-        ' kb, kh, ki and kj are mirrored to pod_di3 the same way as ka. From kp onward, values
+        ' kb, kh, ki and kj are mirrored to the hydraulic form the same way as ka. From kp onward, values
         ' stay on this screen only.
-        My.Forms.pod_di3.tbMk2.Text = ModelData.kb.ToString(nfBroj)
+        My.Forms.izracunHidraulicniPogon_Form.E2TextBox.Text = ModelData.kb.ToString(nfBroj)
         NotifyE2()
     End Sub
 
@@ -36,7 +36,7 @@ Partial Public Class podaciDizalo_Form
         ModelData.kh = vrij
 
         GetTextBox8.Text = ModelData.kh.ToString(nfBroj)
-        My.Forms.pod_di3.tbMuk.Text = ModelData.kh.ToString(nfBroj)
+        My.Forms.izracunHidraulicniPogon_Form.U3TextBox.Text = ModelData.kh.ToString(nfBroj)
         NotifyU3()
     End Sub
 
@@ -46,7 +46,7 @@ Partial Public Class podaciDizalo_Form
         ModelData.ki = vrij
 
         tbMvr.Text = ModelData.ki.ToString(nfBroj)
-        My.Forms.pod_di3.tbMvr.Text = ModelData.ki.ToString(nfBroj)
+        My.Forms.izracunHidraulicniPogon_Form.R3TextBox.Text = ModelData.ki.ToString(nfBroj)
         NotifyR3()
     End Sub
 
@@ -56,7 +56,7 @@ Partial Public Class podaciDizalo_Form
         ModelData.kj = vrij
 
         GetTextBox42.Text = ModelData.kj.ToString(nfBroj)
-        My.Forms.pod_di3.tbMvk.Text = ModelData.kj.ToString(nfBroj)
+        My.Forms.izracunHidraulicniPogon_Form.E3TextBox.Text = ModelData.kj.ToString(nfBroj)
         NotifyE3()
     End Sub
 

@@ -167,13 +167,13 @@ Partial Public Class podaciDizalo_Form
 
     ''' <summary>
     ''' The stored value is mp, but what gets mirrored is the text of TextBox7, copied into two
-    ''' fields on podaci_Form. The main form therefore shows that control's text as it stands, not a
+    ''' fields on ResultsForm. The main form therefore shows that control's text as it stands, not a
     ''' reformatted mp.
     ''' </summary>
     Private Sub ApplyMpFromControl(ByVal sender As Object, ByVal e As System.EventArgs)
         ModelData.mp = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
-        podaci_Form.__neb831fd7addd292897f34ad1.Text = TextBox7.Text
-        podaci_Form.__ne070e509448b4f0a0aae9498.Text = TextBox7.Text
+        MyServices.Screens.ResultsForm.txt_sigmaPerm_a_Cr.Text = TextBox7.Text
+        MyServices.Screens.ResultsForm.txt_sigmaPerm_r_Cr.Text = TextBox7.Text
         If ModelData._isMetric = True Then
             dep_sigmaPerm1_cr()
         End If
@@ -181,10 +181,10 @@ Partial Public Class podaciDizalo_Form
 
     Private Sub ApplyMuFromControl(ByVal sender As Object, ByVal e As System.EventArgs)
         ModelData.mu = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
-        ' The text of DataBox6 is mirrored into two fields on podaci_Form, both of which must stay
+        ' The text of DataBox6 is mirrored into two fields on ResultsForm, both of which must stay
         ' in step with mu.
-        podaci_Form.__n67358ca30adc95109b942a26.Text = DataBox6.Text
-        podaci_Form.__ndbb41f8afb455aabd390e78f.Text = DataBox6.Text
+        MyServices.Screens.ResultsForm.txt_sigmaPerm_a_Cwr.Text = DataBox6.Text
+        MyServices.Screens.ResultsForm.txt_sigmaPerm_r_Cwr.Text = DataBox6.Text
 
         If ModelData._isMetric = True Then
             dep_sigmaPerm1_cwr()
@@ -193,8 +193,8 @@ Partial Public Class podaciDizalo_Form
 
     Private Sub ApplyMqFromControl(ByVal sender As Object, ByVal e As System.EventArgs)
         ModelData.mq = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
-        ' Only one field on podaci_Form mirrors mq. The same holds for mv below.
-        podaci_Form.__n5663c59f70a4f14a660f1060.Text = __n038459fddaedadd99403c798.Text
+        ' Only one field on ResultsForm mirrors mq. The same holds for mv below.
+        MyServices.Screens.ResultsForm.txt_sigmaPerm_re_Cr.Text = __n038459fddaedadd99403c798.Text
 
         If ModelData._isMetric = True Then
             dep_sigmaPerm1e_cr()
@@ -204,7 +204,7 @@ Partial Public Class podaciDizalo_Form
 
     Private Sub ApplyMvFromControl(ByVal sender As Object, ByVal e As System.EventArgs)
         ModelData.mv = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
-        podaci_Form.__n417863299e9e44153a180002.Text = DataBox5.Text
+        MyServices.Screens.ResultsForm.txt_sigmaPerm_re_Cwr.Text = DataBox5.Text
 
         If ModelData._isMetric = True Then
             dep_sigmaPerm1e_cwr()
@@ -359,8 +359,8 @@ Partial Public Class podaciDizalo_Form
         ' floating-point entries above.
         ModelData.fw = InputValidator.ValidateUIntControl(sender, 2, 10, True)
 
-        ' After fw is stored, the text of FieldTwo is mirrored to podaci_Form.
-        podaci_Form.__n1595f7658b23bf08c6fa78c9.Text = FieldTwo.Text
+        ' After fw is stored, the text of FieldTwo is mirrored to izracunVodilice_Form.
+        izracunVodilice_Form.GetHeightBox().Text = FieldTwo.Text
         If ModelData._isMetric = True Then
             NotifyNCr()
         End If
@@ -371,8 +371,8 @@ Partial Public Class podaciDizalo_Form
         ' change whenever those model values change. _maximumLoad is also passed as the last
         ' argument, where the other handlers pass Double.MinValue.
         ModelData.ft = InputValidator.ValidateNumericControl(sender, ModelData._minimumRatio, ModelData._maximumLoad, True, ModelData._maximumLoad)
-        ' After ft is stored, the text of FieldFour is mirrored to podaci_Form.
-        podaci_Form.__n0e1d73bc6bb9393c51bceb54.Text = FieldFour.Text
+        ' After ft is stored, the text of FieldFour is mirrored to izracunVodilice_Form.
+        izracunVodilice_Form.GetWidthBox().Text = FieldFour.Text
         If ModelData._isMetric = True Then
             NotifyLCr()
         End If

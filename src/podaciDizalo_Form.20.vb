@@ -14,7 +14,7 @@ Partial Public Class podaciDizalo_Form
         ' The copy takes FieldThree.Text as it stands after validation, not ModelData.fx. The
         ' second form therefore receives the control's text, and the copy runs whether or not
         ' recalculation follows.
-        MyServices.fdk.fep.__n24828a8f974570c6f1600d6a.Text = FieldThree.Text
+        izracunVodilice_Form.GetDepthBox().Text = FieldThree.Text
         ' Dependent values are recomputed only while ModelData._isMetric is True. Otherwise only
         ' the stored value changes, and dependents keep their old results until recomputed some
         ' other way.
@@ -29,14 +29,14 @@ Partial Public Class podaciDizalo_Form
         ModelData.ge = InputValidator.ValidateUIntControl(insertControl, 2, 10, True)
         ' As in the other copying handlers, the text comes from a named field (FieldEight) rather
         ' than from sender. Rewiring this handler to another control still copies FieldEight.
-        MyServices.fdk.fep.__n1158ab6c68fe7be8c169b6a8.Text = FieldEight.Text
+        izracunVodilice_Form.GetLoadBox().Text = FieldEight.Text
         If ModelData._isMetric Then NotifyNCwr()
     End Sub
 
     Private Sub ReadUIntOneToMillionSecond(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
         ModelData.gf = InputValidator.ValidateUIntControl(insertControl, 1, 1000000, True)
-        MyServices.fdk.fep.__neef6a1a808376892a1a0ec3b.Text = FieldNine.Text
+        izracunVodilice_Form.GetLoadLengthBox().Text = FieldNine.Text
         If ModelData._isMetric Then NotifyLCwrt()
     End Sub
 
@@ -52,7 +52,7 @@ Partial Public Class podaciDizalo_Form
         ModelData.gb = InputValidator.ValidateNumericControl(insertControl, ModelData._minimumSpeed, ModelData._maximumSpeed, True, ModelData._maximumSpeed)
         ' Copies FieldFive's text after gb is stored, in the same order as the other copying
         ' handlers.
-        MyServices.fdk.fep.__na92abefa44ddb2e56d4ea30d.Text = FieldFive.Text
+        izracunVodilice_Form.GetLoadDistanceBox().Text = FieldFive.Text
         If ModelData._isMetric Then NotifyLCwr()
     End Sub
 
@@ -68,7 +68,7 @@ Partial Public Class podaciDizalo_Form
         Dim insertControl = CType(sender, Control)
         ModelData.fr = InputValidator.ValidateNumericControl(insertControl, 0, Double.MaxValue, True, Double.MinValue)
         ' Copies GetDataTextBox15.Text, not the sender's text.
-        MyServices.fdk.fep.__n2393b1e91bad77b552759884.Text = GetDataTextBox15.Text
+        izracunVodilice_Form.GetModulusBox().Text = GetDataTextBox15.Text
         If ModelData._isMetric Then NotifyFp()
     End Sub
 

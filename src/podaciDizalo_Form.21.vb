@@ -81,10 +81,10 @@ Partial Public Class podaciDizalo_Form
         Dim newValue = parsedValue
         ModelData._ednCyl = newValue
         ' The drawing label is updated before the _isMetric test, so the drawing shows the new
-        ' value even when no recalculation runs. My.Forms.DrawingForm is the default instance,
+        ' value even when no recalculation runs. The hydraulic form is the default instance,
         ' created on first access if it does not exist yet. The format string comes from
         ' StringLookup and is the same one used by every drawing label in this form.
-        My.Forms.DrawingForm.EdnCylLabel.Text = ModelData._ednCyl.ToString(StringLookup.GetString(-457088206))
+        My.Forms.izracunHidraulicniPogon_Form.EdnCylLabel.Text = ModelData._ednCyl.ToString(StringLookup.GetString(-457088206))
         If ModelData._isMetric Then NotifyEdnCyl()
 
     End Sub
@@ -143,7 +143,7 @@ Partial Public Class podaciDizalo_Form
         Dim newValue = parsedValue
         ModelData._u1 = newValue
         ' Same drawing update as for _ednCyl; it runs regardless of _isMetric.
-        My.Forms.DrawingForm.U1Label.Text = ModelData._u1.ToString(StringLookup.GetString(-457088206))
+        My.Forms.izracunHidraulicniPogon_Form.U1Label.Text = ModelData._u1.ToString(StringLookup.GetString(-457088206))
         If ModelData._isMetric Then NotifyU1()
 
     End Sub
@@ -154,7 +154,7 @@ Partial Public Class podaciDizalo_Form
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
         Dim newValue = parsedValue
         ModelData._r1 = newValue
-        My.Forms.DrawingForm.R1Label.Text = ModelData._r1.ToString(StringLookup.GetString(-457088206))
+        My.Forms.izracunHidraulicniPogon_Form.R1Label.Text = ModelData._r1.ToString(StringLookup.GetString(-457088206))
         If ModelData._isMetric Then NotifyR1()
 
     End Sub
@@ -165,7 +165,7 @@ Partial Public Class podaciDizalo_Form
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
         Dim newValue = parsedValue
         ModelData._h1 = newValue
-        My.Forms.DrawingForm.H1Label.Text = ModelData._h1.ToString(StringLookup.GetString(-457088206))
+        My.Forms.izracunHidraulicniPogon_Form.H1Label.Text = ModelData._h1.ToString(StringLookup.GetString(-457088206))
         If ModelData._isMetric Then NotifyH1()
 
     End Sub
@@ -176,7 +176,7 @@ Partial Public Class podaciDizalo_Form
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
         Dim newValue = parsedValue
         ModelData._s1 = newValue
-        My.Forms.DrawingForm.S1Label.Text = ModelData._s1.ToString(StringLookup.GetString(-457088206))
+        My.Forms.izracunHidraulicniPogon_Form.S1Label.Text = ModelData._s1.ToString(StringLookup.GetString(-457088206))
         If ModelData._isMetric Then NotifyS1()
 
     End Sub
@@ -187,7 +187,7 @@ Partial Public Class podaciDizalo_Form
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
         Dim newValue = parsedValue
         ModelData._e1 = newValue
-        My.Forms.DrawingForm.E1Label.Text = ModelData._e1.ToString(StringLookup.GetString(-457088206))
+        My.Forms.izracunHidraulicniPogon_Form.E1Label.Text = ModelData._e1.ToString(StringLookup.GetString(-457088206))
         If ModelData._isMetric Then NotifyE1()
 
     End Sub
@@ -198,7 +198,7 @@ Partial Public Class podaciDizalo_Form
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
         Dim newValue = parsedValue
         ModelData._r2 = newValue
-        My.Forms.DrawingForm.R2Label.Text = ModelData._r2.ToString(StringLookup.GetString(-457088206))
+        My.Forms.izracunHidraulicniPogon_Form.R2Label.Text = ModelData._r2.ToString(StringLookup.GetString(-457088206))
         If ModelData._isMetric Then NotifyR2()
 
     End Sub
@@ -209,7 +209,7 @@ Partial Public Class podaciDizalo_Form
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
         Dim newValue = parsedValue
         ModelData._h2 = newValue
-        My.Forms.DrawingForm.H2Label.Text = ModelData._h2.ToString(StringLookup.GetString(-457088206))
+        My.Forms.izracunHidraulicniPogon_Form.H2Label.Text = ModelData._h2.ToString(StringLookup.GetString(-457088206))
         If ModelData._isMetric Then NotifyH2()
 
     End Sub
@@ -222,7 +222,7 @@ Partial Public Class podaciDizalo_Form
         ModelData._bigR2 = newValue
         ' Same label update pattern. The _bigR2 value is shown on its own label, separate from
         ' _r2.
-        My.Forms.DrawingForm.BigR2Label.Text = ModelData._bigR2.ToString(StringLookup.GetString(-457088206))
+        My.Forms.izracunHidraulicniPogon_Form.BigR2Label.Text = ModelData._bigR2.ToString(StringLookup.GetString(-457088206))
         If ModelData._isMetric Then NotifyBigR2()
 
     End Sub
@@ -233,7 +233,7 @@ Partial Public Class podaciDizalo_Form
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
         Dim newValue = parsedValue
         ModelData._e2 = newValue
-        My.Forms.DrawingForm.E2Label.Text = ModelData._e2.ToString(StringLookup.GetString(-457088206))
+        My.Forms.izracunHidraulicniPogon_Form.E2Label.Text = ModelData._e2.ToString(StringLookup.GetString(-457088206))
         If ModelData._isMetric Then NotifyE2()
 
     End Sub
@@ -244,7 +244,7 @@ Partial Public Class podaciDizalo_Form
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
         Dim newValue = parsedValue
         ModelData._u3 = newValue
-        My.Forms.DrawingForm.U3Label.Text = ModelData._u3.ToString(StringLookup.GetString(-457088206))
+        My.Forms.izracunHidraulicniPogon_Form.U3Label.Text = ModelData._u3.ToString(StringLookup.GetString(-457088206))
         If ModelData._isMetric Then NotifyU3()
 
     End Sub
@@ -255,7 +255,7 @@ Partial Public Class podaciDizalo_Form
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
         Dim newValue = parsedValue
         ModelData._r3 = newValue
-        My.Forms.DrawingForm.R3Label.Text = ModelData._r3.ToString(StringLookup.GetString(-457088206))
+        My.Forms.izracunHidraulicniPogon_Form.R3Label.Text = ModelData._r3.ToString(StringLookup.GetString(-457088206))
         If ModelData._isMetric Then NotifyR3()
 
     End Sub
@@ -266,7 +266,7 @@ Partial Public Class podaciDizalo_Form
         Dim parsedValue As Double = InputValidator.ValidateNumericControl(inputControl, 0.01, 50, True, Double.MinValue)
         Dim newValue = parsedValue
         ModelData._e3 = newValue
-        My.Forms.DrawingForm.E3Label.Text = ModelData._e3.ToString(StringLookup.GetString(-457088206))
+        My.Forms.izracunHidraulicniPogon_Form.E3Label.Text = ModelData._e3.ToString(StringLookup.GetString(-457088206))
         If ModelData._isMetric Then NotifyE3()
 
     End Sub

@@ -331,9 +331,9 @@ Partial Public Class podaciDizalo_Form
     Private Sub ShowLicenseDialog(ByVal a As System.Object, ByVal e As System.EventArgs)
         ' The accept button is hidden only while the agreements are viewed, and shown again so the
         ' first-start check still gets it.
-        frmUgovori.btnPrihvati.Visible = False
-        frmUgovori.ShowDialog()
-        frmUgovori.btnPrihvati.Visible = True
+        Licenca.OkButton.Visible = False
+        Licenca.ShowDialog()
+        Licenca.OkButton.Visible = True
     End Sub
 
     ''' <summary>
@@ -350,7 +350,7 @@ Partial Public Class podaciDizalo_Form
 
             ' Only Cancel counts as refusal; any other result stores the current time, so the
             ' agreements are not shown again.
-            If (frmUgovori.ShowDialog() = DialogResult.Cancel) Then
+            If (Licenca.ShowDialog() = DialogResult.Cancel) Then
                 MsgBox(licencaNijePrihvacena_msg)
                 Me.Close()
             Else
