@@ -43,6 +43,12 @@ Partial Public Class podaciDizalo_Form
         ' name throws here.
         System.Threading.Thread.CurrentThread.CurrentUICulture = New System.Globalization.CultureInfo(ImageResources.StringResource01())
         InitializeComponent()
+
+        ' Add any initialization after the InitializeComponent() call.
+        initLanguage()
+        init_zabiljeske()
+        postaviNaslovProjekta()
+        procitajPolja()
     End Sub
 
     'Form overrides dispose to clean up the component list.

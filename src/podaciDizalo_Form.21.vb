@@ -549,9 +549,9 @@ Partial Public Class podaciDizalo_Form
         If ModelData._stationCount > 7UI And ModelData._isMetric Then
             Dim stationBox As TextBox = GetInputBox55()
             ' Writes "7" back into the station box so the screen matches the stored count.
-            ' SetInputBox00 then receives the same box.
+            ' The same box is then assigned back to GetInputBox55.
             InputValidator.SetTextAndBackColor(stationBox, CStr(7UI))
-            SetInputBox00(stationBox)
+            GetInputBox55 = stationBox
             ModelData._stationCount = 7UI
             ' The shown text is demoBrojPostajaOgranicen_msg followed directly by the limit, e.g.
             ' the message text then "7".

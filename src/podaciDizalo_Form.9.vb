@@ -18,37 +18,37 @@ Partial Public Class podaciDizalo_Form
             ' the same state.
             a = GetValueBox08()
             Call InputValidator.ApplyEnabledState(a, False, True)
-            Call SetValueBox08(a)
+            GetValueBox08 = a
             GetValueLabel16().Enabled = False
             GetValueLabel17().Enabled = False
 
 
             a = GetValueBox07()
             Call InputValidator.ApplyEnabledState(a, False, True)
-            Call SetValueBox07(a)
+            GetValueBox07 = a
             GetValueLabel14().Enabled = False
             GetValueLabel15().Enabled = False
 
 
             a = GetValueBox06()
             Call InputValidator.ApplyEnabledState(a, False, True)
-            Call SetValueBox06(a)
+            GetValueBox06 = a
             GetValueLabel12().Enabled = False
             GetValueLabel13().Enabled = False
 
 
             a = GetValueBox05()
             Call InputValidator.ApplyEnabledState(a, False, True)
-            Call SetValueBox05(a)
+            GetValueBox05 = a
             GetValueLabel10().Enabled = False
             GetValueLabel11().Enabled = False
 
 
-            ' InputTextBox16 is used both as getter and, with an argument, as setter, in the same
-            ' way as the SetValueBox calls.
+            ' InputTextBox16 is read into a and assigned back after the state change, in the same
+            ' way as the value boxes.
             a = InputTextBox16()
             Call InputValidator.ApplyEnabledState(a, False, True)
-            Call InputTextBox16(a)
+            InputTextBox16 = a
             InfoLabel26().Enabled = False
             GetValueLabel01().Enabled = False
             Select Case OptionCheckBox02().Checked
@@ -64,7 +64,7 @@ Partial Public Class podaciDizalo_Form
                             GetComboBox16().Text = naDnuVoznogOkna_msg.item_en Or GetComboBox16().Text = naDnuVoznogOkna_msg.item_hr Then
                         a = GetValueBox04()
                         Call InputValidator.ApplyEnabledState(a, True, False)
-                        Call SetValueBox04(a)
+                        GetValueBox04 = a
                         GetValueLabel08().Enabled = True
                         GetValueLabel09().Enabled = True
                         ' Runs after the box is enabled, so the handler sees it in its new state.
@@ -73,21 +73,21 @@ Partial Public Class podaciDizalo_Form
 
                         a = GetValueBox03()
                         Call InputValidator.ApplyEnabledState(a, True, False)
-                        Call SetValueBox03(a)
+                        GetValueBox03 = a
                         GetValueLabel06().Enabled = True
                         GetValueLabel07().Enabled = True
                         ApplyGvValue(GetValueBox03(), New System.EventArgs)
 
                         a = GetValueBox02()
                         Call InputValidator.ApplyEnabledState(a, True, False)
-                        Call SetValueBox02(a)
+                        GetValueBox02 = a
                         GetValueLabel04().Enabled = True
                         GetValueLabel05().Enabled = True
                         ApplyGwValue(GetValueBox02(), New System.EventArgs)
 
                         a = GetValueBox01()
                         Call InputValidator.ApplyEnabledState(a, True, False)
-                        Call SetValueBox01(a)
+                        GetValueBox01 = a
                         GetValueLabel02().Enabled = True
                         GetValueLabel03().Enabled = True
                         ApplyGxValue(GetValueBox01(), New System.EventArgs)
@@ -95,7 +95,7 @@ Partial Public Class podaciDizalo_Form
 
                         a = GetValueBox08()
                         Call InputValidator.ApplyEnabledState(a, False, True)
-                        Call SetValueBox08(a)
+                        GetValueBox08 = a
                         GetValueLabel16().Enabled = False
                         GetValueLabel17().Enabled = False
                         ' The drawing follows the text of GetComboBox18, not its index. Any text
@@ -123,27 +123,27 @@ Partial Public Class podaciDizalo_Form
                                 Or GetComboBox16().Text = uVoznomOknuNaVodilicama_msg.item_hr Then
                         a = GetValueBox04()
                         Call InputValidator.ApplyEnabledState(a, True, False)
-                        Call SetValueBox04(a)
+                        GetValueBox04 = a
                         GetValueLabel08().Enabled = True
                         GetValueLabel09().Enabled = True
                         ApplyGuValue(GetValueBox04(), New System.EventArgs)
 
                         a = GetValueBox03()
                         Call InputValidator.ApplyEnabledState(a, True, False)
-                        Call SetValueBox03(a)
+                        GetValueBox03 = a
                         GetValueLabel06().Enabled = True
                         GetValueLabel07().Enabled = True
                         ApplyGvValue(GetValueBox03(), New System.EventArgs)
 
                         a = GetValueBox02()
                         Call InputValidator.ApplyEnabledState(a, False, True)
-                        Call SetValueBox02(a)
+                        GetValueBox02 = a
                         GetValueLabel04().Enabled = False
                         GetValueLabel05().Enabled = False
 
                         a = GetValueBox01()
                         Call InputValidator.ApplyEnabledState(a, False, True)
-                        Call SetValueBox01(a)
+                        GetValueBox01 = a
                         GetValueLabel02().Enabled = False
                         GetValueLabel03().Enabled = False
 
@@ -173,28 +173,28 @@ Partial Public Class podaciDizalo_Form
                                                 GetComboBox16().Text = naDnuVoznogOkna_msg.item_en Or GetComboBox16().Text = naDnuVoznogOkna_msg.item_hr Then
                         a = GetValueBox04()
                         Call InputValidator.ApplyEnabledState(a, True, False)
-                        Call SetValueBox04(a)
+                        GetValueBox04 = a
                         GetValueLabel08().Enabled = True
                         GetValueLabel09().Enabled = True
                         ApplyGuValue(GetValueBox04(), New System.EventArgs)
 
                         a = GetValueBox03()
                         Call InputValidator.ApplyEnabledState(a, True, False)
-                        Call SetValueBox03(a)
+                        GetValueBox03 = a
                         GetValueLabel06().Enabled = True
                         GetValueLabel07().Enabled = True
                         ApplyGvValue(GetValueBox03(), New System.EventArgs)
 
                         a = GetValueBox02()
                         Call InputValidator.ApplyEnabledState(a, True, False)
-                        Call SetValueBox02(a)
+                        GetValueBox02 = a
                         GetValueLabel04().Enabled = True
                         GetValueLabel05().Enabled = True
                         ApplyGwValue(GetValueBox02(), New System.EventArgs)
 
                         a = GetValueBox01()
                         Call InputValidator.ApplyEnabledState(a, True, False)
-                        Call SetValueBox01(a)
+                        GetValueBox01 = a
                         GetValueLabel02().Enabled = True
                         GetValueLabel03().Enabled = True
                         ApplyGxValue(GetValueBox01(), New System.EventArgs)
@@ -223,27 +223,27 @@ Partial Public Class podaciDizalo_Form
                                 Or GetComboBox16().Text = uVoznomOknuNaVodilicama_msg.item_hr Then
                         a = GetValueBox04()
                         Call InputValidator.ApplyEnabledState(a, True, False)
-                        Call SetValueBox04(a)
+                        GetValueBox04 = a
                         GetValueLabel08().Enabled = True
                         GetValueLabel09().Enabled = True
                         ApplyGuValue(GetValueBox04(), New System.EventArgs)
 
                         a = GetValueBox03()
                         Call InputValidator.ApplyEnabledState(a, True, False)
-                        Call SetValueBox03(a)
+                        GetValueBox03 = a
                         GetValueLabel06().Enabled = True
                         GetValueLabel07().Enabled = True
                         ApplyGvValue(GetValueBox03(), New System.EventArgs)
 
                         a = GetValueBox02()
                         Call InputValidator.ApplyEnabledState(a, False, True)
-                        Call SetValueBox02(a)
+                        GetValueBox02 = a
                         GetValueLabel04().Enabled = False
                         GetValueLabel05().Enabled = False
 
                         a = GetValueBox01()
                         Call InputValidator.ApplyEnabledState(a, False, True)
-                        Call SetValueBox01(a)
+                        GetValueBox01 = a
                         GetValueLabel02().Enabled = False
                         GetValueLabel03().Enabled = False
 
@@ -268,22 +268,22 @@ Partial Public Class podaciDizalo_Form
             If GetOptionCombo28().SelectedIndex = 1 Then
                 a = GetValueBox04()
                 Call InputValidator.ApplyEnabledState(a, False, True)
-                Call SetValueBox04(a)
+                GetValueBox04 = a
                 GetValueLabel08().Enabled = False
                 GetValueLabel09().Enabled = False
                 a = GetValueBox03()
                 Call InputValidator.ApplyEnabledState(a, False, True)
-                Call SetValueBox03(a)
+                GetValueBox03 = a
                 GetValueLabel06().Enabled = False
                 GetValueLabel07().Enabled = False
                 a = GetValueBox02()
                 Call InputValidator.ApplyEnabledState(a, False, True)
-                Call SetValueBox02(a)
+                GetValueBox02 = a
                 GetValueLabel04().Enabled = False
                 GetValueLabel05().Enabled = False
                 a = GetValueBox01()
                 Call InputValidator.ApplyEnabledState(a, False, True)
-                Call SetValueBox01(a)
+                GetValueBox01 = a
                 GetValueLabel02().Enabled = False
                 GetValueLabel03().Enabled = False
                 ' Direct drive disables boxes 07 and 08. The drawing then depends on the piston
@@ -292,24 +292,24 @@ Partial Public Class podaciDizalo_Form
                 If GetOptionCombo27().Text = direktni_msg.item_en Or GetOptionCombo27().Text = direktni_msg.item_hr Then
                     a = GetValueBox08()
                     Call InputValidator.ApplyEnabledState(a, False, True)
-                    Call SetValueBox08(a)
+                    GetValueBox08 = a
                     GetValueLabel16().Enabled = False
                     GetValueLabel17().Enabled = False
                     a = GetValueBox07()
                     Call InputValidator.ApplyEnabledState(a, False, True)
-                    Call SetValueBox07(a)
+                    GetValueBox07 = a
                     GetValueLabel14().Enabled = False
                     GetValueLabel15().Enabled = False
                     If GetOptionButton05().Checked = True Then
                         If DataComboBox1().SelectedIndex = 0 Then
                             a = GetValueBox08()
                             Call InputValidator.ApplyEnabledState(a, False, True)
-                            Call SetValueBox08(a)
+                            GetValueBox08 = a
                             GetValueLabel16().Enabled = False
                             GetValueLabel17().Enabled = False
                             a = GetValueBox07()
                             Call InputValidator.ApplyEnabledState(a, False, True)
-                            Call SetValueBox07(a)
+                            GetValueBox07 = a
                             GetValueLabel14().Enabled = False
                             GetValueLabel15().Enabled = False
                             If OptionCheck01().Checked = True Then
@@ -363,12 +363,12 @@ Partial Public Class podaciDizalo_Form
                         ElseIf DataComboBox1().SelectedIndex = 1 Then
                             a = GetValueBox08()
                             Call InputValidator.ApplyEnabledState(a, False, True)
-                            Call SetValueBox08(a)
+                            GetValueBox08 = a
                             GetValueLabel16().Enabled = False
                             GetValueLabel17().Enabled = False
                             a = GetValueBox07()
                             Call InputValidator.ApplyEnabledState(a, False, True)
-                            Call SetValueBox07(a)
+                            GetValueBox07 = a
                             GetValueLabel14().Enabled = False
                             GetValueLabel15().Enabled = False
                             If OptionCheck01().Checked = True Then
@@ -396,14 +396,14 @@ Partial Public Class podaciDizalo_Form
                     ' is checked the current one stays.
                     a = GetValueBox08()
                     Call InputValidator.ApplyEnabledState(a, True, False)
-                    Call SetValueBox08(a)
+                    GetValueBox08 = a
                     GetValueLabel16().Enabled = True
                     GetValueLabel17().Enabled = True
                     ApplyGyValue(GetValueBox08(), New System.EventArgs)
 
                     a = GetValueBox07()
                     Call InputValidator.ApplyEnabledState(a, True, False)
-                    Call SetValueBox07(a)
+                    GetValueBox07 = a
                     GetValueLabel14().Enabled = True
                     GetValueLabel15().Enabled = True
                     ApplyGzValue(GetValueBox07(), New System.EventArgs)

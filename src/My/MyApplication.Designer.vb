@@ -19,7 +19,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = My.Forms.ListManagerForm
+            Me.MainForm = My.Forms.podaciDizalo_Form
         End Sub
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
