@@ -59,7 +59,7 @@ Partial Public Class podaciDizalo_Form
             defExp = naziv1 & "UexpList"
             ' Only the first returned control's text fills the question column; no match leaves it
             ' empty.
-            ctrlList = a.Controls.GetControlExpressions(defExp, True)
+            ctrlList = a.Controls.Find(defExp, True)
             If ctrlList.Length > 0 Then
                 pitanje = ctrlList(0).Text
             Else
@@ -68,7 +68,7 @@ Partial Public Class podaciDizalo_Form
 
             naziv = naziv1
             defExp = naziv1 & "DependList"
-            ctrlList = a.Controls.GetControlExpressions(defExp, True)
+            ctrlList = a.Controls.Find(defExp, True)
             If ctrlList.Length > 0 Then
                 ' This value can still be replaced by an "ovisna=" entry in the Tag.
                 naziv2 = ctrlList(0).Text 'saznajemo koja su polja ovisna
@@ -100,7 +100,7 @@ Partial Public Class podaciDizalo_Form
             End If
             vrijednost = e.Text
             defExp = naziv1 & "UexpList"
-            ctrlList = a.Controls.GetControlExpressions(defExp, True)
+            ctrlList = a.Controls.Find(defExp, True)
             If ctrlList.Length > 0 Then
                 pitanje = ctrlList(0).Text
             Else
@@ -109,7 +109,7 @@ Partial Public Class podaciDizalo_Form
 
             naziv = naziv1
             defExp = naziv1 & "DependList"
-            ctrlList = a.Controls.GetControlExpressions(defExp, True)
+            ctrlList = a.Controls.Find(defExp, True)
             If ctrlList.Length > 0 Then
                 naziv2 = ctrlList(0).Text 'saznajemo koja su polja ovisna
             Else

@@ -124,6 +124,24 @@ Partial Public Class podaciDizalo_Form
     Public Function GetMachineTypeCombo() As ComboBox
         Return GetOptionCombo28
     End Function
+
+    ''' <summary>
+    ''' The key the report lists this window's rows under (AddControlRow reads it from every printed
+    ''' window).
+    ''' </summary>
+    Public ReadOnly Property Form As String
+        Get
+            Return "podaciDizalo"
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The name the report's header row shows for this window.
+    ''' </summary>
+    Public Function GetFormNazivi() As String
+        Return Me.Text
+    End Function
+
 #End Region
 
     ''' <summary>

@@ -275,15 +275,15 @@ Partial Public Class podaciDizalo_Form
     ''' ModelData. DataBox8 and DataBox9 are disabled here but are not cleared by clearDimvod_cwr.
     ''' </summary>
     Public Sub disableDimvod_cwr()
-        InputValidator.ApplyEnabledState(DataTextBox14, False, False)
+        InputValidator.ApplyEnabledState(GetDataTextBox14, False, False)
 
-        InputValidator.ApplyEnabledState(DataTextBox13, False, False)
+        InputValidator.ApplyEnabledState(GetDataTextBox13, False, False)
 
-        InputValidator.ApplyEnabledState(DataTextBox12, False, False)
+        InputValidator.ApplyEnabledState(SetDataTextBox12, False, False)
 
-        InputValidator.ApplyEnabledState(DataTextBox11, False, False)
+        InputValidator.ApplyEnabledState(GetDataTextBox11, False, False)
 
-        InputValidator.ApplyEnabledState(DataTextBox10, False, False)
+        InputValidator.ApplyEnabledState(GetDataTextBox10, False, False)
 
         InputValidator.ApplyEnabledState(DataTextBox09, False, False)
 
@@ -388,12 +388,12 @@ Partial Public Class podaciDizalo_Form
     ''' and TextChanged fires for each box that held text.
     ''' </summary>
     Public Sub clearDimvod_cwr()
-        DataTextBox14.Clear()
-        DataTextBox13.Clear()
-        DataTextBox12.Clear()
-        DataTextBox11.Clear()
+        GetDataTextBox14.Clear()
+        GetDataTextBox13.Clear()
+        SetDataTextBox12.Clear()
+        GetDataTextBox11.Clear()
 
-        DataTextBox10.Clear()
+        GetDataTextBox10.Clear()
         DataTextBox09.Clear()
         TextBox32.Clear()
         DataTextBox08.Clear()

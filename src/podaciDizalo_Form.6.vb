@@ -49,11 +49,11 @@ Partial Class podaciDizalo_Form
     ''' </summary>
     Public Sub enableDimvod_cwr()
 
-        InputValidator.ApplyEnabledState(DataTextBox14, True, False)
-        InputValidator.ApplyEnabledState(DataTextBox13, True, False)
-        InputValidator.ApplyEnabledState(DataTextBox12, True, False)
-        InputValidator.ApplyEnabledState(DataTextBox11, True, False)
-        InputValidator.ApplyEnabledState(DataTextBox10, True, False)
+        InputValidator.ApplyEnabledState(GetDataTextBox14, True, False)
+        InputValidator.ApplyEnabledState(GetDataTextBox13, True, False)
+        InputValidator.ApplyEnabledState(SetDataTextBox12, True, False)
+        InputValidator.ApplyEnabledState(GetDataTextBox11, True, False)
+        InputValidator.ApplyEnabledState(GetDataTextBox10, True, False)
         InputValidator.ApplyEnabledState(DataTextBox09, True, False)
         InputValidator.ApplyEnabledState(TextBox32, True, False)
         InputValidator.ApplyEnabledState(DataTextBox08, True, False)
@@ -172,11 +172,11 @@ Partial Class podaciDizalo_Form
             vod_n = My.Application.vodiliceVrsta0(tipVodilice)
         End If
 
-        DataTextBox14.Text = vod_n.dimenzija01.ToString(X1)
-        DataTextBox13.Text = vod_n.dimenzija02.ToString(X1)
-        DataTextBox12.Text = vod_n.dimenzija03.ToString(X1)
-        DataTextBox11.Text = vod_n.dimenzija04.ToString(X1)
-        DataTextBox10.Text = vod_n.dimenzija05.ToString(X1)
+        GetDataTextBox14.Text = vod_n.dimenzija01.ToString(X1)
+        GetDataTextBox13.Text = vod_n.dimenzija02.ToString(X1)
+        SetDataTextBox12.Text = vod_n.dimenzija03.ToString(X1)
+        GetDataTextBox11.Text = vod_n.dimenzija04.ToString(X1)
+        GetDataTextBox10.Text = vod_n.dimenzija05.ToString(X1)
         DataTextBox09.Text = vod_n.dimenzija06.ToString(X1)
         TextBox32.Text = vod_n.dimenzija07.ToString(X1)
         DataTextBox08.Text = vod_n.dimenzija08.ToString(X1)
