@@ -4524,6 +4524,8 @@ Partial Class podaciDizalo_Form
         '
         'GetCheckBox46
         '
+        Me.GetCheckBox46.Checked = True
+        Me.GetCheckBox46.CheckState = System.Windows.Forms.CheckState.Checked
         Me.GetCheckBox46.Location = New System.Drawing.Point(6, 46)
         Me.GetCheckBox46.Name = "GetCheckBox46"
         Me.GetCheckBox46.Size = New System.Drawing.Size(280, 20)
@@ -6490,6 +6492,8 @@ Partial Class podaciDizalo_Form
         '
         'OptionTwo
         '
+        Me.OptionTwo.Checked = True
+        Me.OptionTwo.CheckState = System.Windows.Forms.CheckState.Checked
         Me.OptionTwo.Location = New System.Drawing.Point(906, 110)
         Me.OptionTwo.Name = "OptionTwo"
         Me.OptionTwo.Size = New System.Drawing.Size(280, 20)
@@ -7307,6 +7311,8 @@ Partial Class podaciDizalo_Form
         '
         'OptionFour
         '
+        Me.OptionFour.Checked = True
+        Me.OptionFour.CheckState = System.Windows.Forms.CheckState.Checked
         Me.OptionFour.Location = New System.Drawing.Point(906, 110)
         Me.OptionFour.Name = "OptionFour"
         Me.OptionFour.Size = New System.Drawing.Size(280, 20)
