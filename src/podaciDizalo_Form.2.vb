@@ -48,7 +48,17 @@ Partial Public Class podaciDizalo_Form
         initLanguage()
         init_zabiljeske()
         postaviNaslovProjekta()
+    End Sub
+
+    ''' <summary>
+    ''' The fields are read once the window is the program's main form, before the Load handlers
+    ''' apply the demo limits: the other windows that mirror the values reach this form then. From
+    ''' then on the model is live, and every input queues its dependent results.
+    ''' </summary>
+    Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
         procitajPolja()
+        ModelData._isMetric = True
+        MyBase.OnLoad(e)
     End Sub
 
     'Form overrides dispose to clean up the component list.
