@@ -80,7 +80,7 @@ Public Class SupportTests
 
     <Fact>
     Public Sub ContactMessageArrivesAtTheMailServer()
-        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "raldevan-mail-" & Guid.NewGuid().ToString("N"))
+        Dim folder As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "raldevan-mail-" & Guid.NewGuid().ToString("N"))
         Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         probe.Start()
         Dim port As Integer = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
@@ -102,9 +102,9 @@ Public Class SupportTests
             closer.Start()
             SettingsStore.sendMail("Support Desk", "info@support.example", "%23%1", String.Empty, "Qm9keQ==", "failed", "sent")
 
-            Dim files() As String = IO.Directory.GetFiles(folder)
+            Dim files() As String = System.IO.Directory.GetFiles(folder)
             Assert.Single(files)
-            Dim message As String = IO.File.ReadAllText(files(0))
+            Dim message As String = System.IO.File.ReadAllText(files(0))
             Assert.Contains("To: ""Support Desk"" <info@support.example>", message)
             Assert.Contains("Subject: %23%1", message)
             Assert.Contains("Qm9keQ==", message)
@@ -112,7 +112,7 @@ Public Class SupportTests
             closer.Stop()
             My.MySettings.Default("SmtpPort") = keptPort
             server.Stop()
-            IO.Directory.Delete(folder, True)
+            System.IO.Directory.Delete(folder, True)
         End Try
     End Sub
 
