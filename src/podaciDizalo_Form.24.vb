@@ -354,7 +354,12 @@ System.Drawing.Printing.PrintPageEventArgs)
             ' The width is 0.7 of the height, close to the A4 ratio of 827 to 1169. A height of
             ' 800 gives a width of 560.
             PrintPreviewControl.Width = CInt(PrintPreviewControl.Height * 0.7)
+            ' Mono's preview prints through the document's controller when that one already shows a
+            ' status window (as a print leaves it), so to the printer, and it leaves its own preview
+            ' controller on the document: the document gets the standard one before and after.
+            DocumentToPrint.PrintController = New StandardPrintController()
             PrintPreviewControl.ShowDialog()
+            DocumentToPrint.PrintController = New StandardPrintController()
         End If
     End Sub
 

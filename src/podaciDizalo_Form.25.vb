@@ -2,6 +2,13 @@ Partial Public Class podaciDizalo_Form
     Inherits Form
 
     ''' <summary>
+    ''' The form name of the last row AddControlRow listed. A field, not a Static local there: the
+    ''' lock Visual Basic takes around a Static local on every call made the report crash or hang
+    ''' at random under Mono.
+    ''' </summary>
+    Private curPt As String = String.Empty
+
+    ''' <summary>
     ''' Adds the control properties to the list.
     ''' </summary>
     ''' <param name="a">The a.</param>
@@ -17,10 +24,9 @@ Partial Public Class podaciDizalo_Form
         End If
 
         Dim lvi As New ListViewItem
-        ' Static, so the last form name written survives between calls on this instance. A header
+        ' curPt keeps the last form name written between calls on this instance. A header
         ' row is added only when a.Form differs from the previous call, and listing the same form
         ' again later adds no new header.
-        Static curPt As String = String.Empty
         Dim kind, naziv, naziv1, naziv2, vrijednost, pitanje, attr As String
 
         Dim ctrlList() As Control

@@ -452,6 +452,9 @@ Partial Public Class podaciDizalo_Form
             ' Item order in ListView1 follows the order of these calls. PrintPage starts the list
             ' at index 28 and switches sections on a keyed item, so reordering or skipping a form
             ' changes what lands on which page.
+            ' Under Mono a list view lays all its items out again on every Add; held until the
+            ' list is complete, the rows take milliseconds instead of seconds.
+            ListView1.BeginUpdate()
             AddAllControls(Me)
             AddAllControls(My.Forms.izracunVodilice_Form)
             AddAllControls(My.Forms.opterecenjaGradevina_Form)
@@ -467,6 +470,7 @@ Partial Public Class podaciDizalo_Form
             End If
 
             AddAllControls(My.Forms.energetskaUcinkovitost_Form)
+            ListView1.EndUpdate()
 
         End If
     End Sub

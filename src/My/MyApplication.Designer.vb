@@ -14,7 +14,10 @@ Namespace My
             Me.IsSingleInstance = Global.System.Type.GetType("Mono.Runtime") Is Nothing
             Me.EnableVisualStyles = true
             Me.SaveMySettingsOnExit = true
-            Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterAllFormsClose
+            ' The program ends with its main window, whose closing closes the windows opened from it;
+            ' a window that is only hidden (a calculation window after OK, Mono's printing status
+            ' window after a print or preview) does not keep it running.
+            Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
         End Sub
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
