@@ -866,82 +866,602 @@ Module ModelData
 
     ' ---- Guide rails (car and counterweight) ----
 
+    ''' <summary>
+    ''' Standard acceleration of free fall gn (m/s²) and the impact factor k2 of normal running
+    ''' (EN 81-1 / EN 81-2 Annex G, Table G.2; EN 81-50 5.10).
+    ''' </summary>
+    Private Const gnVodilice As Double = 9.81
+    Private Const k2Vodilice As Double = 1.2
+
+    ''' <summary>
+    ''' Permissible deflection of a guide rail in mm, in both directions: 5 mm for the rails of a
+    ''' car or counterweight with safety gear, 10 mm for counterweight rails without one
+    ''' (EN 81-1 10.1.2.2).
+    ''' </summary>
+    Private Const deltaPermSaZahvatnim As Double = 5
+    Private Const deltaPermBezZahvatnog As Double = 10
+
+    ''' <summary>
+    ''' The eccentricity of the counterweight's mass that its rail check assumes, as parts of its
+    ''' depth d_cw (across the rail plane, x) and of its width w_cw (along it, y).
+    ''' </summary>
+    Private Const ekscentricitetDubineUtega As Double = 0.1
+    Private Const ekscentricitetSirineUtega As Double = 0.05
+
+    ''' <summary>
+    ''' The direction in which the centre of the rated load moves from the car centre in load
+    ''' position 0 to 3 (front, right, rear, left, the order of the window's position boxes): x
+    ''' across the rail plane, y along it.
+    ''' </summary>
+    Private ReadOnly _pomakTeretaX() As Double = {1, 0, -1, 0}
+    Private ReadOnly _pomakTeretaY() As Double = {0, 1, 0, -1}
+
+    ''' <summary>
+    ''' One load position of one load case of a guide rail: the point where the load acts (mm), the
+    ''' guide-shoe forces and the vertical force (N), the bending moments (N·mm), the stresses
+    ''' (N/mm²) and the deflections (mm). sigmak holds σk, or σv = (Fv + k3·M) / A where the case
+    ''' is not checked for buckling.
+    ''' </summary>
+    Private Structure RezultatVodilice
+        Public xQ As Double
+        Public yQ As Double
+        Public Fx As Double
+        Public Fy As Double
+        Public Fv As Double
+        Public Mx As Double
+        Public My As Double
+        Public sigmax As Double
+        Public sigmay As Double
+        Public sigmak As Double
+        Public sigmam As Double
+        Public sigma As Double
+        Public sigmac As Double
+        Public sigmaF As Double
+        Public deltax As Double
+        Public deltay As Double
+
+        ''' <summary>
+        ''' The values in the order of the window's result boxes: Fx, Fy, Fv, Mx, My, σx, σy, σk,
+        ''' σm, σ, σc, σF, δx, δy.
+        ''' </summary>
+        Public Function Vrijednosti() As Double()
+            Return New Double() {Fx, Fy, Fv, Mx, My, sigmax, sigmay, sigmak, sigmam, sigma, sigmac, sigmaF, deltax, deltay}
+        End Function
+    End Structure
+
+    ''' <summary>
+    ''' The car rail profile: its smallest radius of gyration imin, the smaller of ixx and iyy,
+    ''' shown on the main window.
+    ''' </summary>
     Public Sub CalculateCarRail1()
+        UpdateRailCount()
+        My.Forms.podaciDizalo_Form.imin_cr_TextBox.Text = TekstVodilice(mm)
     End Sub
 
+    ''' <summary>
+    ''' The slenderness of the car rail, λ = l_cr / imin, with the bracket distance as buckling
+    ''' length.
+    ''' </summary>
     Public Sub CalculateCarRail2()
+        _lambdaCr = _lCr / mm
+        My.Forms.podaciDizalo_Form.lambda_cr_TextBox.Text = TekstVodilice(_lambdaCr)
+        My.Forms.izracunVodilice_Form.SafetyTextBox.Text = TekstVodilice(_lambdaCr)
     End Sub
 
+    ''' <summary>
+    ''' The buckling factor ω of the car rail from its slenderness and Rm.
+    ''' </summary>
     Public Sub CalculateCarRail3()
+        _omegaRCr = FaktorIzvijanja(_lambdaCr, SecondaryLoad.Value30)
+        My.Forms.podaciDizalo_Form.omegaR_cr_TextBox.Text = TekstVodilice(_omegaRCr)
+        My.Forms.izracunVodilice_Form.LoadTextBox.Text = TekstVodilice(_omegaRCr)
     End Sub
 
+    ''' <summary>
+    ''' The permissible stress of the car rail in normal use, σperm1 = Rm / St.
+    ''' </summary>
     Public Sub CalculateCarRail4()
+        SigmaPerm1Cr = DopustenoNaprezanje(SecondaryLoad, False)
+        My.Forms.podaciDizalo_Form.TextBox7.Text = TekstVodilice(SigmaPerm1Cr)
     End Sub
 
+    ''' <summary>
+    ''' The permissible stress of the car rail in safety-gear operation, σperm1e = Rm / St.
+    ''' </summary>
     Public Sub CalculateCarRail5()
+        SigmaPerm1eCr = DopustenoNaprezanje(SecondaryLoad, True)
+        My.Forms.podaciDizalo_Form.txt_sigmaPerm1e_Cr.Text = TekstVodilice(SigmaPerm1eCr)
     End Sub
 
+    ''' <summary>
+    ''' The counterweight rail profile: imin, shown on the main window.
+    ''' </summary>
     Public Sub CalculateCwtRail1()
+        UpdateRailCount()
+        My.Forms.podaciDizalo_Form.imin_cwr_TextBox.Text = TekstVodilice(mr)
     End Sub
 
+    ''' <summary>
+    ''' The slenderness of the counterweight rail, λ = l_cwr / imin.
+    ''' </summary>
     Public Sub CalculateCwtRail2()
+        _lambdaCwr = FrB / mr
+        My.Forms.podaciDizalo_Form.lambda_cwr_TextBox.Text = TekstVodilice(_lambdaCwr)
+        My.Forms.izracunVodilice_Form.NormalWorkTextBox.Text = TekstVodilice(_lambdaCwr)
     End Sub
 
+    ''' <summary>
+    ''' The buckling factor ω of the counterweight rail.
+    ''' </summary>
     Public Sub CalculateCwtRail3()
+        _omegaRCwr = FaktorIzvijanja(_lambdaCwr, PrimaryLoad.Value30)
+        My.Forms.podaciDizalo_Form.omegaR_cwr_TextBox.Text = TekstVodilice(_omegaRCwr)
+        My.Forms.izracunVodilice_Form.NormalLoadTextBox.Text = TekstVodilice(_omegaRCwr)
     End Sub
 
+    ''' <summary>
+    ''' The permissible stress of the counterweight rail in normal use.
+    ''' </summary>
     Public Sub CalculateCwtRail4()
+        SigmaPerm1Cwr = DopustenoNaprezanje(PrimaryLoad, False)
+        My.Forms.podaciDizalo_Form.DataBox6.Text = TekstVodilice(SigmaPerm1Cwr)
     End Sub
 
+    ''' <summary>
+    ''' The permissible stress of the counterweight rail in safety-gear operation.
+    ''' </summary>
     Public Sub CalculateCwtRail5()
+        MvValue = DopustenoNaprezanje(PrimaryLoad, True)
+        My.Forms.podaciDizalo_Form.DataBox5.Text = TekstVodilice(MvValue)
     End Sub
 
+    ''' <summary>
+    ''' The car rails in all three load cases.
+    ''' </summary>
     Public Sub CalculateCar()
+        PrikaziVodiliceKabine()
     End Sub
 
+    ''' <summary>
+    ''' The counterweight rails in all three load cases.
+    ''' </summary>
     Public Sub CalculateCounterweight()
+        PrikaziVodiliceUtega()
     End Sub
 
+    ''' <summary>
+    ''' After ixx or iyy of the car rail changed: imin and the slenderness again.
+    ''' </summary>
     Public Sub izracunK_DinamickaProraduAzurirajDo37()
+        CalculateCarRail1()
+        CalculateCarRail2()
     End Sub
 
+    ''' <summary>
+    ''' After ixx or iyy of the counterweight rail changed: imin and the slenderness again.
+    ''' </summary>
     Public Sub izracunK_DinamickaProraduAzurirajDo38()
+        CalculateCwtRail1()
+        CalculateCwtRail2()
     End Sub
 
+    ''' <summary>
+    ''' After the car rail's slenderness changed: its buckling factor.
+    ''' </summary>
     Public Sub izracunK_DinamickaProraduAzurirajDo43()
+        CalculateCarRail3()
     End Sub
 
+    ''' <summary>
+    ''' After A5 of the car rail changed: both permissible stresses, whose safety factor depends on
+    ''' the elongation.
+    ''' </summary>
     Public Sub izracunK_DinamickaProraduAzurirajDo44()
+        CalculateCarRail4()
+        CalculateCarRail5()
     End Sub
 
+    ''' <summary>
+    ''' The counterweight rails in all three load cases, after any of their inputs changed.
+    ''' </summary>
     Public Sub izracunK_DinamickaProraduAzurirajDo45()
+        PrikaziVodiliceUtega()
     End Sub
 
+    ''' <summary>
+    ''' After the counterweight rail's slenderness changed: its buckling factor.
+    ''' </summary>
     Public Sub izracunK_DinamickaProraduAzurirajDo46()
+        CalculateCwtRail3()
     End Sub
 
+    ''' <summary>
+    ''' After A5 of the counterweight rail changed: both permissible stresses.
+    ''' </summary>
     Public Sub izracunK_DinamickaProraduAzurirajDo47()
+        CalculateCwtRail4()
+        CalculateCwtRail5()
     End Sub
 
+    ''' <summary>
+    ''' The car rails in all three load cases, after a car rail load input changed.
+    ''' </summary>
     Public Sub dep_vireneSmice_MM_1()
+        PrikaziVodiliceKabine()
     End Sub
 
+    ''' <summary>
+    ''' The car rails in all three load cases, after A5 or the eccentric or cantilevered
+    ''' suspension changed.
+    ''' </summary>
     Public Sub dep_vireneSmice_MM_2()
+        PrikaziVodiliceKabine()
     End Sub
 
+    ''' <summary>
+    ''' The counterweight rails in all three load cases, after A5 of their rail changed.
+    ''' </summary>
     Public Sub dep_vireneSmice_MM_4()
+        PrikaziVodiliceUtega()
     End Sub
 
+    ''' <summary>
+    ''' The car rails in safety-gear operation and normal running, whose load positions follow the
+    ''' car size Dx, Dy and the suspension.
+    ''' </summary>
     Public Sub sigmaPgp_ldg_sacr_podaci_fzg()
+        PrikaziSlucajKabine(1)
+        PrikaziSlucajKabine(2)
     End Sub
 
+    ''' <summary>
+    ''' The car rails while the car is loaded, from the sill forces at the entrances.
+    ''' </summary>
     Public Sub ddsigmaPgp_ldg_sacr_podaci_fzg()
+        PrikaziSlucajKabine(3)
     End Sub
 
     Public Sub postavi_FDn()
+        ' Nothing in the code shows how the car safety-gear type sets FD1 to FD4; they stay as entered.
     End Sub
 
     Public Sub postavi_FFr()
+        ' Nothing in the code shows how the counterweight safety-gear type sets FFr; it stays as entered.
+    End Sub
+
+    ''' <summary>
+    ''' A number as the windows show it.
+    ''' </summary>
+    Private Function TekstVodilice(ByVal vrijednost As Double) As String
+        Return vrijednost.ToString(StringLookup.GetString(-457088206))
+    End Function
+
+    ''' <summary>
+    ''' The buckling factor ω for the slenderness λ and the tensile strength Rm: the formula fit of
+    ''' the ω tables of EN 81-1 / EN 81-2 Annex G (Tables G.3 and G.4) for steel with Rm 370 and
+    ''' 520 N/mm², as EN 81-1:1998+A3 Annex G and EN 81-50 5.10 give it; for another Rm the straight
+    ''' line ωR = (ω520 − ω370) · (Rm − 370) / (520 − 370) + ω370. The first and the last range of
+    ''' each fit also serve below λ = 20 and above λ = 250.
+    ''' </summary>
+    Private Function FaktorIzvijanja(ByVal lambda As Double, ByVal Rm As Double) As Double
+        Dim omega370, omega520 As Double
+        If lambda <= 60 Then
+            omega370 = 0.0001292 * lambda ^ 1.89 + 1
+        ElseIf lambda <= 85 Then
+            omega370 = 0.00004627 * lambda ^ 2.14 + 1
+        ElseIf lambda <= 115 Then
+            omega370 = 0.00001711 * lambda ^ 2.35 + 1.04
+        Else
+            omega370 = 0.00016887 * lambda ^ 2
+        End If
+        If lambda <= 50 Then
+            omega520 = 0.0000824 * lambda ^ 2.06 + 1.021
+        ElseIf lambda <= 70 Then
+            omega520 = 0.00001895 * lambda ^ 2.41 + 1.05
+        ElseIf lambda <= 89 Then
+            omega520 = 0.00002447 * lambda ^ 2.36 + 1.03
+        Else
+            omega520 = 0.0002533 * lambda ^ 2
+        End If
+        Return (omega520 - omega370) * (Rm - 370) / (520 - 370) + omega370
+    End Function
+
+    ''' <summary>
+    ''' The permissible stress of a rail, σperm = Rm / St (EN 81-1 / EN 81-2 10.1.2.1): St is 2.25
+    ''' in normal use and 1.8 in safety-gear operation for steel with A5 ≥ 12 %, 3.75 and 3.0 for
+    ''' 8 % ≤ A5 &lt; 12 %. Steel with less elongation may not be used for guide rails, so its
+    ''' permissible stress is 0.
+    ''' </summary>
+    Private Function DopustenoNaprezanje(ByVal vod As LoadRecord, ByVal zahvatni As Boolean) As Double
+        If vod.Value31 >= 12 Then
+            Return vod.Value30 / If(zahvatni, 1.8, 2.25)
+        ElseIf vod.Value31 >= 8 Then
+            Return vod.Value30 / If(zahvatni, 3.0, 3.75)
+        End If
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' The impact factor k1 of a safety gear (Annex G, Table G.2) chosen in one of the main
+    ''' window's lists: 5 for instantaneous safety gear, 3 for instantaneous safety gear with roller
+    ''' or with buffered effect, 2 for progressive safety gear and for the rupture valve.
+    ''' </summary>
+    Private Function FaktorUdaraZahvatnog(ByVal tip As Object) As Double
+        Dim glavni As podaciDizalo_Form = My.Forms.podaciDizalo_Form
+        If tip Is glavni.sTrenutnimDjelovanjem_msg Then
+            Return 5
+        ElseIf tip Is glavni.sTrenutnimDjelovanjemIValjkom_msg OrElse tip Is glavni.sTrenutnimDjelovanjemIPrigusenjem_msg Then
+            Return 3
+        End If
+        Return 2
+    End Function
+
+    ''' <summary>
+    ''' One rail by EN 81-1 / EN 81-2 Annex G (EN 81-50 5.10). The loads' moments about the
+    ''' suspension point, momentX = Σ F·(x − xS) and momentY = Σ F·(y − yS) in N·mm, are taken by
+    ''' the guide shoes of n rails h apart: Fx = momentX / (n·h), Fy = momentY / (n/2·h). With the
+    ''' bracket distance l: My = 3·Fx·l/16, Mx = 3·Fy·l/16, σy = My/Wy, σx = Mx/Wx, σm = σx + σy.
+    ''' With the vertical force Fv and k3·M: σk = (Fv + k3·M)·ω/A, σ = σm + (Fv + k3·M)/A,
+    ''' σc = σk + 0.9·σm. Flange bending σF = 1.85·Fx/c²; deflections δx = 0.7·Fx·l³/(48·E·Iy),
+    ''' δy = 0.7·Fy·l³/(48·E·Ix).
+    ''' </summary>
+    Private Function ProracunajVodilicu(ByVal vod As LoadRecord, ByVal n As Double, ByVal h As Double, ByVal l As Double, ByVal momentX As Double, ByVal momentY As Double, ByVal Fv As Double, ByVal k3M As Double, ByVal omega As Double) As RezultatVodilice
+        Dim r As RezultatVodilice
+        r.Fx = Abs(momentX) / (n * h)
+        r.Fy = Abs(momentY) / (n / 2 * h)
+        r.Fv = Fv
+        r.My = 3 * r.Fx * l / 16
+        r.Mx = 3 * r.Fy * l / 16
+        r.sigmay = r.My / vod.Value28
+        r.sigmax = r.Mx / vod.Value25
+        r.sigmam = r.sigmax + r.sigmay
+        r.sigmak = (Fv + k3M) * omega / vod.Value21
+        r.sigma = r.sigmam + (Fv + k3M) / vod.Value21
+        r.sigmac = r.sigmak + 0.9 * r.sigmam
+        r.sigmaF = 1.85 * r.Fx / (vod.Value06 * vod.Value06)
+        r.deltax = 0.7 * r.Fx * l ^ 3 / (48 * vod.Value32 * vod.Value27)
+        r.deltay = 0.7 * r.Fy * l ^ 3 / (48 * vod.Value32 * vod.Value24)
+        Return r
+    End Function
+
+    ''' <summary>
+    ''' One load position of a car load case: 1 safety-gear operation, 2 normal running, 3 loading.
+    ''' Coordinates in mm from the centre between the car rails, x across the rail plane and y
+    ''' along it. The car's mass P acts at its centre C (xC, yC; moved by c_c away from the rails
+    ''' when the car is cantilevered), the suspension point is S (xS, yS). In cases 1 and 2 the
+    ''' rated load Q lies on three quarters of the floor, its centre moved from C by Dx/8 or Dy/8
+    ''' towards the front, right, rear or left (position 0 to 3), and P and Q act with k1 of the car
+    ''' safety gear or with k2; in case 3 P acts alone and the sill force FDn at entrance n
+    ''' (xn, yn). The vertical force Fv of one rail is its own weight gn·q1·l_crt and the clips'
+    ''' push-through force Fp, and in case 1 also Fk = k1·gn·(P + Q)/n; normal running is not
+    ''' checked for buckling (σv instead of σk).
+    ''' </summary>
+    Private Function OpterecenjeKabine(ByVal slucaj As Integer, ByVal polozaj As Integer) As RezultatVodilice
+        Dim xC As Double = hm + C_cL
+        Dim yC As Double = hn
+        Dim k As Double = 1
+        Dim xQ, yQ, sila As Double
+        If slucaj = 3 Then
+            xQ = HgValues(polozaj)
+            yQ = HhValues(polozaj)
+            sila = HtValues(polozaj)
+        Else
+            k = If(slucaj = 1, FaktorUdaraZahvatnog(My.Forms.podaciDizalo_Form.SecondComboBox.SelectedItem), k2Vodilice)
+            xQ = xC + _pomakTeretaX(polozaj) * HaValue / 8
+            yQ = yC + _pomakTeretaY(polozaj) * HbValue / 8
+            sila = k * gnVodilice * GuideCount
+        End If
+        Dim tezina As Double = k * gnVodilice * HuValue
+        Dim Fv As Double = gnVodilice * SecondaryLoad.Value22 * _lCrt / 1000 + _fp
+        If slucaj = 1 Then
+            Fv += k * gnVodilice * (HuValue + GuideCount) / _nCr
+        End If
+        Dim r As RezultatVodilice = ProracunajVodilicu(SecondaryLoad, _nCr, HeValue, _lCr, tezina * (xC - ho) + sila * (xQ - ho), tezina * (yC - hp) + sila * (yQ - hp), Fv, ig * IdValue, If(slucaj = 2, 1, _omegaRCr))
+        r.xQ = xQ
+        r.yQ = yQ
+        Return r
+    End Function
+
+    ''' <summary>
+    ''' A counterweight load case: 1 safety-gear operation of the counterweight, 2 normal running,
+    ''' 3 the jump of the counterweight when the car's safety gear stops the car. The counterweight's
+    ''' mass G acts 10 % of its depth d_cw across and 5 % of its width w_cw along the rail plane
+    ''' from the suspension point, with k1 of the counterweight's safety gear, with k2, or with k1
+    ''' of the car's safety gear. Fv as for the car, with Fk = k1·gn·G/n in case 1; k3·M with the
+    ''' counterweight's k3 and the auxiliary equipment force M.
+    ''' </summary>
+    Private Function OpterecenjeUtega(ByVal slucaj As Integer) As RezultatVodilice
+        Dim glavni As podaciDizalo_Form = My.Forms.podaciDizalo_Form
+        Dim k As Double
+        Select Case slucaj
+            Case 1
+                k = FaktorUdaraZahvatnog(glavni.GetComboBox41.SelectedItem)
+            Case 2
+                k = k2Vodilice
+            Case Else
+                k = FaktorUdaraZahvatnog(glavni.SecondComboBox.SelectedItem)
+        End Select
+        Dim tezina As Double = k * gnVodilice * LvValue
+        Dim Fv As Double = gnVodilice * PrimaryLoad.Value22 * _lCwrt / 1000 + _fp
+        If slucaj = 1 Then
+            Fv += tezina / _nCwr
+        End If
+        Return ProracunajVodilicu(PrimaryLoad, _nCwr, LuValue, FrB, tezina * ekscentricitetDubineUtega * ls, tezina * ekscentricitetSirineUtega * lt, Fv, GgValue * IdValue, If(slucaj = 2, 1, _omegaRCwr))
+    End Function
+
+    ''' <summary>
+    ''' Writes a load case into its boxes of the guide-rail window: the values (polja in the order
+    ''' of RezultatVodilice.Vrijednosti, Nothing where the case shows no such value), the permissible
+    ''' stress and deflection, and their comparison: σk (or σv), σm, σ, σc and σF against σperm, δx
+    ''' and δy against δperm. A value within its limit gets ValidBackColor, one beyond it
+    ''' InvalidBackColor, and the comparison label shows ≤ or &gt;.
+    ''' </summary>
+    Private Sub PrikaziSlucajVodilice(ByVal vrijednosti() As Double, ByVal polja() As TextBox, ByVal sigmaPermPolje As TextBox, ByVal deltaPermPolje As TextBox, ByVal sigmaUsporedba As Label, ByVal deltaUsporedba As Label, ByVal sigmaPerm As Double, ByVal deltaPerm As Double)
+        Dim sigmaUredu As Boolean = True
+        Dim deltaUredu As Boolean = True
+        For i As Integer = 0 To polja.Length - 1
+            If polja(i) IsNot Nothing Then
+                polja(i).Text = TekstVodilice(vrijednosti(i))
+                If i >= 7 And i <= 11 Then
+                    OznaciUsporedbu(polja(i), vrijednosti(i) <= sigmaPerm, sigmaUredu)
+                ElseIf i >= 12 Then
+                    OznaciUsporedbu(polja(i), vrijednosti(i) <= deltaPerm, deltaUredu)
+                End If
+            End If
+        Next
+        sigmaPermPolje.Text = TekstVodilice(sigmaPerm)
+        deltaPermPolje.Text = TekstVodilice(deltaPerm)
+        sigmaUsporedba.Text = If(sigmaUredu, ChrW(8804), ">")
+        deltaUsporedba.Text = If(deltaUredu, ChrW(8804), ">")
+    End Sub
+
+    Private Sub OznaciUsporedbu(ByVal polje As TextBox, ByVal uGranici As Boolean, ByRef sveUGranici As Boolean)
+        If uGranici Then
+            polje.BackColor = InputValidator.ValidBackColor
+        Else
+            polje.BackColor = InputValidator.InvalidBackColor
+            sveUGranici = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The largest value of each quantity over the given load positions.
+    ''' </summary>
+    Private Function NajveceVrijednosti(ByVal rezultati As List(Of RezultatVodilice)) As Double()
+        Dim najvece() As Double = rezultati(0).Vrijednosti()
+        For Each r As RezultatVodilice In rezultati
+            Dim vrijednosti() As Double = r.Vrijednosti()
+            For i As Integer = 0 To najvece.Length - 1
+                najvece(i) = Max(najvece(i), vrijednosti(i))
+            Next
+        Next
+        Return najvece
+    End Function
+
+    ''' <summary>
+    ''' Empties result boxes of a case that does not apply.
+    ''' </summary>
+    Private Sub ObrisiPolja(ByVal polja() As TextBox)
+        For Each polje As TextBox In polja
+            If polje IsNot Nothing Then
+                polje.Text = String.Empty
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A car load case in the guide-rail window: each load position (in case 3 each entrance) into
+    ''' its own boxes, and the largest values of the positions that apply into the case's boxes,
+    ''' compared with σperm1e (case 1) or σperm1 and with δperm. An entrance whose case the main
+    ''' window has taken out of the report, because the car has no entrance there, does not apply.
+    ''' Returns those largest values, or Nothing when no position applies.
+    ''' </summary>
+    Private Function PrikaziSlucajKabine(ByVal slucaj As Integer) As Double()
+        Dim prozor As izracunVodilice_Form = My.Forms.izracunVodilice_Form
+        Dim rezultati As New List(Of RezultatVodilice)
+        For i As Integer = 0 To 3
+            Dim r As RezultatVodilice = OpterecenjeKabine(slucaj, i)
+            Dim polozaj() As TextBox
+            Select Case slucaj
+                Case 1
+                    polozaj = {prozor.xQ_s1_TextBox(i), prozor.yQ_s1_TextBox(i), prozor.Fx_cr_s1_TextBox(i), prozor.Fy_cr_s1_TextBox(i), prozor.eMy_cr_s1_TextBox(i), prozor.eMx_cr_s1_TextBox(i), prozor.sigmax_cr_s1_TextBox(i), prozor.sigmay_cr_s1_TextBox(i), prozor.sigmam_cr_s1_TextBox(i), prozor.sigma_cr_s1_TextBox(i), prozor.sigmac_cr_s1_TextBox(i), prozor.sigmaF_cr_s1_TextBox(i), prozor.deltax_cr_s1_TextBox(i), prozor.deltay_cr_s1_TextBox(i)}
+                Case 2
+                    polozaj = {prozor.xQ_s2_TextBox(i), prozor.yQ_s2_TextBox(i), prozor.Fx_cr_s2_TextBox(i), prozor.Fy_cr_s2_TextBox(i), prozor.eMy_cr_s2_TextBox(i), prozor.eMx_cr_s2_TextBox(i), prozor.sigmax_cr_s2_TextBox(i), prozor.sigmay_cr_s2_TextBox(i), prozor.sigmam_cr_s2_TextBox(i), prozor.sigma_cr_s2_TextBox(i), Nothing, prozor.sigmaF_cr_s2_TextBox(i), prozor.deltax_cr_s2_TextBox(i), prozor.deltay_cr_s2_TextBox(i)}
+                Case Else
+                    polozaj = {prozor.xQ_s3_TextBox(i), prozor.yQ_s3_TextBox(i), prozor.Fx_cr_s3_TextBox(i), prozor.Fy_cr_s3_TextBox(i), prozor.eMy_cr_s3_TextBox(i), prozor.eMx_cr_s3_TextBox(i), prozor.sigmax_cr_s3_TextBox(i), prozor.sigmay_cr_s3_TextBox(i), prozor.sigmam_cr_s3_TextBox(i), prozor.sigma_cr_s3_TextBox(i), Nothing, prozor.sigmaF_cr_s3_TextBox(i), prozor.deltax_cr_s3_TextBox(i), prozor.deltay_cr_s3_TextBox(i)}
+            End Select
+            Dim vrijednosti() As Double = {r.xQ, r.yQ, r.Fx, r.Fy, r.My, r.Mx, r.sigmax, r.sigmay, r.sigmam, r.sigma, r.sigmac, r.sigmaF, r.deltax, r.deltay}
+            For j As Integer = 0 To polozaj.Length - 1
+                If polozaj(j) IsNot Nothing Then
+                    polozaj(j).Text = TekstVodilice(vrijednosti(j))
+                End If
+            Next
+            If slucaj <> 3 OrElse Not prozor.normalanRadUkrcavanje_cr_arr_GroupBox(i).Tag.ToString.Contains(StringLookup.GetString(-457109450)) Then
+                rezultati.Add(r)
+            End If
+        Next
+
+        Dim polja() As TextBox
+        Select Case slucaj
+            Case 1
+                polja = {prozor.TextBoxSlot08, prozor.TextBoxSlot05, prozor.TextBoxSlot02, prozor.TextBoxSlot04, prozor.TextBoxSlot07, prozor.TextBoxSlot03, prozor.TextBoxSlot06, prozor.TextBoxSlot01, prozor.TextBox8, prozor.InputBox23, prozor.TextBox6, prozor.InputBox22, prozor.InputBox21, prozor.InputBox20}
+            Case 2
+                polja = {prozor.InputBox19, prozor.InputBox16, prozor.InputBox13, prozor.InputBox15, prozor.InputBox18, prozor.InputBox14, prozor.InputBox17, prozor.InputBox12, prozor.InputBox07, prozor.InputBox11, Nothing, prozor.InputBox10, prozor.InputBox09, prozor.InputBox08}
+            Case Else
+                polja = {prozor.InputBox06, prozor.InputBox03, prozor.FactorBox, prozor.InputBox02, prozor.InputBox05, prozor.InputBox01, prozor.InputBox04, prozor.ToleranceBox, prozor.TextBox212, prozor.ResultBox, Nothing, prozor.LimitBox, prozor.DeflectionBox, prozor.StressBox}
+        End Select
+        If rezultati.Count = 0 Then
+            ObrisiPolja(polja)
+            Return Nothing
+        End If
+        Dim najvece() As Double = NajveceVrijednosti(rezultati)
+        Select Case slucaj
+            Case 1
+                PrikaziSlucajVodilice(najvece, polja, prozor.TextBox48, prozor.TextBox45, prozor.Label392, prozor.Label332, SigmaPerm1eCr, deltaPermSaZahvatnim)
+            Case 2
+                PrikaziSlucajVodilice(najvece, polja, prozor.TextBox54, prozor.TextBox51, prozor.Label382, prozor.Label322, SigmaPerm1Cr, deltaPermSaZahvatnim)
+            Case Else
+                PrikaziSlucajVodilice(najvece, polja, prozor.TextBox60, prozor.TextBox57, prozor.Label372, prozor.Label312, SigmaPerm1Cr, deltaPermSaZahvatnim)
+        End Select
+        Return najvece
+    End Function
+
+    ''' <summary>
+    ''' The car rails in all three load cases, their slenderness and buckling factor in the
+    ''' guide-rail window, and the largest forces of one car rail among the building loads: the
+    ''' guide-shoe forces Fx and Fy of all cases and the vertical force in safety-gear operation.
+    ''' </summary>
+    Private Sub PrikaziVodiliceKabine()
+        Dim prozor As izracunVodilice_Form = My.Forms.izracunVodilice_Form
+        prozor.SafetyTextBox.Text = TekstVodilice(_lambdaCr)
+        prozor.LoadTextBox.Text = TekstVodilice(_omegaRCr)
+        Dim zahvatni() As Double = PrikaziSlucajKabine(1)
+        Dim voznja() As Double = PrikaziSlucajKabine(2)
+        Dim ukrcavanje() As Double = PrikaziSlucajKabine(3)
+        Dim Fx As Double = Max(zahvatni(0), voznja(0))
+        Dim Fy As Double = Max(zahvatni(1), voznja(1))
+        If ukrcavanje IsNot Nothing Then
+            Fx = Max(Fx, ukrcavanje(0))
+            Fy = Max(Fy, ukrcavanje(1))
+        End If
+        Dim gradevina As opterecenjaGradevina_Form = My.Forms.opterecenjaGradevina_Form
+        gradevina.FxCrTextBox.Text = TekstVodilice(Fx)
+        gradevina.FyCrTextBox.Text = TekstVodilice(Fy)
+        gradevina.FcrTextBox.Text = TekstVodilice(zahvatni(2))
+    End Sub
+
+    ''' <summary>
+    ''' The counterweight rails in all three load cases (safety-gear operation only when the
+    ''' counterweight has safety gear, which the main window shows by enabling that case), their
+    ''' slenderness and buckling factor, and their largest forces among the building loads.
+    ''' </summary>
+    Private Sub PrikaziVodiliceUtega()
+        Dim prozor As izracunVodilice_Form = My.Forms.izracunVodilice_Form
+        prozor.NormalWorkTextBox.Text = TekstVodilice(_lambdaCwr)
+        prozor.NormalLoadTextBox.Text = TekstVodilice(_omegaRCwr)
+        Dim zahvatniUtega As Boolean = prozor.GetSectionGroup().Enabled
+        Dim deltaPerm As Double = If(zahvatniUtega, deltaPermSaZahvatnim, deltaPermBezZahvatnog)
+        Dim zahvatniPolja() As TextBox = {prozor.TextBox1, prozor.TextBox21, prozor.TextBox18, prozor.TextBox20, prozor.TextBox23, prozor.TextBox19, prozor.TextBox22, prozor.TextBox17, prozor.TextBox142, prozor.TextBox16, prozor.TextBox122, prozor.TextBox15, prozor.TextBox14, prozor.TextBox13}
+        Dim voznja() As Double = OpterecenjeUtega(2).Vrijednosti()
+        Dim poskakivanje() As Double = OpterecenjeUtega(3).Vrijednosti()
+        PrikaziSlucajVodilice(voznja, {prozor.TextBox12, prozor.TextBox09, prozor.TextBox06, prozor.TextBox08, prozor.TextBox11, prozor.TextBox07, prozor.TextBox10, prozor.TextBox05, prozor.TextBoxSlot21, prozor.TextBox04, Nothing, prozor.TextBox03, prozor.TextBox02, prozor.TextBox01}, prozor.FrontTextBox, prozor.RearTextBox, prozor.Label412, prozor.Label352, SigmaPerm1Cwr, deltaPerm)
+        PrikaziSlucajVodilice(poskakivanje, {prozor.TextBoxSlot20, prozor.TextBoxSlot17, prozor.TextBoxSlot14, prozor.TextBoxSlot16, prozor.TextBoxSlot19, prozor.TextBoxSlot15, prozor.TextBoxSlot18, prozor.TextBoxSlot13, prozor.TextBox182, prozor.TextBoxSlot12, Nothing, prozor.TextBoxSlot11, prozor.TextBoxSlot10, prozor.TextBoxSlot09}, prozor.TextBox65, prozor.TextBox66, prozor.Label402, prozor.Label342, SigmaPerm1Cwr, deltaPerm)
+        Dim Fx As Double = Max(voznja(0), poskakivanje(0))
+        Dim Fy As Double = Max(voznja(1), poskakivanje(1))
+        Dim Fv As Double = Max(voznja(2), poskakivanje(2))
+        If zahvatniUtega Then
+            Dim zahvatni() As Double = OpterecenjeUtega(1).Vrijednosti()
+            PrikaziSlucajVodilice(zahvatni, zahvatniPolja, prozor.LeftTextBox, prozor.RightTextBox, prozor.Label422, prozor.Label362, MvValue, deltaPerm)
+            Fx = Max(Fx, zahvatni(0))
+            Fy = Max(Fy, zahvatni(1))
+            Fv = zahvatni(2)
+        Else
+            ObrisiPolja(zahvatniPolja)
+        End If
+        Dim gradevina As opterecenjaGradevina_Form = My.Forms.opterecenjaGradevina_Form
+        gradevina.FxCwrTextBox.Text = TekstVodilice(Fx)
+        gradevina.FyCwrTextBox.Text = TekstVodilice(Fy)
+        gradevina.FcwrTextBox.Text = TekstVodilice(Fv)
     End Sub
 
 
