@@ -931,10 +931,13 @@ Module ModelData
 
     ''' <summary>
     ''' The car rail profile: its smallest radius of gyration imin, the smaller of ixx and iyy,
-    ''' shown on the main window.
+    ''' shown on the main window, and the range it gives the bracket distance l_cr (slenderness
+    ''' 20 to 250).
     ''' </summary>
     Public Sub CalculateCarRail1()
         UpdateRailCount()
+        _minimumRatio = 20 * mm
+        _maximumLoad = 250 * mm
         My.Forms.podaciDizalo_Form.imin_cr_TextBox.Text = TekstVodilice(mm)
     End Sub
 
@@ -974,10 +977,12 @@ Module ModelData
     End Sub
 
     ''' <summary>
-    ''' The counterweight rail profile: imin, shown on the main window.
+    ''' The counterweight rail profile: imin, shown on the main window, and the range of l_cwr.
     ''' </summary>
     Public Sub CalculateCwtRail1()
         UpdateRailCount()
+        _minimumSpeed = 20 * mr
+        _maximumSpeed = 250 * mr
         My.Forms.podaciDizalo_Form.imin_cwr_TextBox.Text = TekstVodilice(mr)
     End Sub
 
@@ -1352,12 +1357,14 @@ Module ModelData
     ''' <summary>
     ''' A car load case in the guide-rail window: each load position (in case 3 each entrance) into
     ''' its own boxes, and the largest values of the positions that apply into the case's boxes,
-    ''' compared with σperm1e (case 1) or σperm1 and with δperm. An entrance whose case the main
-    ''' window has taken out of the report, because the car has no entrance there, does not apply.
+    ''' compared with σperm1e (case 1) or σperm1 and with δperm. In case 3 only the entrances the
+    ''' car has (the main window's entrance check boxes) apply.
     ''' Returns those largest values, or Nothing when no position applies.
     ''' </summary>
     Private Function PrikaziSlucajKabine(ByVal slucaj As Integer) As Double()
         Dim prozor As izracunVodilice_Form = My.Forms.izracunVodilice_Form
+        Dim glavni As podaciDizalo_Form = My.Forms.podaciDizalo_Form
+        Dim ulazi() As CheckBox = {glavni.InputOption1, glavni.InputOption2, glavni.InputOption3, glavni.InputOption4}
         Dim rezultati As New List(Of RezultatVodilice)
         For i As Integer = 0 To 3
             Dim r As RezultatVodilice = OpterecenjeKabine(slucaj, i)
@@ -1376,7 +1383,7 @@ Module ModelData
                     polozaj(j).Text = TekstVodilice(vrijednosti(j))
                 End If
             Next
-            If slucaj <> 3 OrElse Not prozor.normalanRadUkrcavanje_cr_arr_GroupBox(i).Tag.ToString.Contains(StringLookup.GetString(-457109450)) Then
+            If slucaj <> 3 OrElse ulazi(i).Checked Then
                 rezultati.Add(r)
             End If
         Next
