@@ -191,7 +191,7 @@ Public Class GuideRailTests
     End Sub
 
     <Fact>
-    Public Sub CounterweightRailsInNormalRunningAndSafetyGearOperation()
+    Public Sub CounterweightRailsInNormalRunningSafetyGearOperationAndJump()
         Dim glavniProzor As podaciDizalo_Form = Lift()
         glavniProzor.GetCheckBox39.Checked = True
         glavniProzor.GetComboBox41.SelectedItem = glavniProzor.sTrenutnimDjelovanjem_msg
@@ -209,6 +209,8 @@ Public Class GuideRailTests
         Assert.Equal(957.088, Broj(prozor.TextBox21), 3)
         Assert.Equal(29309.027, Broj(prozor.TextBox18), 3)
         Assert.Equal(106.869, Broj(prozor.TextBox17), 3)
+        ' The jump when the car's progressive safety gear acts, k1 = 2: Fx = 2 · 9.81 · 1115 · 12 / 4000 = 65.629
+        Assert.Equal(65.629, Broj(prozor.TextBoxSlot20), 3)
         ' δperm is 5 mm with safety gear on the counterweight
         Assert.Equal(5, Broj(prozor.RearTextBox))
     End Sub
