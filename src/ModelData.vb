@@ -491,7 +491,7 @@ Module ModelData
     Public _pressureSteps() As Double = {0.3, 1, 2, 4.5}
     ''' <summary>
     ''' Energy efficiency (energetskaUcinkovitost_Form): trips a year, working days a year, standby
-    ''' power, reference trip energy and running hours a day, as entered.
+    ''' power, specific travel demand (mWh/(kg·m)) and running hours a day, as entered.
     ''' </summary>
     Public n_proc As Double
     Public nwd As Double
@@ -1028,23 +1028,190 @@ Module ModelData
 
     ' ---- Building loads, masses, travelling cable ----
 
+    ''' <summary>
+    ''' Standard acceleration of free fall g_n of EN 81, m/s².
+    ''' </summary>
+    Private Const StandardGravity As Double = 9.81
+
+    ''' <summary>
+    ''' Density of mineral hydraulic oil, kg per litre, for the weight of the oil volume Voil.
+    ''' </summary>
+    Private Const OilDensity As Double = 0.9
+
+    ''' <summary>
+    ''' Pit loads (opterecenjaGradevina_Form), EN 81-1/EN 81-2 5.7.3.3: under each of the NbC car
+    ''' buffers 4·g_n·(P + Q) / NbC and under each of the NbCw counterweight buffers 4·g_n·G / NbCw,
+    ''' four times the static load. Fcyr is the static load of the jack of a hydraulic lift on the pit
+    ''' floor: c_m·g_n·(P + Q) through the ram (c_m the roping ratio, 1 direct, 2 indirect) and the
+    ''' weight of the ram head Prh, of the cylinder with its ram m_cyrt and of the oil Voil (litres).
+    ''' </summary>
     Public Sub CalculateBuffers()
+        Dim carAndLoad As Double = CarMassWithCable() + GuideCount
+        With My.Forms.opterecenjaGradevina_Form
+            ShowForce(.FbCTextBox, 4 * StandardGravity * carAndLoad / ga)
+            ShowForce(.FbCwTextBox, 4 * StandardGravity * LvValue / gj)
+            ShowForce(.FcyrTextBox, StandardGravity * (RopingRatio * carAndLoad + jg + iy + OilDensity * jf))
+        End With
     End Sub
 
+    ''' <summary>
+    ''' Machine and suspension loads at the top of the shaft. The ropes of an electric lift carry the
+    ''' car with the rated load and the counterweight G; the machine takes 1/r of that on its sheave
+    ''' (r the roping ratio) besides its own mass m_mch, the bedplate m_mbp and m_ae: Fmch. The other
+    ''' (r - 1)/r goes to the rope hitches and pulleys fixed to the building: Fs. The machine of a
+    ''' hydraulic lift carries no ropes, and the fixed rope end of an indirect drive takes the car
+    ''' with the rated load: Fs = g_n·(P + Q), none for direct drive (the jack, Fcyr, carries it).
+    ''' </summary>
     Public Sub CalculateMasses()
+        Dim suspended As Double = CarMassWithCable() + GuideCount
+        Dim sheaveMass As Double
+        Dim suspensionForce As Double
+        If My.Forms.podaciDizalo_Form.GetOptionCombo28.SelectedIndex = 1 Then
+            suspensionForce = IndirectFlag * StandardGravity * suspended
+        Else
+            suspended += LvValue
+            sheaveMass = suspended / RopingRatio
+            suspensionForce = StandardGravity * (suspended - sheaveMass)
+        End If
+        With My.Forms.opterecenjaGradevina_Form
+            ShowForce(.FmchTextBox, StandardGravity * (IaValue + IbValue + IcValue + sheaveMass))
+            ShowForce(.FsTextBox, suspensionForce)
+        End With
     End Sub
 
+    ''' <summary>
+    ''' The car carries half of its travelling cables, and that is part of P in every load on the
+    ''' building, so all of them are worked out again.
+    ''' </summary>
     Public Sub CalculateTravellingCable()
+        CalculateBuildingLoads()
+    End Sub
+
+    ''' <summary>
+    ''' Every load on the building from the lift data as it stands: buffers and jack, machine and
+    ''' suspension, rails. opterecenjaGradevina_Form runs it when it is shown, since P, Q, G, the
+    ''' rails and the safety gear queue only the guide-rail and drive calculations.
+    ''' </summary>
+    Public Sub CalculateBuildingLoads()
+        CalculateBuffers()
+        CalculateMasses()
+        CalculateRailLoads()
+    End Sub
+
+    ''' <summary>
+    ''' Rail loads at the operation of the safety gear, the largest ones (k1 of at least 2 against
+    ''' 1.2 in normal use). Under each car rail the pit floor takes the rail's weight, q1 · l_crt, and
+    ''' the reaction Fk = k1·g_n·(P + Q) / n_cr (EN 81-1/-2 5.7.3.3 and Annex G). The brackets take
+    ''' Fx = k1·g_n·(Q·xQ + P·xP) / (n·h) and Fy = k1·g_n·(Q·yQ + P·yP) / ((n/2)·h) (Annex G), the
+    ''' arms measured from the suspension point (xS, yS) to the car centre (xC, yC), the load's
+    ''' lying Dx/8 and Dy/8 further out (Q on three quarters of the floor), h = h_c the distance
+    ''' between the guide shoes. The counterweight G is taken with its centre 5 % of its width w_cw
+    ''' and 10 % of its depth d_cw off the suspension, h = h_cw; with safety gear k1 as for the car
+    ''' and Fk = k1·g_n·G / n_cwr, without it 1.2 and no Fk.
+    ''' </summary>
+    Private Sub CalculateRailLoads()
+        Dim carMass As Double = CarMassWithCable()
+        Dim armX As Double = Abs(hm - ho)
+        Dim armY As Double = Abs(hn - hp)
+        Dim k1Car As Double
+        Dim kCwt As Double = 1.2
+        Dim fkCwt As Double
+        With My.Forms.podaciDizalo_Form
+            k1Car = ImpactFactorK1(.SecondComboBox.Text)
+            If .GetCheckBox39.Checked Then
+                kCwt = ImpactFactorK1(.GetComboBox41.Text)
+                fkCwt = kCwt * StandardGravity * LvValue / _nCwr
+            End If
+        End With
+        With My.Forms.opterecenjaGradevina_Form
+            ShowForce(.FcrTextBox, StandardGravity * SecondaryLoad.Value22 * _lCrt / 1000 + k1Car * StandardGravity * (carMass + GuideCount) / _nCr)
+            ShowForce(.FxCrTextBox, k1Car * StandardGravity * (GuideCount * (armX + HaValue / 8) + carMass * armX) / (_nCr * HeValue))
+            ShowForce(.FyCrTextBox, k1Car * StandardGravity * (GuideCount * (armY + HbValue / 8) + carMass * armY) / (_nCr / 2 * HeValue))
+            ShowForce(.FcwrTextBox, StandardGravity * PrimaryLoad.Value22 * _lCwrt / 1000 + fkCwt)
+            ShowForce(.FxCwrTextBox, kCwt * StandardGravity * LvValue * 0.05 * lt / (_nCwr * LuValue))
+            ShowForce(.FyCwrTextBox, kCwt * StandardGravity * LvValue * 0.1 * ls / (_nCwr / 2 * LuValue))
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' P as EN 81 counts it for the loads: the car with half of its ntc travelling cables of ltc
+    ''' metres at mtc kg/m, which hang from the car and from the shaft wall at mid-travel.
+    ''' </summary>
+    Private Function CarMassWithCable() As Double
+        Return HuValue + hv * hw * hx / 2
+    End Function
+
+    ''' <summary>
+    ''' Impact factor k1 of EN 81-1/-2 Table G.2 for the safety gear chosen in a list of the main
+    ''' window: 5 for instantaneous safety gear, 3 for the captive-roller type and for instantaneous
+    ''' safety gear with buffered effect, 2 for progressive safety gear and the rupture valve.
+    ''' </summary>
+    Private Function ImpactFactorK1(ByVal safetyGear As String) As Double
+        With My.Forms.podaciDizalo_Form
+            If safetyGear = .sTrenutnimDjelovanjem_msg.item_en Or safetyGear = .sTrenutnimDjelovanjem_msg.item_hr Then Return 5
+            If safetyGear = .sTrenutnimDjelovanjemIValjkom_msg.item_en Or safetyGear = .sTrenutnimDjelovanjemIValjkom_msg.item_hr Or
+                    safetyGear = .sTrenutnimDjelovanjemIPrigusenjem_msg.item_en Or safetyGear = .sTrenutnimDjelovanjemIPrigusenjem_msg.item_hr Then Return 3
+        End With
+        Return 2
+    End Function
+
+    ''' <summary>
+    ''' Writes a force (N) into its box in the number format of the main window.
+    ''' </summary>
+    Private Sub ShowForce(ByVal box As TextBox, ByVal force As Double)
+        box.Text = force.ToString(StringLookup.GetString(-457088206))
     End Sub
 
 
 
     ' ---- Energy efficiency ----
 
+    ''' <summary>
+    ''' The energy figures of energetskaUcinkovitost_Form by VDI 4707-1 for tw running hours a day:
+    ''' standby time tstb = 24 - tw (h), standby energy Es = Pstb · tstb and travel energy Esw =
+    ''' Eref · Q · v · tw · 3.6 (Wh a day, Eref the specific travel demand in mWh/(kg·m), the rated
+    ''' load Q travelling at the rated speed v for tw hours), Ed = Es + Esw (Wh a day) and Ey = Ed ·
+    ''' nwd / 1000 (kWh a year of nwd working days), and the class picture.
+    ''' </summary>
     Public Sub osvjeziVarijable()
+        Dim vrijemeMirovanja As Double = 24 - tw
+        Dim energijaMirovanja As Double = Pstb * vrijemeMirovanja
+        Dim energijaVoznje As Double = Eref * GuideCount * vb * tw * 3.6
+        Dim dnevnaEnergija As Double = energijaMirovanja + energijaVoznje
+        With My.Forms.energetskaUcinkovitost_Form
+            .tstb_TextBox.Text = vrijemeMirovanja.ToString()
+            .Es_TextBox.Text = energijaMirovanja.ToString()
+            .Esw_TextBox.Text = energijaVoznje.ToString()
+            .Ed_TextBox.Text = dnevnaEnergija.ToString()
+            .Ey_TextBox.Text = (dnevnaEnergija * nwd / 1000).ToString()
+            .postaviSlikuEnergetskeUcinkovitosti(razredUcinkovitosti())
+        End With
     End Sub
 
+    ''' <summary>
+    ''' The energy efficiency class, 0 to 6 for A to G (VDI 4707-1): the first class whose lift, of
+    ''' the same rated load, speed and use, would need at least the energy a day this one needs, its
+    ''' standby power on the class limit of _loadSteps (W) and its specific travel demand on that of
+    ''' _dataPoints (mWh/(kg·m)); above the last limits, G.
+    ''' </summary>
+    Public Function razredUcinkovitosti() As Integer
+        Dim vrijemeMirovanja As Double = 24 - tw
+        Dim voznja As Double = GuideCount * vb * tw * 3.6
+        Dim dnevnaEnergija As Double = Pstb * vrijemeMirovanja + Eref * voznja
+        Dim razred As Integer = 0
+        Do While razred < _loadSteps.Length AndAlso dnevnaEnergija > _loadSteps(razred) * vrijemeMirovanja + _dataPoints(razred) * voznja
+            razred += 1
+        Loop
+        Return razred
+    End Function
+
+    ''' <summary>
+    ''' tw, the running hours a day, from n_proc trips a year: the inverse of the form's n_ref, two
+    ''' trips in g_h / 1000 s on each of g_dani days. Shown in tw_TextBox.
+    ''' </summary>
     Public Sub provjeriVarijable()
+        tw = n_proc * (g_h / 1000) / (7200 * g_dani)
+        My.Forms.energetskaUcinkovitost_Form.tw_TextBox.Text = tw.ToString()
     End Sub
 
 
@@ -1052,71 +1219,94 @@ Module ModelData
     ' ---- Plan, car mounting, machine frame ----
 
     Public Sub PlanCalculation01()
+        ' The code shows nothing of what this plan step computes or of what PlanForm shows.
     End Sub
 
     Public Sub PlanCalculation02()
+        ' The code shows nothing of what this plan step computes or of what PlanForm shows.
     End Sub
 
     Public Sub PlanCalculation03()
+        ' The code shows nothing of what this plan step computes or of what PlanForm shows.
     End Sub
 
     Public Sub PlanCalculation04()
+        ' The code shows nothing of what this plan step computes or of what PlanForm shows.
     End Sub
 
     Public Sub PlanCalculation05()
+        ' The code shows nothing of what this plan step computes or of what PlanForm shows.
     End Sub
 
     Public Sub PlanCalculation06()
+        ' The code shows nothing of what this plan step computes or of what PlanForm shows.
     End Sub
 
     Public Sub PlanCalculation07()
+        ' The code shows nothing of what this plan step computes or of what PlanForm shows.
     End Sub
 
     Public Sub PlanCalculation08()
+        ' The code shows nothing of what this plan step computes or of what PlanForm shows.
     End Sub
 
     Public Sub PlanCalculation09()
+        ' The code shows nothing of what this plan step computes or of what PlanForm shows.
     End Sub
 
     Public Sub PlanCalculation10()
+        ' The code shows nothing of what this plan step computes or of what PlanForm shows.
     End Sub
 
     Public Sub PlanCalculation11()
+        ' The code shows nothing of what this plan step computes or of what PlanForm shows.
     End Sub
 
     Public Sub PlanCalculation12()
+        ' The code shows nothing of what this plan step computes or of what PlanForm shows.
     End Sub
 
     Public Sub PlanCalculation13()
+        ' The code shows nothing of what this plan step computes or of what PlanForm shows.
     End Sub
 
     Public Sub PlanCalculation14()
+        ' The code shows nothing of what this plan step computes or of what PlanForm shows.
     End Sub
 
     Public Sub PlanCalculation15()
+        ' The code shows nothing of what this plan step computes or of what PlanForm shows.
     End Sub
 
     Public Sub PlanCalculation16()
+        ' The code shows nothing of what this plan step computes or of what PlanForm shows.
     End Sub
 
     Public Sub PlanCalculation17()
+        ' The code shows nothing of what this plan step computes or of what PlanForm shows.
     End Sub
 
     Public Sub PlanCalculation18()
+        ' The code shows nothing of what this plan step computes or of what PlanForm shows.
     End Sub
 
     Public Sub PlanCalculation19()
+        ' The code shows nothing of what this plan step computes or of what PlanForm shows.
     End Sub
 
     Public Sub PlanCalculation20()
+        ' The code shows nothing of what this plan step computes or of what PlanForm shows.
     End Sub
 
     Public Sub CarMountingCalculation()
+        ' The code shows nothing of what this computes or of what CarMountingForm shows.
     End Sub
 
     Public Sub MachineFrameCalculation1()
+        ' The code shows nothing of what this computes or of what MachineFrameForm shows.
     End Sub
 
     Public Sub MachineFrameCalculation2()
+        ' The code shows nothing of what this computes or of what MachineFrameForm shows.
     End Sub
 End Module
