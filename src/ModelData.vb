@@ -991,37 +991,285 @@ Module ModelData
 
     ' ---- Hydraulic drive ----
 
+    ''' <summary>
+    ''' Standard acceleration of free fall (m/s²) of EN 81.
+    ''' </summary>
+    Private Const gnHidraulike As Double = 9.81
+    ''' <summary>
+    ''' EN 81-2 Annex K (EN 81-50 5.12): the wall thickness is designed for 2.3 times the full-load
+    ''' pressure, 2.3 being the factor of friction losses (1.15) times that of pressure peaks (2),
+    ''' with the safety factor 1.7 referred to the proof stress, plus e0 = 1.0 mm for walls and
+    ''' cylinder bases.
+    ''' </summary>
+    Private Const faktorTrenjaHidraulike As Double = 1.15
+    Private Const faktorTlacnihUdaraHidraulike As Double = 2
+    Private Const faktorSigurnostiHidraulike As Double = 1.7
+    Private Const dodatakStijenkeHidraulike As Double = 1
+    ''' <summary>
+    ''' The pressure relief valve limits the pressure to 140 % of the full-load pressure, and the
+    ''' buckling force Fs carries the same factor 1.4.
+    ''' </summary>
+    Private Const faktorPrekotlakaHidraulike As Double = 1.4
+    ''' <summary>
+    ''' Share of the ram's own mass in the buckling force, and the stress of the short-ram buckling
+    ''' formula at the limit slenderness (N/mm²).
+    ''' </summary>
+    Private Const udioMaseKlipaHidraulike As Double = 0.64
+    Private Const naprezanjeTetmajerHidraulike As Double = 210
+    ''' <summary>
+    ''' Suspension ropes of indirect-acting lifts: pulley to rope diameter at least 40, safety factor
+    ''' at least 12.
+    ''' </summary>
+    Private Const minimalniOmjerDdHidraulike As Double = 40
+    Private Const minimalniFaktorSigurnostiUzadiHidraulike As Double = 12
+
+    ''' <summary>
+    ''' The hydraulic window: pressures p0, p100 and pmax, the coefficients of the wall-thickness
+    ''' formula, the cylinder wall check, the ram stages and their buckling check, the equivalent
+    ''' ram of a telescopic jack without guiding, and for indirect drive the suspension ropes.
+    ''' </summary>
     Public Sub CalculateHydraulics()
+        Dim formatBroja As String = StringLookup.GetString(-457088206)
+        Dim p100 As Double = TlakHidraulike(GuideCount)
+        With My.Forms.izracunHidraulicniPogon_Form
+            .P0TextBox.Text = TlakHidraulike(0).ToString(formatBroja)
+            .P100TextBox.Text = p100.ToString(formatBroja)
+            .PmaxTextBox.Text = (faktorPrekotlakaHidraulike * p100).ToString(formatBroja)
+            .FaktorTrenjaHidraulikaTextBox.Text = faktorTrenjaHidraulike.ToString(formatBroja)
+            .FaktorSigurnostiHidraulikaTextBox.Text = faktorSigurnostiHidraulike.ToString(formatBroja)
+            .LRtTextBox.Text = lb.ToString(formatBroja)
+
+            Dim ie As Double
+            Dim lambdaE As Double = EkvivalentnaVitkostKlipa(ie)
+            If Double.IsNaN(lambdaE) Then
+                .IeTextBox.Text = String.Empty
+                .LambdaeTextBox.Text = String.Empty
+            Else
+                .IeTextBox.Text = ie.ToString(formatBroja)
+                .LambdaeTextBox.Text = lambdaE.ToString(formatBroja)
+            End If
+
+            If RopingRatio > 1 Then
+                Dim omjerDd As Double = ji / GlValue
+                Dim faktorSigurnosti As Double = GkValue * gm / ((HuValue + GuideCount) * gnHidraulike)
+                .DDminTextBox.Text = minimalniOmjerDdHidraulike.ToString(formatBroja)
+                .SfMinEn81TextBox.Text = minimalniFaktorSigurnostiUzadiHidraulike.ToString(formatBroja)
+                PrikaziProvjeruHidraulike(.DPhDrTextBox, omjerDd, omjerDd >= minimalniOmjerDdHidraulike)
+                PrikaziProvjeruHidraulike(.SfHTextBox, faktorSigurnosti, faktorSigurnosti >= minimalniFaktorSigurnostiUzadiHidraulike)
+            End If
+        End With
+        CalculateCylinder()
+        CalculatePiston1()
+        CalculatePiston2()
+        CalculatePiston3()
     End Sub
 
+    ''' <summary>
+    ''' Cylinder wall: e ≥ 2.3 · 1.7 · p · D / (2 · Rp0.2) + e0, with the full-load pressure p, the
+    ''' cylinder diameter d_cyl and its proof stress; the wall edn_cyl is coloured by the check.
+    ''' </summary>
     Public Sub CalculateCylinder()
+        Dim formatBroja As String = StringLookup.GetString(-457088206)
+        Dim ednMin As Double = MinimalnaStijenkaHidraulike(iz, jl)
+        With My.Forms.izracunHidraulicniPogon_Form
+            .EdnCylMinTextBox.Text = ednMin.ToString(formatBroja)
+            PrikaziProvjeruHidraulike(.EdnCylTextBox, jb, jb >= ednMin)
+        End With
     End Sub
 
     Public Sub CalculatePiston1()
+        IzracunajStupanjKlipa(1)
     End Sub
 
     Public Sub CalculatePiston2()
+        IzracunajStupanjKlipa(2)
     End Sub
 
     Public Sub CalculatePiston3()
+        IzracunajStupanjKlipa(3)
     End Sub
 
     Public Sub CalculateOilTemperature()
+        ' The code shows nothing of what this computes: no window has a box for the oil temperatures.
     End Sub
 
     Public Sub CylinderHeadCalculation1()
+        ' The code shows nothing of what this computes: CylinderHeadForm has no controls.
     End Sub
 
     Public Sub CylinderHeadCalculation2()
+        ' The code shows nothing of what this computes: CylinderHeadForm has no controls.
     End Sub
 
     Public Sub CylinderHeadCalculation3()
+        ' The code shows nothing of what this computes: CylinderHeadForm has no controls.
     End Sub
 
     Public Sub CylinderHeadCalculation4()
+        ' The code shows nothing of what this computes: CylinderHeadForm has no controls.
     End Sub
 
     Public Sub CylinderHeadCalculation5()
+        ' The code shows nothing of what this computes: CylinderHeadForm has no controls.
+    End Sub
+
+    ''' <summary>
+    ''' Ram stage n (1 is the innermost; ks to kw at index n - 1): cross-section Ap and second
+    ''' moment of area J of the tube d, d - 2·edn, radius of gyration i, slenderness λ = l / i,
+    ''' the wall the full-load pressure needs, the buckling force
+    ''' Fs = 1.4 · gn · (cm · (P + Q) / n_cyl + 0.64 · m_n + m of the inner stages + Prh) and its
+    ''' limit. A stage the chosen number of stages leaves out shows nothing.
+    ''' </summary>
+    Private Sub IzracunajStupanjKlipa(ByVal n As Integer)
+        Dim formatBroja As String = StringLookup.GetString(-457088206)
+        Dim polja() As TextBox
+        With My.Forms.izracunHidraulicniPogon_Form
+            Select Case n
+                Case 1
+                    polja = New TextBox() {.Ap1TextBox, .J1TextBox, .I1TextBox, .Lambda1TextBox, .EdnMin1TextBox, .F51TextBox, .F5Gran1TextBox}
+                Case 2
+                    polja = New TextBox() {.Ap2TextBox, .J2TextBox, .I2TextBox, .Lambda2TextBox, .EdnMin2TextBox, .F52TextBox, .F5Gran2TextBox}
+                Case Else
+                    polja = New TextBox() {.Ap3TextBox, .J3TextBox, .I3TextBox, .Lambda3TextBox, .EdnMin3TextBox, .F53TextBox, .F5Gran3TextBox}
+            End Select
+        End With
+
+        If n > BrojStupnjevaKlipa() Then
+            For Each polje As TextBox In polja
+                polje.Text = String.Empty
+                polje.BackColor = SystemColors.Control
+            Next
+            Exit Sub
+        End If
+
+        Dim k As Integer = n - 1
+        Dim povrsina As Double = PovrsinaStupnjaKlipa(k)
+        Dim momentTromosti As Double = MomentTromostiStupnjaKlipa(k)
+        Dim polumjerTromosti As Double = Sqrt(momentTromosti / povrsina)
+        Dim vitkost As Double = kv(k) / polumjerTromosti
+        Dim ednMin As Double = MinimalnaStijenkaHidraulike(ks(k), kq)
+
+        Dim masaUnutarnjih As Double = 0
+        For i As Integer = 0 To k - 1
+            masaUnutarnjih += kw(i)
+        Next
+        Dim silaIzvijanja As Double = faktorPrekotlakaHidraulike * gnHidraulike * (RopingRatio * (HuValue + GuideCount) / Ntp + udioMaseKlipaHidraulike * kw(k) + masaUnutarnjih + MasaGlaveKlipaHidraulike())
+
+        ' A telescopic jack without guiding buckles as one equivalent ram.
+        Dim ie As Double
+        Dim vitkostProvjere As Double = EkvivalentnaVitkostKlipa(ie)
+        If Double.IsNaN(vitkostProvjere) Then vitkostProvjere = vitkost
+        Dim granicnaSila As Double = GranicnaSilaIzvijanjaKlipa(povrsina, vitkostProvjere)
+
+        polja(0).Text = povrsina.ToString(formatBroja)
+        polja(1).Text = momentTromosti.ToString(formatBroja)
+        polja(2).Text = polumjerTromosti.ToString(formatBroja)
+        polja(3).Text = vitkost.ToString(formatBroja)
+        PrikaziProvjeruHidraulike(polja(4), ednMin, kt(k) >= ednMin)
+        PrikaziProvjeruHidraulike(polja(5), silaIzvijanja, silaIzvijanja <= granicnaSila)
+        polja(6).Text = granicnaSila.ToString(formatBroja)
+    End Sub
+
+    ''' <summary>
+    ''' Static pressure in the cylinder (N/mm²) with the car at rest carrying the load q (kg): the
+    ''' car and load through the roping (cm = RopingRatio), the ram stages in use and the ram head
+    ''' (Prh) shared by the n_cyl cylinders (Ntp), on the area of the innermost ram d1.
+    ''' </summary>
+    Private Function TlakHidraulike(ByVal q As Double) As Double
+        Dim masaKlipa As Double = 0
+        For i As Integer = 0 To BrojStupnjevaKlipa() - 1
+            masaKlipa += kw(i)
+        Next
+        Return gnHidraulike * (RopingRatio * (HuValue + q) / Ntp + masaKlipa + MasaGlaveKlipaHidraulike()) / (PI * ks(0) ^ 2 / 4)
+    End Function
+
+    ''' <summary>
+    ''' Least wall of a tube of diameter d (mm) under the full-load pressure, for proof stress rp02.
+    ''' </summary>
+    Private Function MinimalnaStijenkaHidraulike(ByVal d As Double, ByVal rp02 As Double) As Double
+        Return faktorTrenjaHidraulike * faktorTlacnihUdaraHidraulike * faktorSigurnostiHidraulike * TlakHidraulike(GuideCount) * d / (2 * rp02) + dodatakStijenkeHidraulike
+    End Function
+
+    ''' <summary>
+    ''' Largest buckling force a ram of cross-section a (mm²) takes at slenderness lambda, with Rm,
+    ''' Rp0.2 and E of the ram: π² · E · A / (2 · λ²) from the limit slenderness
+    ''' λn = π · √(E / (0.8 · Rp0.2)) on, below it A / 2 · (Rm - (Rm - 210) · (λ / λn)²).
+    ''' </summary>
+    Private Function GranicnaSilaIzvijanjaKlipa(ByVal a As Double, ByVal lambda As Double) As Double
+        Dim lambdaN As Double = PI * Sqrt(kr / (0.8 * kq))
+        If lambda >= lambdaN Then
+            Return PI ^ 2 * kr * a / (2 * lambda ^ 2)
+        End If
+        Return a / 2 * (kp - (kp - naprezanjeTetmajerHidraulike) * (lambda / lambdaN) ^ 2)
+    End Function
+
+    ''' <summary>
+    ''' Slenderness λe = l_rt / ie of the equivalent ram of a telescopic jack without guiding, and its
+    ''' radius of gyration ie = √(Je / A) on the outermost stage: Je = φ · J2, φ = 1.25 · ν - 0.2,
+    ''' ν = √(J1 / J2) for two stages; Je = φ · J3, φ = 1.5 · ν - 0.5, ν = √(J1 / J3) for three.
+    ''' NaN for a single ram and for a guided one, which are checked stage by stage.
+    ''' </summary>
+    Private Function EkvivalentnaVitkostKlipa(ByRef ie As Double) As Double
+        Dim brojStupnjeva As Integer = BrojStupnjevaKlipa()
+        If brojStupnjeva = 1 OrElse My.Forms.podaciDizalo_Form.OptionCheck01.Checked Then
+            Return Double.NaN
+        End If
+        Dim vanjski As Integer = brojStupnjeva - 1
+        Dim nu As Double = Sqrt(MomentTromostiStupnjaKlipa(0) / MomentTromostiStupnjaKlipa(vanjski))
+        Dim phi As Double
+        If brojStupnjeva = 2 Then
+            phi = 1.25 * nu - 0.2
+        Else
+            phi = 1.5 * nu - 0.5
+        End If
+        ie = Sqrt(phi * MomentTromostiStupnjaKlipa(vanjski) / PovrsinaStupnjaKlipa(vanjski))
+        Return lb / ie
+    End Function
+
+    Private Function PovrsinaStupnjaKlipa(ByVal k As Integer) As Double
+        Return PI / 4 * (ks(k) ^ 2 - UnutarnjiPromjerStupnjaKlipa(k) ^ 2)
+    End Function
+
+    Private Function MomentTromostiStupnjaKlipa(ByVal k As Integer) As Double
+        Return PI / 64 * (ks(k) ^ 4 - UnutarnjiPromjerStupnjaKlipa(k) ^ 4)
+    End Function
+
+    ''' <summary>
+    ''' Bore d - 2 · edn of ram stage k; a wall of half the diameter or more makes a solid ram.
+    ''' </summary>
+    Private Function UnutarnjiPromjerStupnjaKlipa(ByVal k As Integer) As Double
+        Return Max(0, ks(k) - 2 * kt(k))
+    End Function
+
+    ''' <summary>
+    ''' Number of ram stages chosen on the main window (stup1 to stup3).
+    ''' </summary>
+    Private Function BrojStupnjevaKlipa() As Integer
+        With My.Forms.podaciDizalo_Form
+            If .DataRadioButton1.Checked Then Return 3
+            If .DataRadioButton2.Checked Then Return 2
+        End With
+        Return 1
+    End Function
+
+    ''' <summary>
+    ''' Mass of the ram head equipment Prh, which the main window takes only for a guided ram.
+    ''' </summary>
+    Private Function MasaGlaveKlipaHidraulike() As Double
+        If My.Forms.podaciDizalo_Form.OptionCheck01.Checked Then Return jg
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' Shows a value that is checked against its limit, coloured as the report reads it.
+    ''' </summary>
+    Private Sub PrikaziProvjeruHidraulike(ByVal polje As TextBox, ByVal vrijednost As Double, ByVal zadovoljava As Boolean)
+        polje.Text = vrijednost.ToString(StringLookup.GetString(-457088206))
+        If zadovoljava Then
+            polje.BackColor = InputValidator.ValidBackColor
+        Else
+            polje.BackColor = InputValidator.InvalidBackColor
+        End If
     End Sub
 
 
