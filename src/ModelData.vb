@@ -1016,17 +1016,11 @@ Module ModelData
     ''' </summary>
     Private Const udioMaseKlipaHidraulike As Double = 0.64
     Private Const naprezanjeTetmajerHidraulike As Double = 210
-    ''' <summary>
-    ''' Suspension ropes of indirect-acting lifts: pulley to rope diameter at least 40, safety factor
-    ''' at least 12.
-    ''' </summary>
-    Private Const minimalniOmjerDdHidraulike As Double = 40
-    Private Const minimalniFaktorSigurnostiUzadiHidraulike As Double = 12
 
     ''' <summary>
     ''' The hydraulic window: pressures p0, p100 and pmax, the coefficients of the wall-thickness
-    ''' formula, the cylinder wall check, the ram stages and their buckling check, the equivalent
-    ''' ram of a telescopic jack without guiding, and for indirect drive the suspension ropes.
+    ''' formula, the cylinder wall check, the ram stages and their buckling check, and the
+    ''' equivalent ram of a telescopic jack without guiding.
     ''' </summary>
     Public Sub CalculateHydraulics()
         Dim formatBroja As String = StringLookup.GetString(-457088206)
@@ -1047,15 +1041,6 @@ Module ModelData
             Else
                 .IeTextBox.Text = ie.ToString(formatBroja)
                 .LambdaeTextBox.Text = lambdaE.ToString(formatBroja)
-            End If
-
-            If RopingRatio > 1 Then
-                Dim omjerDd As Double = ji / GlValue
-                Dim faktorSigurnosti As Double = GkValue * gm / ((HuValue + GuideCount) * gnHidraulike)
-                .DDminTextBox.Text = minimalniOmjerDdHidraulike.ToString(formatBroja)
-                .SfMinEn81TextBox.Text = minimalniFaktorSigurnostiUzadiHidraulike.ToString(formatBroja)
-                PrikaziProvjeruHidraulike(.DPhDrTextBox, omjerDd, omjerDd >= minimalniOmjerDdHidraulike)
-                PrikaziProvjeruHidraulike(.SfHTextBox, faktorSigurnosti, faktorSigurnosti >= minimalniFaktorSigurnostiUzadiHidraulike)
             End If
         End With
         CalculateCylinder()
