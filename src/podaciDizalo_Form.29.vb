@@ -180,6 +180,7 @@ Partial Public Class podaciDizalo_Form
         ModelData.Recalculate(AddressOf ModelData.CalculateEfficiency)
         ModelData.Recalculate(AddressOf ModelData.CalculateRopeSafety)
         ModelData.Recalculate(AddressOf ModelData.CalculatePressure)
+        ModelData.Recalculate(AddressOf ModelData.CalculateHydraulics)
     End Sub
 
     Public Sub dep_bazaCyl_radiobutton()
