@@ -948,43 +948,456 @@ Module ModelData
 
     ' ---- Traction, ropes and sheaves ----
 
+    ''' <summary>
+    ''' Standard acceleration of free fall gn of EN 81, m/s².
+    ''' </summary>
+    Private Const StandardGravity As Double = 9.81
+
+    ''' <summary>
+    ''' Smallest ratio of sheave or pulley diameter to rope diameter (EN 81-1 9.2.1, EN 81-20
+    ''' 5.5.2.3.1).
+    ''' </summary>
+    Private Const MinimumDiameterRatio As Double = 40
+
+    ''' <summary>
+    ''' Smallest safety factor of the ropes of a hydraulic lift (EN 81-2 9.2.2, EN 81-20 5.5.2.2).
+    ''' </summary>
+    Private Const HydraulicSafetyFactor As Double = 12
+
+    ''' <summary>
+    ''' Masses (kg) of the suspension ropes hanging from the traction sheave, set by
+    ''' CalculateSuspension: on the car and on the counterweight side, with the car at the lowest
+    ''' and at the highest landing.
+    ''' </summary>
+    Private _ropeCarSideCarLow As Double
+    Private _ropeCarSideCarHigh As Double
+    Private _ropeCwtSideCarLow As Double
+    Private _ropeCwtSideCarHigh As Double
+
+    ''' <summary>
+    ''' The pulley groups as CalculatePtd reduces them: the masses (kg) of the pulleys that travel
+    ''' with the car and the counterweight and of those in the compensation tension device, and the
+    ''' masses equivalent to their rotating inertia (J / R², kg), for the car, counterweight and
+    ''' tension-device pulleys referred to the car's motion, for the deflection pulleys to the
+    ''' motion of the ropes.
+    ''' </summary>
+    Private _carPulleyMass As Double
+    Private _carPulleyInertia As Double
+    Private _cwtPulleyMass As Double
+    Private _cwtPulleyInertia As Double
+    Private _carDeflectionInertia As Double
+    Private _cwtDeflectionInertia As Double
+    Private _tensionPulleyMass As Double
+    Private _tensionPulleyInertia As Double
+
+    ''' <summary>
+    ''' The groove of the traction sheave, as the five groove buttons of the main window choose it.
+    ''' </summary>
+    Private Enum GrooveKind
+        SemiCircular
+        SemiCircularUndercut
+        VHardened
+        VUndercutHardened
+        VUndercut
+    End Enum
+
+    ''' <summary>
+    ''' Traction of the ropes in the grooves (EN 81-1 Annex M, EN 81-50 5.11): T1/T2 against e^(fα)
+    ''' in five cases. 1 loading: 125 % of the rated load at the lowest landing, μ = 0.1. 2 and 3
+    ''' emergency braking with ae: the loaded car going down at the lowest landing, the empty car
+    ''' going up at the highest, μ = 0.1 / (1 + v/10), v the rope speed. 4 starting and stopping
+    ''' with a, the worse of the loaded car at the lowest and the empty car at the highest landing,
+    ''' μ as in braking. 5 car stalled: the counterweight on its buffers, the empty car at the
+    ''' highest landing, μ = 0.2, where T1/T2 must not stay below e^(fα). In 1 to 4 T1 is the
+    ''' larger rope force and T1/T2 must not exceed e^(fα); f follows the groove.
+    ''' </summary>
     Public Sub CalculateTraction()
+        Dim ratedLoad As Double = GuideCount
+        Dim brakingMu As Double = 0.1 / (1 + vb * RopingRatio / 10)
+        With My.Forms.izracunPogonUzadTrakcija_Form
+            ShowTractionCase(.t1Section1TextBox, .t2Section1TextBox, .t1T2Section1TextBox, .extraT1T2Section1TextBox, .vsFSection1TextBox, .vsMiSection1TextBox,
+                             CarSideForce(1.25 * ratedLoad, False, 0, 0), CwtSideForce(False, 0, 0, False), 0.1, False)
+            ShowTractionCase(.t1Section2TextBox, .t2Section2TextBox, .t1T2Section2TextBox, .extraT1T2Section2TextBox, .vsFSection2TextBox, .vsMiSection2TextBox,
+                             CarSideForce(ratedLoad, False, dq, -1), CwtSideForce(False, -dq, 1, False), brakingMu, False)
+            ShowTractionCase(.t1Section3TextBox, .t2Section3TextBox, .t1T2Section3TextBox, .extraT1T2Section3TextBox2, .vsFSection3TextBox, .vsMiSection3TextBox,
+                             CarSideForce(0, True, -dq, 1), CwtSideForce(True, dq, -1, False), brakingMu, False)
+            Dim loadedCar As Double = CarSideForce(ratedLoad, False, dp, 1)
+            Dim loadedCwt As Double = CwtSideForce(False, -dp, -1, False)
+            Dim emptyCar As Double = CarSideForce(0, True, -dp, -1)
+            Dim emptyCwt As Double = CwtSideForce(True, dp, 1, False)
+            If Max(loadedCar, loadedCwt) / Min(loadedCar, loadedCwt) >= Max(emptyCar, emptyCwt) / Min(emptyCar, emptyCwt) Then
+                ShowTractionCase(.t1Section4TextBox, .t2Section4TextBox, .t1T2Section4TextBox, .extraT1T2Section4TextBox, .vsFSection4TextBox, .vsMiSection4TextBox,
+                                 loadedCar, loadedCwt, brakingMu, False)
+            Else
+                ShowTractionCase(.t1Section4TextBox, .t2Section4TextBox, .t1T2Section4TextBox, .extraT1T2Section4TextBox, .vsFSection4TextBox, .vsMiSection4TextBox,
+                                 emptyCar, emptyCwt, brakingMu, False)
+            End If
+            ShowTractionCase(.t1Section5TextBox, .t2Section5TextBox, .t1T2Section5TextBox, .extraT1T2Section5TextBox, .vsFSection5TextBox2, .vsMiSection5TextBox,
+                             CarSideForce(0, True, 0, 0), CwtSideForce(True, 0, 0, True), 0.2, True)
+        End With
     End Sub
 
+    ''' <summary>
+    ''' Safety factor of the suspension ropes (EN 81-1 Annex N, EN 81-50 5.12): Sf = nr · Frbl / T,
+    ''' T the larger static rope force at the sheave with the rated load at the lowest landing,
+    ''' against the smallest factor from Neq and Dt/dr and against 12 or 16 (_baseFactor).
+    ''' Neq = Neq(t) + Neq(p), Neq(t) from the groove table, Neq(p) = Kp · (Nps + 4 · Npr),
+    ''' Kp = (Dt / Dp)⁴ with Dp the mean diameter of the pulleys the ropes pass (car side, counterweight
+    ''' side and all), Npr the reverse bends entered for both sides and Nps the other pulleys. D/d
+    ''' of the traction sheave goes against 40.
+    ''' </summary>
     Public Sub CalculateRopeLoad()
+        Dim diameterRatio As Double = ip / GlValue
+        Dim carPulleys As Double = es + fa
+        Dim cwtPulleys As Double = Count04 + fe
+        Dim reverseBends As Double = EgValue + EiValue
+        Dim simpleBends As Double = carPulleys + cwtPulleys - reverseBends
+        Dim kpAll As Double = PulleyFactor(es * et + fa * fb + Count04 * ex + fe * ff, carPulleys + cwtPulleys)
+        Dim neqGroove As Double = GrooveNeq()
+        Dim neqPulleys As Double = kpAll * (simpleBends + 4 * reverseBends)
+        Dim neq As Double = neqGroove + neqPulleys
+        Dim minimumFactor As Double = 10 ^ (2.6834 - Log10(695850000.0 * neq / diameterRatio ^ 8.567) / Log10(77.09 * diameterRatio ^ -2.894))
+        Dim safetyFactor As Double = GkValue * gm / StaticRopeForce()
+        With My.Forms.izracunPogonUzadTrakcija_Form
+            ShowChecked(.sfTextBox, safetyFactor, safetyFactor >= Max(minimumFactor, _baseFactor))
+            ShowResult(.sfMinTextBox, minimumFactor)
+            .sfMinEn81TextBox.Text = _baseFactor.ToString
+            ShowResult(.neqTextBox, neq)
+            ShowResult(.neqTTextBox, neqGroove)
+            ShowResult(.neqPTextBox, neqPulleys)
+            ShowResult(.kpCTextBox, PulleyFactor(es * et + fa * fb, carPulleys))
+            ShowResult(.kpCwTextBox2, PulleyFactor(Count04 * ex + fe * ff, cwtPulleys))
+            ShowResult(.kpFsTextBox2, kpAll)
+            .nprFsTextBox.Text = reverseBends.ToString
+            .npsFsTextBox.Text = simpleBends.ToString
+            ShowResult(.ddMinTextBox, MinimumDiameterRatio)
+            ShowChecked(.dtsDrTextBox, diameterRatio, diameterRatio >= MinimumDiameterRatio)
+        End With
     End Sub
 
+    ''' <summary>
+    ''' Specific pressure of the ropes in the grooves of the traction sheave (EN 81-1:1985 9.3):
+    ''' p = T / (nr · dr · Dt) · 8 cos(β/2) / (π − β − sin β) for semicircular grooves, β = 0 without
+    ''' undercut, and · 4.5 / sin(γ/2) for V-grooves, T the larger static rope force at the sheave
+    ''' with the rated load at the lowest landing, against (12.5 + 4 vc) / (1 + vc), vc the rope speed.
+    ''' </summary>
     Public Sub CalculateRopeSafety()
+        Dim grooveShape As Double
+        Select Case SelectedGroove()
+            Case GrooveKind.SemiCircular
+                grooveShape = 8 / PI
+            Case GrooveKind.SemiCircularUndercut
+                grooveShape = 8 * Cos(Beta / 2) / (PI - Beta - Sin(Beta))
+            Case Else
+                grooveShape = 4.5 / Sin(Gamma / 2)
+        End Select
+        Dim pressure As Double = StaticRopeForce() / (GkValue * GlValue * ip) * grooveShape
+        Dim ropeSpeed As Double = vb * RopingRatio
+        Dim permitted As Double = (12.5 + 4 * ropeSpeed) / (1 + ropeSpeed)
+        With My.Forms.izracunPogonUzadTrakcija_Form
+            ShowChecked(.pgTextBox2, pressure, pressure <= permitted)
+            ShowResult(.pgdTextBox, permitted)
+        End With
     End Sub
 
+    ''' <summary>
+    ''' Drive figures: the car speed v0 = π · Dt · n / (60 · iR · r) from the motor speed n and the
+    ''' gear ratio iR = vn / vo, the motor torque Mel = F · Dt/2 / (iR · η) and power
+    ''' Pel = F · π · Dt · n / (60 · iR · η), F the larger static out-of-balance force at the sheave
+    ''' (loaded car at the lowest or empty car at the highest landing), and the load SL on the
+    ''' sheave shaft, both rope forces with the loaded car at the lowest landing, twice that with
+    ''' double wrap.
+    ''' </summary>
     Public Sub CalculateEfficiency()
+        Dim ratedLoad As Double = GuideCount
+        Dim gearRatio As Double = vn / vo
+        Dim sheaveTurns As Double = ik / gearRatio / 60
+        Dim loadedCar As Double = CarSideForce(ratedLoad, False, 0, 0)
+        Dim loadedCwt As Double = CwtSideForce(False, 0, 0, False)
+        Dim outOfBalance As Double = Max(loadedCar - loadedCwt, CwtSideForce(True, 0, 0, False) - CarSideForce(0, True, 0, 0))
+        Dim shaftLoad As Double = loadedCar + loadedCwt
+        If My.Forms.podaciDizalo_Form.GetCheckBox02.Checked Then
+            shaftLoad = 2 * shaftLoad
+        End If
+        With My.Forms.izracunPogonUzadTrakcija_Form
+            ShowResult(.slTextBox2, shaftLoad)
+            ShowResult(.v0TextBox2, PI * ip / 1000 * sheaveTurns / RopingRatio)
+            ShowResult(.melTextBox, outOfBalance * ip / 2000 / (gearRatio * hz))
+            ShowResult(.pelTextBox, outOfBalance * PI * ip / 1000 * sheaveTurns / hz / 1000)
+        End With
     End Sub
 
+    ''' <summary>
+    ''' Ropes of an indirect hydraulic lift, on the hydraulic window while its safety-factor group is
+    ''' in use: D/d of the pulley on the ram head (dPh / dr) against 40, and the safety factor
+    ''' Sf = nr · Frbl / ((P + Q + GL + nr · qs · z6) · gn) against 12.
+    ''' </summary>
     Public Sub CalculatePressure()
+        With My.Forms.izracunHidraulicniPogon_Form
+            If .FaktorSigurnostiGroupBox.Enabled Then
+                Dim ratedLoad As Double = GuideCount
+                Dim diameterRatio As Double = ji / GlValue
+                Dim safetyFactor As Double = GkValue * gm / ((HuValue + ratedLoad + hy + GkValue * GnValue * Z6) * StandardGravity)
+                ShowResult(.DDminTextBox, MinimumDiameterRatio)
+                ShowChecked(.DPhDrTextBox, diameterRatio, diameterRatio >= MinimumDiameterRatio)
+                ShowChecked(.SfHTextBox, safetyFactor, safetyFactor >= HydraulicSafetyFactor)
+                ShowResult(.SfMinEn81TextBox, HydraulicSafetyFactor)
+            End If
+        End With
     End Sub
 
+    ''' <summary>
+    ''' Masses of the suspension ropes (nr · qs · length) hanging from the traction sheave: on the car
+    ''' side z1 with the car at the lowest landing and z3 with it at the highest, on the
+    ''' counterweight side z4 with the car at the lowest landing and z2 with it at the highest
+    ''' (z3 and z4 are in use with the machine below or beside the well).
+    ''' </summary>
     Public Sub CalculateSuspension()
+        Dim ropesPerMetre As Double = GkValue * GnValue
+        _ropeCarSideCarLow = ropesPerMetre * Z1
+        _ropeCarSideCarHigh = ropesPerMetre * Z3
+        _ropeCwtSideCarLow = ropesPerMetre * Z4
+        _ropeCwtSideCarHigh = ropesPerMetre * Z2
     End Sub
 
+    ''' <summary>
+    ''' Reduces the pulley groups, each a count with the diameter (mm), mass (kg) and moment of
+    ''' inertia J (kg·m²) of one pulley: the car pulleys (Pc), counterweight pulleys (Pcw), the
+    ''' deflection pulleys of both sides (DPc, DPcw) and the pulleys of the compensation tension
+    ''' device (PTD).
+    ''' </summary>
     Public Sub CalculatePtd()
+        _carPulleyMass = fa * fc
+        _carPulleyInertia = PulleyInertia(fa, fb, fd)
+        _cwtPulleyMass = fe * fg
+        _cwtPulleyInertia = PulleyInertia(fe, ff, fh)
+        _carDeflectionInertia = PulleyInertia(es, et, ev)
+        _cwtDeflectionInertia = PulleyInertia(Count04, ex, ez)
+        _tensionPulleyMass = fi * fk
+        _tensionPulleyInertia = PulleyInertia(fi, fj, fl)
     End Sub
 
     Public Sub CalculateSheaveDiameter()
+        ' Queued with P and BF alone; neither the code nor a window shows what it computes.
     End Sub
 
     Public Sub CalculatePc()
+        ' Queued with the rope diameter alone; neither the code nor a window shows what it computes.
     End Sub
 
     Public Sub CalculatePcw()
+        ' Queued with the rope diameter alone; neither the code nor a window shows what it computes.
     End Sub
 
+    ''' <summary>
+    ''' How far the car sinks at the lowest landing when the rated load comes in (STR, mm): the
+    ''' stretch Q · gn · z1 / (r · nr · Eyg · A) of the ropes, A = π · dr² / 4.
+    ''' </summary>
     Public Sub CalculateDeflection()
+        Dim ratedLoad As Double = GuideCount
+        Dim ropeSection As Double = PI * GlValue ^ 2 / 4
+        ShowResult(My.Forms.izracunPogonUzadTrakcija_Form.strTextBox2, ratedLoad * StandardGravity * Z1 * 1000 / (RopingRatio * GkValue * vi * ropeSection))
     End Sub
 
     Public Sub CalculateRopeForceCwt()
+        ' Queued with BF alone; neither the code nor a window shows what it computes.
     End Sub
 
     Public Sub CalculateRopeSpacing()
+        ' Queued only by dep_razmak_uznice_RadioButton, which nothing calls; no box shows a result.
+    End Sub
+
+    ''' <summary>
+    ''' Shows one load case of the traction check. Outside the stalled case T1 is the larger of the
+    ''' two rope forces; in the stalled case it is the car side's.
+    ''' </summary>
+    Private Sub ShowTractionCase(ByVal t1Box As TextBox, ByVal t2Box As TextBox, ByVal ratioBox As TextBox, ByVal limitBox As TextBox, ByVal frictionBox As TextBox, ByVal muBox As TextBox,
+                                 ByVal carForce As Double, ByVal cwtForce As Double, ByVal mu As Double, ByVal stalled As Boolean)
+        Dim t1 As Double = Max(carForce, cwtForce)
+        Dim t2 As Double = Min(carForce, cwtForce)
+        If stalled Then
+            t1 = carForce
+            t2 = cwtForce
+        End If
+        Dim f As Double = GrooveFrictionFactor(mu, stalled)
+        Dim limit As Double = Exp(f * iq)
+        ShowResult(t1Box, t1)
+        ShowResult(t2Box, t2)
+        If stalled Then
+            ShowChecked(ratioBox, t1 / t2, t1 / t2 >= limit)
+        Else
+            ShowChecked(ratioBox, t1 / t2, t1 / t2 <= limit)
+        End If
+        ShowResult(limitBox, limit)
+        ShowResult(frictionBox, f)
+        ShowResult(muBox, mu)
+    End Sub
+
+    ''' <summary>
+    ''' Force (N) in all the ropes at the traction sheave on the car side: the car with the given
+    ''' load and its pulleys, at the highest landing also the compensation (GK) and the travelling
+    ''' cable (GL) hanging from it, half the compensation tension device (GKR and its pulleys), and
+    ''' the ropes. acceleration (m/s²) is the car's, positive upwards; direction is 1 while the car
+    ''' goes up, -1 down and 0 at rest, so that the guide friction FRc (uk % of the weight of the
+    ''' car and load) opposes the motion.
+    ''' </summary>
+    Private Function CarSideForce(ByVal load As Double, ByVal carAtTop As Boolean, ByVal acceleration As Double, ByVal direction As Integer) As Double
+        Dim moving As Double = HuValue + load + _carPulleyMass
+        Dim ropes As Double = _ropeCarSideCarLow
+        If carAtTop Then
+            moving = moving + MaValue + hy
+            ropes = _ropeCarSideCarHigh
+        End If
+        Dim friction As Double = direction * uk / 100 * (HuValue + load) * StandardGravity
+        Return SideForce(moving, _carPulleyInertia + _tensionPulleyInertia / 2, (LzValue + _tensionPulleyMass) / 2, ropes, _carDeflectionInertia, acceleration, friction)
+    End Function
+
+    ''' <summary>
+    ''' Force (N) in all the ropes at the traction sheave on the counterweight side, as for the car:
+    ''' the counterweight G with its pulleys, with the car at the lowest landing also the
+    ''' compensation, and half the tension device; FRcw is ul % of G. acceleration and direction are
+    ''' the counterweight's. With the counterweight on its buffers only the ropes hang there.
+    ''' </summary>
+    Private Function CwtSideForce(ByVal carAtTop As Boolean, ByVal acceleration As Double, ByVal direction As Integer, ByVal onBuffers As Boolean) As Double
+        Dim ropes As Double = _ropeCwtSideCarLow
+        If carAtTop Then
+            ropes = _ropeCwtSideCarHigh
+        End If
+        If onBuffers Then
+            Return SideForce(0, 0, 0, ropes, _cwtDeflectionInertia, acceleration, 0)
+        End If
+        Dim moving As Double = LvValue + _cwtPulleyMass
+        If Not carAtTop Then
+            moving = moving + MaValue
+        End If
+        Dim friction As Double = direction * ul / 100 * LvValue * StandardGravity
+        Return SideForce(moving, _cwtPulleyInertia + _tensionPulleyInertia / 2, (LzValue + _tensionPulleyMass) / 2, ropes, _cwtDeflectionInertia, acceleration, friction)
+    End Function
+
+    ''' <summary>
+    ''' Rope force at the sheave from one side (N): the masses hanging on the roping factor r with
+    ''' their weight and inertia, rotating pulleys that move with them, the resting tension device,
+    ''' the friction, and the ropes and deflection pulleys, which move r times as fast.
+    ''' </summary>
+    Private Function SideForce(ByVal moving As Double, ByVal rotating As Double, ByVal resting As Double, ByVal ropes As Double, ByVal deflection As Double, ByVal acceleration As Double, ByVal friction As Double) As Double
+        Return (moving * (StandardGravity + acceleration) + rotating * acceleration + resting * StandardGravity + friction) / RopingRatio _
+            + ropes * StandardGravity + (ropes + deflection) * RopingRatio * acceleration
+    End Function
+
+    ''' <summary>
+    ''' The larger of the static rope forces at the sheave with the rated load at the lowest landing.
+    ''' </summary>
+    Private Function StaticRopeForce() As Double
+        Dim ratedLoad As Double = GuideCount
+        Return Max(CarSideForce(ratedLoad, False, 0, 0), CwtSideForce(False, 0, 0, False))
+    End Function
+
+    ''' <summary>
+    ''' Friction factor f of the groove for the friction coefficient μ (EN 81-1 M.2.2.1): 4μ/π for
+    ''' semicircular grooves, μ · 4 (1 − sin(β/2)) / (π − β − sin β) with an undercut, μ / sin(γ/2)
+    ''' for hardened V-grooves and, in the stalled case, for V-grooves that are not hardened.
+    ''' </summary>
+    Private Function GrooveFrictionFactor(ByVal mu As Double, ByVal stalled As Boolean) As Double
+        Select Case SelectedGroove()
+            Case GrooveKind.SemiCircular
+                Return mu * 4 / PI
+            Case GrooveKind.SemiCircularUndercut
+                Return mu * 4 * (1 - Sin(Beta / 2)) / (PI - Beta - Sin(Beta))
+            Case GrooveKind.VUndercut
+                If Not stalled Then
+                    Return mu * 4 * (1 - Sin(Beta / 2)) / (PI - Beta - Sin(Beta))
+                End If
+        End Select
+        Return mu / Sin(Gamma / 2)
+    End Function
+
+    ''' <summary>
+    ''' Neq(t) of the groove (EN 81-1 Table N.1, EN 81-50): 1 for semicircular grooves, from the
+    ''' V-groove column by γ for V-grooves without undercut and from the undercut column by β for
+    ''' every groove with an undercut, interpolated linearly in the working tables.
+    ''' </summary>
+    Private Function GrooveNeq() As Double
+        Select Case SelectedGroove()
+            Case GrooveKind.SemiCircular
+                Return 1
+            Case GrooveKind.VHardened
+                Return Interpolate(_lowerBoundTableNeq, _upperBoundTableNeq, Gamma * 180 / PI)
+        End Select
+        Return Interpolate(_limitTableNeq, _ratioTableNeq, Beta * 180 / PI)
+    End Function
+
+    ''' <summary>
+    ''' Linear interpolation in a table of rising angles; outside it the end value holds.
+    ''' </summary>
+    Private Function Interpolate(ByVal angles() As Double, ByVal values() As Double, ByVal angle As Double) As Double
+        If angle <= angles(0) Then
+            Return values(0)
+        End If
+        For i As Integer = 1 To angles.Length - 1
+            If angle <= angles(i) Then
+                Return values(i - 1) + (values(i) - values(i - 1)) * (angle - angles(i - 1)) / (angles(i) - angles(i - 1))
+            End If
+        Next
+        Return values(angles.Length - 1)
+    End Function
+
+    ''' <summary>
+    ''' The groove chosen on the main window; with no button checked, semicircular.
+    ''' </summary>
+    Private Function SelectedGroove() As GrooveKind
+        With My.Forms.podaciDizalo_Form
+            If .GetRadioButton19.Checked Then
+                Return GrooveKind.SemiCircularUndercut
+            ElseIf .GetRadioButton18.Checked Then
+                Return GrooveKind.VHardened
+            ElseIf .GetOptionButton02.Checked Then
+                Return GrooveKind.VUndercutHardened
+            ElseIf .GetOptionButton03.Checked Then
+                Return GrooveKind.VUndercut
+            End If
+        End With
+        Return GrooveKind.SemiCircular
+    End Function
+
+    ''' <summary>
+    ''' Kp = (Dt / Dp)⁴, Dp the mean of the pulley diameters (their sum over count); 0 with no pulley.
+    ''' </summary>
+    Private Function PulleyFactor(ByVal diameterSum As Double, ByVal count As Double) As Double
+        If count = 0 Then
+            Return 0
+        End If
+        Return (ip / (diameterSum / count)) ^ 4
+    End Function
+
+    ''' <summary>
+    ''' Mass equivalent to the inertia of count pulleys, count · J / R² (kg), R half the diameter
+    ''' in mm; 0 with no pulley.
+    ''' </summary>
+    Private Function PulleyInertia(ByVal count As Double, ByVal diameter As Double, ByVal inertia As Double) As Double
+        If count = 0 Then
+            Return 0
+        End If
+        Return count * inertia / (diameter / 2000) ^ 2
+    End Function
+
+    ''' <summary>
+    ''' Shows a result in a window's box in the display format of the main window.
+    ''' </summary>
+    Private Sub ShowResult(ByVal box As TextBox, ByVal value As Double)
+        box.Text = value.ToString(StringLookup.GetString(-457088206))
+    End Sub
+
+    ''' <summary>
+    ''' Shows a result that is checked against its limit, in the colour the report reads: valid
+    ''' when the check is met, invalid when it is not.
+    ''' </summary>
+    Private Sub ShowChecked(ByVal box As TextBox, ByVal value As Double, ByVal passes As Boolean)
+        ShowResult(box, value)
+        If passes Then
+            box.BackColor = InputValidator.ValidBackColor
+        Else
+            box.BackColor = InputValidator.InvalidBackColor
+        End If
     End Sub
 
 
