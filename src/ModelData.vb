@@ -1158,6 +1158,7 @@ Module ModelData
         _ropeCarSideCarHigh = ropesPerMetre * Z3
         _ropeCwtSideCarLow = ropesPerMetre * Z4
         _ropeCwtSideCarHigh = ropesPerMetre * Z2
+        RecalculateRopeForces()
     End Sub
 
     ''' <summary>
@@ -1175,6 +1176,7 @@ Module ModelData
         _cwtDeflectionInertia = PulleyInertia(Count04, ex, ez)
         _tensionPulleyMass = fi * fk
         _tensionPulleyInertia = PulleyInertia(fi, fj, fl)
+        RecalculateRopeForces()
     End Sub
 
     Public Sub CalculateSheaveDiameter()
@@ -1205,6 +1207,17 @@ Module ModelData
 
     Public Sub CalculateRopeSpacing()
         ' Queued only by dep_razmak_uznice_RadioButton, which nothing calls; no box shows a result.
+    End Sub
+
+    ''' <summary>
+    ''' Queues the routines that read the rope masses and pulley groups, so that they run after
+    ''' CalculateSuspension and CalculatePtd in the same pass even where they had run before them.
+    ''' </summary>
+    Private Sub RecalculateRopeForces()
+        Recalculate(AddressOf CalculateTraction)
+        Recalculate(AddressOf CalculateRopeLoad)
+        Recalculate(AddressOf CalculateRopeSafety)
+        Recalculate(AddressOf CalculateEfficiency)
     End Sub
 
     ''' <summary>
