@@ -173,6 +173,7 @@ Partial Public Class podaciDizalo_Form
     Sub NotifyG()
         ModelData.Recalculate(AddressOf ModelData.CalculateCar)
         ModelData.Recalculate(AddressOf ModelData.CalculateCounterweight)
+        ModelData.Recalculate(AddressOf ModelData.CalculateTraction)
         ModelData.Recalculate(AddressOf ModelData.CalculateRopeLoad)
         ModelData.Recalculate(AddressOf ModelData.CalculateEfficiency)
         ModelData.Recalculate(AddressOf ModelData.CalculateRopeSafety)
@@ -369,6 +370,7 @@ Partial Public Class podaciDizalo_Form
     Sub NotifyDTs()
         ModelData.Recalculate(AddressOf ModelData.CalculateRopeLoad)
         ModelData.Recalculate(AddressOf ModelData.CalculateRopeSafety)
+        ModelData.Recalculate(AddressOf ModelData.CalculateEfficiency)
     End Sub
     '----------------------------------------------
     Sub NotifyFrbl()

@@ -159,6 +159,7 @@ Partial Public Class podaciDizalo_Form
     ''' </summary>
     Public Sub dep_EN81_radiobutton()
         postaviTabliceNeq_t()
+        ModelData.Recalculate(AddressOf ModelData.CalculateRopeLoad)
         ModelData.Recalculate(AddressOf ModelData.CalculateRopeSafety)
     End Sub
 
@@ -180,6 +181,7 @@ Partial Public Class podaciDizalo_Form
         ModelData.Recalculate(AddressOf ModelData.CalculateEfficiency)
         ModelData.Recalculate(AddressOf ModelData.CalculateRopeSafety)
         ModelData.Recalculate(AddressOf ModelData.CalculatePressure)
+        ModelData.Recalculate(AddressOf ModelData.CalculateDeflection)
     End Sub
 
     Public Sub dep_bazaCyl_radiobutton()
@@ -216,6 +218,7 @@ Partial Public Class podaciDizalo_Form
         ModelData.Recalculate(AddressOf ModelData.CalculateEfficiency)
         ModelData.Recalculate(AddressOf ModelData.CalculateRopeSafety)
         ModelData.Recalculate(AddressOf ModelData.CalculatePressure)
+        ModelData.Recalculate(AddressOf ModelData.CalculateDeflection)
     End Sub
 
     ''' <summary>
@@ -294,6 +297,9 @@ Partial Public Class podaciDizalo_Form
     ''' </summary>
     Public Sub dep_nr()
         UpdateDjValue()
+        ModelData.Recalculate(AddressOf ModelData.CalculateSuspension)
+        ModelData.Recalculate(AddressOf ModelData.CalculateTraction)
+        ModelData.Recalculate(AddressOf ModelData.CalculateEfficiency)
         ModelData.Recalculate(AddressOf ModelData.CalculatePc)
         ModelData.Recalculate(AddressOf ModelData.CalculatePcw)
         ModelData.Recalculate(AddressOf ModelData.CalculateRopeLoad)
@@ -394,6 +400,8 @@ Partial Public Class podaciDizalo_Form
         postaviZahvatniUredajKabineItems()
         postaviZahvatniUredajProtuutegaItems()
         postaviZahvatniUredajProtuutega()
+        ModelData.Recalculate(AddressOf ModelData.CalculateTraction)
+        ModelData.Recalculate(AddressOf ModelData.CalculateRopeSafety)
         ModelData.Recalculate(AddressOf ModelData.CalculateBuffers)
         ModelData.Recalculate(AddressOf ModelData.CalculateEfficiency)
     End Sub
