@@ -1688,11 +1688,6 @@ Module ModelData
     ' ---- Building loads, masses, travelling cable ----
 
     ''' <summary>
-    ''' Standard acceleration of free fall g_n of EN 81, m/s².
-    ''' </summary>
-    Private Const StandardGravity As Double = 9.81
-
-    ''' <summary>
     ''' Density of mineral hydraulic oil, kg per litre, for the weight of the oil volume Voil.
     ''' </summary>
     Private Const OilDensity As Double = 0.9
@@ -1703,13 +1698,14 @@ Module ModelData
     ''' four times the static load. Fcyr is the static load of the jack of a hydraulic lift on the pit
     ''' floor: c_m·g_n·(P + Q) through the ram (c_m the roping ratio, 1 direct, 2 indirect) and the
     ''' weight of the ram head Prh, of the cylinder with its ram m_cyrt and of the oil Voil (litres).
+    ''' The rail loads of the window come with the guide-rail calculations.
     ''' </summary>
     Public Sub CalculateBuffers()
         Dim carAndLoad As Double = CarMassWithCable() + GuideCount
         With My.Forms.opterecenjaGradevina_Form
-            ShowForce(.FbCTextBox, 4 * StandardGravity * carAndLoad / ga)
-            ShowForce(.FbCwTextBox, 4 * StandardGravity * LvValue / gj)
-            ShowForce(.FcyrTextBox, StandardGravity * (RopingRatio * carAndLoad + jg + iy + OilDensity * jf))
+            ShowResult(.FbCTextBox, 4 * StandardGravity * carAndLoad / ga)
+            ShowResult(.FbCwTextBox, 4 * StandardGravity * LvValue / gj)
+            ShowResult(.FcyrTextBox, StandardGravity * (RopingRatio * carAndLoad + jg + iy + OilDensity * jf))
         End With
     End Sub
 
@@ -1733,93 +1729,27 @@ Module ModelData
             suspensionForce = StandardGravity * (suspended - sheaveMass)
         End If
         With My.Forms.opterecenjaGradevina_Form
-            ShowForce(.FmchTextBox, StandardGravity * (IaValue + IbValue + IcValue + sheaveMass))
-            ShowForce(.FsTextBox, suspensionForce)
+            ShowResult(.FmchTextBox, StandardGravity * (IaValue + IbValue + IcValue + sheaveMass))
+            ShowResult(.FsTextBox, suspensionForce)
         End With
     End Sub
 
     ''' <summary>
-    ''' The car carries half of its travelling cables, and that is part of P in every load on the
-    ''' building, so all of them are worked out again.
+    ''' The car carries half of its travelling cables, which is part of P in the buffer, jack,
+    ''' machine and suspension loads.
     ''' </summary>
     Public Sub CalculateTravellingCable()
-        CalculateBuildingLoads()
-    End Sub
-
-    ''' <summary>
-    ''' Every load on the building from the lift data as it stands: buffers and jack, machine and
-    ''' suspension, rails. opterecenjaGradevina_Form runs it when it is shown, since P, Q, G, the
-    ''' rails and the safety gear queue only the guide-rail and drive calculations.
-    ''' </summary>
-    Public Sub CalculateBuildingLoads()
         CalculateBuffers()
         CalculateMasses()
-        CalculateRailLoads()
     End Sub
 
     ''' <summary>
-    ''' Rail loads at the operation of the safety gear, the largest ones (k1 of at least 2 against
-    ''' 1.2 in normal use). Under each car rail the pit floor takes the rail's weight, q1 · l_crt, and
-    ''' the reaction Fk = k1·g_n·(P + Q) / n_cr (EN 81-1/-2 5.7.3.3 and Annex G). The brackets take
-    ''' Fx = k1·g_n·(Q·xQ + P·xP) / (n·h) and Fy = k1·g_n·(Q·yQ + P·yP) / ((n/2)·h) (Annex G), the
-    ''' arms measured from the suspension point (xS, yS) to the car centre (xC, yC), the load's
-    ''' lying Dx/8 and Dy/8 further out (Q on three quarters of the floor), h = h_c the distance
-    ''' between the guide shoes. The counterweight G is taken with its centre 5 % of its width w_cw
-    ''' and 10 % of its depth d_cw off the suspension, h = h_cw; with safety gear k1 as for the car
-    ''' and Fk = k1·g_n·G / n_cwr, without it 1.2 and no Fk.
-    ''' </summary>
-    Private Sub CalculateRailLoads()
-        Dim carMass As Double = CarMassWithCable()
-        Dim armX As Double = Abs(hm - ho)
-        Dim armY As Double = Abs(hn - hp)
-        Dim k1Car As Double
-        Dim kCwt As Double = 1.2
-        Dim fkCwt As Double
-        With My.Forms.podaciDizalo_Form
-            k1Car = ImpactFactorK1(.SecondComboBox.Text)
-            If .GetCheckBox39.Checked Then
-                kCwt = ImpactFactorK1(.GetComboBox41.Text)
-                fkCwt = kCwt * StandardGravity * LvValue / _nCwr
-            End If
-        End With
-        With My.Forms.opterecenjaGradevina_Form
-            ShowForce(.FcrTextBox, StandardGravity * SecondaryLoad.Value22 * _lCrt / 1000 + k1Car * StandardGravity * (carMass + GuideCount) / _nCr)
-            ShowForce(.FxCrTextBox, k1Car * StandardGravity * (GuideCount * (armX + HaValue / 8) + carMass * armX) / (_nCr * HeValue))
-            ShowForce(.FyCrTextBox, k1Car * StandardGravity * (GuideCount * (armY + HbValue / 8) + carMass * armY) / (_nCr / 2 * HeValue))
-            ShowForce(.FcwrTextBox, StandardGravity * PrimaryLoad.Value22 * _lCwrt / 1000 + fkCwt)
-            ShowForce(.FxCwrTextBox, kCwt * StandardGravity * LvValue * 0.05 * lt / (_nCwr * LuValue))
-            ShowForce(.FyCwrTextBox, kCwt * StandardGravity * LvValue * 0.1 * ls / (_nCwr / 2 * LuValue))
-        End With
-    End Sub
-
-    ''' <summary>
-    ''' P as EN 81 counts it for the loads: the car with half of its ntc travelling cables of ltc
+    ''' P as EN 81 counts it for these loads: the car with half of its ntc travelling cables of ltc
     ''' metres at mtc kg/m, which hang from the car and from the shaft wall at mid-travel.
     ''' </summary>
     Private Function CarMassWithCable() As Double
         Return HuValue + hv * hw * hx / 2
     End Function
-
-    ''' <summary>
-    ''' Impact factor k1 of EN 81-1/-2 Table G.2 for the safety gear chosen in a list of the main
-    ''' window: 5 for instantaneous safety gear, 3 for the captive-roller type and for instantaneous
-    ''' safety gear with buffered effect, 2 for progressive safety gear and the rupture valve.
-    ''' </summary>
-    Private Function ImpactFactorK1(ByVal safetyGear As String) As Double
-        With My.Forms.podaciDizalo_Form
-            If safetyGear = .sTrenutnimDjelovanjem_msg.item_en Or safetyGear = .sTrenutnimDjelovanjem_msg.item_hr Then Return 5
-            If safetyGear = .sTrenutnimDjelovanjemIValjkom_msg.item_en Or safetyGear = .sTrenutnimDjelovanjemIValjkom_msg.item_hr Or
-                    safetyGear = .sTrenutnimDjelovanjemIPrigusenjem_msg.item_en Or safetyGear = .sTrenutnimDjelovanjemIPrigusenjem_msg.item_hr Then Return 3
-        End With
-        Return 2
-    End Function
-
-    ''' <summary>
-    ''' Writes a force (N) into its box in the number format of the main window.
-    ''' </summary>
-    Private Sub ShowForce(ByVal box As TextBox, ByVal force As Double)
-        box.Text = force.ToString(StringLookup.GetString(-457088206))
-    End Sub
 
 
 
@@ -1835,14 +1765,14 @@ Module ModelData
     Public Sub osvjeziVarijable()
         Dim vrijemeMirovanja As Double = 24 - tw
         Dim energijaMirovanja As Double = Pstb * vrijemeMirovanja
-        Dim energijaVoznje As Double = Eref * GuideCount * vb * tw * 3.6
+        Dim energijaVoznje As Double = Eref * voznjaNaDan()
         Dim dnevnaEnergija As Double = energijaMirovanja + energijaVoznje
         With My.Forms.energetskaUcinkovitost_Form
-            .tstb_TextBox.Text = vrijemeMirovanja.ToString()
-            .Es_TextBox.Text = energijaMirovanja.ToString()
-            .Esw_TextBox.Text = energijaVoznje.ToString()
-            .Ed_TextBox.Text = dnevnaEnergija.ToString()
-            .Ey_TextBox.Text = (dnevnaEnergija * nwd / 1000).ToString()
+            ShowResult(.tstb_TextBox, vrijemeMirovanja)
+            ShowResult(.Es_TextBox, energijaMirovanja)
+            ShowResult(.Esw_TextBox, energijaVoznje)
+            ShowResult(.Ed_TextBox, dnevnaEnergija)
+            ShowResult(.Ey_TextBox, dnevnaEnergija * nwd / 1000)
             .postaviSlikuEnergetskeUcinkovitosti(razredUcinkovitosti())
         End With
     End Sub
@@ -1855,13 +1785,21 @@ Module ModelData
     ''' </summary>
     Public Function razredUcinkovitosti() As Integer
         Dim vrijemeMirovanja As Double = 24 - tw
-        Dim voznja As Double = GuideCount * vb * tw * 3.6
+        Dim voznja As Double = voznjaNaDan()
         Dim dnevnaEnergija As Double = Pstb * vrijemeMirovanja + Eref * voznja
         Dim razred As Integer = 0
         Do While razred < _loadSteps.Length AndAlso dnevnaEnergija > _loadSteps(razred) * vrijemeMirovanja + _dataPoints(razred) * voznja
             razred += 1
         Loop
         Return razred
+    End Function
+
+    ''' <summary>
+    ''' The rated load times the distance it travels a day at the rated speed in tw hours, kg·m, over
+    ''' 1000 (3.6 = 3600 s/h / 1000): times a specific travel demand in mWh/(kg·m) it gives Wh.
+    ''' </summary>
+    Private Function voznjaNaDan() As Double
+        Return GuideCount * vb * tw * 3.6
     End Function
 
     ''' <summary>

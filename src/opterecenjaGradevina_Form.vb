@@ -13,11 +13,4 @@ Public Class opterecenjaGradevina_Form
         Me.Hide()
     End Sub
 
-    ''' <summary>
-    ''' The forces follow the lift data as it stands each time the window is shown.
-    ''' </summary>
-    Private Sub OnVisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
-        If Me.Visible Then ModelData.CalculateBuildingLoads()
-    End Sub
-
 End Class

@@ -142,6 +142,8 @@ Partial Public Class podaciDizalo_Form
         ModelData.Recalculate(AddressOf ModelData.CalculateRopeSafety)
         ModelData.Recalculate(AddressOf ModelData.CalculatePressure)
         ModelData.Recalculate(AddressOf ModelData.CalculateHydraulics)
+        ModelData.Recalculate(AddressOf ModelData.CalculateBuffers)
+        ModelData.Recalculate(AddressOf ModelData.CalculateMasses)
     End Sub
 
     Sub NotifyFp()
@@ -178,6 +180,8 @@ Partial Public Class podaciDizalo_Form
         ModelData.Recalculate(AddressOf ModelData.CalculateRopeLoad)
         ModelData.Recalculate(AddressOf ModelData.CalculateEfficiency)
         ModelData.Recalculate(AddressOf ModelData.CalculateRopeSafety)
+        ModelData.Recalculate(AddressOf ModelData.CalculateBuffers)
+        ModelData.Recalculate(AddressOf ModelData.CalculateMasses)
     End Sub
     Sub NotifyGkr()
         ModelData.Recalculate(AddressOf ModelData.CalculateCar)

@@ -183,6 +183,8 @@ Partial Public Class podaciDizalo_Form
         ModelData.Recalculate(AddressOf ModelData.CalculatePressure)
         ModelData.Recalculate(AddressOf ModelData.CalculateDeflection)
         ModelData.Recalculate(AddressOf ModelData.CalculateHydraulics)
+        ModelData.Recalculate(AddressOf ModelData.CalculateBuffers)
+        ModelData.Recalculate(AddressOf ModelData.CalculateMasses)
     End Sub
 
     Public Sub dep_bazaCyl_radiobutton()
@@ -220,6 +222,7 @@ Partial Public Class podaciDizalo_Form
         ModelData.Recalculate(AddressOf ModelData.CalculateRopeSafety)
         ModelData.Recalculate(AddressOf ModelData.CalculatePressure)
         ModelData.Recalculate(AddressOf ModelData.CalculateDeflection)
+        ModelData.Recalculate(AddressOf ModelData.CalculateMasses)
     End Sub
 
     ''' <summary>
@@ -432,6 +435,8 @@ Partial Public Class podaciDizalo_Form
         ModelData.Recalculate(AddressOf ModelData.CalculateTraction)
         ModelData.Recalculate(AddressOf ModelData.CalculateEfficiency)
         ModelData.Recalculate(AddressOf ModelData.CalculateHydraulics)
+        ModelData.Recalculate(AddressOf ModelData.CalculateBuffers)
+        ModelData.Recalculate(AddressOf ModelData.CalculateMasses)
     End Sub
 
     Public Sub dep_zahvatni_cwt_CheckBox()
