@@ -141,6 +141,9 @@ Partial Public Class podaciDizalo_Form
         ModelData.Recalculate(AddressOf ModelData.CalculateEfficiency)
         ModelData.Recalculate(AddressOf ModelData.CalculateRopeSafety)
         ModelData.Recalculate(AddressOf ModelData.CalculatePressure)
+        ModelData.Recalculate(AddressOf ModelData.CalculateHydraulics)
+        ModelData.Recalculate(AddressOf ModelData.CalculateBuffers)
+        ModelData.Recalculate(AddressOf ModelData.CalculateMasses)
     End Sub
 
     Sub NotifyFp()
@@ -173,9 +176,12 @@ Partial Public Class podaciDizalo_Form
     Sub NotifyG()
         ModelData.Recalculate(AddressOf ModelData.CalculateCar)
         ModelData.Recalculate(AddressOf ModelData.CalculateCounterweight)
+        ModelData.Recalculate(AddressOf ModelData.CalculateTraction)
         ModelData.Recalculate(AddressOf ModelData.CalculateRopeLoad)
         ModelData.Recalculate(AddressOf ModelData.CalculateEfficiency)
         ModelData.Recalculate(AddressOf ModelData.CalculateRopeSafety)
+        ModelData.Recalculate(AddressOf ModelData.CalculateBuffers)
+        ModelData.Recalculate(AddressOf ModelData.CalculateMasses)
     End Sub
     Sub NotifyGkr()
         ModelData.Recalculate(AddressOf ModelData.CalculateCar)
@@ -369,6 +375,7 @@ Partial Public Class podaciDizalo_Form
     Sub NotifyDTs()
         ModelData.Recalculate(AddressOf ModelData.CalculateRopeLoad)
         ModelData.Recalculate(AddressOf ModelData.CalculateRopeSafety)
+        ModelData.Recalculate(AddressOf ModelData.CalculateEfficiency)
     End Sub
     '----------------------------------------------
     Sub NotifyFrbl()
