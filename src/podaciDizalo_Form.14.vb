@@ -2,6 +2,7 @@ Partial Public Class podaciDizalo_Form
     Inherits System.Windows.Forms.Form
 
     Sub dep_vrstaVodilice_cr()
+        postaviPopisVodilica(SelectorTwo, SelectorOne, izracunVodilice_Form.GetModeCombo)
 
         ' The rail type is passed to the rail selection service only while OptionTwo is unchecked.
         ' When it is checked, the service keeps its current type, but the calculations below are
@@ -14,6 +15,8 @@ Partial Public Class podaciDizalo_Form
             End If
 
             MyServices.RailSelection.SetCarRailType(SelectorTwo.SelectedIndex)
+            ModelData.UpdateRailCount()
+            dep_imin_cr()
         End If
 
         ' The picture refresh is queued first, then the five car rail calculations in order, and
@@ -27,6 +30,7 @@ Partial Public Class podaciDizalo_Form
         ModelData.Recalculate(AddressOf ModelData.CalculateCar)
     End Sub
     Sub dep_vrstaVodilice_cwr()
+        postaviPopisVodilica(SelectorThree, SelectorFour, izracunVodilice_Form.GetMaterialCombo)
 
         ' The counterweight rail type is passed to the rail selection service only while
         ' OptionFour is unchecked. The calculations below are queued either way.
@@ -38,6 +42,8 @@ Partial Public Class podaciDizalo_Form
             End If
 
             MyServices.RailSelection.SetCounterweightRailType(SelectorThree.SelectedIndex)
+            ModelData.UpdateRailCount()
+            dep_imin_cwr()
         End If
 
         ' The picture refresh is queued first, then the five counterweight rail calculations, and
@@ -61,6 +67,7 @@ Partial Public Class podaciDizalo_Form
         ModelData.Recalculate()
         updateDimensions_cr(SelectorTwo.SelectedIndex, SelectorOne.SelectedIndex)
         ModelData.UpdateRailCount()
+        dep_imin_cr()
         ModelData.Recalculate(AddressOf postaviSlike_cr)
         ModelData.Recalculate(AddressOf ModelData.CalculateCarRail1)
         ModelData.Recalculate(AddressOf ModelData.CalculateCarRail2)
@@ -76,6 +83,7 @@ Partial Public Class podaciDizalo_Form
 
         updateDimensions_cwr(SelectorThree.SelectedIndex, SelectorFour.SelectedIndex)
         ModelData.UpdateRailCount()
+        dep_imin_cwr()
 
 
         ModelData.Recalculate(AddressOf postaviSlike_cwr)

@@ -46,6 +46,7 @@ Partial Public Class podaciDizalo_Form
 
         ' Add any initialization after the InitializeComponent() call.
         initLanguage()
+        postaviPopiseKataloga()
         init_zabiljeske()
         postaviNaslovProjekta()
     End Sub

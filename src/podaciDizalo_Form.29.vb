@@ -183,6 +183,7 @@ Partial Public Class podaciDizalo_Form
     End Sub
 
     Public Sub dep_bazaCyl_radiobutton()
+        postaviBazuCyl()
         postaviSlike_bazaCyl()
         ModelData.Recalculate(AddressOf ModelData.CalculateHydraulics)
     End Sub
@@ -219,17 +220,20 @@ Partial Public Class podaciDizalo_Form
     End Sub
 
     ''' <summary>
-    ''' i_min gives the slenderness, so it marks what dep_lambda_cr marks.
+    ''' i_min bounds the bracket distance l_cr (slenderness 20 to 250) and gives the slenderness,
+    ''' so it marks what dep_lambda_cr marks.
     ''' </summary>
     Public Sub dep_imin_cr()
+        UpdateFirstValueRange()
         ModelData.oznaciDoKraja(AddressOf ModelData.izracunK_DinamickaProraduAzurirajDo43)
         ModelData.oznaciDoKraja(AddressOf ModelData.dep_vireneSmice_MM_1)
     End Sub
 
     ''' <summary>
-    ''' The counterweight counterpart, marking what dep_lambda_cwr marks.
+    ''' The counterweight counterpart, bounding l_cwr and marking what dep_lambda_cwr marks.
     ''' </summary>
     Public Sub dep_imin_cwr()
+        UpdateSecondValueRange()
         ModelData.oznaciDoKraja(AddressOf ModelData.izracunK_DinamickaProraduAzurirajDo46)
         ModelData.oznaciDoKraja(AddressOf ModelData.izracunK_DinamickaProraduAzurirajDo45)
     End Sub
@@ -354,8 +358,17 @@ Partial Public Class podaciDizalo_Form
         ModelData.oznaciDoKraja(AddressOf ModelData.dep_vireneSmice_MM_1)
     End Sub
 
+    ''' <summary>
+    ''' The groove type decides whether the undercut angle applies and sets both angles to the
+    ''' first entry of their lists. The angles are read again after that: a list entry chosen from
+    ''' code once the list was cleared raises no TextChanged under Mono.
+    ''' </summary>
     Public Sub dep_utor_radiobutton()
         postaviSlikeUtora()
+        postavi_beta()
+        postavi_gama()
+        ReadBetaFromCombo(GetComboBox03, EventArgs.Empty)
+        ReadGamaFromCombo(GetComboBox02, EventArgs.Empty)
         postavi_dvostrukoOmotavanje_utor_checkbox()
         ModelData.Recalculate(AddressOf ModelData.CalculateTraction)
         ModelData.Recalculate(AddressOf ModelData.CalculateRopeLoad)

@@ -9,48 +9,48 @@ Partial Public Class podaciDizalo_Form
     ''' </summary>
     Public Sub postaviBazuCyl()
 
-        ' RadioButton3 group: TextBox15, TextBox14, TextBox13, TextBox122 and TextBox6, each with
+        ' RadioButton3 group: GetTextBox15, GetTextBox14, GetTextBox13, TextBox122 and GetTextBox6, each with
         ' its two labels. The RadioButton2 and RadioButton1 groups are all switched off.
         If RadioButton3.Checked = True Then
-            Call InputValidator.ApplyEnabledState(TextBox15, True, False)
+            Call InputValidator.ApplyEnabledState(GetTextBox15, True, False)
             Label302.Enabled = True
             Label29.Enabled = True
             ' The input handler is called directly with a fresh EventArgs so the box's current
             ' text is re-applied as if the user had just changed it. A value typed while the box
             ' was disabled, or left from another layout, then takes effect.
-            Call ApplyJnInputMirrored(Me.TextBox15, New System.EventArgs)
+            Call ApplyJnInputMirrored(Me.GetTextBox15, New System.EventArgs)
 
-            Call InputValidator.ApplyEnabledState(TextBox14, True, False)
+            Call InputValidator.ApplyEnabledState(GetTextBox14, True, False)
             Label27.Enabled = True
             Label202.Enabled = True
-            Call ApplyJoInputMirrored(Me.TextBox14, New System.EventArgs)
+            Call ApplyJoInputMirrored(Me.GetTextBox14, New System.EventArgs)
 
-            Call InputValidator.ApplyEnabledState(TextBox13, True, False)
+            Call InputValidator.ApplyEnabledState(GetTextBox13, True, False)
             Label282.Enabled = True
             Label19.Enabled = True
-            Call ApplyJpInputMirrored(Me.TextBox13, New System.EventArgs)
+            Call ApplyJpInputMirrored(Me.GetTextBox13, New System.EventArgs)
 
             Call InputValidator.ApplyEnabledState(TextBox122, True, False)
             Label262.Enabled = True
             Label18.Enabled = True
             Call ApplyJqInputMirrored(Me.TextBox122, New System.EventArgs)
 
-            Call InputValidator.ApplyEnabledState(TextBox6, True, False)
+            Call InputValidator.ApplyEnabledState(GetTextBox6, True, False)
             Label12.Enabled = True
             Label112.Enabled = True
-            Call ApplyJrInputMirrored(Me.TextBox6, New System.EventArgs)
+            Call ApplyJrInputMirrored(Me.GetTextBox6, New System.EventArgs)
 
             ' ApplyEnabledState takes its last two arguments as opposites, (True, False) to enable
             ' and (False, True) to disable. Keep that pairing when adding boxes.
-            Call InputValidator.ApplyEnabledState(TextBox11, False, True)
+            Call InputValidator.ApplyEnabledState(GetTextBox11, False, True)
             Label24.Enabled = False
             Label17.Enabled = False
 
-            Call InputValidator.ApplyEnabledState(TextBox9, False, True)
+            Call InputValidator.ApplyEnabledState(GetTextBox9, False, True)
             Label232.Enabled = False
             Label15.Enabled = False
 
-            Call InputValidator.ApplyEnabledState(TextBox10, False, True)
+            Call InputValidator.ApplyEnabledState(GetTextBox10, False, True)
             Label25.Enabled = False
             Label162.Enabled = False
 
@@ -58,7 +58,7 @@ Partial Public Class podaciDizalo_Form
             Label102.Enabled = False
             Label92.Enabled = False
 
-            Call InputValidator.ApplyEnabledState(TextBox8, False, True)
+            Call InputValidator.ApplyEnabledState(GetTextBox8, False, True)
             Label222.Enabled = False
             Label14.Enabled = False
 
@@ -66,22 +66,22 @@ Partial Public Class podaciDizalo_Form
             Label21.Enabled = False
             Label13.Enabled = False
 
-            Call InputValidator.ApplyEnabledState(TextBox42, False, True)
+            Call InputValidator.ApplyEnabledState(GetTextBox42, False, True)
             Label82.Enabled = False
             Label7.Enabled = False
 
         ElseIf Me.RadioButton2.Checked = True Then
-            ' RadioButton2 group: only TextBox8, TextBox72 and TextBox42 stay enabled. Its
+            ' RadioButton2 group: only GetTextBox8, TextBox72 and GetTextBox42 stay enabled. Its
             ' handlers run after the boxes are enabled.
-            Call InputValidator.ApplyEnabledState(TextBox15, False, True)
+            Call InputValidator.ApplyEnabledState(GetTextBox15, False, True)
             Label302.Enabled = False
             Label29.Enabled = False
 
-            Call InputValidator.ApplyEnabledState(TextBox14, False, True)
+            Call InputValidator.ApplyEnabledState(GetTextBox14, False, True)
             Label27.Enabled = False
             Label202.Enabled = False
 
-            Call InputValidator.ApplyEnabledState(TextBox13, False, True)
+            Call InputValidator.ApplyEnabledState(GetTextBox13, False, True)
             Label282.Enabled = False
             Label19.Enabled = False
 
@@ -89,19 +89,19 @@ Partial Public Class podaciDizalo_Form
             Label262.Enabled = False
             Label18.Enabled = False
 
-            Call InputValidator.ApplyEnabledState(TextBox6, False, True)
+            Call InputValidator.ApplyEnabledState(GetTextBox6, False, True)
             Label12.Enabled = False
             Label112.Enabled = False
 
-            Call InputValidator.ApplyEnabledState(TextBox11, False, True)
+            Call InputValidator.ApplyEnabledState(GetTextBox11, False, True)
             Label24.Enabled = False
             Label17.Enabled = False
 
-            Call InputValidator.ApplyEnabledState(TextBox9, False, True)
+            Call InputValidator.ApplyEnabledState(GetTextBox9, False, True)
             Label232.Enabled = False
             Label15.Enabled = False
 
-            Call InputValidator.ApplyEnabledState(TextBox10, False, True)
+            Call InputValidator.ApplyEnabledState(GetTextBox10, False, True)
             Label25.Enabled = False
             Label162.Enabled = False
 
@@ -109,36 +109,36 @@ Partial Public Class podaciDizalo_Form
             Label102.Enabled = False
             Label92.Enabled = False
 
-            Call InputValidator.ApplyEnabledState(TextBox8, True, False)
+            Call InputValidator.ApplyEnabledState(GetTextBox8, True, False)
             Label222.Enabled = True
             Label14.Enabled = True
-            Call OnKhValueChanged(Me.TextBox8, New System.EventArgs)
+            Call OnKhValueChanged(Me.GetTextBox8, New System.EventArgs)
 
             Call InputValidator.ApplyEnabledState(TextBox72, True, False)
             Label21.Enabled = True
             Label13.Enabled = True
             Call OnKiValueChanged(Me.TextBox72, New System.EventArgs)
 
-            Call InputValidator.ApplyEnabledState(TextBox42, True, False)
+            Call InputValidator.ApplyEnabledState(GetTextBox42, True, False)
             Label82.Enabled = True
             Label7.Enabled = True
-            Call OnKjValueChanged(Me.TextBox42, New System.EventArgs)
+            Call OnKjValueChanged(Me.GetTextBox42, New System.EventArgs)
 
 
         ElseIf Me.RadioButton1.Checked = True Then
 
 
-            ' RadioButton1 group: TextBox11, TextBox9, TextBox10 and TextBox5 are enabled. The
+            ' RadioButton1 group: GetTextBox11, GetTextBox9, GetTextBox10 and TextBox5 are enabled. The
             ' five RadioButton3 boxes and the three RadioButton2 boxes are disabled.
-            Call InputValidator.ApplyEnabledState(TextBox15, False, True)
+            Call InputValidator.ApplyEnabledState(GetTextBox15, False, True)
             Label302.Enabled = False
             Label29.Enabled = False
 
-            Call InputValidator.ApplyEnabledState(TextBox14, False, True)
+            Call InputValidator.ApplyEnabledState(GetTextBox14, False, True)
             Label27.Enabled = False
             Label202.Enabled = False
 
-            Call InputValidator.ApplyEnabledState(TextBox13, False, True)
+            Call InputValidator.ApplyEnabledState(GetTextBox13, False, True)
             Label282.Enabled = False
             Label19.Enabled = False
 
@@ -146,31 +146,31 @@ Partial Public Class podaciDizalo_Form
             Label262.Enabled = False
             Label18.Enabled = False
 
-            Call InputValidator.ApplyEnabledState(TextBox6, False, True)
+            Call InputValidator.ApplyEnabledState(GetTextBox6, False, True)
             Label12.Enabled = False
             Label112.Enabled = False
 
-            Call InputValidator.ApplyEnabledState(TextBox11, True, False)
+            Call InputValidator.ApplyEnabledState(GetTextBox11, True, False)
             Label24.Enabled = True
             Label17.Enabled = True
-            Call ApplyJyInputMirrored(Me.TextBox11, New System.EventArgs)
+            Call ApplyJyInputMirrored(Me.GetTextBox11, New System.EventArgs)
 
-            Call InputValidator.ApplyEnabledState(TextBox9, True, False)
+            Call InputValidator.ApplyEnabledState(GetTextBox9, True, False)
             Label232.Enabled = True
             Label15.Enabled = True
-            Call OnKaValueChanged(Me.TextBox9, New System.EventArgs)
+            Call OnKaValueChanged(Me.GetTextBox9, New System.EventArgs)
 
-            Call InputValidator.ApplyEnabledState(TextBox10, True, False)
+            Call InputValidator.ApplyEnabledState(GetTextBox10, True, False)
             Label25.Enabled = True
             Label162.Enabled = True
-            Call ApplyJzInputMirrored(Me.TextBox10, New System.EventArgs)
+            Call ApplyJzInputMirrored(Me.GetTextBox10, New System.EventArgs)
 
             Call InputValidator.ApplyEnabledState(TextBox5, True, False)
             Label102.Enabled = True
             Label92.Enabled = True
             Call OnKbValueChanged(Me.TextBox5, New System.EventArgs)
 
-            Call InputValidator.ApplyEnabledState(TextBox8, False, True)
+            Call InputValidator.ApplyEnabledState(GetTextBox8, False, True)
             Label222.Enabled = False
             Label14.Enabled = False
 
@@ -178,7 +178,7 @@ Partial Public Class podaciDizalo_Form
             Label21.Enabled = False
             Label13.Enabled = False
 
-            Call InputValidator.ApplyEnabledState(TextBox42, False, True)
+            Call InputValidator.ApplyEnabledState(GetTextBox42, False, True)
             Label82.Enabled = False
             Label7.Enabled = False
 
@@ -196,15 +196,15 @@ Partial Public Class podaciDizalo_Form
                 ' from the same handlers, called again with this form's text boxes as the sender.
                 .U1Label.Enabled = True
                 .U1UnitLabel.Enabled = True
-                Call ApplyJnInputMirrored(Me.TextBox15, New System.EventArgs)
+                Call ApplyJnInputMirrored(Me.GetTextBox15, New System.EventArgs)
 
                 .R1Label.Enabled = True
                 .R1UnitLabel.Enabled = True
-                Call ApplyJoInputMirrored(Me.TextBox14, New System.EventArgs)
+                Call ApplyJoInputMirrored(Me.GetTextBox14, New System.EventArgs)
 
                 .H1Label.Enabled = True
                 .H1UnitLabel.Enabled = True
-                Call ApplyJpInputMirrored(Me.TextBox13, New System.EventArgs)
+                Call ApplyJpInputMirrored(Me.GetTextBox13, New System.EventArgs)
 
                 .S1Label.Enabled = True
                 .S1UnitLabel.Enabled = True
@@ -212,7 +212,7 @@ Partial Public Class podaciDizalo_Form
 
                 .E1Label.Enabled = True
                 .E1UnitLabel.Enabled = True
-                Call ApplyJrInputMirrored(Me.TextBox6, New System.EventArgs)
+                Call ApplyJrInputMirrored(Me.GetTextBox6, New System.EventArgs)
 
                 ' Every box outside the chosen group is disabled explicitly. Otherwise a box left
                 ' enabled by an earlier choice would stay active after the layout changes.
@@ -286,7 +286,7 @@ Partial Public Class podaciDizalo_Form
 
                 .U3Label.Enabled = True
                 .U3UnitLabel.Enabled = True
-                Call OnKhValueChanged(Me.TextBox8, New System.EventArgs)
+                Call OnKhValueChanged(Me.GetTextBox8, New System.EventArgs)
 
                 .R3Label.Enabled = True
                 .R3UnitLabel.Enabled = True
@@ -294,7 +294,7 @@ Partial Public Class podaciDizalo_Form
 
                 .E3Label.Enabled = True
                 .E3UnitLabel.Enabled = True
-                Call OnKjValueChanged(Me.TextBox42, New System.EventArgs)
+                Call OnKjValueChanged(Me.GetTextBox42, New System.EventArgs)
 
 
 
@@ -324,15 +324,15 @@ Partial Public Class podaciDizalo_Form
 
                 .R2Label.Enabled = True
                 .R2UnitLabel.Enabled = True
-                Call ApplyJyInputMirrored(Me.TextBox11, New System.EventArgs)
+                Call ApplyJyInputMirrored(Me.GetTextBox11, New System.EventArgs)
 
                 .BigR2Label.Enabled = True
                 .BigR2UnitLabel.Enabled = True
-                Call OnKaValueChanged(Me.TextBox9, New System.EventArgs)
+                Call OnKaValueChanged(Me.GetTextBox9, New System.EventArgs)
 
                 .H2Label.Enabled = True
                 .H2UnitLabel.Enabled = True
-                Call ApplyJzInputMirrored(Me.TextBox10, New System.EventArgs)
+                Call ApplyJzInputMirrored(Me.GetTextBox10, New System.EventArgs)
 
                 .E2Label.Enabled = True
                 .E2UnitLabel.Enabled = True

@@ -4524,8 +4524,6 @@ Partial Class podaciDizalo_Form
         '
         'GetCheckBox46
         '
-        Me.GetCheckBox46.Checked = True
-        Me.GetCheckBox46.CheckState = System.Windows.Forms.CheckState.Checked
         Me.GetCheckBox46.Location = New System.Drawing.Point(6, 46)
         Me.GetCheckBox46.Name = "GetCheckBox46"
         Me.GetCheckBox46.Size = New System.Drawing.Size(280, 20)
@@ -7491,6 +7489,7 @@ Partial Class podaciDizalo_Form
         'GetComboBox03
         '
         Me.GetComboBox03.FormattingEnabled = True
+        Me.GetComboBox03.Items.AddRange(New Object() {"75", "80", "85", "90", "95", "100", "105"})
         Me.GetComboBox03.Location = New System.Drawing.Point(136, 110)
         Me.GetComboBox03.Name = "GetComboBox03"
         Me.GetComboBox03.Size = New System.Drawing.Size(150, 21)
@@ -7509,6 +7508,7 @@ Partial Class podaciDizalo_Form
         'GetComboBox02
         '
         Me.GetComboBox02.FormattingEnabled = True
+        Me.GetComboBox02.Items.AddRange(New Object() {"35", "36", "38", "40", "42", "45"})
         Me.GetComboBox02.Location = New System.Drawing.Point(136, 136)
         Me.GetComboBox02.Name = "GetComboBox02"
         Me.GetComboBox02.Size = New System.Drawing.Size(150, 21)
