@@ -140,7 +140,7 @@ Public Class MainWindowTests
         Assert.Equal(Number(12.5), window.GetTextBox21.Text)
         Assert.Equal(InputValidator.ValidBackColor, window.GetTextBox21.BackColor)
         Assert.Equal(12.5, ModelData.ip)
-        Assert.Equal({"CalculateRopeLoad", "CalculateRopeSafety"}, Queued())
+        Assert.Equal({"CalculateRopeLoad", "CalculateRopeSafety", "CalculateEfficiency"}, Queued())
 
         LeaveBox(window.GetTextBox21)
         Assert.Equal(12.5.ToString(StringLookup.GetString(-457088206)), window.GetTextBox21.Text)
