@@ -210,6 +210,8 @@ Public Class energetskaUcinkovitost_Form
 		End If
 
 		If Me.kategorijaUpotrebe_ComboBox.SelectedIndex < 0 Then Me.kategorijaUpotrebe_ComboBox.SelectedIndex = 0
+		' The pick is over, also where it left the category as it was: the next choice sets n_proc.
+		IsChanged_n_proc = True
 
 		Me.namjenaGradevine_Label.Text = poruke(Me.kategorijaUpotrebe_ComboBox.SelectedIndex)
 

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The buffer, jack, machine and suspension loads of opterecenjaGradevina_Form (its rail loads come
 ''' with the guide-rail calculations). The hand-worked cases use an electric 2:1 lift: P 800 kg,
@@ -10,38 +8,16 @@ Public Class BuildingLoadsTests
 
     Private Const Tolerance As Integer = 6
 
-    ''' <summary>
-    ''' A window of the program as its My.Forms holds it (the test assembly's My.Forms is its own).
-    ''' </summary>
-    Friend Shared Function DefaultForm(ByVal name As String) As Form
-        Dim myProject As Type = GetType(ModelData).Assembly.GetType("Raldevan.My.MyProject")
-        Dim forms As Object = myProject.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
-        Return CType(forms.GetType().GetProperty(name).GetValue(forms), Form)
-    End Function
-
-    Private Shared Function Main() As podaciDizalo_Form
-        Return CType(DefaultForm("podaciDizalo_Form"), podaciDizalo_Form)
-    End Function
-
     Private Shared Function Loads() As opterecenjaGradevina_Form
-        Return CType(DefaultForm("opterecenjaGradevina_Form"), opterecenjaGradevina_Form)
+        Return ProgramForms().opterecenjaGradevina_Form
     End Function
 
     Private Shared Function Force(ByVal box As TextBox) As Double
         Return Double.Parse(box.Text)
     End Function
 
-    ''' <summary>
-    ''' Types a text into a box of the main window and leaves it, as a user does.
-    ''' </summary>
-    Private Shared Sub Enter(ByVal box As Control, ByVal text As String)
-        box.Text = text
-        GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, {EventArgs.Empty})
-    End Sub
-
     Private Shared Sub SetUpElectricLift()
-        Main().GetOptionCombo28.SelectedIndex = 0
-        ModelData.Recalculate()
+        ResetLift(0)
         ModelData.HuValue = 800 : ModelData.GuideCount = 630 : ModelData.LvValue = 1115
         ModelData.hv = 2 : ModelData.hw = 20 : ModelData.hx = 0.25
         ModelData.IaValue = 400 : ModelData.IbValue = 100 : ModelData.IcValue = 20
@@ -52,12 +28,13 @@ Public Class BuildingLoadsTests
     <Fact>
     Public Sub WindowFollowsTheLiftDataThroughTheQueue()
         SetUpElectricLift()
-        Dim window As podaciDizalo_Form = Main()
+        Dim window As podaciDizalo_Form = MainWindow()
         ' P typed on the main window queues the loads that read it.
-        Enter(window.FourthTextBox, (1000).ToString())
+        TypeInto(window.FourthTextBox, (1000).ToString())
         ModelData.Recalculate()
-        ' The main window's button (its handler: the window itself is not shown here).
-        GetType(podaciDizalo_Form).GetMethod("OnBuildingLoadsClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(window, {window.izracunOpterecenjaGradevina_Button, EventArgs.Empty})
+        ' The main window's button.
+        window.MainTabControl.SelectedTab = window.tpZavrsniIzracuni
+        window.izracunOpterecenjaGradevina_Button.PerformClick()
         Try
             Assert.True(Loads().Visible)
             ' 4 · 9.81 · (1000 + 5 + 630) / 2, and 9.81 · (520 + (1635 + 1115) / 2)
@@ -99,8 +76,8 @@ Public Class BuildingLoadsTests
     Public Sub HydraulicMachineCarriesNoRopesAndTheFixedRopeEndTakesTheCar()
         SetUpElectricLift()
         ' A hydraulic lift with indirect drive chosen on the main window, which sets the roping.
-        Main().GetOptionCombo28.SelectedIndex = 1
-        Main().GetOptionCombo27.SelectedIndex = 1
+        MainWindow().GetOptionCombo28.SelectedIndex = 1
+        MainWindow().GetOptionCombo27.SelectedIndex = 1
         Try
             ModelData.Recalculate()
             Assert.Equal(2.0, ModelData.RopingRatio)
@@ -108,7 +85,7 @@ Public Class BuildingLoadsTests
             Assert.Equal(5101.2, Force(Loads().FmchTextBox), Tolerance)
             Assert.Equal(14077.35, Force(Loads().FsTextBox), Tolerance)
         Finally
-            Main().GetOptionCombo28.SelectedIndex = 0
+            MainWindow().GetOptionCombo28.SelectedIndex = 0
             ModelData.Recalculate()
         End Try
     End Sub
@@ -116,8 +93,8 @@ Public Class BuildingLoadsTests
     <Fact>
     Public Sub BufferCountOutOfRangeIsMarkedAndGivesNoFiniteForce()
         SetUpElectricLift()
-        Dim box As TextBox = Main().GetDataTextBox17
-        Enter(box, "25")
+        Dim box As TextBox = MainWindow().GetDataTextBox17
+        TypeInto(box, "25")
         ModelData.Recalculate()
         Assert.Equal(InputValidator.InvalidBackColor, box.BackColor)
         Assert.Equal(0UI, ModelData.ga)

@@ -3,7 +3,7 @@ Public Class EnergyTests
     Private Const Tolerance As Integer = 6
 
     Private Shared Function Energy() As energetskaUcinkovitost_Form
-        Return CType(BuildingLoadsTests.DefaultForm("energetskaUcinkovitost_Form"), energetskaUcinkovitost_Form)
+        Return ProgramForms().energetskaUcinkovitost_Form
     End Function
 
     ''' <summary>
@@ -15,11 +15,11 @@ Public Class EnergyTests
         ModelData.GuideCount = 630
         ModelData.vb = 1
         Dim window As energetskaUcinkovitost_Form = Energy()
-        window.Pstb_TextBox.Text = "100"
-        window.Eref_TextBox.Text = "1"
-        window.nwd_TextBox.Text = "365"
+        TypeInto(window.Pstb_TextBox, "100")
+        TypeInto(window.Eref_TextBox, "1")
+        TypeInto(window.nwd_TextBox, "365")
         window.CheckBox7.Checked = True
-        window.n_proc_TextBox.Text = "1000"
+        TypeInto(window.n_proc_TextBox, "1000")
         Return window
     End Function
 

@@ -6,21 +6,6 @@
 ''' </summary>
 Public Class GuideRailTests
 
-    ''' <summary>
-    ''' The main window as the program makes it; its Shown handler runs the trial check, which throws
-    ''' under the stand-in string lookup.
-    ''' </summary>
-    Private Shared Function Glavni() As podaciDizalo_Form
-        Dim prozor As podaciDizalo_Form = MyServices.GetForms().GetMainForm()
-        If Not prozor.Visible Then
-            Try
-                prozor.Show()
-            Catch ex As InvalidCastException
-            End Try
-        End If
-        Return prozor
-    End Function
-
     Private Shared Function Vodilice() As izracunVodilice_Form
         Return MyServices.Forms().DataForm()
     End Function
@@ -30,8 +15,9 @@ Public Class GuideRailTests
     End Function
 
     ''' <summary>
-    ''' A car of P = 800 kg for Q = 630 kg, Dx = 1100 mm, Dy = 1400 mm, centrally guided and suspended
-    ''' on two T89/B rails (A 1570 mm², q1 12.32 kg/m, c 10 mm, Ix 596000 mm⁴, Wx 14500 mm³,
+    ''' A geared electric lift: a car of P = 800 kg for Q = 630 kg, Dx = 1100 mm, Dy = 1400 mm,
+    ''' centrally guided and suspended on two T89/B rails typed in, not chosen from the catalogue
+    ''' (A 1570 mm², q1 12.32 kg/m, c 10 mm, Ix 596000 mm⁴, Wx 14500 mm³,
     ''' Iy 525000 mm⁴, Wy 11800 mm³, imin 18.3 mm, Rm 370, A5 26 %, E 210000 N/mm²), guide shoes
     ''' h = 3000 mm apart, brackets l = 2000 mm apart, rail line 20 m, Fp = 500 N, k3 = 2, M = 100 N,
     ''' progressive safety gear; entrance 1 with FD = 2472 N at (700, 0), entrance 2 (absent) with
@@ -40,7 +26,9 @@ Public Class GuideRailTests
     ''' 2000 mm apart, k3 = 1.5, without safety gear. The rails' λ, ω and σperm are computed first.
     ''' </summary>
     Private Shared Function Lift(Optional ByVal Rm As Double = 370) As podaciDizalo_Form
-        Dim prozor As podaciDizalo_Form = Glavni()
+        Dim prozor As podaciDizalo_Form = ResetLift(0)
+        prozor.OptionTwo.Checked = True
+        prozor.OptionFour.Checked = True
         ModelData.Recalculate()
         ModelData.SecondaryLoad = New ModelData.LoadRecord("T89/B", 89, 62, 0, 15.88, 33.4, 10, 0, 0, 0, 0, 0, 0, 0, 0, 5000, 0, 0, 0, 0, 0, 1570, 12.32, 0, 596000, 14500, 19.5, 525000, 11800, 18.3, Rm, 26, 210000)
         ModelData.PrimaryLoad = New ModelData.LoadRecord("T70-1/B", 70, 65, 0, 9, 34, 6, 0, 0, 0, 0, 0, 0, 0, 0, 5000, 0, 0, 0, 0, 0, 950, 7.46, 0, 371100, 8000, 19.8, 185900, 5310, 14, 370, 26, 210000)
@@ -93,7 +81,7 @@ Public Class GuideRailTests
         ' My = 3·Fx·l/16 = 3 · 283.26375 · 2000 / 16
         Assert.Equal(106223.906, Broj(prozor.TextBoxSlot07), 3)
 
-        prozor.GetWidthBox().Text = "2500"
+        TypeInto(prozor.GetWidthBox(), "2500")
         ModelData.Recalculate()
         ' λ = 2500 / 18.3; My = 3 · 283.26375 · 2500 / 16
         Assert.Equal(2500, ModelData._lCr)

@@ -2,8 +2,7 @@ Public Class GuideRailWindowTests
 
     <Fact>
     Public Sub AnInputOfTheMainWindowShowsOnTheGuideRailWindow()
-        Dim window As podaciDizalo_Form = MainWindow()
-        ChooseLiftType(0)
+        Dim window As podaciDizalo_Form = ResetLift(0)
 
         TypeInto(window.FieldThree, "1200")
         Assert.Equal("1200", GuideRailWindow().GetDepthBox.Text)
@@ -14,9 +13,8 @@ Public Class GuideRailWindowTests
 
     <Fact>
     Public Sub AnInputOfTheGuideRailWindowShowsOnTheMainWindowAndIsValidatedThere()
-        Dim window As podaciDizalo_Form = MainWindow()
+        Dim window As podaciDizalo_Form = ResetLift(0)
         Dim guideRails As izracunVodilice_Form = GuideRailWindow()
-        ChooseLiftType(0)
 
         TypeInto(guideRails.GetLoadBox, "4")
         Assert.Equal("4", window.FieldEight.Text)
@@ -34,11 +32,12 @@ Public Class GuideRailWindowTests
 
     <Fact>
     Public Sub TheRailChoicesFollowEachOtherBothWays()
-        Dim window As podaciDizalo_Form = MainWindow()
+        Dim window As podaciDizalo_Form = ResetLift(0)
         Dim guideRails As izracunVodilice_Form = GuideRailWindow()
-        ChooseLiftType(0)
         Try
             window.OptionFour.Checked = False
+            ' From the first rail kind to the second, chosen on the guide-rail window.
+            guideRails.GetSectionCombo.SelectedIndex = 0
             guideRails.GetSectionCombo.SelectedIndex = 1
             Assert.Equal(1, window.SelectorThree.SelectedIndex)
             Assert.Equal(window.SelectorFour.Items.Cast(Of String), guideRails.GetMaterialCombo.Items.Cast(Of String))
@@ -55,9 +54,8 @@ Public Class GuideRailWindowTests
 
     <Fact>
     Public Sub OkHidesTheWindowAndKeepsItsInputs()
-        Dim window As podaciDizalo_Form = MainWindow()
+        Dim window As podaciDizalo_Form = ResetLift(1)
         Dim guideRails As izracunVodilice_Form = GuideRailWindow()
-        ChooseLiftType(1)
         window.MainTabControl.SelectedTab = window.tpZavrsniIzracuni
         window.izracunVodilice_Button.PerformClick()
         TypeInto(guideRails.GetDepthBox, "900")

@@ -1,5 +1,4 @@
 Imports System.Globalization
-Imports System.Reflection
 
 ''' <summary>
 ''' The hydraulic window (EN 81-2 Annex K): pressures, cylinder wall, ram buckling. The hand-worked
@@ -9,31 +8,17 @@ Imports System.Reflection
 ''' </summary>
 Public Class HydraulicTests
 
-    Private Shared Function ProgramForm(ByVal name As String) As Form
-        Dim myProject As Type = GetType(ModelData).Assembly.GetType("Raldevan.My.MyProject")
-        Dim forms As Object = myProject.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
-        Return CType(forms.GetType().GetProperty(name).GetValue(forms), Form)
-    End Function
-
     Private Shared Function Value(ByVal box As TextBox) As Double
         Return Double.Parse(box.Text, CultureInfo.CurrentCulture)
     End Function
 
     ''' <summary>
-    ''' Types a text into a box of the main window and leaves it, as a user does.
-    ''' </summary>
-    Private Shared Sub Enter(ByVal box As Control, ByVal text As String)
-        box.Text = text
-        GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, {EventArgs.Empty})
-    End Sub
-
-    ''' <summary>
-    ''' Chooses the number of ram stages and the ram guiding on the main window, then stores the lift
-    ''' data as the handlers do. Stages d 100 / 130 / 160 mm, walls 10 / 8 / 8 mm, masses
-    ''' 120 / 150 / 180 kg, each of length l; l_rt 3500 mm.
+    ''' Chooses a direct hydraulic lift, the number of ram stages and the ram guiding on the main
+    ''' window, then stores the lift data as the handlers do. Stages d 100 / 130 / 160 mm, walls
+    ''' 10 / 8 / 8 mm, masses 120 / 150 / 180 kg, each of length l; l_rt 3500 mm.
     ''' </summary>
     Private Shared Function Lift(ByVal stages As Integer, ByVal guided As Boolean, ByVal l As Double) As izracunHidraulicniPogon_Form
-        With CType(ProgramForm("podaciDizalo_Form"), podaciDizalo_Form)
+        With ResetLift(1)
             Select Case stages
                 Case 1 : .DataRadioButton3.Checked = True
                 Case 2 : .DataRadioButton2.Checked = True
@@ -58,7 +43,7 @@ Public Class HydraulicTests
         ModelData.kt = {10, 8, 8}
         ModelData.kw = {120, 150, 180}
         ModelData.kv = {l, l, l}
-        Return CType(ProgramForm("izracunHidraulicniPogon_Form"), izracunHidraulicniPogon_Form)
+        Return ProgramForms().izracunHidraulicniPogon_Form
     End Function
 
     <Fact>
@@ -70,7 +55,7 @@ Public Class HydraulicTests
         Assert.Equal(1.99848, Value(window.P100TextBox), 5)
 
         ' P typed on the main window: 9.81 · (1000 + 630 + 170) / 7853.98
-        Enter(CType(ProgramForm("podaciDizalo_Form"), podaciDizalo_Form).FourthTextBox, (1000).ToString())
+        TypeInto(MainWindow().FourthTextBox, (1000).ToString())
         ModelData.Recalculate()
         Assert.Equal(2.24829, Value(window.P100TextBox), 5)
     End Sub
@@ -161,7 +146,7 @@ Public Class HydraulicTests
     Public Sub CylinderWallOutOfRangeIsStoredAsZeroAndFails()
         Dim window = Lift(1, True, 3500)
         ' The edn_cyl box takes 0.01 to 20 mm; 25 is stored as 0 and shown failing.
-        Enter(CType(ProgramForm("podaciDizalo_Form"), podaciDizalo_Form).InputBox012, (25).ToString())
+        TypeInto(MainWindow().InputBox012, (25).ToString())
         ModelData.Recalculate()
         Assert.Equal(0, ModelData.jb)
         Assert.Equal("0", window.EdnCylTextBox.Text)

@@ -2,7 +2,9 @@ Imports System.Reflection
 
 ''' <summary>
 ''' The main window as the program starts it, and the means to drive it as a user does. Every
-''' test of the windows shares this one window, as the program does.
+''' test of the windows shares this one window, the other windows and ModelData, as the program
+''' does; the test classes run in a random order, so each test sets up what it relies on, from
+''' ResetLift on.
 ''' </summary>
 Friend Module Windows
 
@@ -22,23 +24,45 @@ Friend Module Windows
 
     ''' <summary>
     ''' The main window, shown as the program shows it. Its trial check on Shown fails closed under
-    ''' the stand-in string lookup; that is the one exception let through, and it is kept. A test
-    ''' that ends the message loop (Application.ExitThread) closes the window; it is shown again.
+    ''' the stand-in string lookup; that is the one exception let through, and it is kept. A window
+    ''' that a test closed (Application.ExitThread closes them all) is shown anew; afresh closes it
+    ''' and starts a new one in any case, so that its start is seen. A new window starts as in the
+    ''' program: the model is live only from its OnLoad on.
     ''' </summary>
-    Friend Function MainWindow() As podaciDizalo_Form
+    Friend Function MainWindow(Optional ByVal afresh As Boolean = False) As podaciDizalo_Form
         Dim window As podaciDizalo_Form = ProgramForms().podaciDizalo_Form
-        If _trialCheck Is Nothing AndAlso window.Visible Then
-            ' Shown before by another test: it starts afresh, so that its start is seen.
+        If afresh Then
             window.Close()
+            window.Dispose()
             window = ProgramForms().podaciDizalo_Form
         End If
-        If _trialCheck Is Nothing OrElse Not window.IsHandleCreated Then
+        If Not window.Visible Then
+            If Not window.IsHandleCreated Then ModelData._isMetric = False
             Try
                 window.Show()
             Catch ex As InvalidCastException When ex.StackTrace.Contains("CheckTrialPeriod")
                 _trialCheck = ex
             End Try
         End If
+        Return window
+    End Function
+
+    ''' <summary>
+    ''' The state a test of the windows starts from, whatever ran before it: the main window shown,
+    ''' every other window hidden, the model live (as the window's start leaves it), nothing
+    ''' waiting in the queue, and the lift type (electric 0, hydraulic 1) with its drive (geared or
+    ''' direct 0, gearless or indirect 1) chosen anew. The other type is chosen first, so that the
+    ''' handlers of both choices lay out this window and the calculation windows even where the
+    ''' same lift was chosen before.
+    ''' </summary>
+    Friend Function ResetLift(ByVal liftType As Integer, Optional ByVal drive As Integer = 0) As podaciDizalo_Form
+        Dim window As podaciDizalo_Form = MainWindow()
+        Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot window).ToList().ForEach(Sub(f) f.Hide())
+        ModelData._isMetric = True
+        ChooseLiftType(1 - liftType)
+        ChooseLiftType(liftType)
+        Answering(Sub() window.GetOptionCombo27.SelectedIndex = drive)
+        Answering(Sub() ModelData.Recalculate())
         Return window
     End Function
 
@@ -117,7 +141,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub StartFillsTheWindowReadsItsFieldsAppliesTheDemoLimitsAndRunsTheTrialCheck()
-        Dim window As podaciDizalo_Form = MainWindow()
+        Dim window As podaciDizalo_Form = MainWindow(afresh:=True)
 
         Assert.Contains("CheckTrialPeriod", TrialCheck.StackTrace)
         Assert.True(window.Visible)
@@ -129,12 +153,12 @@ Public Class MainWindowTests
         Assert.Equal("0", window.GetInputBox24.Text)
         Assert.False(window.DataButton1.Enabled)
         Assert.Equal(window.demoVerzijaNapomena_msg, window.DataTextBox8.Text)
+        Answering(Sub() ModelData.Recalculate())
     End Sub
 
     <Fact>
     Public Sub TypingAValueValidatesItStoresItAndQueuesWhatDependsOnIt()
-        Dim window As podaciDizalo_Form = MainWindow()
-        ChooseLiftType(0)
+        Dim window As podaciDizalo_Form = ResetLift(0)
 
         TypeInto(window.GetTextBox21, Number(12.5), leave:=False)
         Assert.Equal(Number(12.5), window.GetTextBox21.Text)
@@ -149,8 +173,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub AValueOutOfRangeIsMarkedInvalidAndNotStored()
-        Dim window As podaciDizalo_Form = MainWindow()
-        ChooseLiftType(0)
+        Dim window As podaciDizalo_Form = ResetLift(0)
 
         TypeInto(window.GetTextBox21, Number(5000), leave:=False)
         Assert.Equal(InputValidator.InvalidBackColor, window.GetTextBox21.BackColor)
@@ -164,7 +187,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub TheLiftTypeShowsItsTabPagesHereAndOnTheGuideRailWindow()
-        Dim window As podaciDizalo_Form = MainWindow()
+        Dim window As podaciDizalo_Form = ResetLift(0)
         Dim pages As TabControl.TabPageCollection = window.MainTabControl.TabPages
         Dim guideRailPages As TabControl.TabPageCollection = GuideRailWindow().GetMainTabs.TabPages
 
@@ -182,8 +205,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub TheCylinderBaseEnablesItsOwnBoxesAndTheGrooveTypeItsAngle()
-        Dim window As podaciDizalo_Form = MainWindow()
-        ChooseLiftType(1)
+        Dim window As podaciDizalo_Form = ResetLift(1)
         window.GetRadioButton3.Checked = False
         Dim sketch As Image = window.PictureBox1.Image
 
@@ -194,6 +216,8 @@ Public Class MainWindowTests
         Assert.NotSame(sketch, window.PictureBox1.Image)
 
         ChooseLiftType(0)
+        ' From the semicircular groove to the V-groove, then to the undercut one.
+        window.GetOptionButton01.Checked = True
         window.GetRadioButton18.Checked = True
         Assert.False(window.GetComboBox03.Enabled)
         Assert.Equal(0.0, ModelData.Beta)
@@ -207,8 +231,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub TheDemoLimitsCapTheStopsAndTheSuspensionFactor()
-        Dim window As podaciDizalo_Form = MainWindow()
-        ChooseLiftType(0)
+        Dim window As podaciDizalo_Form = ResetLift(0)
 
         Assert.Equal({window.demoBrojPostajaOgranicen_msg & "7"}, Answering(Sub() TypeInto(window.GetInputBox55, "9", leave:=False)))
         Assert.Equal("7", window.GetInputBox55.Text)
@@ -222,10 +245,9 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub TheCalculationButtonsOpenTheirWindowsAndEnergyGivesTheDemoNotice()
-        Dim window As podaciDizalo_Form = MainWindow()
+        Dim window As podaciDizalo_Form = ResetLift(0)
         Dim calculations As New List(Of Form) From {GuideRailWindow(), ProgramForms().izracunPogonUzadTrakcija_Form,
                                                     ProgramForms().opterecenjaGradevina_Form, ProgramForms().izracunHidraulicniPogon_Form}
-        ChooseLiftType(0)
         window.MainTabControl.SelectedTab = window.tpZavrsniIzracuni
         Try
             window.izracunVodilice_Button.PerformClick()
@@ -247,7 +269,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub TheProjectMenuOpensTheWizardAndAnswersOpenAndSaveWithTheDemoNotice()
-        Dim window As podaciDizalo_Form = MainWindow()
+        Dim window As podaciDizalo_Form = ResetLift(0)
         Dim files As ToolStripMenuItem() = {window.loadProjectToolStripMenuItem, window.saveToolStripMenuItem, window.spremiKaoToolStripMenuItem, window.loadToolStripMenuItem, window.saveToolStripMenuItem1}
 
         Assert.Equal({"frmOpenWizard"}, Answering(Sub() window.noviProjektToolStripMenuItem.PerformClick()))
@@ -257,7 +279,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub TheViewMenuOpensTheElevatorViewWithCtrlAltZAndTheCalculationWindows()
-        Dim window As podaciDizalo_Form = MainWindow()
+        Dim window As podaciDizalo_Form = ResetLift(0)
         Dim view As Form = ProgramForms().ElevatorViewForm
         Dim windows As Form() = {ProgramForms().PlanForm, ProgramForms().CarMountingForm, ProgramForms().CylinderHeadForm, ProgramForms().MachineFrameForm}
         Dim items As ToolStripMenuItem() = {window.planToolStripMenuItem, window.carMountingToolStripMenuItem, window.cylinderHeadToolStripMenuItem, window.machineFrameToolStripMenuItem}
@@ -280,11 +302,14 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub TheCataloguesFillTheRailAndRopeBoxes()
-        Dim window As podaciDizalo_Form = MainWindow()
+        Dim window As podaciDizalo_Form = ResetLift(0)
         Dim railKind0 As ModelData.LoadRecord() = ProgramApplication().vodiliceVrsta0
         Dim railKind1 As ModelData.LoadRecord() = ProgramApplication().vodiliceVrsta1
-        ChooseLiftType(0)
         window.SelectorTwo.SelectedIndex = 0
+        ' The profile the window remembers from the catalogue, for when it is chosen again: the first.
+        window.OptionTwo.Checked = False
+        window.SelectorOne.SelectedIndex = 0
+        window.OptionTwo.Checked = True
         Try
             window.OptionTwo.Checked = False
             Assert.Equal(railKind0.Select(Function(r) r._recordName), window.SelectorOne.Items.Cast(Of String))

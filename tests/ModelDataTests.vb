@@ -1,17 +1,6 @@
-Imports System.Reflection
-
 Public Class ModelDataTests
 
     Private Shared ReadOnly _ran As New List(Of String)
-
-    ''' <summary>
-    ''' The program's My.Application, reached late-bound: in this test assembly My.Application is
-    ''' the test assembly's own.
-    ''' </summary>
-    Private Shared Function Program() As Object
-        Dim myProject As Type = GetType(ModelData.LoadRecord).Assembly.GetType("Raldevan.My.MyProject")
-        Return myProject.GetProperty("Application", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
-    End Function
 
     Private Shared Sub First()
         _ran.Add("First")
@@ -90,9 +79,9 @@ Public Class ModelDataTests
 
     <Fact>
     Public Sub RailCataloguesHoldElevenProfilesEach()
-        Assert.Equal(11, Program().vodiliceVrsta0.Length)
-        Assert.Equal(11, Program().vodiliceVrsta1.Length)
-        Dim t89 As ModelData.LoadRecord = Program().vodiliceVrsta0(3)
+        Assert.Equal(11, ProgramApplication().vodiliceVrsta0.Length)
+        Assert.Equal(11, ProgramApplication().vodiliceVrsta1.Length)
+        Dim t89 As ModelData.LoadRecord = ProgramApplication().vodiliceVrsta0(3)
         Assert.Equal("T89/B", t89._recordName)
         Assert.Equal(89.0, t89.Value01)
         Assert.Equal(1570.0, t89.Value21)
@@ -101,8 +90,8 @@ Public Class ModelDataTests
 
     <Fact>
     Public Sub UpdateRailCountTakesTheSmallestRadiusOfGyration()
-        ModelData.SecondaryLoad = Program().vodiliceVrsta0(3)
-        ModelData.PrimaryLoad = Program().vodiliceVrsta1(0)
+        ModelData.SecondaryLoad = ProgramApplication().vodiliceVrsta0(3)
+        ModelData.PrimaryLoad = ProgramApplication().vodiliceVrsta1(0)
         ModelData.UpdateRailCount()
         Assert.Equal(18.3, ModelData.mm)
         Assert.Equal(9.4, ModelData.mr)
@@ -112,7 +101,7 @@ Public Class ModelDataTests
     Public Sub RopeTypesLoadFromTheCatalogueFile()
         ModelData.UcitajTipoveUzadi()
         Try
-            Dim uze As ModelData.ProfileRecord = Program().tipoviUzadi(0)
+            Dim uze As ModelData.ProfileRecord = ProgramApplication().tipoviUzadi(0)
             Assert.Equal("8x19S-FC 1570/1770 8 mm", uze._profileName)
             Assert.Equal(8.0, uze._profileWidth)
             Assert.Equal(0.218, uze._profileHeight)

@@ -1,23 +1,7 @@
-Imports System.Reflection
-
 Public Class TractionTests
 
-    ''' <summary>
-    ''' The program's default instance of a form, reached late-bound: in this test assembly My.Forms
-    ''' is the test assembly's own.
-    ''' </summary>
-    Private Shared Function ProgramForm(ByVal name As String) As Object
-        Dim myProject As Type = GetType(ModelData.LoadRecord).Assembly.GetType("Raldevan.My.MyProject")
-        Dim forms As Object = myProject.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
-        Return forms.GetType().GetProperty(name).GetValue(forms)
-    End Function
-
     Private Shared Function Window() As izracunPogonUzadTrakcija_Form
-        Return CType(ProgramForm("izracunPogonUzadTrakcija_Form"), izracunPogonUzadTrakcija_Form)
-    End Function
-
-    Private Shared Function MainWindow() As podaciDizalo_Form
-        Return CType(ProgramForm("podaciDizalo_Form"), podaciDizalo_Form)
+        Return ProgramForms().izracunPogonUzadTrakcija_Form
     End Function
 
     ''' <summary>
@@ -32,11 +16,13 @@ Public Class TractionTests
     End Sub
 
     ''' <summary>
-    ''' A 1:1 lift with a semicircular groove: P 1000 kg, Q 630 kg, G 1315 kg, five ropes of 10 mm,
-    ''' 0.35 kg/m and 60 kN with 30 m on each side, Dt 400 mm, α 180°, v 1 m/s, ae 0.5 and a 0.8
-    ''' m/s², no compensation, travelling cable, guide friction or pulleys; EN 81-1 tables.
+    ''' A geared electric 1:1 lift (or the lift type and drive given) with a semicircular groove:
+    ''' P 1000 kg, Q 630 kg, G 1315 kg, five ropes of 10 mm, 0.35 kg/m and 60 kN with 30 m on each
+    ''' side, Dt 400 mm, α 180°, v 1 m/s, ae 0.5 and a 0.8 m/s², no compensation, travelling cable,
+    ''' guide friction or pulleys; EN 81-1 tables.
     ''' </summary>
-    Private Shared Sub SetUpLift()
+    Private Shared Sub SetUpLift(Optional ByVal liftType As Integer = 0, Optional ByVal drive As Integer = 0)
+        ResetLift(liftType, drive)
         ModelData._isMetric = False
         ChooseGroove(MainWindow().GetOptionButton01, 0, 40)
         MainWindow().GetCheckBox02.Checked = False
@@ -103,7 +89,7 @@ Public Class TractionTests
         SetUpLift()
         Run(AddressOf ModelData.CalculateTraction)
         ModelData._isMetric = True
-        MainWindow().FourthTextBox.Text = (1100).ToString()
+        TypeInto(MainWindow().FourthTextBox, (1100).ToString())
         ModelData._isMetric = False
         ModelData.Recalculate()
         ' (1100 + 1.25 · 630 + 5 · 0.35 · 30) · 9.81
@@ -211,7 +197,7 @@ Public Class TractionTests
     <Fact>
     Public Sub DriveFiguresStretchAndHydraulicRopes()
         SetUpLift()
-        Run(AddressOf ModelData.CalculateEfficiency, AddressOf ModelData.CalculateDeflection, AddressOf ModelData.CalculatePressure)
+        Run(AddressOf ModelData.CalculateEfficiency, AddressOf ModelData.CalculateDeflection)
         With Window()
             ' 1450/min through 40:1 on 400 mm; out of balance 3605.175 N either way; η 0.7.
             AssertShows(0.759218, .v0TextBox2)
@@ -225,8 +211,10 @@ Public Class TractionTests
         MainWindow().GetCheckBox02.Checked = True
         Run(AddressOf ModelData.CalculateEfficiency)
         AssertShows(58810.95, Window().slTextBox2)
-        ' Indirect hydraulic: 5 · 60000 / ((1000 + 630 + 17.5) · 9.81), dPh/dr = 40.
-        With CType(ProgramForm("izracunHidraulicniPogon_Form"), izracunHidraulicniPogon_Form)
+        ' The same ropes on an indirect hydraulic lift: 5 · 60000 / ((1000 + 630 + 17.5) · 9.81), dPh/dr = 40.
+        SetUpLift(1, 1)
+        Run(AddressOf ModelData.CalculatePressure)
+        With CType(ProgramForms().izracunHidraulicniPogon_Form, izracunHidraulicniPogon_Form)
             AssertShows(18.56209, .SfHTextBox)
             AssertShows(40, .DPhDrTextBox)
         End With
@@ -237,7 +225,7 @@ Public Class TractionTests
         SetUpLift()
         ' 600° lies outside 20° to 520°: the box turns invalid and α becomes 0, so e^(fα) = 1.
         ModelData._isMetric = True
-        MainWindow().GetInputBox15.Text = (600).ToString()
+        TypeInto(MainWindow().GetInputBox15, (600).ToString())
         ModelData._isMetric = False
         Run()
         Assert.Equal(InputValidator.InvalidBackColor, MainWindow().GetInputBox15.BackColor)
