@@ -524,6 +524,84 @@ Partial Public Class podaciDizalo_Form
             Return GetPistonLoadComboBox
         End Get
     End Property
+
+    ''' <summary>
+    ''' The switches and position boxes of the four load positions under the names ApplyModeSettings
+    ''' (podaciDizalo_Form.8.vb) uses: each of its groups sets the same force box (NinthTextBox,
+    ''' SeventhTextBox, SixthTextBox, FifthTextBox) as ApplyReportSlot0 to 2 and ApplyInputModeState,
+    ''' which read these switches.
+    ''' </summary>
+    Private ReadOnly Property CheckBoxGazistePrebacivoDaLiPre As CheckBox
+        Get
+            Return bezVi180
+        End Get
+    End Property
+
+    Private ReadOnly Property TextBoxNazivGazistePo As TextBox
+        Get
+            Return dim180va
+        End Get
+    End Property
+
+    Private ReadOnly Property TextBoxKuceGazistePo As TextBox
+        Get
+            Return dim180ra
+        End Get
+    End Property
+
+    Private ReadOnly Property CheckBoxGazisteGoreFiksiraoDaLiPren As CheckBox
+        Get
+            Return bezVi360
+        End Get
+    End Property
+
+    Private ReadOnly Property TextBoxVisinaGazisteGoreFiksiraoPo As TextBox
+        Get
+            Return dim360va
+        End Get
+    End Property
+
+    Private ReadOnly Property TextBoxVisinaGazisteDoleFiksiraoPo As TextBox
+        Get
+            Return dim360ra
+        End Get
+    End Property
+
+    Private ReadOnly Property CheckBoxGazisteDoleFiksiraoDaLiPren As CheckBox
+        Get
+            Return bezHr360
+        End Get
+    End Property
+
+    Private ReadOnly Property TextBoxNazivGazistePrenosivogaDoleFiksiranogaPo As TextBox
+        Get
+            Return dimhrva360
+        End Get
+    End Property
+
+    Private ReadOnly Property TextBoxVisinaGazisteDoleFiksiranogaPrenosivogaPo As TextBox
+        Get
+            Return dimhrra360
+        End Get
+    End Property
+
+    Private ReadOnly Property CheckBoxGazisteDodatnoDaLiPren As RadioButton
+        Get
+            Return jedinicni_RadioButton
+        End Get
+    End Property
+
+    Private ReadOnly Property TextBoxNazivGazisteDodatnogPo As TextBox
+        Get
+            Return dq_TextBox
+        End Get
+    End Property
+
+    Private ReadOnly Property TextBoxVisinaGazisteDodatnogPo As TextBox
+        Get
+            Return dX_TextBox
+        End Get
+    End Property
 #End Region
 
 End Class

@@ -199,26 +199,6 @@ Partial Class podaciDizalo_Form
         Me.m3n = New System.Windows.Forms.CheckBox()
         Me.m4n = New System.Windows.Forms.CheckBox()
         Me.m5n = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxGazistePrebacivoDaLiPre = New System.Windows.Forms.CheckBox()
-        Me.TextBoxNazivGazistePo_Label = New System.Windows.Forms.Label()
-        Me.TextBoxNazivGazistePo = New System.Windows.Forms.TextBox()
-        Me.TextBoxKuceGazistePo_Label = New System.Windows.Forms.Label()
-        Me.TextBoxKuceGazistePo = New System.Windows.Forms.TextBox()
-        Me.CheckBoxGazisteGoreFiksiraoDaLiPren = New System.Windows.Forms.CheckBox()
-        Me.TextBoxVisinaGazisteGoreFiksiraoPo_Label = New System.Windows.Forms.Label()
-        Me.TextBoxVisinaGazisteGoreFiksiraoPo = New System.Windows.Forms.TextBox()
-        Me.TextBoxVisinaGazisteDoleFiksiraoPo_Label = New System.Windows.Forms.Label()
-        Me.TextBoxVisinaGazisteDoleFiksiraoPo = New System.Windows.Forms.TextBox()
-        Me.CheckBoxGazisteDoleFiksiraoDaLiPren = New System.Windows.Forms.CheckBox()
-        Me.TextBoxNazivGazistePrenosivogaDoleFiksiranogaPo_Label = New System.Windows.Forms.Label()
-        Me.TextBoxNazivGazistePrenosivogaDoleFiksiranogaPo = New System.Windows.Forms.TextBox()
-        Me.TextBoxVisinaGazisteDoleFiksiranogaPrenosivogaPo_Label = New System.Windows.Forms.Label()
-        Me.TextBoxVisinaGazisteDoleFiksiranogaPrenosivogaPo = New System.Windows.Forms.TextBox()
-        Me.CheckBoxGazisteDodatnoDaLiPren = New System.Windows.Forms.CheckBox()
-        Me.TextBoxNazivGazisteDodatnogPo_Label = New System.Windows.Forms.Label()
-        Me.TextBoxNazivGazisteDodatnogPo = New System.Windows.Forms.TextBox()
-        Me.TextBoxVisinaGazisteDodatnogPo_Label = New System.Windows.Forms.Label()
-        Me.TextBoxVisinaGazisteDodatnogPo = New System.Windows.Forms.TextBox()
         Me.pnlVi180 = New System.Windows.Forms.Panel()
         Me.bezVi180 = New System.Windows.Forms.CheckBox()
         Me.NinthTextBox_Label = New System.Windows.Forms.Label()
@@ -1340,26 +1320,6 @@ Partial Class podaciDizalo_Form
         Me.GetTabPage43.Controls.Add(Me.m3n)
         Me.GetTabPage43.Controls.Add(Me.m4n)
         Me.GetTabPage43.Controls.Add(Me.m5n)
-        Me.GetTabPage43.Controls.Add(Me.CheckBoxGazistePrebacivoDaLiPre)
-        Me.GetTabPage43.Controls.Add(Me.TextBoxNazivGazistePo_Label)
-        Me.GetTabPage43.Controls.Add(Me.TextBoxNazivGazistePo)
-        Me.GetTabPage43.Controls.Add(Me.TextBoxKuceGazistePo_Label)
-        Me.GetTabPage43.Controls.Add(Me.TextBoxKuceGazistePo)
-        Me.GetTabPage43.Controls.Add(Me.CheckBoxGazisteGoreFiksiraoDaLiPren)
-        Me.GetTabPage43.Controls.Add(Me.TextBoxVisinaGazisteGoreFiksiraoPo_Label)
-        Me.GetTabPage43.Controls.Add(Me.TextBoxVisinaGazisteGoreFiksiraoPo)
-        Me.GetTabPage43.Controls.Add(Me.TextBoxVisinaGazisteDoleFiksiraoPo_Label)
-        Me.GetTabPage43.Controls.Add(Me.TextBoxVisinaGazisteDoleFiksiraoPo)
-        Me.GetTabPage43.Controls.Add(Me.CheckBoxGazisteDoleFiksiraoDaLiPren)
-        Me.GetTabPage43.Controls.Add(Me.TextBoxNazivGazistePrenosivogaDoleFiksiranogaPo_Label)
-        Me.GetTabPage43.Controls.Add(Me.TextBoxNazivGazistePrenosivogaDoleFiksiranogaPo)
-        Me.GetTabPage43.Controls.Add(Me.TextBoxVisinaGazisteDoleFiksiranogaPrenosivogaPo_Label)
-        Me.GetTabPage43.Controls.Add(Me.TextBoxVisinaGazisteDoleFiksiranogaPrenosivogaPo)
-        Me.GetTabPage43.Controls.Add(Me.CheckBoxGazisteDodatnoDaLiPren)
-        Me.GetTabPage43.Controls.Add(Me.TextBoxNazivGazisteDodatnogPo_Label)
-        Me.GetTabPage43.Controls.Add(Me.TextBoxNazivGazisteDodatnogPo)
-        Me.GetTabPage43.Controls.Add(Me.TextBoxVisinaGazisteDodatnogPo_Label)
-        Me.GetTabPage43.Controls.Add(Me.TextBoxVisinaGazisteDodatnogPo)
         Me.GetTabPage43.Controls.Add(Me.pnlVi180)
         Me.GetTabPage43.Controls.Add(Me.pnlVi360)
         Me.GetTabPage43.Controls.Add(Me.Section05)
@@ -3295,162 +3255,6 @@ Partial Class podaciDizalo_Form
         Me.m5n.TabIndex = 63
         Me.m5n.Text = "m5n"
         Me.m5n.UseVisualStyleBackColor = True
-        '
-        'CheckBoxGazistePrebacivoDaLiPre
-        '
-        Me.CheckBoxGazistePrebacivoDaLiPre.Location = New System.Drawing.Point(906, 6)
-        Me.CheckBoxGazistePrebacivoDaLiPre.Name = "CheckBoxGazistePrebacivoDaLiPre"
-        Me.CheckBoxGazistePrebacivoDaLiPre.Size = New System.Drawing.Size(280, 20)
-        Me.CheckBoxGazistePrebacivoDaLiPre.TabIndex = 64
-        Me.CheckBoxGazistePrebacivoDaLiPre.Text = "CheckBoxGazistePrebacivoDaLiPre"
-        Me.CheckBoxGazistePrebacivoDaLiPre.UseVisualStyleBackColor = True
-        '
-        'TextBoxNazivGazistePo_Label
-        '
-        Me.TextBoxNazivGazistePo_Label.Location = New System.Drawing.Point(906, 35)
-        Me.TextBoxNazivGazistePo_Label.Name = "TextBoxNazivGazistePo_Label"
-        Me.TextBoxNazivGazistePo_Label.Size = New System.Drawing.Size(128, 17)
-        Me.TextBoxNazivGazistePo_Label.TabIndex = 65
-        Me.TextBoxNazivGazistePo_Label.Text = "TextBoxNazivGazistePo"
-        '
-        'TextBoxNazivGazistePo
-        '
-        Me.TextBoxNazivGazistePo.Location = New System.Drawing.Point(1036, 32)
-        Me.TextBoxNazivGazistePo.Name = "TextBoxNazivGazistePo"
-        Me.TextBoxNazivGazistePo.Size = New System.Drawing.Size(150, 20)
-        Me.TextBoxNazivGazistePo.TabIndex = 66
-        '
-        'TextBoxKuceGazistePo_Label
-        '
-        Me.TextBoxKuceGazistePo_Label.Location = New System.Drawing.Point(906, 61)
-        Me.TextBoxKuceGazistePo_Label.Name = "TextBoxKuceGazistePo_Label"
-        Me.TextBoxKuceGazistePo_Label.Size = New System.Drawing.Size(128, 17)
-        Me.TextBoxKuceGazistePo_Label.TabIndex = 67
-        Me.TextBoxKuceGazistePo_Label.Text = "TextBoxKuceGazistePo"
-        '
-        'TextBoxKuceGazistePo
-        '
-        Me.TextBoxKuceGazistePo.Location = New System.Drawing.Point(1036, 58)
-        Me.TextBoxKuceGazistePo.Name = "TextBoxKuceGazistePo"
-        Me.TextBoxKuceGazistePo.Size = New System.Drawing.Size(150, 20)
-        Me.TextBoxKuceGazistePo.TabIndex = 68
-        '
-        'CheckBoxGazisteGoreFiksiraoDaLiPren
-        '
-        Me.CheckBoxGazisteGoreFiksiraoDaLiPren.Location = New System.Drawing.Point(906, 84)
-        Me.CheckBoxGazisteGoreFiksiraoDaLiPren.Name = "CheckBoxGazisteGoreFiksiraoDaLiPren"
-        Me.CheckBoxGazisteGoreFiksiraoDaLiPren.Size = New System.Drawing.Size(280, 20)
-        Me.CheckBoxGazisteGoreFiksiraoDaLiPren.TabIndex = 69
-        Me.CheckBoxGazisteGoreFiksiraoDaLiPren.Text = "CheckBoxGazisteGoreFiksiraoDaLiPren"
-        Me.CheckBoxGazisteGoreFiksiraoDaLiPren.UseVisualStyleBackColor = True
-        '
-        'TextBoxVisinaGazisteGoreFiksiraoPo_Label
-        '
-        Me.TextBoxVisinaGazisteGoreFiksiraoPo_Label.Location = New System.Drawing.Point(906, 113)
-        Me.TextBoxVisinaGazisteGoreFiksiraoPo_Label.Name = "TextBoxVisinaGazisteGoreFiksiraoPo_Label"
-        Me.TextBoxVisinaGazisteGoreFiksiraoPo_Label.Size = New System.Drawing.Size(128, 17)
-        Me.TextBoxVisinaGazisteGoreFiksiraoPo_Label.TabIndex = 70
-        Me.TextBoxVisinaGazisteGoreFiksiraoPo_Label.Text = "TextBoxVisinaGazisteGoreFiksiraoPo"
-        '
-        'TextBoxVisinaGazisteGoreFiksiraoPo
-        '
-        Me.TextBoxVisinaGazisteGoreFiksiraoPo.Location = New System.Drawing.Point(1036, 110)
-        Me.TextBoxVisinaGazisteGoreFiksiraoPo.Name = "TextBoxVisinaGazisteGoreFiksiraoPo"
-        Me.TextBoxVisinaGazisteGoreFiksiraoPo.Size = New System.Drawing.Size(150, 20)
-        Me.TextBoxVisinaGazisteGoreFiksiraoPo.TabIndex = 71
-        '
-        'TextBoxVisinaGazisteDoleFiksiraoPo_Label
-        '
-        Me.TextBoxVisinaGazisteDoleFiksiraoPo_Label.Location = New System.Drawing.Point(906, 139)
-        Me.TextBoxVisinaGazisteDoleFiksiraoPo_Label.Name = "TextBoxVisinaGazisteDoleFiksiraoPo_Label"
-        Me.TextBoxVisinaGazisteDoleFiksiraoPo_Label.Size = New System.Drawing.Size(128, 17)
-        Me.TextBoxVisinaGazisteDoleFiksiraoPo_Label.TabIndex = 72
-        Me.TextBoxVisinaGazisteDoleFiksiraoPo_Label.Text = "TextBoxVisinaGazisteDoleFiksiraoPo"
-        '
-        'TextBoxVisinaGazisteDoleFiksiraoPo
-        '
-        Me.TextBoxVisinaGazisteDoleFiksiraoPo.Location = New System.Drawing.Point(1036, 136)
-        Me.TextBoxVisinaGazisteDoleFiksiraoPo.Name = "TextBoxVisinaGazisteDoleFiksiraoPo"
-        Me.TextBoxVisinaGazisteDoleFiksiraoPo.Size = New System.Drawing.Size(150, 20)
-        Me.TextBoxVisinaGazisteDoleFiksiraoPo.TabIndex = 73
-        '
-        'CheckBoxGazisteDoleFiksiraoDaLiPren
-        '
-        Me.CheckBoxGazisteDoleFiksiraoDaLiPren.Location = New System.Drawing.Point(906, 162)
-        Me.CheckBoxGazisteDoleFiksiraoDaLiPren.Name = "CheckBoxGazisteDoleFiksiraoDaLiPren"
-        Me.CheckBoxGazisteDoleFiksiraoDaLiPren.Size = New System.Drawing.Size(280, 20)
-        Me.CheckBoxGazisteDoleFiksiraoDaLiPren.TabIndex = 74
-        Me.CheckBoxGazisteDoleFiksiraoDaLiPren.Text = "CheckBoxGazisteDoleFiksiraoDaLiPren"
-        Me.CheckBoxGazisteDoleFiksiraoDaLiPren.UseVisualStyleBackColor = True
-        '
-        'TextBoxNazivGazistePrenosivogaDoleFiksiranogaPo_Label
-        '
-        Me.TextBoxNazivGazistePrenosivogaDoleFiksiranogaPo_Label.Location = New System.Drawing.Point(906, 191)
-        Me.TextBoxNazivGazistePrenosivogaDoleFiksiranogaPo_Label.Name = "TextBoxNazivGazistePrenosivogaDoleFiksiranogaPo_Label"
-        Me.TextBoxNazivGazistePrenosivogaDoleFiksiranogaPo_Label.Size = New System.Drawing.Size(128, 17)
-        Me.TextBoxNazivGazistePrenosivogaDoleFiksiranogaPo_Label.TabIndex = 75
-        Me.TextBoxNazivGazistePrenosivogaDoleFiksiranogaPo_Label.Text = "TextBoxNazivGazistePrenosivogaDoleFiksiranogaPo"
-        '
-        'TextBoxNazivGazistePrenosivogaDoleFiksiranogaPo
-        '
-        Me.TextBoxNazivGazistePrenosivogaDoleFiksiranogaPo.Location = New System.Drawing.Point(1036, 188)
-        Me.TextBoxNazivGazistePrenosivogaDoleFiksiranogaPo.Name = "TextBoxNazivGazistePrenosivogaDoleFiksiranogaPo"
-        Me.TextBoxNazivGazistePrenosivogaDoleFiksiranogaPo.Size = New System.Drawing.Size(150, 20)
-        Me.TextBoxNazivGazistePrenosivogaDoleFiksiranogaPo.TabIndex = 76
-        '
-        'TextBoxVisinaGazisteDoleFiksiranogaPrenosivogaPo_Label
-        '
-        Me.TextBoxVisinaGazisteDoleFiksiranogaPrenosivogaPo_Label.Location = New System.Drawing.Point(906, 217)
-        Me.TextBoxVisinaGazisteDoleFiksiranogaPrenosivogaPo_Label.Name = "TextBoxVisinaGazisteDoleFiksiranogaPrenosivogaPo_Label"
-        Me.TextBoxVisinaGazisteDoleFiksiranogaPrenosivogaPo_Label.Size = New System.Drawing.Size(128, 17)
-        Me.TextBoxVisinaGazisteDoleFiksiranogaPrenosivogaPo_Label.TabIndex = 77
-        Me.TextBoxVisinaGazisteDoleFiksiranogaPrenosivogaPo_Label.Text = "TextBoxVisinaGazisteDoleFiksiranogaPrenosivogaPo"
-        '
-        'TextBoxVisinaGazisteDoleFiksiranogaPrenosivogaPo
-        '
-        Me.TextBoxVisinaGazisteDoleFiksiranogaPrenosivogaPo.Location = New System.Drawing.Point(1036, 214)
-        Me.TextBoxVisinaGazisteDoleFiksiranogaPrenosivogaPo.Name = "TextBoxVisinaGazisteDoleFiksiranogaPrenosivogaPo"
-        Me.TextBoxVisinaGazisteDoleFiksiranogaPrenosivogaPo.Size = New System.Drawing.Size(150, 20)
-        Me.TextBoxVisinaGazisteDoleFiksiranogaPrenosivogaPo.TabIndex = 78
-        '
-        'CheckBoxGazisteDodatnoDaLiPren
-        '
-        Me.CheckBoxGazisteDodatnoDaLiPren.Location = New System.Drawing.Point(906, 240)
-        Me.CheckBoxGazisteDodatnoDaLiPren.Name = "CheckBoxGazisteDodatnoDaLiPren"
-        Me.CheckBoxGazisteDodatnoDaLiPren.Size = New System.Drawing.Size(280, 20)
-        Me.CheckBoxGazisteDodatnoDaLiPren.TabIndex = 79
-        Me.CheckBoxGazisteDodatnoDaLiPren.Text = "CheckBoxGazisteDodatnoDaLiPren"
-        Me.CheckBoxGazisteDodatnoDaLiPren.UseVisualStyleBackColor = True
-        '
-        'TextBoxNazivGazisteDodatnogPo_Label
-        '
-        Me.TextBoxNazivGazisteDodatnogPo_Label.Location = New System.Drawing.Point(906, 269)
-        Me.TextBoxNazivGazisteDodatnogPo_Label.Name = "TextBoxNazivGazisteDodatnogPo_Label"
-        Me.TextBoxNazivGazisteDodatnogPo_Label.Size = New System.Drawing.Size(128, 17)
-        Me.TextBoxNazivGazisteDodatnogPo_Label.TabIndex = 80
-        Me.TextBoxNazivGazisteDodatnogPo_Label.Text = "TextBoxNazivGazisteDodatnogPo"
-        '
-        'TextBoxNazivGazisteDodatnogPo
-        '
-        Me.TextBoxNazivGazisteDodatnogPo.Location = New System.Drawing.Point(1036, 266)
-        Me.TextBoxNazivGazisteDodatnogPo.Name = "TextBoxNazivGazisteDodatnogPo"
-        Me.TextBoxNazivGazisteDodatnogPo.Size = New System.Drawing.Size(150, 20)
-        Me.TextBoxNazivGazisteDodatnogPo.TabIndex = 81
-        '
-        'TextBoxVisinaGazisteDodatnogPo_Label
-        '
-        Me.TextBoxVisinaGazisteDodatnogPo_Label.Location = New System.Drawing.Point(906, 295)
-        Me.TextBoxVisinaGazisteDodatnogPo_Label.Name = "TextBoxVisinaGazisteDodatnogPo_Label"
-        Me.TextBoxVisinaGazisteDodatnogPo_Label.Size = New System.Drawing.Size(128, 17)
-        Me.TextBoxVisinaGazisteDodatnogPo_Label.TabIndex = 82
-        Me.TextBoxVisinaGazisteDodatnogPo_Label.Text = "TextBoxVisinaGazisteDodatnogPo"
-        '
-        'TextBoxVisinaGazisteDodatnogPo
-        '
-        Me.TextBoxVisinaGazisteDodatnogPo.Location = New System.Drawing.Point(1036, 292)
-        Me.TextBoxVisinaGazisteDodatnogPo.Name = "TextBoxVisinaGazisteDodatnogPo"
-        Me.TextBoxVisinaGazisteDodatnogPo.Size = New System.Drawing.Size(150, 20)
-        Me.TextBoxVisinaGazisteDodatnogPo.TabIndex = 83
         '
         'pnlVi180
         '
@@ -9674,26 +9478,6 @@ Partial Class podaciDizalo_Form
     Friend WithEvents m3n As System.Windows.Forms.CheckBox
     Friend WithEvents m4n As System.Windows.Forms.CheckBox
     Friend WithEvents m5n As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBoxGazistePrebacivoDaLiPre As System.Windows.Forms.CheckBox
-    Friend WithEvents TextBoxNazivGazistePo_Label As System.Windows.Forms.Label
-    Friend WithEvents TextBoxNazivGazistePo As System.Windows.Forms.TextBox
-    Friend WithEvents TextBoxKuceGazistePo_Label As System.Windows.Forms.Label
-    Friend WithEvents TextBoxKuceGazistePo As System.Windows.Forms.TextBox
-    Friend WithEvents CheckBoxGazisteGoreFiksiraoDaLiPren As System.Windows.Forms.CheckBox
-    Friend WithEvents TextBoxVisinaGazisteGoreFiksiraoPo_Label As System.Windows.Forms.Label
-    Friend WithEvents TextBoxVisinaGazisteGoreFiksiraoPo As System.Windows.Forms.TextBox
-    Friend WithEvents TextBoxVisinaGazisteDoleFiksiraoPo_Label As System.Windows.Forms.Label
-    Friend WithEvents TextBoxVisinaGazisteDoleFiksiraoPo As System.Windows.Forms.TextBox
-    Friend WithEvents CheckBoxGazisteDoleFiksiraoDaLiPren As System.Windows.Forms.CheckBox
-    Friend WithEvents TextBoxNazivGazistePrenosivogaDoleFiksiranogaPo_Label As System.Windows.Forms.Label
-    Friend WithEvents TextBoxNazivGazistePrenosivogaDoleFiksiranogaPo As System.Windows.Forms.TextBox
-    Friend WithEvents TextBoxVisinaGazisteDoleFiksiranogaPrenosivogaPo_Label As System.Windows.Forms.Label
-    Friend WithEvents TextBoxVisinaGazisteDoleFiksiranogaPrenosivogaPo As System.Windows.Forms.TextBox
-    Friend WithEvents CheckBoxGazisteDodatnoDaLiPren As System.Windows.Forms.CheckBox
-    Friend WithEvents TextBoxNazivGazisteDodatnogPo_Label As System.Windows.Forms.Label
-    Friend WithEvents TextBoxNazivGazisteDodatnogPo As System.Windows.Forms.TextBox
-    Friend WithEvents TextBoxVisinaGazisteDodatnogPo_Label As System.Windows.Forms.Label
-    Friend WithEvents TextBoxVisinaGazisteDodatnogPo As System.Windows.Forms.TextBox
     Friend WithEvents pnlVi180 As System.Windows.Forms.Panel
     Friend WithEvents bezVi180 As System.Windows.Forms.CheckBox
     Friend WithEvents NinthTextBox_Label As System.Windows.Forms.Label

@@ -244,6 +244,22 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub TheSuspensionModeOpensTheLoadPositionsItUses()
+        Dim window As podaciDizalo_Form = ResetLift(0)
+        window.GetRadioButton6.Checked = True
+        window.GetRadioButton5.Checked = True
+        Answering(Sub() ModelData.Recalculate())
+
+        ' A centrally suspended car is loaded at the first position only.
+        Assert.True(window.bezVi180.Checked)
+        Assert.True(window.NinthTextBox.Enabled)
+        Assert.True(window.dim180va.Enabled)
+        Assert.False(window.bezVi360.Checked)
+        Assert.False(window.SeventhTextBox.Enabled)
+        Assert.False(window.dim360ra.Enabled)
+    End Sub
+
+    <Fact>
     Public Sub TheCalculationButtonsOpenTheirWindowsAndEnergyGivesTheDemoNotice()
         Dim window As podaciDizalo_Form = ResetLift(0)
         Dim calculations As New List(Of Form) From {GuideRailWindow(), ProgramForms().izracunPogonUzadTrakcija_Form,
