@@ -867,10 +867,8 @@ Module ModelData
     ' ---- Guide rails (car and counterweight) ----
 
     ''' <summary>
-    ''' Standard acceleration of free fall gn (m/s²) and the impact factor k2 of normal running
-    ''' (EN 81-1 / EN 81-2 Annex G, Table G.2; EN 81-50 5.10).
+    ''' The impact factor k2 of normal running (EN 81-1 / EN 81-2 Annex G, Table G.2; EN 81-50 5.10).
     ''' </summary>
-    Private Const gnVodilice As Double = 9.81
     Private Const k2Vodilice As Double = 1.2
 
     ''' <summary>
@@ -938,7 +936,7 @@ Module ModelData
         UpdateRailCount()
         _minimumRatio = 20 * mm
         _maximumLoad = 250 * mm
-        My.Forms.podaciDizalo_Form.imin_cr_TextBox.Text = TekstVodilice(mm)
+        ShowResult(My.Forms.podaciDizalo_Form.imin_cr_TextBox, mm)
     End Sub
 
     ''' <summary>
@@ -947,8 +945,8 @@ Module ModelData
     ''' </summary>
     Public Sub CalculateCarRail2()
         _lambdaCr = _lCr / mm
-        My.Forms.podaciDizalo_Form.lambda_cr_TextBox.Text = TekstVodilice(_lambdaCr)
-        My.Forms.izracunVodilice_Form.SafetyTextBox.Text = TekstVodilice(_lambdaCr)
+        ShowResult(My.Forms.podaciDizalo_Form.lambda_cr_TextBox, _lambdaCr)
+        ShowResult(My.Forms.izracunVodilice_Form.SafetyTextBox, _lambdaCr)
     End Sub
 
     ''' <summary>
@@ -956,8 +954,8 @@ Module ModelData
     ''' </summary>
     Public Sub CalculateCarRail3()
         _omegaRCr = FaktorIzvijanja(_lambdaCr, SecondaryLoad.Value30)
-        My.Forms.podaciDizalo_Form.omegaR_cr_TextBox.Text = TekstVodilice(_omegaRCr)
-        My.Forms.izracunVodilice_Form.LoadTextBox.Text = TekstVodilice(_omegaRCr)
+        ShowResult(My.Forms.podaciDizalo_Form.omegaR_cr_TextBox, _omegaRCr)
+        ShowResult(My.Forms.izracunVodilice_Form.LoadTextBox, _omegaRCr)
     End Sub
 
     ''' <summary>
@@ -965,7 +963,7 @@ Module ModelData
     ''' </summary>
     Public Sub CalculateCarRail4()
         SigmaPerm1Cr = DopustenoNaprezanje(SecondaryLoad, False)
-        My.Forms.podaciDizalo_Form.TextBox7.Text = TekstVodilice(SigmaPerm1Cr)
+        ShowResult(My.Forms.podaciDizalo_Form.TextBox7, SigmaPerm1Cr)
     End Sub
 
     ''' <summary>
@@ -973,7 +971,7 @@ Module ModelData
     ''' </summary>
     Public Sub CalculateCarRail5()
         SigmaPerm1eCr = DopustenoNaprezanje(SecondaryLoad, True)
-        My.Forms.podaciDizalo_Form.txt_sigmaPerm1e_Cr.Text = TekstVodilice(SigmaPerm1eCr)
+        ShowResult(My.Forms.podaciDizalo_Form.txt_sigmaPerm1e_Cr, SigmaPerm1eCr)
     End Sub
 
     ''' <summary>
@@ -983,7 +981,7 @@ Module ModelData
         UpdateRailCount()
         _minimumSpeed = 20 * mr
         _maximumSpeed = 250 * mr
-        My.Forms.podaciDizalo_Form.imin_cwr_TextBox.Text = TekstVodilice(mr)
+        ShowResult(My.Forms.podaciDizalo_Form.imin_cwr_TextBox, mr)
     End Sub
 
     ''' <summary>
@@ -991,8 +989,8 @@ Module ModelData
     ''' </summary>
     Public Sub CalculateCwtRail2()
         _lambdaCwr = FrB / mr
-        My.Forms.podaciDizalo_Form.lambda_cwr_TextBox.Text = TekstVodilice(_lambdaCwr)
-        My.Forms.izracunVodilice_Form.NormalWorkTextBox.Text = TekstVodilice(_lambdaCwr)
+        ShowResult(My.Forms.podaciDizalo_Form.lambda_cwr_TextBox, _lambdaCwr)
+        ShowResult(My.Forms.izracunVodilice_Form.NormalWorkTextBox, _lambdaCwr)
     End Sub
 
     ''' <summary>
@@ -1000,8 +998,8 @@ Module ModelData
     ''' </summary>
     Public Sub CalculateCwtRail3()
         _omegaRCwr = FaktorIzvijanja(_lambdaCwr, PrimaryLoad.Value30)
-        My.Forms.podaciDizalo_Form.omegaR_cwr_TextBox.Text = TekstVodilice(_omegaRCwr)
-        My.Forms.izracunVodilice_Form.NormalLoadTextBox.Text = TekstVodilice(_omegaRCwr)
+        ShowResult(My.Forms.podaciDizalo_Form.omegaR_cwr_TextBox, _omegaRCwr)
+        ShowResult(My.Forms.izracunVodilice_Form.NormalLoadTextBox, _omegaRCwr)
     End Sub
 
     ''' <summary>
@@ -1009,7 +1007,7 @@ Module ModelData
     ''' </summary>
     Public Sub CalculateCwtRail4()
         SigmaPerm1Cwr = DopustenoNaprezanje(PrimaryLoad, False)
-        My.Forms.podaciDizalo_Form.DataBox6.Text = TekstVodilice(SigmaPerm1Cwr)
+        ShowResult(My.Forms.podaciDizalo_Form.DataBox6, SigmaPerm1Cwr)
     End Sub
 
     ''' <summary>
@@ -1017,7 +1015,7 @@ Module ModelData
     ''' </summary>
     Public Sub CalculateCwtRail5()
         MvValue = DopustenoNaprezanje(PrimaryLoad, True)
-        My.Forms.podaciDizalo_Form.DataBox5.Text = TekstVodilice(MvValue)
+        ShowResult(My.Forms.podaciDizalo_Form.DataBox5, MvValue)
     End Sub
 
     ''' <summary>
@@ -1135,13 +1133,6 @@ Module ModelData
     End Sub
 
     ''' <summary>
-    ''' A number as the windows show it.
-    ''' </summary>
-    Private Function TekstVodilice(ByVal vrijednost As Double) As String
-        Return vrijednost.ToString(StringLookup.GetString(-457088206))
-    End Function
-
-    ''' <summary>
     ''' The buckling factor ω for the slenderness λ and the tensile strength Rm: the formula fit of
     ''' the ω tables of EN 81-1 / EN 81-2 Annex G (Tables G.3 and G.4) for steel with Rm 370 and
     ''' 520 N/mm², as EN 81-1:1998+A3 Annex G and EN 81-50 5.10 give it; for another Rm the straight
@@ -1254,12 +1245,12 @@ Module ModelData
             k = If(slucaj = 1, FaktorUdaraZahvatnog(My.Forms.podaciDizalo_Form.SecondComboBox.SelectedItem), k2Vodilice)
             xQ = xC + _pomakTeretaX(polozaj) * HaValue / 8
             yQ = yC + _pomakTeretaY(polozaj) * HbValue / 8
-            sila = k * gnVodilice * GuideCount
+            sila = k * StandardGravity * GuideCount
         End If
-        Dim tezina As Double = k * gnVodilice * HuValue
-        Dim Fv As Double = gnVodilice * SecondaryLoad.Value22 * _lCrt / 1000 + _fp
+        Dim tezina As Double = k * StandardGravity * HuValue
+        Dim Fv As Double = StandardGravity * SecondaryLoad.Value22 * _lCrt / 1000 + _fp
         If slucaj = 1 Then
-            Fv += k * gnVodilice * (HuValue + GuideCount) / _nCr
+            Fv += k * StandardGravity * (HuValue + GuideCount) / _nCr
         End If
         Dim r As RezultatVodilice = ProracunajVodilicu(SecondaryLoad, _nCr, HeValue, _lCr, tezina * (xC - ho) + sila * (xQ - ho), tezina * (yC - hp) + sila * (yQ - hp), Fv, ig * IdValue, If(slucaj = 2, 1, _omegaRCr))
         r.xQ = xQ
@@ -1286,8 +1277,8 @@ Module ModelData
             Case Else
                 k = FaktorUdaraZahvatnog(glavni.SecondComboBox.SelectedItem)
         End Select
-        Dim tezina As Double = k * gnVodilice * LvValue
-        Dim Fv As Double = gnVodilice * PrimaryLoad.Value22 * _lCwrt / 1000 + _fp
+        Dim tezina As Double = k * StandardGravity * LvValue
+        Dim Fv As Double = StandardGravity * PrimaryLoad.Value22 * _lCwrt / 1000 + _fp
         If slucaj = 1 Then
             Fv += tezina / _nCwr
         End If
@@ -1306,7 +1297,7 @@ Module ModelData
         Dim deltaUredu As Boolean = True
         For i As Integer = 0 To polja.Length - 1
             If polja(i) IsNot Nothing Then
-                polja(i).Text = TekstVodilice(vrijednosti(i))
+                ShowResult(polja(i), vrijednosti(i))
                 If i >= 7 And i <= 11 Then
                     OznaciUsporedbu(polja(i), vrijednosti(i) <= sigmaPerm, sigmaUredu)
                 ElseIf i >= 12 Then
@@ -1314,8 +1305,8 @@ Module ModelData
                 End If
             End If
         Next
-        sigmaPermPolje.Text = TekstVodilice(sigmaPerm)
-        deltaPermPolje.Text = TekstVodilice(deltaPerm)
+        ShowResult(sigmaPermPolje, sigmaPerm)
+        ShowResult(deltaPermPolje, deltaPerm)
         sigmaUsporedba.Text = If(sigmaUredu, ChrW(8804), ">")
         deltaUsporedba.Text = If(deltaUredu, ChrW(8804), ">")
     End Sub
@@ -1380,7 +1371,7 @@ Module ModelData
             Dim vrijednosti() As Double = {r.xQ, r.yQ, r.Fx, r.Fy, r.My, r.Mx, r.sigmax, r.sigmay, r.sigmam, r.sigma, r.sigmac, r.sigmaF, r.deltax, r.deltay}
             For j As Integer = 0 To polozaj.Length - 1
                 If polozaj(j) IsNot Nothing Then
-                    polozaj(j).Text = TekstVodilice(vrijednosti(j))
+                    ShowResult(polozaj(j), vrijednosti(j))
                 End If
             Next
             If slucaj <> 3 OrElse ulazi(i).Checked Then
@@ -1420,8 +1411,8 @@ Module ModelData
     ''' </summary>
     Private Sub PrikaziVodiliceKabine()
         Dim prozor As izracunVodilice_Form = My.Forms.izracunVodilice_Form
-        prozor.SafetyTextBox.Text = TekstVodilice(_lambdaCr)
-        prozor.LoadTextBox.Text = TekstVodilice(_omegaRCr)
+        ShowResult(prozor.SafetyTextBox, _lambdaCr)
+        ShowResult(prozor.LoadTextBox, _omegaRCr)
         Dim zahvatni() As Double = PrikaziSlucajKabine(1)
         Dim voznja() As Double = PrikaziSlucajKabine(2)
         Dim ukrcavanje() As Double = PrikaziSlucajKabine(3)
@@ -1432,9 +1423,9 @@ Module ModelData
             Fy = Max(Fy, ukrcavanje(1))
         End If
         Dim gradevina As opterecenjaGradevina_Form = My.Forms.opterecenjaGradevina_Form
-        gradevina.FxCrTextBox.Text = TekstVodilice(Fx)
-        gradevina.FyCrTextBox.Text = TekstVodilice(Fy)
-        gradevina.FcrTextBox.Text = TekstVodilice(zahvatni(2))
+        ShowResult(gradevina.FxCrTextBox, Fx)
+        ShowResult(gradevina.FyCrTextBox, Fy)
+        ShowResult(gradevina.FcrTextBox, zahvatni(2))
     End Sub
 
     ''' <summary>
@@ -1444,8 +1435,8 @@ Module ModelData
     ''' </summary>
     Private Sub PrikaziVodiliceUtega()
         Dim prozor As izracunVodilice_Form = My.Forms.izracunVodilice_Form
-        prozor.NormalWorkTextBox.Text = TekstVodilice(_lambdaCwr)
-        prozor.NormalLoadTextBox.Text = TekstVodilice(_omegaRCwr)
+        ShowResult(prozor.NormalWorkTextBox, _lambdaCwr)
+        ShowResult(prozor.NormalLoadTextBox, _omegaRCwr)
         Dim zahvatniUtega As Boolean = prozor.GetSectionGroup().Enabled
         Dim deltaPerm As Double = If(zahvatniUtega, deltaPermSaZahvatnim, deltaPermBezZahvatnog)
         Dim zahvatniPolja() As TextBox = {prozor.TextBox1, prozor.TextBox21, prozor.TextBox18, prozor.TextBox20, prozor.TextBox23, prozor.TextBox19, prozor.TextBox22, prozor.TextBox17, prozor.TextBox142, prozor.TextBox16, prozor.TextBox122, prozor.TextBox15, prozor.TextBox14, prozor.TextBox13}
@@ -1466,9 +1457,9 @@ Module ModelData
             ObrisiPolja(zahvatniPolja)
         End If
         Dim gradevina As opterecenjaGradevina_Form = My.Forms.opterecenjaGradevina_Form
-        gradevina.FxCwrTextBox.Text = TekstVodilice(Fx)
-        gradevina.FyCwrTextBox.Text = TekstVodilice(Fy)
-        gradevina.FcwrTextBox.Text = TekstVodilice(Fv)
+        ShowResult(gradevina.FxCwrTextBox, Fx)
+        ShowResult(gradevina.FyCwrTextBox, Fy)
+        ShowResult(gradevina.FcwrTextBox, Fv)
     End Sub
 
 
@@ -1945,10 +1936,6 @@ Module ModelData
     ' ---- Hydraulic drive ----
 
     ''' <summary>
-    ''' Standard acceleration of free fall (m/s²) of EN 81.
-    ''' </summary>
-    Private Const gnHidraulike As Double = 9.81
-    ''' <summary>
     ''' EN 81-2 Annex K (EN 81-50 5.12): the wall thickness is designed for 2.3 times the full-load
     ''' pressure, 2.3 being the factor of friction losses (1.15) times that of pressure peaks (2),
     ''' with the safety factor 1.7 referred to the proof stress, plus e0 = 1.0 mm for walls and
@@ -1976,15 +1963,14 @@ Module ModelData
     ''' equivalent ram of a telescopic jack without guiding.
     ''' </summary>
     Public Sub CalculateHydraulics()
-        Dim formatBroja As String = StringLookup.GetString(-457088206)
         Dim p100 As Double = TlakHidraulike(GuideCount)
         With My.Forms.izracunHidraulicniPogon_Form
-            .P0TextBox.Text = TlakHidraulike(0).ToString(formatBroja)
-            .P100TextBox.Text = p100.ToString(formatBroja)
-            .PmaxTextBox.Text = (faktorPrekotlakaHidraulike * p100).ToString(formatBroja)
-            .FaktorTrenjaHidraulikaTextBox.Text = faktorTrenjaHidraulike.ToString(formatBroja)
-            .FaktorSigurnostiHidraulikaTextBox.Text = faktorSigurnostiHidraulike.ToString(formatBroja)
-            .LRtTextBox.Text = lb.ToString(formatBroja)
+            ShowResult(.P0TextBox, TlakHidraulike(0))
+            ShowResult(.P100TextBox, p100)
+            ShowResult(.PmaxTextBox, (faktorPrekotlakaHidraulike * p100))
+            ShowResult(.FaktorTrenjaHidraulikaTextBox, faktorTrenjaHidraulike)
+            ShowResult(.FaktorSigurnostiHidraulikaTextBox, faktorSigurnostiHidraulike)
+            ShowResult(.LRtTextBox, lb)
 
             Dim ie As Double
             Dim lambdaE As Double = EkvivalentnaVitkostKlipa(ie)
@@ -1992,8 +1978,8 @@ Module ModelData
                 .IeTextBox.Text = String.Empty
                 .LambdaeTextBox.Text = String.Empty
             Else
-                .IeTextBox.Text = ie.ToString(formatBroja)
-                .LambdaeTextBox.Text = lambdaE.ToString(formatBroja)
+                ShowResult(.IeTextBox, ie)
+                ShowResult(.LambdaeTextBox, lambdaE)
             End If
         End With
         CalculateCylinder()
@@ -2007,11 +1993,10 @@ Module ModelData
     ''' cylinder diameter d_cyl and its proof stress; the wall edn_cyl is coloured by the check.
     ''' </summary>
     Public Sub CalculateCylinder()
-        Dim formatBroja As String = StringLookup.GetString(-457088206)
         Dim ednMin As Double = MinimalnaStijenkaHidraulike(iz, jl)
         With My.Forms.izracunHidraulicniPogon_Form
-            .EdnCylMinTextBox.Text = ednMin.ToString(formatBroja)
-            PrikaziProvjeruHidraulike(.EdnCylTextBox, jb, jb >= ednMin)
+            ShowResult(.EdnCylMinTextBox, ednMin)
+            ShowChecked(.EdnCylTextBox, jb, jb >= ednMin)
         End With
     End Sub
 
@@ -2059,7 +2044,6 @@ Module ModelData
     ''' limit. A stage the chosen number of stages leaves out shows nothing.
     ''' </summary>
     Private Sub IzracunajStupanjKlipa(ByVal n As Integer)
-        Dim formatBroja As String = StringLookup.GetString(-457088206)
         Dim polja() As TextBox
         With My.Forms.izracunHidraulicniPogon_Form
             Select Case n
@@ -2091,7 +2075,7 @@ Module ModelData
         For i As Integer = 0 To k - 1
             masaUnutarnjih += kw(i)
         Next
-        Dim silaIzvijanja As Double = faktorPrekotlakaHidraulike * gnHidraulike * (RopingRatio * (HuValue + GuideCount) / Ntp + udioMaseKlipaHidraulike * kw(k) + masaUnutarnjih + MasaGlaveKlipaHidraulike())
+        Dim silaIzvijanja As Double = faktorPrekotlakaHidraulike * StandardGravity * (RopingRatio * (HuValue + GuideCount) / Ntp + udioMaseKlipaHidraulike * kw(k) + masaUnutarnjih + MasaGlaveKlipaHidraulike())
 
         ' A telescopic jack without guiding buckles as one equivalent ram.
         Dim ie As Double
@@ -2099,13 +2083,13 @@ Module ModelData
         If Double.IsNaN(vitkostProvjere) Then vitkostProvjere = vitkost
         Dim granicnaSila As Double = GranicnaSilaIzvijanjaKlipa(povrsina, vitkostProvjere)
 
-        polja(0).Text = povrsina.ToString(formatBroja)
-        polja(1).Text = momentTromosti.ToString(formatBroja)
-        polja(2).Text = polumjerTromosti.ToString(formatBroja)
-        polja(3).Text = vitkost.ToString(formatBroja)
-        PrikaziProvjeruHidraulike(polja(4), ednMin, kt(k) >= ednMin)
-        PrikaziProvjeruHidraulike(polja(5), silaIzvijanja, silaIzvijanja <= granicnaSila)
-        polja(6).Text = granicnaSila.ToString(formatBroja)
+        ShowResult(polja(0), povrsina)
+        ShowResult(polja(1), momentTromosti)
+        ShowResult(polja(2), polumjerTromosti)
+        ShowResult(polja(3), vitkost)
+        ShowChecked(polja(4), ednMin, kt(k) >= ednMin)
+        ShowChecked(polja(5), silaIzvijanja, silaIzvijanja <= granicnaSila)
+        ShowResult(polja(6), granicnaSila)
     End Sub
 
     ''' <summary>
@@ -2118,7 +2102,7 @@ Module ModelData
         For i As Integer = 0 To BrojStupnjevaKlipa() - 1
             masaKlipa += kw(i)
         Next
-        Return gnHidraulike * (RopingRatio * (HuValue + q) / Ntp + masaKlipa + MasaGlaveKlipaHidraulike()) / (PI * ks(0) ^ 2 / 4)
+        Return StandardGravity * (RopingRatio * (HuValue + q) / Ntp + masaKlipa + MasaGlaveKlipaHidraulike()) / (PI * ks(0) ^ 2 / 4)
     End Function
 
     ''' <summary>
@@ -2197,18 +2181,6 @@ Module ModelData
         If My.Forms.podaciDizalo_Form.OptionCheck01.Checked Then Return jg
         Return 0
     End Function
-
-    ''' <summary>
-    ''' Shows a value that is checked against its limit, coloured as the report reads it.
-    ''' </summary>
-    Private Sub PrikaziProvjeruHidraulike(ByVal polje As TextBox, ByVal vrijednost As Double, ByVal zadovoljava As Boolean)
-        polje.Text = vrijednost.ToString(StringLookup.GetString(-457088206))
-        If zadovoljava Then
-            polje.BackColor = InputValidator.ValidBackColor
-        Else
-            polje.BackColor = InputValidator.InvalidBackColor
-        End If
-    End Sub
 
 
 
