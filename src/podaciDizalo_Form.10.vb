@@ -46,13 +46,13 @@ Partial Public Class podaciDizalo_Form
         If GetOptionCombo27.Text = reduktorski_msg.item_en Or _
            GetOptionCombo27.Text = reduktorski_msg.item_hr Then
             GetGroupBox24.Enabled = True
-            Call InputValidator.ApplyEnabledState(SetTextBox27, True, False)
+            Call InputValidator.ApplyEnabledState(tbNp, True, False)
             Call InputValidator.ApplyEnabledState(GetTextBox25, True, False)
             Call InputValidator.ApplyEnabledState(tbReduktorL, True, False)
             GetLabel28.Enabled = True
         Else
             GetGroupBox24.Enabled = False
-            Call InputValidator.ApplyEnabledState(SetTextBox27, False, True)
+            Call InputValidator.ApplyEnabledState(tbNp, False, True)
             Call InputValidator.ApplyEnabledState(GetTextBox25, False, True)
             Call InputValidator.ApplyEnabledState(tbReduktorL, False, True)
             GetLabel28.Enabled = False
@@ -332,7 +332,7 @@ Partial Public Class podaciDizalo_Form
             With GetTextBox55
                 .Text = My.Application.tipoviUzadi(GetComboBox51.SelectedIndex)._profileWidth.ToString
             End With
-            With SetTextBox54
+            With promjer_bubnja_troslojne_trake_TextBox
                 .Text = My.Application.tipoviUzadi(GetComboBox51.SelectedIndex)._profileHeight.ToString
             End With
             With GetTextBox47
@@ -363,18 +363,18 @@ Partial Public Class podaciDizalo_Form
 
                 Call InputValidator.ApplyEnabledState(GetTextBox55, True, False)
                 Call InputValidator.ApplyEnabledState(GetTextBox47, True, False)
-                Call InputValidator.ApplyEnabledState(SetTextBox54, True, False)
+                Call InputValidator.ApplyEnabledState(promjer_bubnja_troslojne_trake_TextBox, True, False)
 
                 ' In manual mode the rope profile starts at zero, and the user is expected to
                 ' enter width, height and weight by hand.
                 GetTextBox55.Text = "0"
                 GetTextBox47.Text = "0"
-                SetTextBox54.Text = "0"
+                promjer_bubnja_troslojne_trake_TextBox.Text = "0"
 
             Else
                 Call InputValidator.ApplyEnabledState(GetTextBox55, False, False)
                 Call InputValidator.ApplyEnabledState(GetTextBox47, False, False)
-                Call InputValidator.ApplyEnabledState(SetTextBox54, False, False)
+                Call InputValidator.ApplyEnabledState(promjer_bubnja_troslojne_trake_TextBox, False, False)
 
                 GetComboBox51.Enabled = True
                 ' The style must be DropDownList again before an item is selected, so only
@@ -405,7 +405,7 @@ Partial Public Class podaciDizalo_Form
 
             Call InputValidator.ApplyEnabledState(GetTextBox55, False, True)
             Call InputValidator.ApplyEnabledState(GetTextBox47, False, True)
-            Call InputValidator.ApplyEnabledState(SetTextBox54, False, True)
+            Call InputValidator.ApplyEnabledState(promjer_bubnja_troslojne_trake_TextBox, False, True)
             Call InputValidator.ApplyEnabledState(SetInputBox3, False, True)
             Call InputValidator.ApplyEnabledState(GetValueBox09, False, True)
         End If

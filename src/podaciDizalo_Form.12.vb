@@ -14,11 +14,11 @@ Partial Public Class podaciDizalo_Form
         ' field, label and report Tag exactly as it was.
         If GetOptionCombo28.SelectedIndex = 1 Then
             If DataRadioButton3.Checked Then
-                InputValidator.ApplyEnabledState(InputBox06, False, True)
-                InputValidator.ApplyEnabledState(InputBox05, False, True)
-                InputValidator.ApplyEnabledState(InputBox09, False, True)
-                InputValidator.ApplyEnabledState(InputBox08, False, True)
-                InputValidator.ApplyEnabledState(InputBox12, False, True)
+                InputValidator.ApplyEnabledState(InputBox062, False, True)
+                InputValidator.ApplyEnabledState(tbDin3, False, True)
+                InputValidator.ApplyEnabledState(InputBox092, False, True)
+                InputValidator.ApplyEnabledState(InputBox082, False, True)
+                InputValidator.ApplyEnabledState(InputBox122, False, True)
                 InputValidator.ApplyEnabledState(InputBox11, False, True)
                 InputValidator.ApplyEnabledState(InputBox19, False, False)
                 InputValidator.ApplyEnabledState(InputBox17, False, True)
@@ -48,7 +48,7 @@ Partial Public Class podaciDizalo_Form
                 OutputForm.cbalo_dop.Tag = OutputForm.cbalo_dop.Tag.ToString() & StringLookup.GetString(-457109450)
 
                 InputValidator.ApplyEnabledState(InputBox16, False, True)
-                InputValidator.ApplyEnabledState(InputBox14, False, True)
+                InputValidator.ApplyEnabledState(InputBox142, False, True)
             ElseIf DataRadioButton2.Checked Then
                 ' A default is written only when the stored guide value is exactly 0, so a value
                 ' the user already entered is never overwritten. Index 1 feeds the first box of
@@ -57,27 +57,27 @@ Partial Public Class podaciDizalo_Form
                     ' ToString uses the current culture. The text becomes "0.01" or "0,01"
                     ' depending on the machine's decimal separator, and anything parsing this box
                     ' back must use the same culture.
-                    InputValidator.SetTextAndBackColor(InputBox06, (0.01).ToString())
+                    InputValidator.SetTextAndBackColor(InputBox062, (0.01).ToString())
                 End If
-                InputValidator.ApplyEnabledState(InputBox06, True, False)
+                InputValidator.ApplyEnabledState(InputBox062, True, False)
                 ' BackColor is assigned after the helper calls, so Window is the colour that
                 ' stays, whatever those calls set.
-                InputBox06.BackColor = SystemColors.Window
-                InputValidator.ApplyEnabledState(InputBox05, False, True)
+                InputBox062.BackColor = SystemColors.Window
+                InputValidator.ApplyEnabledState(tbDin3, False, True)
 
                 If ModelData.kt(1) = 0 Then
-                    InputValidator.SetTextAndBackColor(InputBox09, (0.01).ToString())
+                    InputValidator.SetTextAndBackColor(InputBox092, (0.01).ToString())
                 End If
-                InputValidator.ApplyEnabledState(InputBox09, True, False)
-                InputBox09.BackColor = SystemColors.Window
-                InputValidator.ApplyEnabledState(InputBox08, False, True)
+                InputValidator.ApplyEnabledState(InputBox092, True, False)
+                InputBox092.BackColor = SystemColors.Window
+                InputValidator.ApplyEnabledState(InputBox082, False, True)
 
                 If ModelData.ku(1) = 0 Then
-                    ' The InputBox12 and InputBox11 defaults are negative (-0.01), unlike the
+                    ' The InputBox122 and InputBox11 defaults are negative (-0.01), unlike the
                     ' positive 0.01 used for every other guide value.
-                    InputValidator.SetTextAndBackColor(InputBox12, (-0.01).ToString())
+                    InputValidator.SetTextAndBackColor(InputBox122, (-0.01).ToString())
                 End If
-                InputBox12.BackColor = SystemColors.Window
+                InputBox122.BackColor = SystemColors.Window
                 InputValidator.ApplyEnabledState(InputBox11, False, True)
 
                 InputValidator.ApplyEnabledState(InputBox19, False, False)
@@ -106,7 +106,7 @@ Partial Public Class podaciDizalo_Form
                 End If
                 InputValidator.ApplyEnabledState(InputBox16, True, False)
                 InputBox16.BackColor = SystemColors.Window
-                InputValidator.ApplyEnabledState(InputBox14, False, True)
+                InputValidator.ApplyEnabledState(InputBox142, False, True)
 
                 ' This branch mixes both directions. cball_dop, tcbalo_dop and cbalo_dop get the
                 ' marker, while RBalocr_dopuno, tcball_dop and cbdoplogu2 have it stripped. Append
@@ -119,33 +119,33 @@ Partial Public Class podaciDizalo_Form
                 OutputForm.cbalo_dop.Tag = OutputForm.cbalo_dop.Tag.ToString() & StringLookup.GetString(-457109450)
             Else
                 If ModelData.ks(1) = 0 Then
-                    InputValidator.SetTextAndBackColor(InputBox06, (0.01).ToString())
+                    InputValidator.SetTextAndBackColor(InputBox062, (0.01).ToString())
                 End If
-                InputValidator.ApplyEnabledState(InputBox06, True, False)
-                InputBox06.BackColor = SystemColors.Window
+                InputValidator.ApplyEnabledState(InputBox062, True, False)
+                InputBox062.BackColor = SystemColors.Window
 
                 If ModelData.ks(2) = 0 Then
-                    InputValidator.SetTextAndBackColor(InputBox05, (0.01).ToString())
+                    InputValidator.SetTextAndBackColor(tbDin3, (0.01).ToString())
                 End If
-                InputValidator.ApplyEnabledState(InputBox05, True, False)
-                InputBox05.BackColor = SystemColors.Window
+                InputValidator.ApplyEnabledState(tbDin3, True, False)
+                tbDin3.BackColor = SystemColors.Window
 
                 If ModelData.kt(1) = 0 Then
-                    InputValidator.SetTextAndBackColor(InputBox09, (0.01).ToString())
+                    InputValidator.SetTextAndBackColor(InputBox092, (0.01).ToString())
                 End If
-                InputValidator.ApplyEnabledState(InputBox09, True, False)
-                InputBox09.BackColor = SystemColors.Window
+                InputValidator.ApplyEnabledState(InputBox092, True, False)
+                InputBox092.BackColor = SystemColors.Window
 
                 If ModelData.kt(2) = 0 Then
-                    InputValidator.SetTextAndBackColor(InputBox08, (0.01).ToString())
+                    InputValidator.SetTextAndBackColor(InputBox082, (0.01).ToString())
                 End If
-                InputValidator.ApplyEnabledState(InputBox08, True, False)
-                InputBox08.BackColor = SystemColors.Window
+                InputValidator.ApplyEnabledState(InputBox082, True, False)
+                InputBox082.BackColor = SystemColors.Window
 
                 If ModelData.ku(1) = 0 Then
-                    InputValidator.SetTextAndBackColor(InputBox12, (-0.01).ToString())
+                    InputValidator.SetTextAndBackColor(InputBox122, (-0.01).ToString())
                 End If
-                InputBox12.BackColor = SystemColors.Window
+                InputBox122.BackColor = SystemColors.Window
 
                 If ModelData.ku(2) = 0 Then
                     InputValidator.SetTextAndBackColor(InputBox11, (-0.01).ToString())
@@ -179,10 +179,10 @@ Partial Public Class podaciDizalo_Form
                 InputBox16.BackColor = SystemColors.Window
 
                 If ModelData.kw(2) = 0 Then
-                    InputValidator.SetTextAndBackColor(InputBox14, (0.01).ToString())
+                    InputValidator.SetTextAndBackColor(InputBox142, (0.01).ToString())
                 End If
-                InputValidator.ApplyEnabledState(InputBox14, True, False)
-                InputBox14.BackColor = SystemColors.Window
+                InputValidator.ApplyEnabledState(InputBox142, True, False)
+                InputBox142.BackColor = SystemColors.Window
 
                 OutputForm.RBalocr_dopuno.Tag = OutputForm.RBalocr_dopuno.Tag.ToString().Replace(StringLookup.GetString(-457109450), String.Empty)
                 OutputForm.cball_dop.Tag = OutputForm.cball_dop.Tag.ToString().Replace(StringLookup.GetString(-457109450), String.Empty)

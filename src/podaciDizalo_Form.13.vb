@@ -274,27 +274,27 @@ Partial Public Class podaciDizalo_Form
     End Sub
 
     ''' <summary>
-    ''' The second block overrides the InputBox03 state set by the first, so InputBox03 ends up
+    ''' The second block overrides the tbDph state set by the first, so tbDph ends up
     ''' enabled only for the indirect selection. Keep the two blocks in this order.
     ''' </summary>
     Public Sub postavi_Prh_dPh()
         '*************************************************************************
         If OptionCheck01.Checked Then
-            Call InputValidator.ApplyEnabledState(InputBox04, True, False)
+            Call InputValidator.ApplyEnabledState(PotrA_ctrl, True, False)
             InfoLabel092.Enabled = True
             InfoLabel082.Enabled = True
-            Call ApplyJgInput(InputBox04, New EventArgs())
-            Call InputValidator.ApplyEnabledState(InputBox03, True, False)
+            Call ApplyJgInput(PotrA_ctrl, New EventArgs())
+            Call InputValidator.ApplyEnabledState(tbDph, True, False)
             InfoLabel072.Enabled = True
             InfoLabel062.Enabled = True
             ' This runs whenever OptionCheck01 is checked, even if the block below then disables
-            ' InputBox03.
-            Call OnJiValueChanged(InputBox03, New EventArgs())
+            ' tbDph.
+            Call OnJiValueChanged(tbDph, New EventArgs())
         Else
-            Call InputValidator.ApplyEnabledState(InputBox04, False, True)
+            Call InputValidator.ApplyEnabledState(PotrA_ctrl, False, True)
             InfoLabel092.Enabled = False
             InfoLabel082.Enabled = False
-            Call InputValidator.ApplyEnabledState(InputBox03, False, True)
+            Call InputValidator.ApplyEnabledState(tbDph, False, True)
             InfoLabel072.Enabled = False
             InfoLabel062.Enabled = False
 
@@ -303,11 +303,11 @@ Partial Public Class podaciDizalo_Form
 
         If GetOptionCombo27.Text = indirektni_msg.item_en Or GetOptionCombo27.Text = indirektni_msg.item_hr Then
             InfoLabel072.Enabled = True
-            Call InputValidator.ApplyEnabledState(InputBox03, True, False)
+            Call InputValidator.ApplyEnabledState(tbDph, True, False)
             InfoLabel062.Enabled = True
         Else
             InfoLabel072.Enabled = False
-            Call InputValidator.ApplyEnabledState(InputBox03, False, True)
+            Call InputValidator.ApplyEnabledState(tbDph, False, True)
             InfoLabel062.Enabled = False
         End If
     End Sub

@@ -665,7 +665,7 @@ Partial Public Class podaciDizalo_Form
         ModelData.Recalculate(AddressOf ModelData.CalculateEfficiency)
         ' This is a plain text join of the two displayed values, so "3" and "2" give "3 / 2". No
         ' ratio is computed, and the result follows whatever those boxes currently show.
-        txt_omjerMaterijala.Text = txt_omjerRXMaterijal_r.Text & " / " & GetTextBox25.Text
+        txt_omjerMaterijala.Text = tbNp.Text & " / " & GetTextBox25.Text
 
     End Sub
 

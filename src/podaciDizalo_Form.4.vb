@@ -626,9 +626,9 @@ Partial Public Class podaciDizalo_Form
             Me.GetTextBox47.Text = ModelData.gm.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.GnValue = InputValidator.ValidateNumericControl(Me.SetTextBox54, 0, Double.MaxValue, True, Double.MinValue)
-        If Me.SetTextBox54.Enabled Then
-            Me.SetTextBox54.Text = ModelData.GnValue.ToString(StringLookup.GetString(-457088206))
+        ModelData.GnValue = InputValidator.ValidateNumericControl(Me.promjer_bubnja_troslojne_trake_TextBox, 0, Double.MaxValue, True, Double.MinValue)
+        If Me.promjer_bubnja_troslojne_trake_TextBox.Enabled Then
+            Me.promjer_bubnja_troslojne_trake_TextBox.Text = ModelData.GnValue.ToString(StringLookup.GetString(-457088206))
         End If
 
         ModelData.GlValue = InputValidator.ValidateNumericControl(Me.GetTextBox55, 0, Double.MaxValue, True, Double.MinValue)
@@ -1007,9 +1007,9 @@ Partial Public Class podaciDizalo_Form
             Me.GetTextBox25.Text = ModelData.vo.ToString()
         End If
 
-        ModelData.Count18 = InputValidator.ValidateUIntControl(Me.SetTextBox27, 0, UInteger.MaxValue, True)
-        If Me.SetTextBox27.Enabled Then
-            Me.SetTextBox27.Text = ModelData.Count18.ToString()
+        ModelData.vn = InputValidator.ValidateUIntControl(Me.tbNp, 0, UInteger.MaxValue, True)
+        If Me.tbNp.Enabled Then
+            Me.tbNp.Text = ModelData.vn.ToString()
         End If
 
         ModelData.ii = InputValidator.ValidateNumericControl(Me.GetValueBox13, 0, Double.MaxValue, True, Double.MinValue)
@@ -1147,9 +1147,9 @@ Partial Public Class podaciDizalo_Form
             Me.InputBox02.Text = ModelData.iz.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.ji = InputValidator.ValidateNumericControl(Me.InputBox03, 0, Double.MaxValue, True, Double.MinValue)
-        If Me.InputBox03.Enabled Then
-            Me.InputBox03.Text = ModelData.ji.ToString(StringLookup.GetString(-457088206))
+        ModelData.ji = InputValidator.ValidateNumericControl(Me.tbDph, 0, Double.MaxValue, True, Double.MinValue)
+        If Me.tbDph.Enabled Then
+            Me.tbDph.Text = ModelData.ji.ToString(StringLookup.GetString(-457088206))
         End If
 
         ModelData.Measure102 = InputValidator.ValidateNumericControl(Me.AuxTextBox11, 0, Double.MaxValue, True, Double.MinValue)

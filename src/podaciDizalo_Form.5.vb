@@ -154,13 +154,13 @@ Partial Public Class podaciDizalo_Form
         InputValidator.SetTextAndBackColor(InputTextBox02, String.Empty)
         ModelData.fi = 0
 
-        InputValidator.SetTextAndBackColor(InputBox522, String.Empty)
+        InputValidator.SetTextAndBackColor(GetInputBox52, String.Empty)
         ModelData.fj = 0
 
-        InputValidator.SetTextAndBackColor(InputTextBox01, String.Empty)
+        InputValidator.SetTextAndBackColor(GetInputBox54, String.Empty)
         ModelData.fk = 0
 
-        InputValidator.SetTextAndBackColor(InputBox482, String.Empty)
+        InputValidator.SetTextAndBackColor(GetInputBox48, String.Empty)
         ModelData.fl = 0
 
     End Sub
@@ -169,16 +169,16 @@ Partial Public Class podaciDizalo_Form
     ''' </summary>
     Private Sub ResetEsGroup()
 
-        InputValidator.SetTextAndBackColor(InputBox042, String.Empty)
+        InputValidator.SetTextAndBackColor(InputBox04, String.Empty)
         ModelData.es = 0
 
-        InputValidator.SetTextAndBackColor(InputBox052, String.Empty)
+        InputValidator.SetTextAndBackColor(InputBox05, String.Empty)
         ModelData.et = 0
 
-        InputValidator.SetTextAndBackColor(InputBox062, String.Empty)
+        InputValidator.SetTextAndBackColor(InputBox06, String.Empty)
         ModelData.eu = 0
 
-        InputValidator.SetTextAndBackColor(InputBox072, String.Empty)
+        InputValidator.SetTextAndBackColor(InputBox07, String.Empty)
         ModelData.ev = 0
 
     End Sub
@@ -187,16 +187,16 @@ Partial Public Class podaciDizalo_Form
     ''' </summary>
     Private Sub ResetEwGroup()
 
-        InputValidator.SetTextAndBackColor(TextBox102, String.Empty)
+        InputValidator.SetTextAndBackColor(GetTextBox102, String.Empty)
         ModelData.Count04 = 0
 
-        InputValidator.SetTextAndBackColor(InputBox012, String.Empty)
+        InputValidator.SetTextAndBackColor(GetTextBox112, String.Empty)
         ModelData.ex = 0
 
-        InputValidator.SetTextAndBackColor(InputBox022, String.Empty)
+        InputValidator.SetTextAndBackColor(InputBox01, String.Empty)
         ModelData.ey = 0
 
-        InputValidator.SetTextAndBackColor(InputBox032, String.Empty)
+        InputValidator.SetTextAndBackColor(InputBox022, String.Empty)
         ModelData.ez = 0
 
     End Sub

@@ -296,16 +296,6 @@ Partial Class podaciDizalo_Form
         Me.GetComboBox18 = New System.Windows.Forms.ComboBox()
         Me.GetComboBox16_Label = New System.Windows.Forms.Label()
         Me.GetComboBox16 = New System.Windows.Forms.ComboBox()
-        Me.InputBox522_Label = New System.Windows.Forms.Label()
-        Me.InputBox522 = New System.Windows.Forms.TextBox()
-        Me.InputTextBox01_Label = New System.Windows.Forms.Label()
-        Me.InputTextBox01 = New System.Windows.Forms.TextBox()
-        Me.InputBox482_Label = New System.Windows.Forms.Label()
-        Me.InputBox482 = New System.Windows.Forms.TextBox()
-        Me.TextBox102_Label = New System.Windows.Forms.Label()
-        Me.TextBox102 = New System.Windows.Forms.TextBox()
-        Me.InputBox032_Label = New System.Windows.Forms.Label()
-        Me.InputBox032 = New System.Windows.Forms.TextBox()
         Me.GetValueLabel16 = New System.Windows.Forms.Label()
         Me.GetValueLabel17 = New System.Windows.Forms.Label()
         Me.GetValueLabel14 = New System.Windows.Forms.Label()
@@ -324,8 +314,6 @@ Partial Class podaciDizalo_Form
         Me.GetCheckBox46 = New System.Windows.Forms.CheckBox()
         Me.GetTextBox55_Label = New System.Windows.Forms.Label()
         Me.GetTextBox55 = New System.Windows.Forms.TextBox()
-        Me.SetTextBox54_Label = New System.Windows.Forms.Label()
-        Me.SetTextBox54 = New System.Windows.Forms.TextBox()
         Me.GetTextBox47_Label = New System.Windows.Forms.Label()
         Me.GetTextBox47 = New System.Windows.Forms.TextBox()
         Me.SetInputBox3_Label = New System.Windows.Forms.Label()
@@ -681,8 +669,6 @@ Partial Class podaciDizalo_Form
         Me.GetCheckBox02 = New System.Windows.Forms.CheckBox()
         Me.txt_omjerMaterijala_Label = New System.Windows.Forms.Label()
         Me.txt_omjerMaterijala = New System.Windows.Forms.TextBox()
-        Me.txt_omjerRXMaterijal_r_Label = New System.Windows.Forms.Label()
-        Me.txt_omjerRXMaterijal_r = New System.Windows.Forms.TextBox()
         Me.stepen_iskoristenja_Ctrl_Label = New System.Windows.Forms.Label()
         Me.stepen_iskoristenja_Ctrl = New System.Windows.Forms.TextBox()
         Me.tbNp_Label = New System.Windows.Forms.Label()
@@ -706,8 +692,6 @@ Partial Class podaciDizalo_Form
         Me.TextBox52_Label = New System.Windows.Forms.Label()
         Me.TextBox52 = New System.Windows.Forms.TextBox()
         Me.GetGroupBox24 = New System.Windows.Forms.GroupBox()
-        Me.SetTextBox27_Label = New System.Windows.Forms.Label()
-        Me.SetTextBox27 = New System.Windows.Forms.TextBox()
         Me.GetTextBox25_Label = New System.Windows.Forms.Label()
         Me.GetTextBox25 = New System.Windows.Forms.TextBox()
         Me.tbReduktorL_Label = New System.Windows.Forms.Label()
@@ -760,8 +744,6 @@ Partial Class podaciDizalo_Form
         Me.InputBox012 = New System.Windows.Forms.TextBox()
         Me.InputBox02_Label = New System.Windows.Forms.Label()
         Me.InputBox02 = New System.Windows.Forms.TextBox()
-        Me.InputBox03_Label = New System.Windows.Forms.Label()
-        Me.InputBox03 = New System.Windows.Forms.TextBox()
         Me.AuxTextBox11_Label = New System.Windows.Forms.Label()
         Me.AuxTextBox11 = New System.Windows.Forms.TextBox()
         Me.tbDin3_Label = New System.Windows.Forms.Label()
@@ -815,10 +797,6 @@ Partial Class podaciDizalo_Form
         Me.DataComboBox1_Label = New System.Windows.Forms.Label()
         Me.DataComboBox1 = New System.Windows.Forms.ComboBox()
         Me.DataLabel12 = New System.Windows.Forms.Label()
-        Me.InputBox09_Label = New System.Windows.Forms.Label()
-        Me.InputBox09 = New System.Windows.Forms.TextBox()
-        Me.InputBox08_Label = New System.Windows.Forms.Label()
-        Me.InputBox08 = New System.Windows.Forms.TextBox()
         Me.InputBox12_Label = New System.Windows.Forms.Label()
         Me.InputBox12 = New System.Windows.Forms.TextBox()
         Me.InfoLabel112 = New System.Windows.Forms.Label()
@@ -846,12 +824,6 @@ Partial Class podaciDizalo_Form
         Me.GetComboBox42 = New System.Windows.Forms.ComboBox()
         Me.TextBox42_Label = New System.Windows.Forms.Label()
         Me.TextBox42 = New System.Windows.Forms.TextBox()
-        Me.InputBox042_Label = New System.Windows.Forms.Label()
-        Me.InputBox042 = New System.Windows.Forms.TextBox()
-        Me.InputBox052_Label = New System.Windows.Forms.Label()
-        Me.InputBox052 = New System.Windows.Forms.TextBox()
-        Me.InputBox072_Label = New System.Windows.Forms.Label()
-        Me.InputBox072 = New System.Windows.Forms.TextBox()
         Me.Label302 = New System.Windows.Forms.Label()
         Me.Label29 = New System.Windows.Forms.Label()
         Me.label27 = New System.Windows.Forms.Label()
@@ -1391,16 +1363,6 @@ Partial Class podaciDizalo_Form
         Me.MainTab.Controls.Add(Me.GetComboBox18)
         Me.MainTab.Controls.Add(Me.GetComboBox16_Label)
         Me.MainTab.Controls.Add(Me.GetComboBox16)
-        Me.MainTab.Controls.Add(Me.InputBox522_Label)
-        Me.MainTab.Controls.Add(Me.InputBox522)
-        Me.MainTab.Controls.Add(Me.InputTextBox01_Label)
-        Me.MainTab.Controls.Add(Me.InputTextBox01)
-        Me.MainTab.Controls.Add(Me.InputBox482_Label)
-        Me.MainTab.Controls.Add(Me.InputBox482)
-        Me.MainTab.Controls.Add(Me.TextBox102_Label)
-        Me.MainTab.Controls.Add(Me.TextBox102)
-        Me.MainTab.Controls.Add(Me.InputBox032_Label)
-        Me.MainTab.Controls.Add(Me.InputBox032)
         Me.MainTab.Controls.Add(Me.GetValueLabel16)
         Me.MainTab.Controls.Add(Me.GetValueLabel17)
         Me.MainTab.Controls.Add(Me.GetValueLabel14)
@@ -1716,8 +1678,6 @@ Partial Class podaciDizalo_Form
         Me.SecondTabPage.Controls.Add(Me.GetCheckBox02)
         Me.SecondTabPage.Controls.Add(Me.txt_omjerMaterijala_Label)
         Me.SecondTabPage.Controls.Add(Me.txt_omjerMaterijala)
-        Me.SecondTabPage.Controls.Add(Me.txt_omjerRXMaterijal_r_Label)
-        Me.SecondTabPage.Controls.Add(Me.txt_omjerRXMaterijal_r)
         Me.SecondTabPage.Controls.Add(Me.stepen_iskoristenja_Ctrl_Label)
         Me.SecondTabPage.Controls.Add(Me.stepen_iskoristenja_Ctrl)
         Me.SecondTabPage.Controls.Add(Me.tbNp_Label)
@@ -1794,8 +1754,6 @@ Partial Class podaciDizalo_Form
         Me.GetDataTabPage.Controls.Add(Me.InputBox012)
         Me.GetDataTabPage.Controls.Add(Me.InputBox02_Label)
         Me.GetDataTabPage.Controls.Add(Me.InputBox02)
-        Me.GetDataTabPage.Controls.Add(Me.InputBox03_Label)
-        Me.GetDataTabPage.Controls.Add(Me.InputBox03)
         Me.GetDataTabPage.Controls.Add(Me.AuxTextBox11_Label)
         Me.GetDataTabPage.Controls.Add(Me.AuxTextBox11)
         Me.GetDataTabPage.Controls.Add(Me.tbDin3_Label)
@@ -1849,10 +1807,6 @@ Partial Class podaciDizalo_Form
         Me.GetDataTabPage.Controls.Add(Me.DataComboBox1_Label)
         Me.GetDataTabPage.Controls.Add(Me.DataComboBox1)
         Me.GetDataTabPage.Controls.Add(Me.DataLabel12)
-        Me.GetDataTabPage.Controls.Add(Me.InputBox09_Label)
-        Me.GetDataTabPage.Controls.Add(Me.InputBox09)
-        Me.GetDataTabPage.Controls.Add(Me.InputBox08_Label)
-        Me.GetDataTabPage.Controls.Add(Me.InputBox08)
         Me.GetDataTabPage.Controls.Add(Me.InputBox12_Label)
         Me.GetDataTabPage.Controls.Add(Me.InputBox12)
         Me.GetDataTabPage.Controls.Add(Me.InfoLabel112)
@@ -1880,12 +1834,6 @@ Partial Class podaciDizalo_Form
         Me.GetDataTabPage.Controls.Add(Me.GetComboBox42)
         Me.GetDataTabPage.Controls.Add(Me.TextBox42_Label)
         Me.GetDataTabPage.Controls.Add(Me.TextBox42)
-        Me.GetDataTabPage.Controls.Add(Me.InputBox042_Label)
-        Me.GetDataTabPage.Controls.Add(Me.InputBox042)
-        Me.GetDataTabPage.Controls.Add(Me.InputBox052_Label)
-        Me.GetDataTabPage.Controls.Add(Me.InputBox052)
-        Me.GetDataTabPage.Controls.Add(Me.InputBox072_Label)
-        Me.GetDataTabPage.Controls.Add(Me.InputBox072)
         Me.GetDataTabPage.Controls.Add(Me.Label302)
         Me.GetDataTabPage.Controls.Add(Me.Label29)
         Me.GetDataTabPage.Controls.Add(Me.label27)
@@ -4117,81 +4065,6 @@ Partial Class podaciDizalo_Form
         Me.GetComboBox16.TabIndex = 53
         AddHandler Me.GetComboBox16.SelectedIndexChanged, AddressOf Me.SyncPositionIndex
         '
-        'InputBox522_Label
-        '
-        Me.InputBox522_Label.Location = New System.Drawing.Point(606, 191)
-        Me.InputBox522_Label.Name = "InputBox522_Label"
-        Me.InputBox522_Label.Size = New System.Drawing.Size(128, 17)
-        Me.InputBox522_Label.TabIndex = 54
-        Me.InputBox522_Label.Text = "InputBox522"
-        '
-        'InputBox522
-        '
-        Me.InputBox522.Location = New System.Drawing.Point(736, 188)
-        Me.InputBox522.Name = "InputBox522"
-        Me.InputBox522.Size = New System.Drawing.Size(150, 20)
-        Me.InputBox522.TabIndex = 55
-        '
-        'InputTextBox01_Label
-        '
-        Me.InputTextBox01_Label.Location = New System.Drawing.Point(606, 217)
-        Me.InputTextBox01_Label.Name = "InputTextBox01_Label"
-        Me.InputTextBox01_Label.Size = New System.Drawing.Size(128, 17)
-        Me.InputTextBox01_Label.TabIndex = 56
-        Me.InputTextBox01_Label.Text = "InputTextBox01"
-        '
-        'InputTextBox01
-        '
-        Me.InputTextBox01.Location = New System.Drawing.Point(736, 214)
-        Me.InputTextBox01.Name = "InputTextBox01"
-        Me.InputTextBox01.Size = New System.Drawing.Size(150, 20)
-        Me.InputTextBox01.TabIndex = 57
-        '
-        'InputBox482_Label
-        '
-        Me.InputBox482_Label.Location = New System.Drawing.Point(606, 243)
-        Me.InputBox482_Label.Name = "InputBox482_Label"
-        Me.InputBox482_Label.Size = New System.Drawing.Size(128, 17)
-        Me.InputBox482_Label.TabIndex = 58
-        Me.InputBox482_Label.Text = "InputBox482"
-        '
-        'InputBox482
-        '
-        Me.InputBox482.Location = New System.Drawing.Point(736, 240)
-        Me.InputBox482.Name = "InputBox482"
-        Me.InputBox482.Size = New System.Drawing.Size(150, 20)
-        Me.InputBox482.TabIndex = 59
-        '
-        'TextBox102_Label
-        '
-        Me.TextBox102_Label.Location = New System.Drawing.Point(606, 269)
-        Me.TextBox102_Label.Name = "TextBox102_Label"
-        Me.TextBox102_Label.Size = New System.Drawing.Size(128, 17)
-        Me.TextBox102_Label.TabIndex = 60
-        Me.TextBox102_Label.Text = "TextBox102"
-        '
-        'TextBox102
-        '
-        Me.TextBox102.Location = New System.Drawing.Point(736, 266)
-        Me.TextBox102.Name = "TextBox102"
-        Me.TextBox102.Size = New System.Drawing.Size(150, 20)
-        Me.TextBox102.TabIndex = 61
-        '
-        'InputBox032_Label
-        '
-        Me.InputBox032_Label.Location = New System.Drawing.Point(606, 295)
-        Me.InputBox032_Label.Name = "InputBox032_Label"
-        Me.InputBox032_Label.Size = New System.Drawing.Size(128, 17)
-        Me.InputBox032_Label.TabIndex = 62
-        Me.InputBox032_Label.Text = "InputBox032"
-        '
-        'InputBox032
-        '
-        Me.InputBox032.Location = New System.Drawing.Point(736, 292)
-        Me.InputBox032.Name = "InputBox032"
-        Me.InputBox032.Size = New System.Drawing.Size(150, 20)
-        Me.InputBox032.TabIndex = 63
-        '
         'GetValueLabel16
         '
         Me.GetValueLabel16.Location = New System.Drawing.Point(606, 318)
@@ -4295,8 +4168,6 @@ Partial Class podaciDizalo_Form
         Me.GetGroupBox45.Controls.Add(Me.GetCheckBox46)
         Me.GetGroupBox45.Controls.Add(Me.GetTextBox55_Label)
         Me.GetGroupBox45.Controls.Add(Me.GetTextBox55)
-        Me.GetGroupBox45.Controls.Add(Me.SetTextBox54_Label)
-        Me.GetGroupBox45.Controls.Add(Me.SetTextBox54)
         Me.GetGroupBox45.Controls.Add(Me.GetTextBox47_Label)
         Me.GetGroupBox45.Controls.Add(Me.GetTextBox47)
         Me.GetGroupBox45.Controls.Add(Me.SetInputBox3_Label)
@@ -4352,21 +4223,6 @@ Partial Class podaciDizalo_Form
         Me.GetTextBox55.TabIndex = 4
         AddHandler Me.GetTextBox55.TextChanged, AddressOf Me.ReadDoubleZeroPointOneToThirty
         AddHandler Me.GetTextBox55.Leave, AddressOf Me.ApplyGlValue
-        '
-        'SetTextBox54_Label
-        '
-        Me.SetTextBox54_Label.Location = New System.Drawing.Point(6, 101)
-        Me.SetTextBox54_Label.Name = "SetTextBox54_Label"
-        Me.SetTextBox54_Label.Size = New System.Drawing.Size(128, 17)
-        Me.SetTextBox54_Label.TabIndex = 5
-        Me.SetTextBox54_Label.Text = "SetTextBox54"
-        '
-        'SetTextBox54
-        '
-        Me.SetTextBox54.Location = New System.Drawing.Point(136, 98)
-        Me.SetTextBox54.Name = "SetTextBox54"
-        Me.SetTextBox54.Size = New System.Drawing.Size(150, 20)
-        Me.SetTextBox54.TabIndex = 6
         '
         'GetTextBox47_Label
         '
@@ -7447,21 +7303,6 @@ Partial Class podaciDizalo_Form
         Me.txt_omjerMaterijala.Size = New System.Drawing.Size(150, 20)
         Me.txt_omjerMaterijala.TabIndex = 26
         '
-        'txt_omjerRXMaterijal_r_Label
-        '
-        Me.txt_omjerRXMaterijal_r_Label.Location = New System.Drawing.Point(606, 9)
-        Me.txt_omjerRXMaterijal_r_Label.Name = "txt_omjerRXMaterijal_r_Label"
-        Me.txt_omjerRXMaterijal_r_Label.Size = New System.Drawing.Size(128, 17)
-        Me.txt_omjerRXMaterijal_r_Label.TabIndex = 27
-        Me.txt_omjerRXMaterijal_r_Label.Text = "txt_omjerRXMaterijal_r"
-        '
-        'txt_omjerRXMaterijal_r
-        '
-        Me.txt_omjerRXMaterijal_r.Location = New System.Drawing.Point(736, 6)
-        Me.txt_omjerRXMaterijal_r.Name = "txt_omjerRXMaterijal_r"
-        Me.txt_omjerRXMaterijal_r.Size = New System.Drawing.Size(150, 20)
-        Me.txt_omjerRXMaterijal_r.TabIndex = 28
-        '
         'stepen_iskoristenja_Ctrl_Label
         '
         Me.stepen_iskoristenja_Ctrl_Label.Location = New System.Drawing.Point(606, 35)
@@ -7633,8 +7474,6 @@ Partial Class podaciDizalo_Form
         '
         'GetGroupBox24
         '
-        Me.GetGroupBox24.Controls.Add(Me.SetTextBox27_Label)
-        Me.GetGroupBox24.Controls.Add(Me.SetTextBox27)
         Me.GetGroupBox24.Controls.Add(Me.GetTextBox25_Label)
         Me.GetGroupBox24.Controls.Add(Me.GetTextBox25)
         Me.GetGroupBox24.Controls.Add(Me.tbReduktorL_Label)
@@ -7645,21 +7484,6 @@ Partial Class podaciDizalo_Form
         Me.GetGroupBox24.Size = New System.Drawing.Size(612, 80)
         Me.GetGroupBox24.TabIndex = 51
         Me.GetGroupBox24.Text = "GetGroupBox24"
-        '
-        'SetTextBox27_Label
-        '
-        Me.SetTextBox27_Label.Location = New System.Drawing.Point(6, 23)
-        Me.SetTextBox27_Label.Name = "SetTextBox27_Label"
-        Me.SetTextBox27_Label.Size = New System.Drawing.Size(128, 17)
-        Me.SetTextBox27_Label.TabIndex = 0
-        Me.SetTextBox27_Label.Text = "SetTextBox27"
-        '
-        'SetTextBox27
-        '
-        Me.SetTextBox27.Location = New System.Drawing.Point(136, 20)
-        Me.SetTextBox27.Name = "SetTextBox27"
-        Me.SetTextBox27.Size = New System.Drawing.Size(150, 20)
-        Me.SetTextBox27.TabIndex = 1
         '
         'GetTextBox25_Label
         '
@@ -8106,21 +7930,6 @@ Partial Class podaciDizalo_Form
         AddHandler Me.InputBox02.TextChanged, AddressOf Me.OnIzValueChanged
         AddHandler Me.InputBox02.Leave, AddressOf Me.ApplyIzInput
         '
-        'InputBox03_Label
-        '
-        Me.InputBox03_Label.Location = New System.Drawing.Point(6, 529)
-        Me.InputBox03_Label.Name = "InputBox03_Label"
-        Me.InputBox03_Label.Size = New System.Drawing.Size(128, 17)
-        Me.InputBox03_Label.TabIndex = 40
-        Me.InputBox03_Label.Text = "InputBox03"
-        '
-        'InputBox03
-        '
-        Me.InputBox03.Location = New System.Drawing.Point(136, 526)
-        Me.InputBox03.Name = "InputBox03"
-        Me.InputBox03.Size = New System.Drawing.Size(150, 20)
-        Me.InputBox03.TabIndex = 41
-        '
         'AuxTextBox11_Label
         '
         Me.AuxTextBox11_Label.Location = New System.Drawing.Point(6, 555)
@@ -8565,36 +8374,6 @@ Partial Class podaciDizalo_Form
         Me.DataLabel12.TabIndex = 94
         Me.DataLabel12.Text = "DataLabel12"
         '
-        'InputBox09_Label
-        '
-        Me.InputBox09_Label.Location = New System.Drawing.Point(606, 35)
-        Me.InputBox09_Label.Name = "InputBox09_Label"
-        Me.InputBox09_Label.Size = New System.Drawing.Size(128, 17)
-        Me.InputBox09_Label.TabIndex = 95
-        Me.InputBox09_Label.Text = "InputBox09"
-        '
-        'InputBox09
-        '
-        Me.InputBox09.Location = New System.Drawing.Point(736, 32)
-        Me.InputBox09.Name = "InputBox09"
-        Me.InputBox09.Size = New System.Drawing.Size(150, 20)
-        Me.InputBox09.TabIndex = 96
-        '
-        'InputBox08_Label
-        '
-        Me.InputBox08_Label.Location = New System.Drawing.Point(606, 61)
-        Me.InputBox08_Label.Name = "InputBox08_Label"
-        Me.InputBox08_Label.Size = New System.Drawing.Size(128, 17)
-        Me.InputBox08_Label.TabIndex = 97
-        Me.InputBox08_Label.Text = "InputBox08"
-        '
-        'InputBox08
-        '
-        Me.InputBox08.Location = New System.Drawing.Point(736, 58)
-        Me.InputBox08.Name = "InputBox08"
-        Me.InputBox08.Size = New System.Drawing.Size(150, 20)
-        Me.InputBox08.TabIndex = 98
-        '
         'InputBox12_Label
         '
         Me.InputBox12_Label.Location = New System.Drawing.Point(606, 87)
@@ -8814,51 +8593,6 @@ Partial Class podaciDizalo_Form
         Me.TextBox42.Name = "TextBox42"
         Me.TextBox42.Size = New System.Drawing.Size(150, 20)
         Me.TextBox42.TabIndex = 125
-        '
-        'InputBox042_Label
-        '
-        Me.InputBox042_Label.Location = New System.Drawing.Point(606, 529)
-        Me.InputBox042_Label.Name = "InputBox042_Label"
-        Me.InputBox042_Label.Size = New System.Drawing.Size(128, 17)
-        Me.InputBox042_Label.TabIndex = 126
-        Me.InputBox042_Label.Text = "InputBox042"
-        '
-        'InputBox042
-        '
-        Me.InputBox042.Location = New System.Drawing.Point(736, 526)
-        Me.InputBox042.Name = "InputBox042"
-        Me.InputBox042.Size = New System.Drawing.Size(150, 20)
-        Me.InputBox042.TabIndex = 127
-        '
-        'InputBox052_Label
-        '
-        Me.InputBox052_Label.Location = New System.Drawing.Point(606, 555)
-        Me.InputBox052_Label.Name = "InputBox052_Label"
-        Me.InputBox052_Label.Size = New System.Drawing.Size(128, 17)
-        Me.InputBox052_Label.TabIndex = 128
-        Me.InputBox052_Label.Text = "InputBox052"
-        '
-        'InputBox052
-        '
-        Me.InputBox052.Location = New System.Drawing.Point(736, 552)
-        Me.InputBox052.Name = "InputBox052"
-        Me.InputBox052.Size = New System.Drawing.Size(150, 20)
-        Me.InputBox052.TabIndex = 129
-        '
-        'InputBox072_Label
-        '
-        Me.InputBox072_Label.Location = New System.Drawing.Point(606, 581)
-        Me.InputBox072_Label.Name = "InputBox072_Label"
-        Me.InputBox072_Label.Size = New System.Drawing.Size(128, 17)
-        Me.InputBox072_Label.TabIndex = 130
-        Me.InputBox072_Label.Text = "InputBox072"
-        '
-        'InputBox072
-        '
-        Me.InputBox072.Location = New System.Drawing.Point(736, 578)
-        Me.InputBox072.Name = "InputBox072"
-        Me.InputBox072.Size = New System.Drawing.Size(150, 20)
-        Me.InputBox072.TabIndex = 131
         '
         'Label302
         '
@@ -9570,15 +9304,6 @@ Partial Class podaciDizalo_Form
     Friend WithEvents GetComboBox18 As System.Windows.Forms.ComboBox
     Friend WithEvents GetComboBox16_Label As System.Windows.Forms.Label
     Friend WithEvents GetComboBox16 As System.Windows.Forms.ComboBox
-    Friend WithEvents InputBox522_Label As System.Windows.Forms.Label
-    Friend WithEvents InputBox522 As System.Windows.Forms.TextBox
-    Friend WithEvents InputTextBox01_Label As System.Windows.Forms.Label
-    Friend WithEvents InputBox482_Label As System.Windows.Forms.Label
-    Friend WithEvents InputBox482 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox102_Label As System.Windows.Forms.Label
-    Friend WithEvents TextBox102 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox032_Label As System.Windows.Forms.Label
-    Friend WithEvents InputBox032 As System.Windows.Forms.TextBox
     Friend WithEvents GetValueLabel16 As System.Windows.Forms.Label
     Friend WithEvents GetValueLabel17 As System.Windows.Forms.Label
     Friend WithEvents GetValueLabel14 As System.Windows.Forms.Label
@@ -9597,8 +9322,6 @@ Partial Class podaciDizalo_Form
     Friend WithEvents GetCheckBox46 As System.Windows.Forms.CheckBox
     Friend WithEvents GetTextBox55_Label As System.Windows.Forms.Label
     Friend WithEvents GetTextBox55 As System.Windows.Forms.TextBox
-    Friend WithEvents SetTextBox54_Label As System.Windows.Forms.Label
-    Friend WithEvents SetTextBox54 As System.Windows.Forms.TextBox
     Friend WithEvents GetTextBox47_Label As System.Windows.Forms.Label
     Friend WithEvents GetTextBox47 As System.Windows.Forms.TextBox
     Friend WithEvents SetInputBox3_Label As System.Windows.Forms.Label
@@ -9911,8 +9634,6 @@ Partial Class podaciDizalo_Form
     Friend WithEvents GetCheckBox02 As System.Windows.Forms.CheckBox
     Friend WithEvents txt_omjerMaterijala_Label As System.Windows.Forms.Label
     Friend WithEvents txt_omjerMaterijala As System.Windows.Forms.TextBox
-    Friend WithEvents txt_omjerRXMaterijal_r_Label As System.Windows.Forms.Label
-    Friend WithEvents txt_omjerRXMaterijal_r As System.Windows.Forms.TextBox
     Friend WithEvents stepen_iskoristenja_Ctrl_Label As System.Windows.Forms.Label
     Friend WithEvents stepen_iskoristenja_Ctrl As System.Windows.Forms.TextBox
     Friend WithEvents tbNp_Label As System.Windows.Forms.Label
@@ -9936,8 +9657,6 @@ Partial Class podaciDizalo_Form
     Friend WithEvents TextBox52_Label As System.Windows.Forms.Label
     Friend WithEvents TextBox52 As System.Windows.Forms.TextBox
     Friend WithEvents GetGroupBox24 As System.Windows.Forms.GroupBox
-    Friend WithEvents SetTextBox27_Label As System.Windows.Forms.Label
-    Friend WithEvents SetTextBox27 As System.Windows.Forms.TextBox
     Friend WithEvents GetTextBox25_Label As System.Windows.Forms.Label
     Friend WithEvents GetTextBox25 As System.Windows.Forms.TextBox
     Friend WithEvents tbReduktorL_Label As System.Windows.Forms.Label
@@ -9988,8 +9707,6 @@ Partial Class podaciDizalo_Form
     Friend WithEvents InputBox012 As System.Windows.Forms.TextBox
     Friend WithEvents InputBox02_Label As System.Windows.Forms.Label
     Friend WithEvents InputBox02 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox03_Label As System.Windows.Forms.Label
-    Friend WithEvents InputBox03 As System.Windows.Forms.TextBox
     Friend WithEvents AuxTextBox11_Label As System.Windows.Forms.Label
     Friend WithEvents AuxTextBox11 As System.Windows.Forms.TextBox
     Friend WithEvents tbDin3_Label As System.Windows.Forms.Label
@@ -10033,10 +9750,6 @@ Partial Class podaciDizalo_Form
     Friend WithEvents DataTextBox5_Label As System.Windows.Forms.Label
     Friend WithEvents DataTextBox7_Label As System.Windows.Forms.Label
     Friend WithEvents DataComboBox1_Label As System.Windows.Forms.Label
-    Friend WithEvents InputBox09_Label As System.Windows.Forms.Label
-    Friend WithEvents InputBox09 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox08_Label As System.Windows.Forms.Label
-    Friend WithEvents InputBox08 As System.Windows.Forms.TextBox
     Friend WithEvents InputBox12_Label As System.Windows.Forms.Label
     Friend WithEvents InputBox12 As System.Windows.Forms.TextBox
     Friend WithEvents InfoLabel112 As System.Windows.Forms.Label
@@ -10064,12 +9777,6 @@ Partial Class podaciDizalo_Form
     Friend WithEvents GetComboBox42 As System.Windows.Forms.ComboBox
     Friend WithEvents TextBox42_Label As System.Windows.Forms.Label
     Friend WithEvents TextBox42 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox042_Label As System.Windows.Forms.Label
-    Friend WithEvents InputBox042 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox052_Label As System.Windows.Forms.Label
-    Friend WithEvents InputBox052 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox072_Label As System.Windows.Forms.Label
-    Friend WithEvents InputBox072 As System.Windows.Forms.TextBox
     Friend WithEvents Label302 As System.Windows.Forms.Label
     Friend WithEvents Label29 As System.Windows.Forms.Label
     Friend WithEvents Label282 As System.Windows.Forms.Label
