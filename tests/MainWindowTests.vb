@@ -354,4 +354,75 @@ Public Class MainWindowTests
         ModelData.Recalculate()
     End Sub
 
+    <Fact>
+    Public Sub MoreRamStagesOpenAndSeedTheStageBoxesAndLeaveThePulleyBoxes()
+        Dim window As podaciDizalo_Form = ResetLift(1)
+        window.DataRadioButton3.Checked = True
+        TypeInto(window.InputBox06, Number(2.5))
+        Array.ForEach({window.InputBox062, window.InputBox092, window.InputBox17, window.tbDin3, window.InputBox082, window.tbl3, window.InputBox142}, Sub(box) box.Text = String.Empty)
+
+        window.DataRadioButton2.Checked = True
+        Assert.True(window.InputBox062.Enabled)
+        Assert.True(window.InputBox092.Enabled)
+        Assert.False(window.tbDin3.Enabled)
+        Assert.Equal({0.01, 0.01, 0.01}, {ModelData.ks(1), ModelData.kt(1), ModelData.kv(1)})
+
+        window.DataRadioButton1.Checked = True
+        Assert.True(window.tbDin3.Enabled)
+        Assert.True(window.InputBox082.Enabled)
+        Assert.True(window.InputBox142.Enabled)
+        Assert.Equal({0.01, 0.01, 0.01, 0.01}, {ModelData.ks(2), ModelData.kt(2), ModelData.kv(2), ModelData.kw(2)})
+        Assert.Equal(Number(2.5), window.InputBox06.Text)
+        Assert.Equal(2.5, ModelData.eu)
+        Answering(Sub() ModelData.Recalculate())
+    End Sub
+
+    <Fact>
+    Public Sub TheDriveAndTheRamGuideKeepTheTypedRamHeadMass()
+        Dim window As podaciDizalo_Form = ResetLift(1)
+        window.DataRadioButton3.Checked = True
+        window.OptionCheck01.Checked = True
+        TypeInto(window.PotrA_ctrl, "40")
+        TypeInto(window.InputBox04, "3")
+
+        Answering(Sub() window.GetOptionCombo27.SelectedIndex = 1)
+        Answering(Sub() window.GetOptionCombo27.SelectedIndex = 0)
+        window.OptionCheck01.Checked = False
+        window.OptionCheck01.Checked = True
+        Answering(Sub() ModelData.Recalculate())
+        Assert.Equal("40", window.PotrA_ctrl.Text)
+        Assert.Equal(40.0, ModelData.jg)
+
+        ModelData.HuValue = 800 : ModelData.GuideCount = 630 : ModelData.hv = 0 : ModelData.RopingRatio = 1 : ModelData.Ntp = 1
+        ModelData.iy = 300 : ModelData.jf = 100 : ModelData.ks = {100, 0, 0} : ModelData.kw = {120, 0, 0}
+        ModelData.RunCalculation(AddressOf ModelData.CalculateBuffers)
+        ModelData.RunCalculation(AddressOf ModelData.CalculateHydraulics)
+        ' 9.81 · (1430 + 40 + 300 + 0.9 · 100), and 9.81 · (1430 + 120 + 40) / (π · 100² / 4)
+        Dim loads As opterecenjaGradevina_Form = ProgramForms().opterecenjaGradevina_Form
+        Dim hydraulics As izracunHidraulicniPogon_Form = ProgramForms().izracunHidraulicniPogon_Form
+        Assert.Equal(18246.6, Double.Parse(loads.FcyrTextBox.Text), 6)
+        Assert.Equal(1.986, Double.Parse(hydraulics.P100TextBox.Text), 3)
+    End Sub
+
+    <Fact>
+    Public Sub TurningOffThePulleysAndTheCompensationEmptiesTheBoxesThatHoldTheirValues()
+        Dim window As podaciDizalo_Form = ResetLift(0)
+        window.ChoiceBox01.Checked = True
+        window.ChoiceBox02.Checked = True
+        window.OptionCheckBox02.Checked = True
+        window.GetCheckBox1.Checked = True
+        Dim boxes As TextBox() = {window.InputBox04, window.InputBox05, window.InputBox06, window.InputBox07,
+                                  window.GetTextBox102, window.GetTextBox112, window.InputBox01, window.InputBox022,
+                                  window.GetInputBox52, window.GetInputBox54, window.GetInputBox48}
+        Array.ForEach(boxes, Sub(box) TypeInto(box, "2"))
+
+        window.ChoiceBox01.Checked = False
+        window.ChoiceBox02.Checked = False
+        window.OptionCheckBox02.Checked = False
+        Assert.All(boxes, Sub(box) Assert.Equal(String.Empty, box.Text))
+        Assert.Equal({0.0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0}, {ModelData.es, ModelData.et, ModelData.eu, ModelData.ev, ModelData.Count04,
+                                                         ModelData.ex, ModelData.ey, ModelData.ez, ModelData.fj, ModelData.fk, ModelData.fl})
+        Answering(Sub() ModelData.Recalculate())
+    End Sub
+
 End Class
