@@ -1620,15 +1620,15 @@ Module ModelData
 
     ''' <summary>
     ''' Drive figures: the car speed v0 = π · Dt · n / (60 · iR · r) from the motor speed n and the
-    ''' gear ratio iR = vn / vo, the motor torque Mel = F · Dt/2 / (iR · η) and power
-    ''' Pel = F · π · Dt · n / (60 · iR · η), F the larger static out-of-balance force at the sheave
-    ''' (loaded car at the lowest or empty car at the highest landing), and the load SL on the
-    ''' sheave shaft, both rope forces with the loaded car at the lowest landing, twice that with
-    ''' double wrap.
+    ''' gear ratio iR = vn / vo (1 without a gearbox), the motor torque Mel = F · Dt/2 / (iR · η)
+    ''' and power Pel = F · π · Dt · n / (60 · iR · η), F the larger static out-of-balance force at
+    ''' the sheave (loaded car at the lowest or empty car at the highest landing), and the load SL
+    ''' on the sheave shaft, both rope forces with the loaded car at the lowest landing, twice that
+    ''' with double wrap.
     ''' </summary>
     Public Sub CalculateEfficiency()
         Dim ratedLoad As Double = GuideCount
-        Dim gearRatio As Double = vn / vo
+        Dim gearRatio As Double = If(My.Forms.podaciDizalo_Form.GetGroupBox24.Enabled, vn / vo, 1)
         Dim sheaveTurns As Double = ik / gearRatio / 60
         Dim loadedCar As Double = CarSideForce(ratedLoad, False, 0, 0)
         Dim loadedCwt As Double = CwtSideForce(False, 0, 0, False)

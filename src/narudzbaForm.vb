@@ -115,7 +115,7 @@ Public Class narudzbaForm
         base64Encoded = Convert.ToBase64String(textbytes)
 
         Dim strToReplace As String
-        strToReplace = Regex.Replace(nazivTvrtke_TextBox.Text, ("[\\b]"), String.Empty)
+        strToReplace = Regex.Replace(nazivTvrtke_TextBox.Text, ("[\b]"), String.Empty)
 
         If strToReplace.Length > 20 Then
             strToReplace = strToReplace.Substring(0, 19)

@@ -185,6 +185,7 @@ Partial Public Class podaciDizalo_Form
         ModelData.Recalculate(AddressOf ModelData.CalculateHydraulics)
         ModelData.Recalculate(AddressOf ModelData.CalculateBuffers)
         ModelData.Recalculate(AddressOf ModelData.CalculateMasses)
+        ModelData.Recalculate(AddressOf ModelData.osvjeziVarijable)
     End Sub
 
     Public Sub dep_bazaCyl_radiobutton()
@@ -421,6 +422,7 @@ Partial Public Class podaciDizalo_Form
         ModelData.Recalculate(AddressOf ModelData.CalculateRopeSafety)
         ModelData.Recalculate(AddressOf ModelData.CalculateBuffers)
         ModelData.Recalculate(AddressOf ModelData.CalculateEfficiency)
+        ModelData.Recalculate(AddressOf ModelData.osvjeziVarijable)
     End Sub
 
     Public Sub dep_vodenjeKlipa_CheckBox()

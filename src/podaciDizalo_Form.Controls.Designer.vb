@@ -2279,6 +2279,7 @@ Partial Class podaciDizalo_Form
         Me.DataRadioButton4.Text = "DataRadioButton4"
         Me.DataRadioButton4.UseVisualStyleBackColor = True
         AddHandler Me.DataRadioButton4.CheckedChanged, AddressOf Me.OnEN81Radio1Changed
+        Me.DataRadioButton4.Checked = True
         '
         'DataRadioButton5
         '

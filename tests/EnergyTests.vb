@@ -48,6 +48,18 @@ Public Class EnergyTests
     End Sub
 
     <Fact>
+    Public Sub RatedLoadAndSpeedTypedOnTheMainWindowChangeTheEnergy()
+        Dim main As podaciDizalo_Form = ResetLift(0)
+        Dim window As energetskaUcinkovitost_Form = SetUpLift()
+        window.kategorijaUpotrebe_ComboBox.SelectedIndex = 2
+        TypeInto(main.GetGuideCountCombo, "1000")
+        TypeInto(main.v_TextBox, Number(1.6))
+        Answering(Sub() ModelData.Recalculate())
+        ' 1 mWh/(kg·m) · 1000 kg · 1.6 m/s · 1.5 h · 3.6
+        Assert.Equal(8640, Double.Parse(window.Esw_TextBox.Text), Tolerance)
+    End Sub
+
+    <Fact>
     Public Sub TypedTripsGiveTheRunningHoursAndTheCategory()
         Dim window As energetskaUcinkovitost_Form = SetUpLift()
         window.n_proc_TextBox.Text = "45625"

@@ -64,7 +64,6 @@ Public Class TractionTests
         ModelData.hz = 0.7
         ModelData.vi = 80000
         ModelData.ji = 400
-        MainWindow().postaviTabliceNeq_t()
     End Sub
 
     ''' <summary>
@@ -195,6 +194,23 @@ Public Class TractionTests
     End Sub
 
     <Fact>
+    Public Sub RopeSafetyTablesAreFilledFromTheStart()
+        For Each table As Double() In {ModelData._lowerBoundTableNeq, ModelData._upperBoundTableNeq, ModelData._limitTableNeq, ModelData._ratioTableNeq}
+            Array.Clear(table, 0, table.Length)
+        Next
+        MainWindow(afresh:=True)
+        SetUpLift()
+        ChooseGroove(MainWindow().GetRadioButton18, 0, 40)
+        Run(AddressOf ModelData.CalculateRopeLoad)
+        With Window()
+            ' Hardened V-groove, γ 40°, no pulleys: Neq(t) = Neq = 7.1; Annex N with Dt/dr = 40.
+            AssertShows(7.1, .neqTTextBox)
+            AssertShows(7.1, .neqTextBox)
+            AssertShows(16.48981, .sfMinTextBox)
+        End With
+    End Sub
+
+    <Fact>
     Public Sub DriveFiguresStretchAndHydraulicRopes()
         SetUpLift()
         Run(AddressOf ModelData.CalculateEfficiency, AddressOf ModelData.CalculateDeflection)
@@ -217,6 +233,21 @@ Public Class TractionTests
         With CType(ProgramForms().izracunHidraulicniPogon_Form, izracunHidraulicniPogon_Form)
             AssertShows(18.56209, .SfHTextBox)
             AssertShows(40, .DPhDrTextBox)
+        End With
+    End Sub
+
+    <Fact>
+    Public Sub GearlessDriveTurnsTheSheaveAtTheMotorSpeed()
+        SetUpLift(0, 1)
+        ModelData.ip = 320
+        ModelData.ik = 240
+        ModelData.RopingRatio = 2
+        Run(AddressOf ModelData.CalculateEfficiency)
+        With Window()
+            ' No gearbox, so vn:vo 40:1 does not count: π · 0.32 · 240/60 / 2; out of balance (315/2 + 52.5) · 9.81 N, η 0.7.
+            AssertShows(2.010619, .v0TextBox2)
+            AssertShows(470.88, .melTextBox)
+            AssertShows(11.834505, .pelTextBox)
         End With
     End Sub
 
