@@ -210,7 +210,7 @@ Public Class ReportTests
                                        order.brojLicenci_TextBox.Text = "2"
                                        order.Button1.PerformClick()
                                        mailAfterRefusal = System.IO.Directory.GetFiles(folder).Length
-                                       order.nazivTvrtke_TextBox.Text = "Dizala d.o.o."
+                                       order.nazivTvrtke_TextBox.Text = "Dizala Babic d.o.o."
                                        order.Button1.PerformClick()
                                        order.Close()
                                    Else
@@ -240,9 +240,9 @@ Public Class ReportTests
             Dim files() As String = System.IO.Directory.GetFiles(folder).OrderBy(Function(f) f).ToArray()
             Assert.Equal(2, files.Length)
             Dim orderMail As String = System.IO.File.ReadAllText(files(0))
-            Assert.Contains("Subject: Dizala d.o.o.", orderMail)
+            Assert.Contains("Subject: Dizala Babic d.o.o.", orderMail)
             Dim orderBody As String = Text.Encoding.UTF8.GetString(Convert.FromBase64String(orderMail.Split({vbCr(0), vbLf(0)}, StringSplitOptions.RemoveEmptyEntries).Last()))
-            Assert.EndsWith(vbTab & "Dizala d.o.o." & vbTab & "Ilica 7, Zagreb" & vbTab & "12345678901" & vbTab & "Ana" & vbTab & "Horvat" & vbTab & "ana@example.hr" & vbTab & "+385 1 234 567" & vbTab & "2" & vbTab & vbTab & "en-US" & vbTab, orderBody)
+            Assert.EndsWith(vbTab & "Dizala Babic d.o.o." & vbTab & "Ilica 7, Zagreb" & vbTab & "12345678901" & vbTab & "Ana" & vbTab & "Horvat" & vbTab & "ana@example.hr" & vbTab & "+385 1 234 567" & vbTab & "2" & vbTab & vbTab & "en-US" & vbTab, orderBody)
             Dim contactMail As String = System.IO.File.ReadAllText(files(1))
             Assert.Contains("To: ""Support Desk"" <info@support.example>", contactMail)
             Assert.Contains(Convert.ToBase64String(Text.Encoding.UTF8.GetBytes("Ana Horvat||||ana@example.hr||||Licenca||||Koliko stoji puna verzija?")), contactMail)

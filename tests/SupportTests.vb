@@ -116,27 +116,4 @@ Public Class SupportTests
         End Try
     End Sub
 
-    <Fact>
-    Public Sub OrderArrivesWithTheCompanyNameAsItsSubject()
-        Dim folder As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "raldevan-mail-" & Guid.NewGuid().ToString("N"))
-        ' The order window reads the settings again before it sends: the stand-in listens on their port.
-        SettingsStore.LoadSettings()
-        Dim server As New MailServer.SmtpReceiver(My.MySettings.Default.SmtpPort, folder)
-        Dim order As narudzbaForm = ProgramForms().narudzbaForm
-        server.Start()
-        Try
-            order.Show()
-            For Each box As TextBox In {order.adresa_TextBox, order.OIB_TextBox, order.ime_TextBox, order.prezime_TextBox, order.email_TextBox, order.telefon_TextBox, order.brojLicenci_TextBox}
-                box.Text = "1"
-            Next
-            order.nazivTvrtke_TextBox.Text = "Dizala Babic d.o.o."
-            Answering(AddressOf order.Button1.PerformClick)
-            Assert.Contains("Subject: Dizala Babic d.o.o." & vbLf, System.IO.File.ReadAllText(System.IO.Directory.GetFiles(folder).Single()))
-        Finally
-            order.Close()
-            server.Stop()
-            System.IO.Directory.Delete(folder, True)
-        End Try
-    End Sub
-
 End Class
