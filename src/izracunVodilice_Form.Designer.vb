@@ -9,7 +9,7 @@ Partial Public Class izracunVodilice_Form
         ' Add any initialization after the InitializeComponent() call.
         initLanguage()
 
-        Dim naziv() As String = {"nazivniPrednji_msg", "nazivniDesni_msg", "nazivniStraznji_msg", "nazivniLijevi_msg"}
+        Dim naziv() As String = {nazivniPrednji_msg, nazivniDesni_msg, nazivniStraznji_msg, nazivniLijevi_msg}
         Dim nazivNormalanRad() As String = {nazivniPrednji_msg, nazivniDesni_msg, nazivniStraznji_msg, nazivniLijevi_msg}
         djelovanjeSigurnosnog_cr_arr_GroupBox = New Windows.Forms.GroupBox(3) {}
         normalanRadUkrcavanje_cr_arr_GroupBox = New Windows.Forms.GroupBox(3) {}
