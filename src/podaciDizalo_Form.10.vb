@@ -304,6 +304,9 @@ Partial Public Class podaciDizalo_Form
                     .DPhDrTextBox.Text = "0"
                     .DDminTextBox.Text = "0"
 
+                    Call InputValidator.ApplyEnabledState(.SfHTextBox, True, False)
+                    Call InputValidator.ApplyEnabledState(.DPhDrTextBox, True, False)
+
                     .Label86.Enabled = True
                     .DPhDrLabel.Enabled = True
                     .Label89.Enabled = True

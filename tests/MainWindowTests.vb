@@ -386,6 +386,9 @@ Public Class MainWindowTests
         TypeInto(window.InputBox04, "3")
 
         Answering(Sub() window.GetOptionCombo27.SelectedIndex = 1)
+        ' Indirect drive opens the safety factor and pipe diameter boxes that direct drive shut.
+        Dim hydraulics As izracunHidraulicniPogon_Form = ProgramForms().izracunHidraulicniPogon_Form
+        Assert.True(hydraulics.SfHTextBox.Enabled And hydraulics.DPhDrTextBox.Enabled)
         Answering(Sub() window.GetOptionCombo27.SelectedIndex = 0)
         window.OptionCheck01.Checked = False
         window.OptionCheck01.Checked = True
@@ -399,7 +402,6 @@ Public Class MainWindowTests
         ModelData.RunCalculation(AddressOf ModelData.CalculateHydraulics)
         ' 9.81 · (1430 + 40 + 300 + 0.9 · 100), and 9.81 · (1430 + 120 + 40) / (π · 100² / 4)
         Dim loads As opterecenjaGradevina_Form = ProgramForms().opterecenjaGradevina_Form
-        Dim hydraulics As izracunHidraulicniPogon_Form = ProgramForms().izracunHidraulicniPogon_Form
         Assert.Equal(18246.6, Double.Parse(loads.FcyrTextBox.Text), 6)
         Assert.Equal(1.986, Double.Parse(hydraulics.P100TextBox.Text), 3)
     End Sub
