@@ -293,7 +293,7 @@ Partial Public Class podaciDizalo_Form
 
     ''' <summary>
     ''' The car's safety-gear choices narrow as rated speed vb rises. Below 0.63 there are four
-    ''' types, from 0.63 up to but not including 1 there are two, and from 1 only the progressive
+    ''' types, from 0.63 up to and including 1 there are two, and above 1 only the progressive
     ''' type. For example, vb = 0.8 gives two entries.
     ''' </summary>
     Public Sub postaviZahvatniUredajKabineItems()
@@ -304,7 +304,7 @@ Partial Public Class podaciDizalo_Form
             SecondComboBox.Items.Add(sTrenutnimDjelovanjemIPrigusenjem_msg)
             SecondComboBox.Items.Add(sPostupnimDjelovanjem_msg)
         Else
-            If ModelData.vb < 1 Then
+            If ModelData.vb <= 1 Then
                 SecondComboBox.Items.Add(sTrenutnimDjelovanjemIPrigusenjem_msg)
                 SecondComboBox.Items.Add(sPostupnimDjelovanjem_msg)
             Else
@@ -326,8 +326,8 @@ Partial Public Class podaciDizalo_Form
     End Sub
 
     ''' <summary>
-    ''' The counterweight bound is inclusive (vb &lt;= 1), unlike the car's strict &lt; 1. At vb = 1
-    ''' the counterweight still offers four types while the car offers only progressive.
+    ''' The counterweight bound is inclusive (vb &lt;= 1), like the car's two-type bound. At vb = 1
+    ''' the counterweight still offers four types while the car offers two.
     ''' </summary>
     Public Sub postaviZahvatniUredajProtuutegaItems()
         GetComboBox41.Items.Clear()

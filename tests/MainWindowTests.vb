@@ -378,6 +378,16 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub TheRatedSpeedNarrowsTheSafetyGearLists()
+        Dim window As podaciDizalo_Form = ResetLift(0)
+        ' At 1 m/s the car may still have instantaneous gear with buffered effect.
+        TypeInto(window.v_TextBox, Number(1))
+        Assert.Equal({window.sTrenutnimDjelovanjemIPrigusenjem_msg, window.sPostupnimDjelovanjem_msg}, window.SecondComboBox.Items.Cast(Of Object)())
+        Assert.Equal(4, window.GetComboBox41.Items.Count)
+        Answering(Sub() ModelData.Recalculate())
+    End Sub
+
+    <Fact>
     Public Sub TheDriveAndTheRamGuideKeepTheTypedRamHeadMass()
         Dim window As podaciDizalo_Form = ResetLift(1)
         window.DataRadioButton3.Checked = True
