@@ -377,6 +377,12 @@ eee:
         xbrush.Alignment = StringAlignment.Far
         a.DrawString(txt3, tfFont, brush, rect3, xbrush)
 
+        xbrush.Dispose()
+        tfFont.Dispose()
+        sfFont.Dispose()
+        fFont.Dispose()
+        brush.Dispose()
+
     End Sub
 
     ''' <summary>
@@ -441,6 +447,12 @@ eee:
         xbrush.Alignment = StringAlignment.Far
         a.DrawString(txt3, tfFont, brush, rect3, xbrush)
 
+        xbrush.Dispose()
+        tfFont.Dispose()
+        sfFont.Dispose()
+        fFont.Dispose()
+        brush.Dispose()
+
     End Sub
 
     ''' <summary>
@@ -462,6 +474,8 @@ eee:
         Dim Y As Integer = s
 
         a.DrawString(e, fcFont, brush, X, Y)
+        brush.Dispose()
+        fcFont.Dispose()
 
         ' Clears the forced break once a centred line is drawn.
         _forcePageBreak = False
