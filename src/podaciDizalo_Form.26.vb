@@ -17,6 +17,8 @@ Partial Public Class podaciDizalo_Form
         Dim myY As Integer = Margins
         a.DrawString(naziv, myFont, myBrush, myX, myY)
         _forcePageBreak = False
+        myBrush.Dispose()
+        myFont.Dispose()
         ' The returned advance is the font height plus a fixed 50 of spacing. It does not
         ' depend on the text length.
         Return myHeight + 20 + 30
@@ -30,6 +32,8 @@ Partial Public Class podaciDizalo_Form
         Dim myX As Integer = _marginLeft
         Dim myY As Integer = Margins
         a.DrawString(naziv, myFont, myBrush, myX, myY)
+        myBrush.Dispose()
+        myFont.Dispose()
         Return myHeight
     End Function
 
@@ -73,6 +77,8 @@ Partial Public Class podaciDizalo_Form
             _forcePageBreak = True
         End If
 
+        myBrush.Dispose()
+        myFont.Dispose()
         ' The height is returned whether or not the block was drawn.
         Return myRect.Height + Margins + red
     End Function
@@ -108,6 +114,8 @@ Partial Public Class podaciDizalo_Form
         myRect.Y = myY + Margins
 
         a.DrawString(myText, myFont, myBrush, myRect)
+        myBrush.Dispose()
+        myFont.Dispose()
         Return myRect.Height + Margins + red
     End Function
 
@@ -140,6 +148,9 @@ Partial Public Class podaciDizalo_Form
             ' the next page.
             _bitMaskC -= 1
         End If
+        myStringFormat.Dispose()
+        myBrush.Dispose()
+        myFont.Dispose()
         Return myRect.Height + Margins + red
     End Function
 
@@ -169,6 +180,9 @@ Partial Public Class podaciDizalo_Form
             _bitMaskD -= 1
             _forcePageBreak = True
         End If
+        myStringFormat.Dispose()
+        myBrush.Dispose()
+        myFont.Dispose()
         Return myRect.Height + Margins + red
     End Function
 
@@ -193,10 +207,12 @@ Partial Public Class podaciDizalo_Form
         ' the image's left edge, and the image sits 50 below the message.
         Dim myX As Integer = _marginRight - slikaWidth
         Dim myY As Integer = Margins + width
-        a.DrawString(klasaEnergetske_msg, New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), myX + 50, myY)
+        Using msgFont As New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Regular), msgBrush As New System.Drawing.SolidBrush(System.Drawing.Color.Black)
+            a.DrawString(klasaEnergetske_msg, msgFont, msgBrush, myX + 50, myY)
+        End Using
         ' Unlike DrawImageBlock, a missing image here also sets _forcePageBreak. The message
         ' above is drawn in either case.
-        If Not slika Is Nothing And Margins + width + slikaHeight < _bottomLimit Then
+        If Not slika Is Nothing And Margins + width + 50 + slikaHeight < _bottomLimit Then
             a.DrawImage(slika, myX, myY + 50, slikaWidth, slikaHeight)
             _forcePageBreak = False
         Else
@@ -259,7 +275,7 @@ Partial Public Class podaciDizalo_Form
         myRect_veci.X = _marginLeft + 5 * _contentWidth / 10
         myRect_veci.Y = myRect.Y
 
-        If Margins + myRect_veci.Height < _bottomLimit Then
+        If width + Margins + myRect_veci.Height < _bottomLimit Then
             a.DrawRectangle(Pens.DarkGray, myRect)
             a.DrawRectangle(Pens.DarkGray, myRect_veci)
 
@@ -270,6 +286,9 @@ Partial Public Class podaciDizalo_Form
         Else
             _forcePageBreak = True
         End If
+        myBrush.Dispose()
+        myFont.Dispose()
+        myFont_veci.Dispose()
         ' The height is returned whether or not the row was drawn.
         Return myRect_veci.Height + Redni + width
     End Function
@@ -321,7 +340,7 @@ Partial Public Class podaciDizalo_Form
         myRect_Third.X = _marginLeft + 7 * _contentWidth / 10
         myRect_Third.Y = myRect.Y
 
-        If Margins + myRect_Veci.Height < _bottomLimit Then
+        If width + Margins + myRect_Veci.Height < _bottomLimit Then
             a.DrawRectangle(Pens.DarkGray, myRect)
             a.DrawRectangle(Pens.DarkGray, myRect_Veci)
             a.DrawRectangle(Pens.DarkGray, myRect_Third)
@@ -346,6 +365,11 @@ Partial Public Class podaciDizalo_Form
         Else
             _forcePageBreak = True
         End If
+        myBrush.Dispose()
+        myFont.Dispose()
+        myFont_Veci.Dispose()
+        Font_Third.Dispose()
+        myFont_Mala.Dispose()
         Return myRect_Veci.Height + Redni + width
     End Function
 
@@ -414,7 +438,7 @@ Partial Public Class podaciDizalo_Form
         myRect_Fourth.X = _marginLeft + 9 * _contentWidth / 10
         myRect_Fourth.Y = myRect.Y
 
-        If Margins + myRect_Veci.Height < _bottomLimit Then
+        If Margins + Redni + myRect_Veci.Height < _bottomLimit Then
             Dim text As String
             a.DrawRectangle(Pens.DarkGray, myRect)
             a.DrawRectangle(Pens.DarkGray, myRect_Veci)
@@ -436,6 +460,13 @@ Partial Public Class podaciDizalo_Form
         Else
             _forcePageBreak = True
         End If
+        myBrush.Dispose()
+        myBrush_Nedostatci.Dispose()
+        myFont.Dispose()
+        myFont_veci.Dispose()
+        Font_Third.Dispose()
+        myFont_Mala.Dispose()
+        Font_Fourth.Dispose()
         Return myRect_Veci.Height + width + Redni
     End Function
 
@@ -479,6 +510,10 @@ Partial Public Class podaciDizalo_Form
         ' This note never checks _bottomLimit and always clears the flag.
         _forcePageBreak = False
 
+        myStringFormat.Dispose()
+        myBrush.Dispose()
+        myFont.Dispose()
+        myFont_Mala.Dispose()
         Return myRect.Height + myHeight_Veci
     End Function
 
@@ -501,6 +536,9 @@ Partial Public Class podaciDizalo_Form
         myStringFormat.Alignment = StringAlignment.Center
         a.DrawRectangle(Pens.Black, myRect)
         a.DrawString(Mid(naziv, 1), myFont, myBrush, myRect, myStringFormat)
+        myStringFormat.Dispose()
+        myBrush.Dispose()
+        myFont.Dispose()
         Return myRect.Height
     End Function
 
@@ -521,6 +559,9 @@ Partial Public Class podaciDizalo_Form
         myStringFormat.Alignment = StringAlignment.Center
         a.DrawRectangle(Pens.Black, myRect)
         a.DrawString(Mid(naziv, 1), myFont, myBrush, myRect, myStringFormat)
+        myStringFormat.Dispose()
+        myBrush.Dispose()
+        myFont.Dispose()
         Return myRect.Height
     End Function
 
@@ -533,6 +574,8 @@ Partial Public Class podaciDizalo_Form
         Dim myY As Integer = Margins + width
         a.DrawString(naziv, myFont, myBrush, myX, myY)
         _forcePageBreak = False
+        myBrush.Dispose()
+        myFont.Dispose()
         Return myHeight + Redni + width
     End Function
 
@@ -616,6 +659,10 @@ Partial Public Class podaciDizalo_Form
 
         a.DrawString(noviNaziv, myFont_Veci, myBrush, myRect_Veci, myStringFormat)
 
+        myStringFormat.Dispose()
+        myBrush.Dispose()
+        myFont.Dispose()
+        myFont_Veci.Dispose()
         Return myRect_Veci.Height + Redni + width
 
     End Function
