@@ -75,6 +75,10 @@ Partial Public Class podaciDizalo_Form
         'ispis u celije
         str_format.Alignment = StringAlignment.Center
         g.DrawString(txt_celije, fontcelije, one_brush, rect_celijeOtisak_max_visina_reda_teksta_celije_popuni_shrafuru_ne_vraca_se, str_format)
+        str_format.Dispose()
+        fontcelije.Dispose()
+        fontnormal.Dispose()
+        one_brush.Dispose()
 
         ' The returned advance adds both extra offsets to the row height, since the row was drawn
         ' fromx below [from].
@@ -370,6 +374,7 @@ Partial Public Class podaciDizalo_Form
                 End Try
 
                 _previousCalculation.SelectedRtf = tmp_ostaliPodaciRichTextBox.Rtf
+                tmp_ostaliPodaciRichTextBox.Dispose()
 
                 _previousCalculation.SelectedRtf = _currentCalculation.Rtf
 
@@ -489,7 +494,9 @@ Partial Public Class podaciDizalo_Form
             Try
                 filepath = openDialogBox.FileName
                 Dim Converted As Bitmap
-                Dim thumbnail_image As New Bitmap(System.Drawing.Image.FromFile(filepath))
+                Dim source_image As Image = System.Drawing.Image.FromFile(filepath)
+                Dim thumbnail_image As New Bitmap(source_image)
+                source_image.Dispose()
                 Converted = New Bitmap(300, 300)
                 Dim loadImage As Graphics = Graphics.FromImage(Converted)
 
@@ -497,6 +504,8 @@ Partial Public Class podaciDizalo_Form
                 ' pixel on the far edges is clipped by the bitmap.
                 loadImage.DrawImage(thumbnail_image, 0, 0, Converted.Width + 1,
                 Converted.Height + 1)
+                thumbnail_image.Dispose()
+                loadImage.Dispose()
 
                 ReportPictureBox.Image = Converted
 
