@@ -69,14 +69,14 @@ Partial Public Class podaciDizalo_Form
         ' GetDataComboBox01 and GetDataComboBox02 carry identical entries. A change to one list
         ' should be made to the other as well.
         Me.GetDataComboBox01.Items.Clear()
-        Me.GetDataComboBox01.Items.Add(New locItem("4.25", "4 3/4"))
+        Me.GetDataComboBox01.Items.Add(New locItem("4.25", "4 1/4"))
         Me.GetDataComboBox01.Items.Add(New locItem("4.5", "4 1/2"))
-        Me.GetDataComboBox01.Items.Add(New locItem("4.75", "4 3/8"))
+        Me.GetDataComboBox01.Items.Add(New locItem("4.75", "4 3/4"))
 
         Me.GetDataComboBox02.Items.Clear()
-        Me.GetDataComboBox02.Items.Add(New locItem("4.25", "4 3/4"))
+        Me.GetDataComboBox02.Items.Add(New locItem("4.25", "4 1/4"))
         Me.GetDataComboBox02.Items.Add(New locItem("4.5", "4 1/2"))
-        Me.GetDataComboBox02.Items.Add(New locItem("4.75", "4 3/8"))
+        Me.GetDataComboBox02.Items.Add(New locItem("4.75", "4 3/4"))
 
         Me.FirstComboBox.Items.Clear()
         ' FirstComboBox and GetComboBox01 are built from the same StringTable keys. Both lists
