@@ -10,7 +10,7 @@ Partial Public Class podaciDizalo_Form
         DataBox5.Text = ModelData.MvValue.ToString(c.lokalizacija)
         ' This copies the already formatted text of DataBox5, so the summary form shows the same
         ' string. It must come after the line above, or ResultsForm would receive the previous text.
-        MyServices.Screens.ResultsForm.txt_sigmaPerm_re_Cwr.Text = DataBox5.Text
+        My.Forms.ResultsForm.txt_sigmaPerm_re_Cwr.Text = DataBox5.Text
         dep_sigmaPerm1e_cwr()
     End Sub
 

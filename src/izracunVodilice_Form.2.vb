@@ -44,19 +44,19 @@ Partial Public Class izracunVodilice_Form
     ''' An index beyond that combo's item count throws.
     ''' </summary>
     Private Sub SyncFrontComboIndex(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        MyServices.GetForms().GetMainForm().GetFrontCombo().SelectedIndex = GetUnitCombo().SelectedIndex
+        My.Forms.podaciDizalo_Form.GetFrontCombo().SelectedIndex = GetUnitCombo().SelectedIndex
     End Sub
 
     Private Sub SyncRearComboIndex(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        MyServices.GetForms().GetMainForm().GetRearCombo().SelectedIndex = GetModeCombo().SelectedIndex
+        My.Forms.podaciDizalo_Form.GetRearCombo().SelectedIndex = GetModeCombo().SelectedIndex
     End Sub
 
     Private Sub SyncLeftComboIndex(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        MyServices.GetForms().GetMainForm().GetLeftCombo().SelectedIndex = GetSectionCombo().SelectedIndex
+        My.Forms.podaciDizalo_Form.GetLeftCombo().SelectedIndex = GetSectionCombo().SelectedIndex
     End Sub
 
     Private Sub SyncRightComboIndex(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        MyServices.GetForms().GetMainForm().GetRightCombo().SelectedIndex = GetMaterialCombo().SelectedIndex
+        My.Forms.podaciDizalo_Form.GetRightCombo().SelectedIndex = GetMaterialCombo().SelectedIndex
     End Sub
 
     Private Sub UpdateFrontDistance(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -65,46 +65,46 @@ Partial Public Class izracunVodilice_Form
         ' after both hold the new value.
         ModelData._lCr = InputValidator.ValidateNumericControl(sender, ModelData._minimumRatio, ModelData._maximumLoad, True, ModelData._maximumLoad)
         GetWidthBox().Text = ModelData._lCr.ToString()
-        MyServices.GetForms().GetMainForm().GetLCrTextBox().Text = GetWidthBox().Text
-        MyServices.GetForms().GetMainForm().NotifyLCr()
+        My.Forms.podaciDizalo_Form.GetLCrTextBox().Text = GetWidthBox().Text
+        My.Forms.podaciDizalo_Form.NotifyLCr()
     End Sub
 
     Private Sub UpdateFrontLength(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' The bounds passed are 1 to 1000000 as unsigned integers.
         ModelData._lCrt = InputValidator.ValidateUIntControl(sender, 1UI, 1000000UI, True)
         GetDepthBox().Text = ModelData._lCrt.ToString()
-        MyServices.GetForms().GetMainForm().GetLCrtTextBox().Text = GetDepthBox().Text
-        MyServices.GetForms().GetMainForm().NotifyLCrt()
+        My.Forms.podaciDizalo_Form.GetLCrtTextBox().Text = GetDepthBox().Text
+        My.Forms.podaciDizalo_Form.NotifyLCrt()
     End Sub
 
     Private Sub UpdateRearCount(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Only 2 to 10 is passed as the range for this count.
         ModelData._nCr = InputValidator.ValidateUIntControl(sender, 2UI, 10UI, True)
         GetHeightBox().Text = ModelData._nCr.ToString()
-        MyServices.GetForms().GetMainForm().GetNCrTextBox().Text = GetHeightBox().Text
-        MyServices.GetForms().GetMainForm().NotifyNCr()
+        My.Forms.podaciDizalo_Form.GetNCrTextBox().Text = GetHeightBox().Text
+        My.Forms.podaciDizalo_Form.NotifyNCr()
     End Sub
 
     Private Sub UpdateLoadCount(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Same 2 to 10 range as the count above.
         ModelData._nCwr = InputValidator.ValidateUIntControl(sender, 2UI, 10UI, True)
         GetLoadBox().Text = ModelData._nCwr.ToString()
-        MyServices.GetForms().GetMainForm().GetNCwrTextBox().Text = GetLoadBox().Text
-        MyServices.GetForms().GetMainForm().NotifyNCwr()
+        My.Forms.podaciDizalo_Form.GetNCwrTextBox().Text = GetLoadBox().Text
+        My.Forms.podaciDizalo_Form.NotifyNCwr()
     End Sub
 
     Private Sub UpdateLoadDistance(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ModelData.FrB = InputValidator.ValidateNumericControl(sender, ModelData._minimumSpeed, ModelData._maximumSpeed, True, ModelData._maximumSpeed)
         GetLoadDistanceBox().Text = ModelData.FrB.ToString()
-        MyServices.GetForms().GetMainForm().GetLCwrTextBox().Text = GetLoadDistanceBox().Text
-        MyServices.GetForms().GetMainForm().NotifyLCwr()
+        My.Forms.podaciDizalo_Form.GetLCwrTextBox().Text = GetLoadDistanceBox().Text
+        My.Forms.podaciDizalo_Form.NotifyLCwr()
     End Sub
 
     Private Sub UpdateLoadLength(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ModelData._lCwrt = InputValidator.ValidateUIntControl(sender, 1UI, 1000000UI, True)
         GetLoadLengthBox().Text = ModelData._lCwrt.ToString()
-        MyServices.GetForms().GetMainForm().GetLCwrtTextBox().Text = GetLoadLengthBox().Text
-        MyServices.GetForms().GetMainForm().NotifyLCwrt()
+        My.Forms.podaciDizalo_Form.GetLCwrtTextBox().Text = GetLoadLengthBox().Text
+        My.Forms.podaciDizalo_Form.NotifyLCwrt()
     End Sub
 
     Private Sub UpdateFpValue(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -112,8 +112,8 @@ Partial Public Class izracunVodilice_Form
         ' lookup format, and the main form gets that formatted text rather than the raw input.
         ModelData._fp = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         GetModulusBox().Text = ModelData._fp.ToString(StringLookup.GetString(-457088206))
-        MyServices.GetForms().GetMainForm().GetFpTextBox().Text = GetModulusBox().Text
-        MyServices.GetForms().GetMainForm().NotifyFp()
+        My.Forms.podaciDizalo_Form.GetFpTextBox().Text = GetModulusBox().Text
+        My.Forms.podaciDizalo_Form.NotifyFp()
     End Sub
 
     ''' <summary>
@@ -122,8 +122,8 @@ Partial Public Class izracunVodilice_Form
     ''' </summary>
     Private Sub RefreshFrontDistanceText(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ModelData._lCr = InputValidator.ValidateNumericControl(sender, ModelData._minimumRatio, ModelData._maximumLoad, True, ModelData._maximumLoad)
-        MyServices.GetForms().GetMainForm().GetLCrTextBox().Text = GetWidthBox().Text
-        MyServices.GetForms().GetMainForm().NotifyLCr()
+        My.Forms.podaciDizalo_Form.GetLCrTextBox().Text = GetWidthBox().Text
+        My.Forms.podaciDizalo_Form.NotifyLCr()
     End Sub
 
     ''' <summary>
@@ -131,32 +131,32 @@ Partial Public Class izracunVodilice_Form
     ''' </summary>
     Private Sub RefreshFrontLengthText(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ModelData._lCrt = InputValidator.ValidateUIntControl(sender, 1UI, 1000000UI, True)
-        MyServices.GetForms().GetMainForm().GetLCrtTextBox().Text = GetDepthBox().Text
-        MyServices.GetForms().GetMainForm().NotifyLCrt()
+        My.Forms.podaciDizalo_Form.GetLCrtTextBox().Text = GetDepthBox().Text
+        My.Forms.podaciDizalo_Form.NotifyLCrt()
     End Sub
 
     Private Sub RefreshRearCountText(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ModelData._nCr = InputValidator.ValidateUIntControl(sender, 2UI, 10UI, True)
-        MyServices.GetForms().GetMainForm().GetNCrTextBox().Text = GetHeightBox().Text
-        MyServices.GetForms().GetMainForm().NotifyNCr()
+        My.Forms.podaciDizalo_Form.GetNCrTextBox().Text = GetHeightBox().Text
+        My.Forms.podaciDizalo_Form.NotifyNCr()
     End Sub
 
     Private Sub RefreshLoadCountText(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ModelData._nCwr = InputValidator.ValidateUIntControl(sender, 2UI, 10UI, True)
-        MyServices.GetForms().GetMainForm().GetNCwrTextBox().Text = GetLoadBox().Text
-        MyServices.GetForms().GetMainForm().NotifyNCwr()
+        My.Forms.podaciDizalo_Form.GetNCwrTextBox().Text = GetLoadBox().Text
+        My.Forms.podaciDizalo_Form.NotifyNCwr()
     End Sub
 
     Private Sub RefreshLoadDistanceText(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ModelData.FrB = InputValidator.ValidateNumericControl(sender, ModelData._minimumSpeed, ModelData._maximumSpeed, True, ModelData._maximumSpeed)
-        MyServices.GetForms().GetMainForm().GetLCwrTextBox().Text = GetLoadDistanceBox().Text
-        MyServices.GetForms().GetMainForm().NotifyLCwr()
+        My.Forms.podaciDizalo_Form.GetLCwrTextBox().Text = GetLoadDistanceBox().Text
+        My.Forms.podaciDizalo_Form.NotifyLCwr()
     End Sub
 
     Private Sub RefreshLoadLengthText(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ModelData._lCwrt = InputValidator.ValidateUIntControl(sender, 1UI, 1000000UI, True)
-        MyServices.GetForms().GetMainForm().GetLCwrtTextBox().Text = GetLoadLengthBox().Text
-        MyServices.GetForms().GetMainForm().NotifyLCwrt()
+        My.Forms.podaciDizalo_Form.GetLCwrtTextBox().Text = GetLoadLengthBox().Text
+        My.Forms.podaciDizalo_Form.NotifyLCwrt()
     End Sub
 
     ''' <summary>
@@ -165,8 +165,8 @@ Partial Public Class izracunVodilice_Form
     ''' </summary>
     Private Sub RefreshFpText(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ModelData._fp = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
-        MyServices.GetForms().GetMainForm().GetFpTextBox().Text = GetModulusBox().Text
-        MyServices.GetForms().GetMainForm().NotifyFp()
+        My.Forms.podaciDizalo_Form.GetFpTextBox().Text = GetModulusBox().Text
+        My.Forms.podaciDizalo_Form.NotifyFp()
     End Sub
 
     Private Sub HideForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -274,10 +274,10 @@ Partial Public Class izracunVodilice_Form
             Me.GetMainTabs().TabPages.Remove(GetSecondTabPage())
         End If
 
-        If (GetMainTabs().Controls.Contains(GetSecondTabPage()) And MyServices.GetForms().GetMainForm().GetMachineTypeCombo().SelectedIndex = 1) Then
+        If (GetMainTabs().Controls.Contains(GetSecondTabPage()) And My.Forms.podaciDizalo_Form.GetMachineTypeCombo().SelectedIndex = 1) Then
             GetMainTabs().TabPages.Remove(GetSecondTabPage())
 
-        ElseIf (Not GetMainTabs().Controls.Contains(GetSecondTabPage()) And Not MyServices.GetForms().GetMainForm().GetMachineTypeCombo().SelectedIndex = 1) Then
+        ElseIf (Not GetMainTabs().Controls.Contains(GetSecondTabPage()) And Not My.Forms.podaciDizalo_Form.GetMachineTypeCombo().SelectedIndex = 1) Then
             GetMainTabs().TabPages.Insert(1, GetSecondTabPage())
         End If
 

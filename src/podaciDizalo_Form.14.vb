@@ -4,17 +4,16 @@ Partial Public Class podaciDizalo_Form
     Sub dep_vrstaVodilice_cr()
         postaviPopisVodilica(SelectorTwo, SelectorOne, izracunVodilice_Form.GetModeCombo)
 
-        ' The rail type is passed to the rail selection service only while OptionTwo is unchecked.
-        ' When it is checked, the service keeps its current type, but the calculations below are
-        ' still queued.
+        ' The rail type loads its dimensions only while OptionTwo is unchecked. When it is checked,
+        ' the rail keeps its current dimensions, but the calculations below are still queued.
         If OptionTwo.Checked = False Then
             ' An unselected combo box reports -1. It is set to the first entry so that
-            ' SetCarRailType never receives a negative index.
+            ' updateDimensions_cr never receives a negative index.
             If SelectorTwo.SelectedIndex < 0 Then
                 SelectorTwo.SelectedIndex = 0
             End If
 
-            MyServices.RailSelection.SetCarRailType(SelectorTwo.SelectedIndex)
+            updateDimensions_cr(SelectorTwo.SelectedIndex, SelectorOne.SelectedIndex)
             ModelData.UpdateRailCount()
             dep_imin_cr()
         End If
@@ -32,16 +31,16 @@ Partial Public Class podaciDizalo_Form
     Sub dep_vrstaVodilice_cwr()
         postaviPopisVodilica(SelectorThree, SelectorFour, izracunVodilice_Form.GetMaterialCombo)
 
-        ' The counterweight rail type is passed to the rail selection service only while
-        ' OptionFour is unchecked. The calculations below are queued either way.
+        ' The counterweight rail type loads its dimensions only while OptionFour is unchecked. The
+        ' calculations below are queued either way.
         If OptionFour.Checked = False Then
             ' An unselected combo box reports -1. It is set to the first entry so that
-            ' SetCounterweightRailType never receives a negative index.
+            ' updateDimensions_cwr never receives a negative index.
             If SelectorThree.SelectedIndex < 0 Then
                 SelectorThree.SelectedIndex = 0
             End If
 
-            MyServices.RailSelection.SetCounterweightRailType(SelectorThree.SelectedIndex)
+            updateDimensions_cwr(SelectorThree.SelectedIndex, SelectorFour.SelectedIndex)
             ModelData.UpdateRailCount()
             dep_imin_cwr()
         End If
@@ -799,8 +798,8 @@ Partial Public Class podaciDizalo_Form
         ' The results screen receives the already formatted text from TextBox7, so both result
         ' fields show the same rounding as this form. These lines must stay after TextBox7 is
         ' rewritten.
-        MyServices.Screens.ResultsForm.txt_sigmaPerm_a_Cr.Text = TextBox7.Text
-        MyServices.Screens.ResultsForm.txt_sigmaPerm_r_Cr.Text = TextBox7.Text
+        My.Forms.ResultsForm.txt_sigmaPerm_a_Cr.Text = TextBox7.Text
+        My.Forms.ResultsForm.txt_sigmaPerm_r_Cr.Text = TextBox7.Text
 
         dep_sigmaPerm1_cr()
     End Sub
@@ -815,8 +814,8 @@ Partial Public Class podaciDizalo_Form
 
         ' Both result fields copy the formatted text from DataBox6, so they must stay after
         ' DataBox6 is rewritten.
-        MyServices.Screens.ResultsForm.txt_sigmaPerm_a_Cwr.Text = DataBox6.Text
-        MyServices.Screens.ResultsForm.txt_sigmaPerm_r_Cwr.Text = DataBox6.Text
+        My.Forms.ResultsForm.txt_sigmaPerm_a_Cwr.Text = DataBox6.Text
+        My.Forms.ResultsForm.txt_sigmaPerm_r_Cwr.Text = DataBox6.Text
 
         dep_sigmaPerm1_cwr()
     End Sub
@@ -829,7 +828,7 @@ Partial Public Class podaciDizalo_Form
 
         ' This value is copied to only one result field, while the permitted stress above goes to
         ' two.
-        MyServices.Screens.ResultsForm.txt_sigmaPerm_re_Cr.Text = txt_sigmaPerm1e_Cr.Text
+        My.Forms.ResultsForm.txt_sigmaPerm_re_Cr.Text = txt_sigmaPerm1e_Cr.Text
 
         dep_sigmaPerm1e_cr()
     End Sub

@@ -172,8 +172,8 @@ Partial Public Class podaciDizalo_Form
     ''' </summary>
     Private Sub ApplyMpFromControl(ByVal sender As Object, ByVal e As System.EventArgs)
         ModelData.SigmaPerm1Cr = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
-        MyServices.Screens.ResultsForm.txt_sigmaPerm_a_Cr.Text = TextBox7.Text
-        MyServices.Screens.ResultsForm.txt_sigmaPerm_r_Cr.Text = TextBox7.Text
+        My.Forms.ResultsForm.txt_sigmaPerm_a_Cr.Text = TextBox7.Text
+        My.Forms.ResultsForm.txt_sigmaPerm_r_Cr.Text = TextBox7.Text
         If ModelData._isMetric = True Then
             dep_sigmaPerm1_cr()
         End If
@@ -183,8 +183,8 @@ Partial Public Class podaciDizalo_Form
         ModelData.SigmaPerm1Cwr = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         ' The text of DataBox6 is mirrored into two fields on ResultsForm, both of which must stay
         ' in step with mu.
-        MyServices.Screens.ResultsForm.txt_sigmaPerm_a_Cwr.Text = DataBox6.Text
-        MyServices.Screens.ResultsForm.txt_sigmaPerm_r_Cwr.Text = DataBox6.Text
+        My.Forms.ResultsForm.txt_sigmaPerm_a_Cwr.Text = DataBox6.Text
+        My.Forms.ResultsForm.txt_sigmaPerm_r_Cwr.Text = DataBox6.Text
 
         If ModelData._isMetric = True Then
             dep_sigmaPerm1_cwr()
@@ -194,7 +194,7 @@ Partial Public Class podaciDizalo_Form
     Private Sub ApplyMqFromControl(ByVal sender As Object, ByVal e As System.EventArgs)
         ModelData.SigmaPerm1eCr = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         ' Only one field on ResultsForm mirrors mq. The same holds for mv below.
-        MyServices.Screens.ResultsForm.txt_sigmaPerm_re_Cr.Text = __n038459fddaedadd99403c798.Text
+        My.Forms.ResultsForm.txt_sigmaPerm_re_Cr.Text = __n038459fddaedadd99403c798.Text
 
         If ModelData._isMetric = True Then
             dep_sigmaPerm1e_cr()
@@ -204,7 +204,7 @@ Partial Public Class podaciDizalo_Form
 
     Private Sub ApplyMvFromControl(ByVal sender As Object, ByVal e As System.EventArgs)
         ModelData.MvValue = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
-        MyServices.Screens.ResultsForm.txt_sigmaPerm_re_Cwr.Text = DataBox5.Text
+        My.Forms.ResultsForm.txt_sigmaPerm_re_Cwr.Text = DataBox5.Text
 
         If ModelData._isMetric = True Then
             dep_sigmaPerm1e_cwr()

@@ -136,7 +136,7 @@ Partial Public Class podaciDizalo_Form
     ''' </summary>
     Private Sub ApplyRailTypeCr(sender As Object, e As System.EventArgs)
         If ModelData._isMetric Then
-            MyServices.Forms().DataForm().CabinRailTypeCombo().SelectedIndex = SelectorTwo().SelectedIndex
+            My.Forms.izracunVodilice_Form.CabinRailTypeCombo().SelectedIndex = SelectorTwo().SelectedIndex
         End If
         dep_vrstaVodilice_cr()
 
@@ -145,7 +145,7 @@ Partial Public Class podaciDizalo_Form
 
     Private Sub ApplyRailTypeCwr(sender As Object, e As System.EventArgs)
         If ModelData._isMetric Then
-            MyServices.Forms().DataForm().CounterweightRailTypeCombo().SelectedIndex = SelectorThree().SelectedIndex
+            My.Forms.izracunVodilice_Form.CounterweightRailTypeCombo().SelectedIndex = SelectorThree().SelectedIndex
         End If
         dep_vrstaVodilice_cwr()
 
@@ -154,7 +154,7 @@ Partial Public Class podaciDizalo_Form
 
     Private Sub ApplyGuideTypeCr(sender As Object, e As System.EventArgs)
         If ModelData._isMetric Then
-            MyServices.Forms().DataForm().CabinGuideTypeCombo().SelectedIndex = SelectorOne().SelectedIndex
+            My.Forms.izracunVodilice_Form.CabinGuideTypeCombo().SelectedIndex = SelectorOne().SelectedIndex
         End If
         dep_tipVodilice_cr()
 
@@ -163,7 +163,7 @@ Partial Public Class podaciDizalo_Form
 
     Private Sub ApplyGuideTypeCwr(sender As Object, e As System.EventArgs)
         If ModelData._isMetric Then
-            MyServices.Forms().DataForm().CounterweightGuideTypeCombo().SelectedIndex = SelectorFour().SelectedIndex
+            My.Forms.izracunVodilice_Form.CounterweightGuideTypeCombo().SelectedIndex = SelectorFour().SelectedIndex
         End If
         dep_tipVodilice_cwr()
 

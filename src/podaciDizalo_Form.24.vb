@@ -105,9 +105,9 @@ Partial Public Class podaciDizalo_Form
     ''' </summary>
     Private Sub OnAppWindowCheckChanged(sender As Object, e As System.EventArgs)
         If dep_pogledNaDizalo_ctrl_alt_Z_ToolStripMenuItem.Checked = True Then
-            MyServices.Forms.ElevatorViewForm.Show()
+            My.Forms.ElevatorViewForm.Show()
         Else
-            MyServices.Forms.ElevatorViewForm.Hide()
+            My.Forms.ElevatorViewForm.Hide()
         End If
     End Sub
     ''' <summary>
@@ -118,8 +118,8 @@ Partial Public Class podaciDizalo_Form
     Private Sub OnSetupTabsClicked(sender As Object, e As System.EventArgs)
         postaviTabPages(False)
         MsgBox(demoPojedinacniIzracuniNisuPodrzani_msg)
-        If MyServices.Forms.ElevatorViewForm.dep_afterCalcExsample_CheckBox.Checked = True Then
-            MyServices.Application.ProcessEvents()
+        If My.Forms.ElevatorViewForm.dep_afterCalcExsample_CheckBox.Checked = True Then
+            My.Application.DoEvents()
         Else
             ' The twenty plan calculations run in their numbered order, each through
             ' RunCalculation.
@@ -148,8 +148,8 @@ Partial Public Class podaciDizalo_Form
 
         ' Show alone does not raise a window that is already open, so BringToFront follows to put
         ' it on top.
-        MyServices.Forms.PlanForm.Show()
-        MyServices.Forms.PlanForm.BringToFront()
+        My.Forms.PlanForm.Show()
+        My.Forms.PlanForm.BringToFront()
     End Sub
     ''' <summary>
     ''' When the check box is ticked, the car mounting calculation is skipped and the window shows
@@ -157,14 +157,14 @@ Partial Public Class podaciDizalo_Form
     ''' </summary>
     Private Sub OnShowFetClicked(sender As Object, e As System.EventArgs)
         MsgBox(demoPojedinacniIzracuniNisuPodrzani_msg)
-        If MyServices.Forms.ElevatorViewForm.dep_afterCalcExsample_CheckBox.Checked = True Then
-            MyServices.Application.ProcessEvents()
+        If My.Forms.ElevatorViewForm.dep_afterCalcExsample_CheckBox.Checked = True Then
+            My.Application.DoEvents()
         Else
             ModelData.RunCalculation(AddressOf ModelData.CarMountingCalculation)
         End If
 
-        MyServices.Forms.CarMountingForm.Show()
-        MyServices.Forms.CarMountingForm.BringToFront()
+        My.Forms.CarMountingForm.Show()
+        My.Forms.CarMountingForm.BringToFront()
     End Sub
     ''' <summary>
     ''' The five cylinder head calculations run in their numbered order unless the ElevatorViewForm
@@ -172,8 +172,8 @@ Partial Public Class podaciDizalo_Form
     ''' </summary>
     Private Sub OnShowFeoClicked(sender As Object, e As System.EventArgs)
         MsgBox(demoPojedinacniIzracuniNisuPodrzani_msg)
-        If MyServices.Forms.ElevatorViewForm.dep_afterCalcExsample_CheckBox.Checked = True Then
-            MyServices.Application.ProcessEvents()
+        If My.Forms.ElevatorViewForm.dep_afterCalcExsample_CheckBox.Checked = True Then
+            My.Application.DoEvents()
         Else
             ModelData.RunCalculation(AddressOf ModelData.CylinderHeadCalculation1)
             ModelData.RunCalculation(AddressOf ModelData.CylinderHeadCalculation2)
@@ -181,8 +181,8 @@ Partial Public Class podaciDizalo_Form
             ModelData.RunCalculation(AddressOf ModelData.CylinderHeadCalculation4)
             ModelData.RunCalculation(AddressOf ModelData.CylinderHeadCalculation5)
         End If
-        MyServices.Forms.CylinderHeadForm.Show()
-        MyServices.Forms.CylinderHeadForm.BringToFront()
+        My.Forms.CylinderHeadForm.Show()
+        My.Forms.CylinderHeadForm.BringToFront()
     End Sub
     ''' <summary>
     ''' The two machine frame calculations run in order unless the ElevatorViewForm check box is
@@ -190,14 +190,14 @@ Partial Public Class podaciDizalo_Form
     ''' </summary>
     Private Sub OnShowFenClicked(sender As Object, e As System.EventArgs)
         MsgBox(demoPojedinacniIzracuniNisuPodrzani_msg)
-        If MyServices.Forms.ElevatorViewForm.dep_afterCalcExsample_CheckBox.Checked = True Then
-            MyServices.Application.ProcessEvents()
+        If My.Forms.ElevatorViewForm.dep_afterCalcExsample_CheckBox.Checked = True Then
+            My.Application.DoEvents()
         Else
             ModelData.RunCalculation(AddressOf ModelData.MachineFrameCalculation1)
             ModelData.RunCalculation(AddressOf ModelData.MachineFrameCalculation2)
         End If
-        MyServices.Forms.MachineFrameForm.Show()
-        MyServices.Forms.MachineFrameForm.BringToFront()
+        My.Forms.MachineFrameForm.Show()
+        My.Forms.MachineFrameForm.BringToFront()
     End Sub
     Private Sub OnEnergyDemoClicked(sender As Object, e As System.EventArgs)
         MsgBox(demoIzracunEnergetskeNijeDostupan_msg)
@@ -217,12 +217,12 @@ Partial Public Class podaciDizalo_Form
     ''' after it.
     ''' </summary>
     Private Sub OnFormClosedCloseWindows(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        MyServices.Forms.ElevatorViewForm.Close()
-        MyServices.Forms.AuxiliaryForm.Close()
-        MyServices.Forms.MachineFrameForm.Close()
-        MyServices.Forms.CylinderHeadForm.Close()
-        MyServices.Forms.PlanForm.Close()
-        MyServices.Forms.CarMountingForm.Close()
+        My.Forms.ElevatorViewForm.Close()
+        My.Forms.AuxiliaryForm.Close()
+        My.Forms.MachineFrameForm.Close()
+        My.Forms.CylinderHeadForm.Close()
+        My.Forms.PlanForm.Close()
+        My.Forms.CarMountingForm.Close()
     End Sub
     Private Sub OnSaveLoadDemo3Clicked(sender As Object, e As EventArgs)
         MsgBox(demoSpremanjeCitanjeProjektaNijeDostupno_msg)
@@ -294,8 +294,8 @@ System.Drawing.Printing.PrintPageEventArgs)
         End If
 
         'If printer is installed, check paper size
-        If MyServices.Forms.ElevatorViewForm.dep_afterCalcExsample_CheckBox.Checked = True Then
-            MyServices.Application.ProcessEvents()
+        If My.Forms.ElevatorViewForm.dep_afterCalcExsample_CheckBox.Checked = True Then
+            My.Application.DoEvents()
         End If
         Dim i As Integer
         Dim foundA4 As Boolean = False
@@ -330,7 +330,7 @@ System.Drawing.Printing.PrintPageEventArgs)
     Private Sub OnPrintClicked(sender As Object, e As EventArgs)
         PrintDialogControl.Document = DocumentToPrint
         If PrintDialogControl.ShowDialog() = DialogResult.OK Then
-            MyServices.Application.ProcessEvents()
+            My.Application.DoEvents()
             ' The paper is set up only after the print dialog, so the A4 search uses the paper
             ' sizes of the printer chosen there.
             If ConfigureA4Paper() = True Then
@@ -344,7 +344,7 @@ System.Drawing.Printing.PrintPageEventArgs)
         ' The preview opens only when a printer with A4 paper is present, so it always shows the
         ' A4 layout.
         If ConfigureA4Paper() = True Then
-            MyServices.Application.ProcessEvents()
+            My.Application.DoEvents()
             PrintPreviewControl.Icon = ImageResources.IconResource02
             PrintPreviewControl.Text = pregledPrijeIspisa_msg
             PrintPreviewControl.UseAntiAlias = True

@@ -7,7 +7,7 @@
 Public Class GuideRailTests
 
     Private Shared Function Vodilice() As izracunVodilice_Form
-        Return MyServices.Forms().DataForm()
+        Return GuideRailWindow()
     End Function
 
     Private Shared Function Broj(ByVal polje As Control) As Double
