@@ -6,7 +6,7 @@ Module LayoutMath
     ''' <summary>
     ''' The largest of the given heights or line counts.
     ''' </summary>
-    Public Function vp(ByVal ParamArray values() As Integer) As Integer
+    Public Function Largest(ByVal ParamArray values() As Integer) As Integer
         Return values.Max()
     End Function
 
@@ -14,7 +14,7 @@ Module LayoutMath
     ''' The largest of three heights or line counts.
     ''' </summary>
     Public Function Max3(ByVal a As Integer, ByVal b As Integer, ByVal c As Integer) As Integer
-        Return vp(a, b, c)
+        Return Largest(a, b, c)
     End Function
 
 End Module

@@ -309,7 +309,7 @@ Partial Public Class podaciDizalo_Form
         Dim myHeight As Integer = System.Convert.ToInt32(myFont.GetHeight(a))
         Dim myHeight_Veci As Integer = System.Convert.ToInt32(myFont_Veci.GetHeight(a))
         Dim Third_Height As Integer = System.Convert.ToInt32(Font_Third.GetHeight(a))
-        Dim MaxHeight As Integer = CInt(LayoutMath.vp(myHeight, myHeight_Veci, Third_Height))
+        Dim MaxHeight As Integer = LayoutMath.Largest(myHeight, myHeight_Veci, Third_Height)
         Dim myWidth As Integer = 0
         Dim myWidth_Veci As Integer = 0
         Dim myRect As New Rectangle
@@ -325,7 +325,7 @@ Partial Public Class podaciDizalo_Form
         myWidth = a.MeasureString(stariNaziv, myFont).Width \ (myRect.Width - 8) + 1
         myWidth_Veci = a.MeasureString(novaAdresa, myFont_Veci).Width \ (myRect_Veci.Width - 8) + 1
         Dim Third_Width As Integer = a.MeasureString(staraAdresa, Font_Third).Width \ (myRect_Third.Width - 8) + 1
-        Dim MaxWidth As Integer = CInt(LayoutMath.vp(myWidth, myWidth_Veci, Third_Width))
+        Dim MaxWidth As Integer = LayoutMath.Largest(myWidth, myWidth_Veci, Third_Width)
 
         myRect.Height = MaxHeight * MaxWidth + 2 * MaxWidth
         myRect_Veci.Height = myRect.Height
@@ -401,7 +401,7 @@ Partial Public Class podaciDizalo_Form
         Dim myHeight_veci As Integer = System.Convert.ToInt32(myFont_veci.GetHeight(a))
         Dim Third_Height As Integer = System.Convert.ToInt32(Font_Third.GetHeight(a))
         Dim Fourth_Height As Integer = System.Convert.ToInt32(Font_Fourth.GetHeight(a))
-        Dim MaxHeight As Integer = CInt(LayoutMath.vp(myHeight, myHeight_veci, Third_Height, Fourth_Height))
+        Dim MaxHeight As Integer = LayoutMath.Largest(myHeight, myHeight_veci, Third_Height, Fourth_Height)
         Dim myWidth As Integer = 0
         Dim myWidth_Veci As Integer = 0
         Dim myRect, myRect_Veci, myRect_Third, myRect_Fourth As New Rectangle
@@ -417,7 +417,7 @@ Partial Public Class podaciDizalo_Form
         myWidth_Veci = a.MeasureString(noviNaziv, myFont_veci).Width \ (myRect_Veci.Width - 8) + 1
         Dim third_width As Integer = a.MeasureString(third, Font_Third).Width \ (myRect_Third.Width - 8) + 1
         Dim fourth_width As Integer = a.MeasureString(myText, Font_Fourth).Width \ (myRect_Fourth.Width - 8) + 1
-        Dim MaxWidth As Integer = CInt(LayoutMath.vp(myWidth, myWidth_Veci, third_width, fourth_width))
+        Dim MaxWidth As Integer = LayoutMath.Largest(myWidth, myWidth_Veci, third_width, fourth_width)
 
         myRect.Height = MaxHeight * MaxWidth + 2 * MaxWidth
         myRect_Veci.Height = myRect.Height
