@@ -184,7 +184,7 @@ Partial Public Class podaciDizalo_Form
             End If
 
             For counter = _listIndex To ListView1.Items.Count - 1
-                items = CType(ListView1.Items(counter), ListViewItem)
+                items = ListView1.Items(counter)
 
                 _currentX = _marginLeft
 
@@ -488,8 +488,7 @@ Partial Public Class podaciDizalo_Form
         openDialogBox.Title = StringLookup.GetString(-457121254)
         openDialogBox.Filter = StringLookup.GetString(-457121274)
         result = openDialogBox.ShowDialog()
-        ' 2 is DialogResult.Cancel; any other result tries to load the file.
-        If result <> 2 Then
+        If result <> DialogResult.Cancel Then
             Dim filepath As String = String.Empty
             Try
                 filepath = openDialogBox.FileName
