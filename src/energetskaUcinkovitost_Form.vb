@@ -70,41 +70,22 @@ Public Class energetskaUcinkovitost_Form
 	''' </summary>
 	Public Sub procitajPolja()
 
-		Dim _s As Control
-
 		' Writing the validated value back fires the box's TextChanged handler, which stores it
 		' again and may recompute dependent values.
-		_s = Me.Eref_TextBox
-		Dim _Eref As Double = InputValidator.ValidateNumericControl(_s, 0.0, Double.MaxValue, True, Double.MinValue)
-		Me.Eref_TextBox = DirectCast(_s, TextBox)
-
-		ModelData.Eref = _Eref
+		ModelData.Eref = InputValidator.ValidateNumericControl(Me.Eref_TextBox, 0.0, Double.MaxValue, True, Double.MinValue)
 		Me.Eref_TextBox.Text = ModelData.Eref.ToString()
 
 
-		_s = Me.Pstb_TextBox
-		Dim _Pstb As Double = InputValidator.ValidateNumericControl(_s, 0.0, Double.MaxValue, True, Double.MinValue)
-		Me.Pstb_TextBox = DirectCast(_s, TextBox)
-
-		ModelData.Pstb = _Pstb
+		ModelData.Pstb = InputValidator.ValidateNumericControl(Me.Pstb_TextBox, 0.0, Double.MaxValue, True, Double.MinValue)
 		Me.Pstb_TextBox.Text = ModelData.Pstb.ToString()
 
 
-		_s = Me.nwd_TextBox
-		Dim _nwd As Double = InputValidator.ValidateNumericControl(_s, 0.0, Double.MaxValue, True, Double.MinValue)
-		Me.nwd_TextBox = DirectCast(_s, TextBox)
-
-		ModelData.nwd = _nwd
+		ModelData.nwd = InputValidator.ValidateNumericControl(Me.nwd_TextBox, 0.0, Double.MaxValue, True, Double.MinValue)
 		Me.nwd_TextBox.Text = ModelData.nwd.ToString()
 
 
 		' Setting this text also re-runs the category selection in n_proc_TextBox_TextChanged.
-		_s = Me.n_proc_TextBox
-		Dim _n_proc As Double = InputValidator.ValidateNumericControl(_s, 0.0, Double.MaxValue, True, Double.MinValue)
-		Me.n_proc_TextBox = DirectCast(_s, TextBox)
-
-
-		ModelData.n_proc = _n_proc
+		ModelData.n_proc = InputValidator.ValidateNumericControl(Me.n_proc_TextBox, 0.0, Double.MaxValue, True, Double.MinValue)
 		Me.n_proc_TextBox.Text = ModelData.n_proc.ToString()
 
 
