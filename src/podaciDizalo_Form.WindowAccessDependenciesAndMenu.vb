@@ -2,7 +2,7 @@ Partial Public Class podaciDizalo_Form
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' The format of the numbers written back into the boxes: the key podaciDizalo_Form.4.vb
+    ''' The format of the numbers written back into the boxes: the key podaciDizalo_Form.ReadAllInputs.vb
     ''' formats with. l, pogled and X1 are the same format under the names other parts of the form
     ''' read it by.
     ''' </summary>
@@ -12,7 +12,7 @@ Partial Public Class podaciDizalo_Form
     Private ReadOnly X1 As String = nfBroj
 
     ''' <summary>
-    ''' The same number format under the name PodaciDizalo_Form.15.vb reads it by.
+    ''' The same number format under the name podaciDizalo_Form.GeometryLeaveHandlers.vb reads it by.
     ''' </summary>
     Private NotInheritable Class c
         Public Shared ReadOnly lokalizacija As String = StringLookup.GetString(-457088206)

@@ -3,7 +3,7 @@ Partial Class izracunVodilice_Form
 
     ''' <summary>
     ''' The controls that InitializeComponent creates under these names and that no other part
-    ''' declares. The TextBoxSlot/LabelSlot controls are declared in izracunVodilice_Form.5.Designer.vb.
+    ''' declares. The TextBoxSlot/LabelSlot controls are declared in izracunVodilice_Form.SlotControls.Designer.vb.
     ''' </summary>
     Friend WithEvents ConfirmButton As System.Windows.Forms.Button
     Friend WithEvents FirstTabPage As System.Windows.Forms.TabPage

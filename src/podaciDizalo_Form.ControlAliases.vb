@@ -527,7 +527,7 @@ Partial Public Class podaciDizalo_Form
 
     ''' <summary>
     ''' The switches and position boxes of the four load positions under the names ApplyModeSettings
-    ''' (podaciDizalo_Form.8.vb) uses: each of its groups sets the same force box (NinthTextBox,
+    ''' (podaciDizalo_Form.CarPositionAndMachineLocation.vb) uses: each of its groups sets the same force box (NinthTextBox,
     ''' SeventhTextBox, SixthTextBox, FifthTextBox) as ApplyReportSlot0 to 2 and ApplyInputModeState,
     ''' which read these switches.
     ''' </summary>
