@@ -609,7 +609,7 @@ Module ModelData
     Public Count06 As UInteger
     Public Count10 As UInteger
     Public Count18 As UInteger
-    Public GuideCount As UInteger
+    Public Q As UInteger
     Public _dr As UInteger
     Public Measure01 As Double
     Public Measure04 As Double
@@ -1245,12 +1245,12 @@ Module ModelData
             k = If(slucaj = 1, FaktorUdaraZahvatnog(My.Forms.podaciDizalo_Form.SecondComboBox.SelectedItem), k2Vodilice)
             xQ = xC + _pomakTeretaX(polozaj) * HaValue / 8
             yQ = yC + _pomakTeretaY(polozaj) * HbValue / 8
-            sila = k * StandardGravity * GuideCount
+            sila = k * StandardGravity * Q
         End If
         Dim tezina As Double = k * StandardGravity * HuValue
         Dim Fv As Double = StandardGravity * SecondaryLoad.Value22 * _lCrt / 1000 + _fp
         If slucaj = 1 Then
-            Fv += k * StandardGravity * (HuValue + GuideCount) / _nCr
+            Fv += k * StandardGravity * (HuValue + Q) / _nCr
         End If
         Dim r As RezultatVodilice = ProracunajVodilicu(SecondaryLoad, _nCr, HeValue, _lCr, tezina * (xC - ho) + sila * (xQ - ho), tezina * (yC - hp) + sila * (yQ - hp), Fv, ig * IdValue, If(slucaj = 2, 1, _omegaRCr))
         r.xQ = xQ
@@ -1530,7 +1530,7 @@ Module ModelData
     ''' larger rope force and T1/T2 must not exceed e^(fα); f follows the groove.
     ''' </summary>
     Public Sub CalculateTraction()
-        Dim ratedLoad As Double = GuideCount
+        Dim ratedLoad As Double = Q
         Dim brakingMu As Double = 0.1 / (1 + vb * RopingRatio / 10)
         With My.Forms.izracunPogonUzadTrakcija_Form
             ShowTractionCase(.t1Section1TextBox, .t2Section1TextBox, .t1T2Section1TextBox, .extraT1T2Section1TextBox, .vsFSection1TextBox, .vsMiSection1TextBox,
@@ -1627,7 +1627,7 @@ Module ModelData
     ''' with double wrap.
     ''' </summary>
     Public Sub CalculateEfficiency()
-        Dim ratedLoad As Double = GuideCount
+        Dim ratedLoad As Double = Q
         Dim gearRatio As Double = If(My.Forms.podaciDizalo_Form.GetGroupBox24.Enabled, vn / vo, 1)
         Dim sheaveTurns As Double = ik / gearRatio / 60
         Dim loadedCar As Double = CarSideForce(ratedLoad, False, 0, 0)
@@ -1653,7 +1653,7 @@ Module ModelData
     Public Sub CalculatePressure()
         With My.Forms.izracunHidraulicniPogon_Form
             If .FaktorSigurnostiGroupBox.Enabled Then
-                Dim ratedLoad As Double = GuideCount
+                Dim ratedLoad As Double = Q
                 Dim diameterRatio As Double = ji / GlValue
                 Dim safetyFactor As Double = GkValue * gm / ((HuValue + ratedLoad + hy + GkValue * GnValue * Z6) * StandardGravity)
                 ShowResult(.DDminTextBox, MinimumDiameterRatio)
@@ -1714,7 +1714,7 @@ Module ModelData
     ''' stretch Q · gn · z1 / (r · nr · Eyg · A) of the ropes, A = π · dr² / 4.
     ''' </summary>
     Public Sub CalculateDeflection()
-        Dim ratedLoad As Double = GuideCount
+        Dim ratedLoad As Double = Q
         Dim ropeSection As Double = PI * GlValue ^ 2 / 4
         ShowResult(My.Forms.izracunPogonUzadTrakcija_Form.strTextBox2, ratedLoad * StandardGravity * Z1 * 1000 / (RopingRatio * GkValue * vi * ropeSection))
     End Sub
@@ -1819,7 +1819,7 @@ Module ModelData
     ''' The larger of the static rope forces at the sheave with the rated load at the lowest landing.
     ''' </summary>
     Private Function StaticRopeForce() As Double
-        Dim ratedLoad As Double = GuideCount
+        Dim ratedLoad As Double = Q
         Return Max(CarSideForce(ratedLoad, False, 0, 0), CwtSideForce(False, 0, 0, False))
     End Function
 
@@ -1963,7 +1963,7 @@ Module ModelData
     ''' equivalent ram of a telescopic jack without guiding.
     ''' </summary>
     Public Sub CalculateHydraulics()
-        Dim p100 As Double = TlakHidraulike(GuideCount)
+        Dim p100 As Double = TlakHidraulike(Q)
         With My.Forms.izracunHidraulicniPogon_Form
             ShowResult(.P0TextBox, TlakHidraulike(0))
             ShowResult(.P100TextBox, p100)
@@ -2075,7 +2075,7 @@ Module ModelData
         For i As Integer = 0 To k - 1
             masaUnutarnjih += kw(i)
         Next
-        Dim silaIzvijanja As Double = faktorPrekotlakaHidraulike * StandardGravity * (RopingRatio * (HuValue + GuideCount) / Ntp + udioMaseKlipaHidraulike * kw(k) + masaUnutarnjih + MasaGlaveKlipaHidraulike())
+        Dim silaIzvijanja As Double = faktorPrekotlakaHidraulike * StandardGravity * (RopingRatio * (HuValue + Q) / Ntp + udioMaseKlipaHidraulike * kw(k) + masaUnutarnjih + MasaGlaveKlipaHidraulike())
 
         ' A telescopic jack without guiding buckles as one equivalent ram.
         Dim ie As Double
@@ -2109,7 +2109,7 @@ Module ModelData
     ''' Least wall of a tube of diameter d (mm) under the full-load pressure, for proof stress rp02.
     ''' </summary>
     Private Function MinimalnaStijenkaHidraulike(ByVal d As Double, ByVal rp02 As Double) As Double
-        Return faktorTrenjaHidraulike * faktorTlacnihUdaraHidraulike * faktorSigurnostiHidraulike * TlakHidraulike(GuideCount) * d / (2 * rp02) + dodatakStijenkeHidraulike
+        Return faktorTrenjaHidraulike * faktorTlacnihUdaraHidraulike * faktorSigurnostiHidraulike * TlakHidraulike(Q) * d / (2 * rp02) + dodatakStijenkeHidraulike
     End Function
 
     ''' <summary>
@@ -2200,7 +2200,7 @@ Module ModelData
     ''' The rail loads of the window come with the guide-rail calculations.
     ''' </summary>
     Public Sub CalculateBuffers()
-        Dim carAndLoad As Double = CarMassWithCable() + GuideCount
+        Dim carAndLoad As Double = CarMassWithCable() + Q
         With My.Forms.opterecenjaGradevina_Form
             ShowResult(.FbCTextBox, 4 * StandardGravity * carAndLoad / ga)
             ShowResult(.FbCwTextBox, 4 * StandardGravity * LvValue / gj)
@@ -2217,7 +2217,7 @@ Module ModelData
     ''' with the rated load: Fs = g_n·(P + Q), none for direct drive (the jack, Fcyr, carries it).
     ''' </summary>
     Public Sub CalculateMasses()
-        Dim suspended As Double = CarMassWithCable() + GuideCount
+        Dim suspended As Double = CarMassWithCable() + Q
         Dim sheaveMass As Double
         Dim suspensionForce As Double
         If My.Forms.podaciDizalo_Form.GetOptionCombo28.SelectedIndex = 1 Then
@@ -2298,7 +2298,7 @@ Module ModelData
     ''' 1000 (3.6 = 3600 s/h / 1000): times a specific travel demand in mWh/(kg·m) it gives Wh.
     ''' </summary>
     Private Function voznjaNaDan() As Double
-        Return GuideCount * vb * tw * 3.6
+        Return Q * vb * tw * 3.6
     End Function
 
     ''' <summary>

@@ -2550,8 +2550,8 @@ Partial Class podaciDizalo_Form
         Me.GetGuideCountCombo.Name = "GetGuideCountCombo"
         Me.GetGuideCountCombo.Size = New System.Drawing.Size(150, 21)
         Me.GetGuideCountCombo.TabIndex = 36
-        AddHandler Me.GetGuideCountCombo.SelectedIndexChanged, AddressOf Me.SyncIndexesAndReadSpeed
-        AddHandler Me.GetGuideCountCombo.Leave, AddressOf Me.ReadSpeedInput
+        AddHandler Me.GetGuideCountCombo.SelectedIndexChanged, AddressOf Me.SyncIndexesAndReadQ
+        AddHandler Me.GetGuideCountCombo.Leave, AddressOf Me.ReadQInput
         '
         'GetOptionCombo31_Label
         '

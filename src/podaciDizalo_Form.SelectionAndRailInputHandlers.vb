@@ -105,10 +105,10 @@ Partial Public Class podaciDizalo_Form
     End Sub
 
     ''' <summary>
-    ''' Copies in the opposite direction, then reads the guide count from the sender with a lower
+    ''' Copies in the opposite direction, then reads Q, the rated load, from the sender with a lower
     ''' bound of 1.
     ''' </summary>
-    Private Sub SyncIndexesAndReadSpeed(sender As Object, e As System.EventArgs)
+    Private Sub SyncIndexesAndReadQ(sender As Object, e As System.EventArgs)
 
         If GetCheckBox2().Checked = False AndAlso
             GetGuideCountCombo().SelectedIndex <> GetOptionCombo31().SelectedIndex Then
@@ -116,10 +116,10 @@ Partial Public Class podaciDizalo_Form
 
         End If
 
-        ModelData.GuideCount = InputValidator.ValidateUIntControl(sender, 1, UInteger.MaxValue, True)
+        ModelData.Q = InputValidator.ValidateUIntControl(sender, 1, UInteger.MaxValue, True)
         ' Writes the stored value back so the combo shows the validated number rather than the raw
         ' entry.
-        GetGuideCountCombo().Text = ModelData.GuideCount.ToString
+        GetGuideCountCombo().Text = ModelData.Q.ToString
         dep_Q()
 
     End Sub
@@ -264,10 +264,10 @@ Partial Public Class podaciDizalo_Form
 
     End Sub
 
-    Private Sub ReadSpeedInput(sender As Object, e As System.EventArgs)
-        ' Same read as the end of SyncIndexesAndReadSpeed, without the index sync.
-        ModelData.GuideCount = InputValidator.ValidateUIntControl(sender, 1, UInteger.MaxValue, True)
-        GetGuideCountCombo().Text = ModelData.GuideCount.ToString
+    Private Sub ReadQInput(sender As Object, e As System.EventArgs)
+        ' Same read as the end of SyncIndexesAndReadQ, without the index sync.
+        ModelData.Q = InputValidator.ValidateUIntControl(sender, 1, UInteger.MaxValue, True)
+        GetGuideCountCombo().Text = ModelData.Q.ToString
         dep_Q()
 
     End Sub

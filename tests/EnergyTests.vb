@@ -12,7 +12,7 @@ Public Class EnergyTests
     ''' </summary>
     Private Shared Function SetUpLift() As energetskaUcinkovitost_Form
         ModelData._isMetric = True
-        ModelData.GuideCount = 630
+        ModelData.Q = 630
         ModelData.vb = 1
         Dim window As energetskaUcinkovitost_Form = Energy()
         TypeInto(window.Pstb_TextBox, "100")

@@ -33,7 +33,7 @@ Public Class GuideRailTests
         ModelData.SecondaryLoad = New ModelData.LoadRecord("T89/B", 89, 62, 0, 15.88, 33.4, 10, 0, 0, 0, 0, 0, 0, 0, 0, 5000, 0, 0, 0, 0, 0, 1570, 12.32, 0, 596000, 14500, 19.5, 525000, 11800, 18.3, Rm, 26, 210000)
         ModelData.PrimaryLoad = New ModelData.LoadRecord("T70-1/B", 70, 65, 0, 9, 34, 6, 0, 0, 0, 0, 0, 0, 0, 0, 5000, 0, 0, 0, 0, 0, 950, 7.46, 0, 371100, 8000, 19.8, 185900, 5310, 14, 370, 26, 210000)
         ModelData.HuValue = 800
-        ModelData.GuideCount = 630
+        ModelData.Q = 630
         ModelData.HaValue = 1100
         ModelData.HbValue = 1400
         ModelData.hm = 0

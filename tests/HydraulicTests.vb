@@ -28,7 +28,7 @@ Public Class HydraulicTests
         End With
         ModelData.Recalculate()
         ModelData.HuValue = 800
-        ModelData.GuideCount = 630
+        ModelData.Q = 630
         ModelData.RopingRatio = 1
         ModelData.Ntp = 1
         ModelData.iz = 140

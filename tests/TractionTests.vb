@@ -27,7 +27,7 @@ Public Class TractionTests
         ChooseGroove(MainWindow().GetOptionButton01, 0, 40)
         MainWindow().GetCheckBox02.Checked = False
         ModelData.HuValue = 1000
-        ModelData.GuideCount = 630
+        ModelData.Q = 630
         ModelData.LvValue = 1315
         ModelData.RopingRatio = 1
         ModelData.GkValue = 5
