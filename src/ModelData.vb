@@ -85,8 +85,8 @@ Module ModelData
     ''' The starting value 0.01 is the smallest positive preset here. 20000 on the next line is four
     ''' orders of magnitude larger.
     ''' </summary>
-    Public _minimumRatio As Double = 0.01
-    Public _maximumLoad As Double = 20000
+    Public _lCrMin As Double = 0.01
+    Public _lCrMax As Double = 20000
     Public _nCr As UInteger
     Public _lCrt As UInteger
     ''' <summary>
@@ -96,9 +96,9 @@ Module ModelData
     Public SecondaryLoad As LoadRecord
     Public _value40 As Double
     Public ga As UInteger
-    Public FrB As Double
-    Public _minimumSpeed As Double = 0.01
-    Public _maximumSpeed As Double = 20000
+    Public _lCwr As Double
+    Public _lCwrMin As Double = 0.01
+    Public _lCwrMax As Double = 20000
     Public _nCwr As UInteger
     Public _lCwrt As UInteger
     Public GgValue As Double
@@ -310,7 +310,7 @@ Module ModelData
     Public _value169 As Double
     ''' <summary>
     ''' The values from lr to mv lie among _value135 to _value169, but not at places that can be told
-    ''' apart, so they are declared here. mm and mr are the smallest radii of gyration (imin) of the
+    ''' apart, so they are declared here. IminCr and IminCwr are the smallest radii of gyration (imin) of the
     ''' car and counterweight rail; lambda and omega are the rails' slenderness and buckling factor.
     ''' </summary>
     Public LrValue As Double
@@ -320,12 +320,12 @@ Module ModelData
     Public LvValue As Double
     Public LzValue As Double
     Public MaValue As Double
-    Public mm As Double
+    Public IminCr As Double
     Public _lambdaCr As Double
     Public _omegaRCr As Double
     Public SigmaPerm1Cr As Double
     Public SigmaPerm1eCr As Double
-    Public mr As Double
+    Public IminCwr As Double
     Public _lambdaCwr As Double
     Public _omegaRCwr As Double
     Public SigmaPerm1Cwr As Double
@@ -822,13 +822,13 @@ Module ModelData
     End Function
 
     ''' <summary>
-    ''' After a rail profile has been loaded: mm and mr, the smallest radius of gyration of the car and
+    ''' After a rail profile has been loaded: IminCr and IminCwr, the smallest radius of gyration of the car and
     ''' the counterweight rail (the smaller of ixx and iyy), which bound the bracket distances l_cr and
     ''' l_cwr to slenderness 20 to 250.
     ''' </summary>
-    Public Sub UpdateRailCount()
-        mm = Min(SecondaryLoad.Value26, SecondaryLoad.Value29)
-        mr = Min(PrimaryLoad.Value26, PrimaryLoad.Value29)
+    Public Sub UpdateImin()
+        IminCr = Min(SecondaryLoad.Value26, SecondaryLoad.Value29)
+        IminCwr = Min(PrimaryLoad.Value26, PrimaryLoad.Value29)
     End Sub
 
     Private _datotekaTipovaUzadi As Integer
@@ -933,10 +933,10 @@ Module ModelData
     ''' 20 to 250).
     ''' </summary>
     Public Sub CalculateCarRail1()
-        UpdateRailCount()
-        _minimumRatio = 20 * mm
-        _maximumLoad = 250 * mm
-        ShowResult(My.Forms.podaciDizalo_Form.imin_cr_TextBox, mm)
+        UpdateImin()
+        _lCrMin = 20 * IminCr
+        _lCrMax = 250 * IminCr
+        ShowResult(My.Forms.podaciDizalo_Form.imin_cr_TextBox, IminCr)
     End Sub
 
     ''' <summary>
@@ -944,7 +944,7 @@ Module ModelData
     ''' length.
     ''' </summary>
     Public Sub CalculateCarRail2()
-        _lambdaCr = _lCr / mm
+        _lambdaCr = _lCr / IminCr
         ShowResult(My.Forms.podaciDizalo_Form.lambda_cr_TextBox, _lambdaCr)
         ShowResult(My.Forms.izracunVodilice_Form.SafetyTextBox, _lambdaCr)
     End Sub
@@ -978,17 +978,17 @@ Module ModelData
     ''' The counterweight rail profile: imin, shown on the main window, and the range of l_cwr.
     ''' </summary>
     Public Sub CalculateCwtRail1()
-        UpdateRailCount()
-        _minimumSpeed = 20 * mr
-        _maximumSpeed = 250 * mr
-        ShowResult(My.Forms.podaciDizalo_Form.imin_cwr_TextBox, mr)
+        UpdateImin()
+        _lCwrMin = 20 * IminCwr
+        _lCwrMax = 250 * IminCwr
+        ShowResult(My.Forms.podaciDizalo_Form.imin_cwr_TextBox, IminCwr)
     End Sub
 
     ''' <summary>
     ''' The slenderness of the counterweight rail, λ = l_cwr / imin.
     ''' </summary>
     Public Sub CalculateCwtRail2()
-        _lambdaCwr = FrB / mr
+        _lambdaCwr = _lCwr / IminCwr
         ShowResult(My.Forms.podaciDizalo_Form.lambda_cwr_TextBox, _lambdaCwr)
         ShowResult(My.Forms.izracunVodilice_Form.NormalWorkTextBox, _lambdaCwr)
     End Sub
@@ -1282,7 +1282,7 @@ Module ModelData
         If slucaj = 1 Then
             Fv += tezina / _nCwr
         End If
-        Return ProracunajVodilicu(PrimaryLoad, _nCwr, LuValue, FrB, tezina * ekscentricitetDubineUtega * ls, tezina * ekscentricitetSirineUtega * lt, Fv, GgValue * IdValue, If(slucaj = 2, 1, _omegaRCwr))
+        Return ProracunajVodilicu(PrimaryLoad, _nCwr, LuValue, _lCwr, tezina * ekscentricitetDubineUtega * ls, tezina * ekscentricitetSirineUtega * lt, Fv, GgValue * IdValue, If(slucaj = 2, 1, _omegaRCwr))
     End Function
 
     ''' <summary>

@@ -63,7 +63,7 @@ Partial Public Class izracunVodilice_Form
         ' Order matters here. The model field is set first, then this box is rewritten with the
         ' validated value. The main form's box is filled next, and the dependency call comes last,
         ' after both hold the new value.
-        ModelData._lCr = InputValidator.ValidateNumericControl(sender, ModelData._minimumRatio, ModelData._maximumLoad, True, ModelData._maximumLoad)
+        ModelData._lCr = InputValidator.ValidateNumericControl(sender, ModelData._lCrMin, ModelData._lCrMax, True, ModelData._lCrMax)
         GetWidthBox().Text = ModelData._lCr.ToString()
         My.Forms.podaciDizalo_Form.GetLCrTextBox().Text = GetWidthBox().Text
         My.Forms.podaciDizalo_Form.NotifyLCr()
@@ -94,8 +94,8 @@ Partial Public Class izracunVodilice_Form
     End Sub
 
     Private Sub UpdateLoadDistance(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ModelData.FrB = InputValidator.ValidateNumericControl(sender, ModelData._minimumSpeed, ModelData._maximumSpeed, True, ModelData._maximumSpeed)
-        GetLoadDistanceBox().Text = ModelData.FrB.ToString()
+        ModelData._lCwr = InputValidator.ValidateNumericControl(sender, ModelData._lCwrMin, ModelData._lCwrMax, True, ModelData._lCwrMax)
+        GetLoadDistanceBox().Text = ModelData._lCwr.ToString()
         My.Forms.podaciDizalo_Form.GetLCwrTextBox().Text = GetLoadDistanceBox().Text
         My.Forms.podaciDizalo_Form.NotifyLCwr()
     End Sub
@@ -121,7 +121,7 @@ Partial Public Class izracunVodilice_Form
     ''' as typed, while ModelData._lCr holds the validated result.
     ''' </summary>
     Private Sub RefreshFrontDistanceText(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ModelData._lCr = InputValidator.ValidateNumericControl(sender, ModelData._minimumRatio, ModelData._maximumLoad, True, ModelData._maximumLoad)
+        ModelData._lCr = InputValidator.ValidateNumericControl(sender, ModelData._lCrMin, ModelData._lCrMax, True, ModelData._lCrMax)
         My.Forms.podaciDizalo_Form.GetLCrTextBox().Text = GetWidthBox().Text
         My.Forms.podaciDizalo_Form.NotifyLCr()
     End Sub
@@ -148,7 +148,7 @@ Partial Public Class izracunVodilice_Form
     End Sub
 
     Private Sub RefreshLoadDistanceText(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ModelData.FrB = InputValidator.ValidateNumericControl(sender, ModelData._minimumSpeed, ModelData._maximumSpeed, True, ModelData._maximumSpeed)
+        ModelData._lCwr = InputValidator.ValidateNumericControl(sender, ModelData._lCwrMin, ModelData._lCwrMax, True, ModelData._lCwrMax)
         My.Forms.podaciDizalo_Form.GetLCwrTextBox().Text = GetLoadDistanceBox().Text
         My.Forms.podaciDizalo_Form.NotifyLCwr()
     End Sub

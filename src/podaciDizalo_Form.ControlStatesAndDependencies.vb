@@ -79,31 +79,31 @@ Partial Public Class podaciDizalo_Form
     End Sub
 
     ''' <summary>
-    ''' The allowed Fg range is 20 to 250 times mm. For example, mm = 4 gives 80 to 1000.
+    ''' The allowed l_cr range is 20 to 250 times IminCr. For example, IminCr = 4 gives 80 to 1000.
     ''' </summary>
-    Private Sub UpdateFirstValueRange()
-        ModelData._minimumRatio = ModelData.mm * 20
-        ModelData._maximumLoad = ModelData.mm * 250
+    Private Sub UpdateLCrRange()
+        ModelData._lCrMin = ModelData.IminCr * 20
+        ModelData._lCrMax = ModelData.IminCr * 250
 
-        ' Out-of-range values go to the maximum, not to the nearest bound. With mm = 4, Fg = 50
+        ' Out-of-range values go to the maximum, not to the nearest bound. With IminCr = 4, l_cr = 50
         ' becomes 1000, not 80.
-        If (ModelData._lCr < ModelData._minimumRatio) Or (ModelData._lCr > ModelData._maximumLoad) Then
-            ModelData._lCr = ModelData._maximumLoad
+        If (ModelData._lCr < ModelData._lCrMin) Or (ModelData._lCr > ModelData._lCrMax) Then
+            ModelData._lCr = ModelData._lCrMax
         End If
         FieldFour.Text = ModelData._lCr.ToString(pogled)
     End Sub
 
     ''' <summary>
-    ''' This follows the same rule as UpdateFirstValueRange, applied to FrB and scaled by mr.
+    ''' This follows the same rule as UpdateLCrRange, applied to _lCwr and scaled by IminCwr.
     ''' </summary>
-    Private Sub UpdateSecondValueRange()
-        ModelData._minimumSpeed = ModelData.mr * 20
-        ModelData._maximumSpeed = ModelData.mr * 250
+    Private Sub UpdateLCwrRange()
+        ModelData._lCwrMin = ModelData.IminCwr * 20
+        ModelData._lCwrMax = ModelData.IminCwr * 250
 
-        If (ModelData.FrB < ModelData._minimumSpeed) Or (ModelData.FrB > ModelData._maximumSpeed) Then
-            ModelData.FrB = ModelData._maximumSpeed
+        If (ModelData._lCwr < ModelData._lCwrMin) Or (ModelData._lCwr > ModelData._lCwrMax) Then
+            ModelData._lCwr = ModelData._lCwrMax
         End If
-        FieldFive.Text = ModelData.FrB.ToString(pogled)
+        FieldFive.Text = ModelData._lCwr.ToString(pogled)
     End Sub
 
     Private Sub UpdateDependentCheckbox()

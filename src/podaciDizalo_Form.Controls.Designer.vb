@@ -6234,7 +6234,7 @@ Partial Class podaciDizalo_Form
         Me.imin_cr_TextBox.Name = "imin_cr_TextBox"
         Me.imin_cr_TextBox.Size = New System.Drawing.Size(150, 20)
         Me.imin_cr_TextBox.TabIndex = 107
-        AddHandler Me.imin_cr_TextBox.TextChanged, AddressOf Me.OnMinCurrentChanged
+        AddHandler Me.imin_cr_TextBox.TextChanged, AddressOf Me.OnIminChanged
         '
         'lambda_cr_Label
         '
@@ -7021,7 +7021,7 @@ Partial Class podaciDizalo_Form
         Me.imin_cwr_TextBox.Name = "imin_cwr_TextBox"
         Me.imin_cwr_TextBox.Size = New System.Drawing.Size(150, 20)
         Me.imin_cwr_TextBox.TabIndex = 85
-        AddHandler Me.imin_cwr_TextBox.TextChanged, AddressOf Me.OnMinCurrentWrChanged
+        AddHandler Me.imin_cwr_TextBox.TextChanged, AddressOf Me.OnIminWrChanged
         '
         'lambda_cwr_Label
         '

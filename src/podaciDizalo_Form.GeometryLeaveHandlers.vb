@@ -138,10 +138,10 @@ Partial Public Class podaciDizalo_Form
     End Sub
 
     Private Sub ApplyFtValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ' Unlike most handlers, the fifth argument here is ModelData._maximumLoad, the same as the
+        ' Unlike most handlers, the fifth argument here is ModelData._lCrMax, the same as the
         ' upper bound, not Double.MinValue. Both ends of the range come from ModelData fields, so
-        ' changing _minimumRatio or _maximumLoad moves the accepted range.
-        ModelData._lCr = InputValidator.ValidateNumericControl(sender, ModelData._minimumRatio, ModelData._maximumLoad, True, ModelData._maximumLoad)
+        ' changing _lCrMin or _lCrMax moves the accepted range.
+        ModelData._lCr = InputValidator.ValidateNumericControl(sender, ModelData._lCrMin, ModelData._lCrMax, True, ModelData._lCrMax)
         FieldFour.Text = ModelData._lCr.ToString(c.lokalizacija)
         izracunVodilice_Form.GetWidthBox().Text = FieldFour.Text
         NotifyLCr()
@@ -172,11 +172,11 @@ Partial Public Class podaciDizalo_Form
     End Sub
 
     Private Sub ApplyGbValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ' Like the FtValue handler, this passes the upper bound (_maximumSpeed) again as the fifth
-        ' argument instead of Double.MinValue. The range follows ModelData._minimumSpeed and
-        ' _maximumSpeed.
-        ModelData.FrB = InputValidator.ValidateNumericControl(sender, ModelData._minimumSpeed, ModelData._maximumSpeed, True, ModelData._maximumSpeed)
-        FieldFive.Text = ModelData.FrB.ToString(c.lokalizacija)
+        ' Like the FtValue handler, this passes the upper bound (_lCwrMax) again as the fifth
+        ' argument instead of Double.MinValue. The range follows ModelData._lCwrMin and
+        ' _lCwrMax.
+        ModelData._lCwr = InputValidator.ValidateNumericControl(sender, ModelData._lCwrMin, ModelData._lCwrMax, True, ModelData._lCwrMax)
+        FieldFive.Text = ModelData._lCwr.ToString(c.lokalizacija)
         izracunVodilice_Form.GetLoadDistanceBox().Text = FieldFive.Text
         NotifyLCwr()
     End Sub

@@ -41,15 +41,15 @@ Partial Public Class podaciDizalo_Form
     End Sub
 
     ''' <summary>
-    ''' The range comes from ModelData._minimumSpeed and _maximumSpeed at the moment the event
+    ''' The range comes from ModelData._lCwrMin and _lCwrMax at the moment the event
     ''' fires, not from constants.
     ''' </summary>
     Private Sub ReadDoubleBetweenConfiguredBounds(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ' Changing _minimumSpeed or _maximumSpeed later does not recheck gb, because only this
-        ' handler applies them. This is the only handler that passes _maximumSpeed as the last
+        ' Changing _lCwrMin or _lCwrMax later does not recheck gb, because only this
+        ' handler applies them. This is the only handler that passes _lCwrMax as the last
         ' argument; the others pass Double.MinValue.
-        ModelData.FrB = InputValidator.ValidateNumericControl(insertControl, ModelData._minimumSpeed, ModelData._maximumSpeed, True, ModelData._maximumSpeed)
+        ModelData._lCwr = InputValidator.ValidateNumericControl(insertControl, ModelData._lCwrMin, ModelData._lCwrMax, True, ModelData._lCwrMax)
         ' Copies FieldFive's text after gb is stored, in the same order as the other copying
         ' handlers.
         izracunVodilice_Form.GetLoadDistanceBox().Text = FieldFive.Text

@@ -549,8 +549,8 @@ Partial Public Class podaciDizalo_Form
     ''' The value is validated with a lower bound of 0. Dependent values are recalculated only when
     ''' ModelData._isMetric is set.
     ''' </summary>
-    Private Sub OnMinCurrentChanged(ByVal a As Object, ByVal e As System.EventArgs)
-        ModelData.mm = InputValidator.ValidateNumericControl(a, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub OnIminChanged(ByVal a As Object, ByVal e As System.EventArgs)
+        ModelData.IminCr = InputValidator.ValidateNumericControl(a, 0, Double.MaxValue, True, Double.MinValue)
 
         If ModelData._isMetric Then
             dep_imin_cr()
@@ -582,8 +582,8 @@ Partial Public Class podaciDizalo_Form
     Private Sub NoOpHandler07(ByVal a As Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub OnMinCurrentWrChanged(ByVal a As Object, ByVal e As System.EventArgs)
-        ModelData.mr = InputValidator.ValidateNumericControl(a, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub OnIminWrChanged(ByVal a As Object, ByVal e As System.EventArgs)
+        ModelData.IminCwr = InputValidator.ValidateNumericControl(a, 0, Double.MaxValue, True, Double.MinValue)
 
         If ModelData._isMetric Then
             dep_imin_cwr()

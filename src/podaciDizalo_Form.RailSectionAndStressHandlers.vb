@@ -367,10 +367,10 @@ Partial Public Class podaciDizalo_Form
     End Sub
 
     Private Sub ApplyFtFromControl(ByVal sender As Object, ByVal e As System.EventArgs)
-        ' The bounds for ft come from ModelData._minimumRatio and ModelData._maximumLoad, so they
-        ' change whenever those model values change. _maximumLoad is also passed as the last
+        ' The bounds for ft come from ModelData._lCrMin and ModelData._lCrMax, so they
+        ' change whenever those model values change. _lCrMax is also passed as the last
         ' argument, where the other handlers pass Double.MinValue.
-        ModelData._lCr = InputValidator.ValidateNumericControl(sender, ModelData._minimumRatio, ModelData._maximumLoad, True, ModelData._maximumLoad)
+        ModelData._lCr = InputValidator.ValidateNumericControl(sender, ModelData._lCrMin, ModelData._lCrMax, True, ModelData._lCrMax)
         ' After ft is stored, the text of FieldFour is mirrored to izracunVodilice_Form.
         izracunVodilice_Form.GetWidthBox().Text = FieldFour.Text
         If ModelData._isMetric = True Then

@@ -682,10 +682,10 @@ Partial Public Class podaciDizalo_Form
         End If
 
         ' RatedLoad and RatedSpeed are the only fields here that pass a model value instead of
-        ' Double.MinValue as the last argument. This one passes ModelData._maximumLoad.
-        ' Nothing in this method assigns _maximumLoad, so it must already be set when the
+        ' Double.MinValue as the last argument. This one passes ModelData._lCrMax.
+        ' Nothing in this method assigns _lCrMax, so it must already be set when the
         ' method runs.
-        ModelData._lCr = InputValidator.ValidateNumericControl(Me.FieldFour, 0, Double.MaxValue, True, ModelData._maximumLoad)
+        ModelData._lCr = InputValidator.ValidateNumericControl(Me.FieldFour, 0, Double.MaxValue, True, ModelData._lCrMax)
         If Me.FieldFour.Enabled Then
             Me.FieldFour.Text = ModelData._lCr.ToString(StringLookup.GetString(-457088206))
         End If
@@ -735,12 +735,12 @@ Partial Public Class podaciDizalo_Form
             Me.DataBox6.Text = ModelData.SigmaPerm1Cwr.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ' Like RatedLoad, this passes ModelData._maximumSpeed as the last argument instead of
-        ' Double.MinValue. _maximumSpeed is not assigned in this method and must already hold
+        ' Like RatedLoad, this passes ModelData._lCwrMax as the last argument instead of
+        ' Double.MinValue. _lCwrMax is not assigned in this method and must already hold
         ' its value.
-        ModelData.FrB = InputValidator.ValidateNumericControl(Me.FieldFive, 0, Double.MaxValue, True, ModelData._maximumSpeed)
+        ModelData._lCwr = InputValidator.ValidateNumericControl(Me.FieldFive, 0, Double.MaxValue, True, ModelData._lCwrMax)
         If Me.FieldFive.Enabled Then
-            Me.FieldFive.Text = ModelData.FrB.ToString(StringLookup.GetString(-457088206))
+            Me.FieldFive.Text = ModelData._lCwr.ToString(StringLookup.GetString(-457088206))
         End If
 
         ModelData.ul = InputValidator.ValidateNumericControl(Me.FieldSix, 0, Double.MaxValue, True, Double.MinValue)
@@ -1318,8 +1318,8 @@ Partial Public Class podaciDizalo_Form
         postaviUzniceSkretanje_cw()
         postaviKlipove()
         UpdateSelectorIndex()
-        UpdateFirstValueRange()
-        UpdateSecondValueRange()
+        UpdateLCrRange()
+        UpdateLCwrRange()
         postaviZahvatniUredajProtuutega()
         ApplyDrivePanelState()
         postaviOvjesneUzniceKabine()

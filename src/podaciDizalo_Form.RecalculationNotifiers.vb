@@ -14,7 +14,7 @@ Partial Public Class podaciDizalo_Form
             End If
 
             updateDimensions_cr(SelectorTwo.SelectedIndex, SelectorOne.SelectedIndex)
-            ModelData.UpdateRailCount()
+            ModelData.UpdateImin()
             dep_imin_cr()
         End If
 
@@ -41,7 +41,7 @@ Partial Public Class podaciDizalo_Form
             End If
 
             updateDimensions_cwr(SelectorThree.SelectedIndex, SelectorFour.SelectedIndex)
-            ModelData.UpdateRailCount()
+            ModelData.UpdateImin()
             dep_imin_cwr()
         End If
 
@@ -61,11 +61,11 @@ Partial Public Class podaciDizalo_Form
     ''' </summary>
     Sub dep_tipVodilice_cr()
         ' The argument-free Recalculate runs before the dimensions and rail count change. The
-        ' specific calculations are queued only after updateDimensions_cr and UpdateRailCount have
+        ' specific calculations are queued only after updateDimensions_cr and UpdateImin have
         ' set the new values.
         ModelData.Recalculate()
         updateDimensions_cr(SelectorTwo.SelectedIndex, SelectorOne.SelectedIndex)
-        ModelData.UpdateRailCount()
+        ModelData.UpdateImin()
         dep_imin_cr()
         ModelData.Recalculate(AddressOf postaviSlike_cr)
         ModelData.Recalculate(AddressOf ModelData.CalculateCarRail1)
@@ -81,7 +81,7 @@ Partial Public Class podaciDizalo_Form
         ModelData.Recalculate()
 
         updateDimensions_cwr(SelectorThree.SelectedIndex, SelectorFour.SelectedIndex)
-        ModelData.UpdateRailCount()
+        ModelData.UpdateImin()
         dep_imin_cwr()
 
 

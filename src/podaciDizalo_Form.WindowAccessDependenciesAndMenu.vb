@@ -232,7 +232,7 @@ Partial Public Class podaciDizalo_Form
     ''' so it marks what dep_lambda_cr marks.
     ''' </summary>
     Public Sub dep_imin_cr()
-        UpdateFirstValueRange()
+        UpdateLCrRange()
         ModelData.oznaciDoKraja(AddressOf ModelData.izracunK_DinamickaProraduAzurirajDo43)
         ModelData.oznaciDoKraja(AddressOf ModelData.dep_vireneSmice_MM_1)
     End Sub
@@ -241,7 +241,7 @@ Partial Public Class podaciDizalo_Form
     ''' The counterweight counterpart, bounding l_cwr and marking what dep_lambda_cwr marks.
     ''' </summary>
     Public Sub dep_imin_cwr()
-        UpdateSecondValueRange()
+        UpdateLCwrRange()
         ModelData.oznaciDoKraja(AddressOf ModelData.izracunK_DinamickaProraduAzurirajDo46)
         ModelData.oznaciDoKraja(AddressOf ModelData.izracunK_DinamickaProraduAzurirajDo45)
     End Sub

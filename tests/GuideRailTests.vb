@@ -61,7 +61,7 @@ Public Class GuideRailTests
         ModelData.ls = 120
         ModelData.lt = 700
         ModelData._nCwr = 2
-        ModelData.FrB = 2000
+        ModelData._lCwr = 2000
         ModelData._lCwrt = 20000
         ModelData.GgValue = 1.5
         prozor.GetCheckBox39.Checked = False

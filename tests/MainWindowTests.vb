@@ -336,9 +336,9 @@ Public Class MainWindowTests
             window.SelectorOne.SelectedIndex = 3
             window.SelectorTwo.SelectedIndex = 1
             Assert.Equal(railKind1(3)._recordName, window.SelectorOne.Text)
-            Assert.Equal(Math.Min(railKind1(3).Value26, railKind1(3).Value29), ModelData.mm)
-            Assert.Equal(20 * ModelData.mm, ModelData._minimumRatio)
-            Assert.Equal(250 * ModelData.mm, ModelData._maximumLoad)
+            Assert.Equal(Math.Min(railKind1(3).Value26, railKind1(3).Value29), ModelData.IminCr)
+            Assert.Equal(20 * ModelData.IminCr, ModelData._lCrMin)
+            Assert.Equal(250 * ModelData.IminCr, ModelData._lCrMax)
         Finally
             window.OptionTwo.Checked = True
             ModelData.Recalculate()

@@ -89,12 +89,12 @@ Public Class ModelDataTests
     End Sub
 
     <Fact>
-    Public Sub UpdateRailCountTakesTheSmallestRadiusOfGyration()
+    Public Sub UpdateIminTakesTheSmallestRadiusOfGyration()
         ModelData.SecondaryLoad = ProgramApplication().vodiliceVrsta0(3)
         ModelData.PrimaryLoad = ProgramApplication().vodiliceVrsta1(0)
-        ModelData.UpdateRailCount()
-        Assert.Equal(18.3, ModelData.mm)
-        Assert.Equal(9.4, ModelData.mr)
+        ModelData.UpdateImin()
+        Assert.Equal(18.3, ModelData.IminCr)
+        Assert.Equal(9.4, ModelData.IminCwr)
     End Sub
 
     <Fact>
