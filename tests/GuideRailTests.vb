@@ -15,7 +15,7 @@ Public Class GuideRailTests
     End Function
 
     ''' <summary>
-    ''' A geared electric lift: a car of P = 800 kg for Q = 630 kg, Dx = 1100 mm, Dy = 1400 mm,
+    ''' A geared electric lift at 1 m/s: a car of P = 800 kg for Q = 630 kg, Dx = 1100 mm, Dy = 1400 mm,
     ''' centrally guided and suspended on two T89/B rails typed in, not chosen from the catalogue
     ''' (A 1570 mm², q1 12.32 kg/m, c 10 mm, Ix 596000 mm⁴, Wx 14500 mm³,
     ''' Iy 525000 mm⁴, Wy 11800 mm³, imin 18.3 mm, Rm 370, A5 26 %, E 210000 N/mm²), guide shoes
@@ -29,6 +29,8 @@ Public Class GuideRailTests
         Dim prozor As podaciDizalo_Form = ResetLift(0)
         prozor.OptionTwo.Checked = True
         prozor.OptionFour.Checked = True
+        ' 1 m/s, at which the safety gear lists offer every type these tests choose.
+        TypeInto(prozor.v_TextBox, Number(1))
         ModelData.Recalculate()
         ModelData.SecondaryLoad = New ModelData.LoadRecord("T89/B", 89, 62, 0, 15.88, 33.4, 10, 0, 0, 0, 0, 0, 0, 0, 0, 5000, 0, 0, 0, 0, 0, 1570, 12.32, 0, 596000, 14500, 19.5, 525000, 11800, 18.3, Rm, 26, 210000)
         ModelData.PrimaryLoad = New ModelData.LoadRecord("T70-1/B", 70, 65, 0, 9, 34, 6, 0, 0, 0, 0, 0, 0, 0, 0, 5000, 0, 0, 0, 0, 0, 950, 7.46, 0, 371100, 8000, 19.8, 185900, 5310, 14, 370, 26, 210000)
