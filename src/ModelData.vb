@@ -474,21 +474,22 @@ Module ModelData
     Public _value271 As Double
     Public _value272 As Double
     ''' <summary>
-    ''' Rising values, each about 1.5 times the previous one. For example 1.26 × 1.5 = 1.89, and
-    ''' 1.89 × 1.5 ≈ 2.8.
+    ''' The energy classes' limits of the specific travel demand (mWh/(kg·m)), each about 1.5 times
+    ''' the previous one. For example 1.26 × 1.5 = 1.89, and 1.89 × 1.5 ≈ 2.8.
     ''' </summary>
-    Public _dataPoints() As Double = {0.56, 0.84, 1.26, 1.89, 2.8, 4.2}
+    Public _travelEnergyLimits() As Double = {0.56, 0.84, 1.26, 1.89, 2.8, 4.2}
     ''' <summary>
-    ''' Each entry doubles the one before: 50, 100, 200 and so on up to 1600. Six entries, indexes 0
-    ''' to 5.
+    ''' The energy classes' limits of the standby power (W). Each entry doubles the one before: 50,
+    ''' 100, 200 and so on up to 1600. Six entries, indexes 0 to 5.
     ''' </summary>
-    Public _loadSteps() As Double = {50, 100, 200, 400, 800, 1600}
+    Public _standbyPowerLimits() As Double = {50, 100, 200, 400, 800, 1600}
     ''' <summary>
-    ''' These two are shorter, with five and four entries. An index valid for _loadSteps, up to 5,
-    ''' runs past their ends.
+    ''' The running hours a day of each usage category, and the limits of tw between the categories.
+    ''' These two are shorter, with five and four entries. An index valid for _standbyPowerLimits, up
+    ''' to 5, runs past their ends.
     ''' </summary>
-    Public _speedSteps() As Double = {0.2, 0.5, 1.5, 3, 6}
-    Public _pressureSteps() As Double = {0.3, 1, 2, 4.5}
+    Public _categoryHours() As Double = {0.2, 0.5, 1.5, 3, 6}
+    Public _categoryHourLimits() As Double = {0.3, 1, 2, 4.5}
     ''' <summary>
     ''' Energy efficiency (energetskaUcinkovitost_Form): trips a year, working days a year, standby
     ''' power, specific travel demand (mWh/(kg·m)) and running hours a day, as entered.
@@ -2279,15 +2280,15 @@ Module ModelData
     ''' <summary>
     ''' The energy efficiency class, 0 to 6 for A to G (VDI 4707-1): the first class whose lift, of
     ''' the same rated load, speed and use, would need at least the energy a day this one needs, its
-    ''' standby power on the class limit of _loadSteps (W) and its specific travel demand on that of
-    ''' _dataPoints (mWh/(kg·m)); above the last limits, G.
+    ''' standby power on the class limit of _standbyPowerLimits (W) and its specific travel demand on that of
+    ''' _travelEnergyLimits (mWh/(kg·m)); above the last limits, G.
     ''' </summary>
     Public Function razredUcinkovitosti() As Integer
         Dim vrijemeMirovanja As Double = 24 - tw
         Dim voznja As Double = voznjaNaDan()
         Dim dnevnaEnergija As Double = Pstb * vrijemeMirovanja + Eref * voznja
         Dim razred As Integer = 0
-        Do While razred < _loadSteps.Length AndAlso dnevnaEnergija > _loadSteps(razred) * vrijemeMirovanja + _dataPoints(razred) * voznja
+        Do While razred < _standbyPowerLimits.Length AndAlso dnevnaEnergija > _standbyPowerLimits(razred) * vrijemeMirovanja + _travelEnergyLimits(razred) * voznja
             razred += 1
         Loop
         Return razred

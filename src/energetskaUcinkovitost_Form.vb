@@ -125,7 +125,7 @@ Public Class energetskaUcinkovitost_Form
 
 		' Reference value for the chosen category. For example, a step of 1 with g_dani 10 and g_h
 		' 2000 gives 1 * 7200 * 10 / 2 = 36000.
-		Dim _n_ref As Double = ModelData._speedSteps(Me.kategorijaUpotrebe_ComboBox.SelectedIndex) * 7200.0 * ModelData.g_dani / (ModelData.g_h / 1000.0)
+		Dim _n_ref As Double = ModelData._categoryHours(Me.kategorijaUpotrebe_ComboBox.SelectedIndex) * 7200.0 * ModelData.g_dani / (ModelData.g_h / 1000.0)
 
 		' The flag is False only while n_proc_TextBox_TextChanged picks the category, so the
 		' user's typed n_proc is not overwritten. Writing the text here fires that handler again.
@@ -176,15 +176,15 @@ Public Class energetskaUcinkovitost_Form
 		ModelData.provjeriVarijable()
 
 
-		' Bounds are inclusive and checked in order, so _pressureSteps must ascend. A tw above
-		' _pressureSteps(3) falls into category 4.
-		If ModelData.tw <= ModelData._pressureSteps(0) Then
+		' Bounds are inclusive and checked in order, so _categoryHourLimits must ascend. A tw above
+		' _categoryHourLimits(3) falls into category 4.
+		If ModelData.tw <= ModelData._categoryHourLimits(0) Then
 			Me.kategorijaUpotrebe_ComboBox.SelectedIndex = 0
-		ElseIf ModelData.tw <= ModelData._pressureSteps(1) Then
+		ElseIf ModelData.tw <= ModelData._categoryHourLimits(1) Then
 			Me.kategorijaUpotrebe_ComboBox.SelectedIndex = 1
-		ElseIf ModelData.tw <= ModelData._pressureSteps(2) Then
+		ElseIf ModelData.tw <= ModelData._categoryHourLimits(2) Then
 			Me.kategorijaUpotrebe_ComboBox.SelectedIndex = 2
-		ElseIf ModelData.tw <= ModelData._pressureSteps(3) Then
+		ElseIf ModelData.tw <= ModelData._categoryHourLimits(3) Then
 			Me.kategorijaUpotrebe_ComboBox.SelectedIndex = 3
 		Else
 			Me.kategorijaUpotrebe_ComboBox.SelectedIndex = 4
