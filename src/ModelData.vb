@@ -664,14 +664,15 @@ Module ModelData
     Public Delegate Sub CalculationCallback()
 
     ''' <summary>
-    ''' Value type. Assigning one record to another copies all four fields, and the name starts as
-    ''' Nothing.
+    ''' A rope type of tipoviUzadi.txt: name, diameter (mm), mass (kg/m) and minimum breaking load
+    ''' (N). Value type: assigning one record to another copies all four fields, and the name starts
+    ''' as Nothing.
     ''' </summary>
-    Public Structure ProfileRecord
-        Public _profileName As String
-        Public _profileWidth As Double
-        Public _profileHeight As Double
-        Public _profileWeight As Double
+    Public Structure RopeType
+        Public _name As String
+        Public _diameter As Double
+        Public _massPerMetre As Double
+        Public _breakingLoad As Double
     End Structure
 
     ''' <summary>
@@ -847,10 +848,10 @@ Module ModelData
             Dim red As String = LineInput(_datotekaTipovaUzadi).Trim()
             If red.Length > 0 AndAlso Not red.StartsWith("#") Then
                 Dim polja() As String = red.Split(";"c)
-                My.Application.tipoviUzadi(i)._profileName = polja(0).Trim()
-                My.Application.tipoviUzadi(i)._profileWidth = Val(polja(1))
-                My.Application.tipoviUzadi(i)._profileHeight = Val(polja(2))
-                My.Application.tipoviUzadi(i)._profileWeight = Val(polja(3))
+                My.Application.tipoviUzadi(i)._name = polja(0).Trim()
+                My.Application.tipoviUzadi(i)._diameter = Val(polja(1))
+                My.Application.tipoviUzadi(i)._massPerMetre = Val(polja(2))
+                My.Application.tipoviUzadi(i)._breakingLoad = Val(polja(3))
                 i += 1
             End If
         Loop

@@ -17,8 +17,8 @@ Partial Public Class podaciDizalo_Form
     ''' </summary>
     Private Sub postaviPopisTipovaUzadi()
         ModelData.UcitajTipoveUzadi()
-        For Each uze As ModelData.ProfileRecord In My.Application.tipoviUzadi
-            If uze._profileName IsNot Nothing Then GetComboBox51.Items.Add(uze._profileName)
+        For Each uze As ModelData.RopeType In My.Application.tipoviUzadi
+            If uze._name IsNot Nothing Then GetComboBox51.Items.Add(uze._name)
         Next
         ModelData.ZatvoriTipoveUzadi()
     End Sub

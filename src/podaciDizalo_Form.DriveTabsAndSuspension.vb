@@ -333,13 +333,13 @@ Partial Public Class podaciDizalo_Form
             Call ModelData.UcitajTipoveUzadi()
 
             With GetTextBox55
-                .Text = My.Application.tipoviUzadi(GetComboBox51.SelectedIndex)._profileWidth.ToString
+                .Text = My.Application.tipoviUzadi(GetComboBox51.SelectedIndex)._diameter.ToString
             End With
             With promjer_bubnja_troslojne_trake_TextBox
-                .Text = My.Application.tipoviUzadi(GetComboBox51.SelectedIndex)._profileHeight.ToString
+                .Text = My.Application.tipoviUzadi(GetComboBox51.SelectedIndex)._massPerMetre.ToString
             End With
             With GetTextBox47
-                .Text = My.Application.tipoviUzadi(GetComboBox51.SelectedIndex)._profileWeight.ToString
+                .Text = My.Application.tipoviUzadi(GetComboBox51.SelectedIndex)._breakingLoad.ToString
             End With
 
             Call ModelData.ZatvoriTipoveUzadi()

@@ -345,12 +345,12 @@ Public Class MainWindowTests
         End Try
 
         ModelData.UcitajTipoveUzadi()
-        Dim rope As ModelData.ProfileRecord = ProgramApplication().tipoviUzadi(1)
+        Dim rope As ModelData.RopeType = ProgramApplication().tipoviUzadi(1)
         ModelData.ZatvoriTipoveUzadi()
         window.GetComboBox51.SelectedIndex = 1
-        Assert.Equal(rope._profileName, window.GetComboBox51.Text)
-        Assert.Equal(rope._profileWidth.ToString(), window.GetTextBox55.Text)
-        Assert.Equal(rope._profileWidth, ModelData.GlValue)
+        Assert.Equal(rope._name, window.GetComboBox51.Text)
+        Assert.Equal(rope._diameter.ToString(), window.GetTextBox55.Text)
+        Assert.Equal(rope._diameter, ModelData.GlValue)
         ModelData.Recalculate()
     End Sub
 

@@ -101,11 +101,11 @@ Public Class ModelDataTests
     Public Sub RopeTypesLoadFromTheCatalogueFile()
         ModelData.UcitajTipoveUzadi()
         Try
-            Dim uze As ModelData.ProfileRecord = ProgramApplication().tipoviUzadi(0)
-            Assert.Equal("8x19S-FC 1570/1770 8 mm", uze._profileName)
-            Assert.Equal(8.0, uze._profileWidth)
-            Assert.Equal(0.218, uze._profileHeight)
-            Assert.Equal(28100.0, uze._profileWeight)
+            Dim uze As ModelData.RopeType = ProgramApplication().tipoviUzadi(0)
+            Assert.Equal("8x19S-FC 1570/1770 8 mm", uze._name)
+            Assert.Equal(8.0, uze._diameter)
+            Assert.Equal(0.218, uze._massPerMetre)
+            Assert.Equal(28100.0, uze._breakingLoad)
         Finally
             ModelData.ZatvoriTipoveUzadi()
         End Try

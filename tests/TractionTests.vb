@@ -271,16 +271,16 @@ Public Class TractionTests
     Public Sub ARopeChosenFromTheListGivesItsMassToTheRopeForces()
         SetUpLift()
         ModelData.UcitajTipoveUzadi()
-        Dim rope As ModelData.ProfileRecord = ProgramApplication().tipoviUzadi(3)
+        Dim rope As ModelData.RopeType = ProgramApplication().tipoviUzadi(3)
         ModelData.ZatvoriTipoveUzadi()
         ModelData._isMetric = True
         MainWindow().GetCheckBox46.Checked = False
         MainWindow().GetComboBox51.SelectedIndex = 3
         ModelData._isMetric = False
         ModelData.Recalculate()
-        Assert.Equal(rope._profileHeight, ModelData.GnValue)
+        Assert.Equal(rope._massPerMetre, ModelData.GnValue)
         ' (1000 + 1.25 · 630 + 5 · qs · 30) · 9.81
-        AssertShows((1787.5 + 150 * rope._profileHeight) * 9.81, Window().t1Section1TextBox)
+        AssertShows((1787.5 + 150 * rope._massPerMetre) * 9.81, Window().t1Section1TextBox)
     End Sub
 
 End Class

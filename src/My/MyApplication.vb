@@ -44,7 +44,7 @@ Namespace My
         ''' <summary>
         ''' Holds 151 records, indexes 0 to 150: the rope types that ModelData.UcitajTipoveUzadi reads.
         ''' </summary>
-        Public tipoviUzadi(150) As ModelData.ProfileRecord
+        Public tipoviUzadi(150) As ModelData.RopeType
         Public _userName As String
         Public _userCompany As String
         Public _userKey As String
