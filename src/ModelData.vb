@@ -90,10 +90,10 @@ Module ModelData
     Public _nCr As UInteger
     Public _lCrt As UInteger
     ''' <summary>
-    ''' LoadRecord is a Structure, so reading this field into a local gives a copy. Change the
-    ''' shared record by writing through SecondaryLoad itself.
+    ''' RailProfile is a Structure, so reading this field into a local gives a copy. Change the
+    ''' shared record by writing through RailCr itself.
     ''' </summary>
-    Public SecondaryLoad As LoadRecord
+    Public RailCr As RailProfile
     Public _value40 As Double
     Public ga As UInteger
     Public _lCwr As Double
@@ -103,9 +103,9 @@ Module ModelData
     Public _lCwrt As UInteger
     Public GgValue As Double
     ''' <summary>
-    ''' Copy semantics as for SecondaryLoad apply here too.
+    ''' Copy semantics as for RailCr apply here too.
     ''' </summary>
-    Public PrimaryLoad As LoadRecord
+    Public RailCwr As RailProfile
     Public _value45 As Double
     Public gj As UInteger
     Public GkValue As UInteger
@@ -678,9 +678,9 @@ Module ModelData
     ''' <summary>
     ''' Value type with two strings and 32 Doubles, copied whole on every assignment or ByVal pass.
     ''' Its Value01 to Value32 are the guide-rail profile's dimensions, section values and material
-    ''' figures, in the order of the rail catalogue (modeldata-names.md).
+    ''' figures, in the order of the rail catalogue.
     ''' </summary>
-    Public Structure LoadRecord
+    Public Structure RailProfile
         Public _recordName As String
         Public _recordUnit As String
         Public Value01 As Double
@@ -829,8 +829,8 @@ Module ModelData
     ''' l_cwr to slenderness 20 to 250.
     ''' </summary>
     Public Sub UpdateImin()
-        IminCr = Min(SecondaryLoad.Value26, SecondaryLoad.Value29)
-        IminCwr = Min(PrimaryLoad.Value26, PrimaryLoad.Value29)
+        IminCr = Min(RailCr.Value26, RailCr.Value29)
+        IminCwr = Min(RailCwr.Value26, RailCwr.Value29)
     End Sub
 
     Private _datotekaTipovaUzadi As Integer
@@ -955,7 +955,7 @@ Module ModelData
     ''' The buckling factor ω of the car rail from its slenderness and Rm.
     ''' </summary>
     Public Sub CalculateCarRail3()
-        _omegaRCr = FaktorIzvijanja(_lambdaCr, SecondaryLoad.Value30)
+        _omegaRCr = FaktorIzvijanja(_lambdaCr, RailCr.Value30)
         ShowResult(My.Forms.podaciDizalo_Form.omegaR_cr_TextBox, _omegaRCr)
         ShowResult(My.Forms.izracunVodilice_Form.LoadTextBox, _omegaRCr)
     End Sub
@@ -964,7 +964,7 @@ Module ModelData
     ''' The permissible stress of the car rail in normal use, σperm1 = Rm / St.
     ''' </summary>
     Public Sub CalculateCarRail4()
-        SigmaPerm1Cr = DopustenoNaprezanje(SecondaryLoad, False)
+        SigmaPerm1Cr = DopustenoNaprezanje(RailCr, False)
         ShowResult(My.Forms.podaciDizalo_Form.TextBox7, SigmaPerm1Cr)
     End Sub
 
@@ -972,7 +972,7 @@ Module ModelData
     ''' The permissible stress of the car rail in safety-gear operation, σperm1e = Rm / St.
     ''' </summary>
     Public Sub CalculateCarRail5()
-        SigmaPerm1eCr = DopustenoNaprezanje(SecondaryLoad, True)
+        SigmaPerm1eCr = DopustenoNaprezanje(RailCr, True)
         ShowResult(My.Forms.podaciDizalo_Form.txt_sigmaPerm1e_Cr, SigmaPerm1eCr)
     End Sub
 
@@ -999,7 +999,7 @@ Module ModelData
     ''' The buckling factor ω of the counterweight rail.
     ''' </summary>
     Public Sub CalculateCwtRail3()
-        _omegaRCwr = FaktorIzvijanja(_lambdaCwr, PrimaryLoad.Value30)
+        _omegaRCwr = FaktorIzvijanja(_lambdaCwr, RailCwr.Value30)
         ShowResult(My.Forms.podaciDizalo_Form.omegaR_cwr_TextBox, _omegaRCwr)
         ShowResult(My.Forms.izracunVodilice_Form.NormalLoadTextBox, _omegaRCwr)
     End Sub
@@ -1008,7 +1008,7 @@ Module ModelData
     ''' The permissible stress of the counterweight rail in normal use.
     ''' </summary>
     Public Sub CalculateCwtRail4()
-        SigmaPerm1Cwr = DopustenoNaprezanje(PrimaryLoad, False)
+        SigmaPerm1Cwr = DopustenoNaprezanje(RailCwr, False)
         ShowResult(My.Forms.podaciDizalo_Form.DataBox6, SigmaPerm1Cwr)
     End Sub
 
@@ -1016,7 +1016,7 @@ Module ModelData
     ''' The permissible stress of the counterweight rail in safety-gear operation.
     ''' </summary>
     Public Sub CalculateCwtRail5()
-        MvValue = DopustenoNaprezanje(PrimaryLoad, True)
+        MvValue = DopustenoNaprezanje(RailCwr, True)
         ShowResult(My.Forms.podaciDizalo_Form.DataBox5, MvValue)
     End Sub
 
@@ -1170,7 +1170,7 @@ Module ModelData
     ''' 8 % ≤ A5 &lt; 12 %. Steel with less elongation may not be used for guide rails, so its
     ''' permissible stress is 0.
     ''' </summary>
-    Private Function DopustenoNaprezanje(ByVal vod As LoadRecord, ByVal zahvatni As Boolean) As Double
+    Private Function DopustenoNaprezanje(ByVal vod As RailProfile, ByVal zahvatni As Boolean) As Double
         If vod.Value31 >= 12 Then
             Return vod.Value30 / If(zahvatni, 1.8, 2.25)
         ElseIf vod.Value31 >= 8 Then
@@ -1203,7 +1203,7 @@ Module ModelData
     ''' σc = σk + 0.9·σm. Flange bending σF = 1.85·Fx/c²; deflections δx = 0.7·Fx·l³/(48·E·Iy),
     ''' δy = 0.7·Fy·l³/(48·E·Ix).
     ''' </summary>
-    Private Function ProracunajVodilicu(ByVal vod As LoadRecord, ByVal n As Double, ByVal h As Double, ByVal l As Double, ByVal momentX As Double, ByVal momentY As Double, ByVal Fv As Double, ByVal k3M As Double, ByVal omega As Double) As RezultatVodilice
+    Private Function ProracunajVodilicu(ByVal vod As RailProfile, ByVal n As Double, ByVal h As Double, ByVal l As Double, ByVal momentX As Double, ByVal momentY As Double, ByVal Fv As Double, ByVal k3M As Double, ByVal omega As Double) As RezultatVodilice
         Dim r As RezultatVodilice
         r.Fx = Abs(momentX) / (n * h)
         r.Fy = Abs(momentY) / (n / 2 * h)
@@ -1250,11 +1250,11 @@ Module ModelData
             sila = k * StandardGravity * Q
         End If
         Dim tezina As Double = k * StandardGravity * HuValue
-        Dim Fv As Double = StandardGravity * SecondaryLoad.Value22 * _lCrt / 1000 + _fp
+        Dim Fv As Double = StandardGravity * RailCr.Value22 * _lCrt / 1000 + _fp
         If slucaj = 1 Then
             Fv += k * StandardGravity * (HuValue + Q) / _nCr
         End If
-        Dim r As RezultatVodilice = ProracunajVodilicu(SecondaryLoad, _nCr, HeValue, _lCr, tezina * (xC - ho) + sila * (xQ - ho), tezina * (yC - hp) + sila * (yQ - hp), Fv, ig * IdValue, If(slucaj = 2, 1, _omegaRCr))
+        Dim r As RezultatVodilice = ProracunajVodilicu(RailCr, _nCr, HeValue, _lCr, tezina * (xC - ho) + sila * (xQ - ho), tezina * (yC - hp) + sila * (yQ - hp), Fv, ig * IdValue, If(slucaj = 2, 1, _omegaRCr))
         r.xQ = xQ
         r.yQ = yQ
         Return r
@@ -1280,11 +1280,11 @@ Module ModelData
                 k = FaktorUdaraZahvatnog(glavni.SecondComboBox.SelectedItem)
         End Select
         Dim tezina As Double = k * StandardGravity * LvValue
-        Dim Fv As Double = StandardGravity * PrimaryLoad.Value22 * _lCwrt / 1000 + _fp
+        Dim Fv As Double = StandardGravity * RailCwr.Value22 * _lCwrt / 1000 + _fp
         If slucaj = 1 Then
             Fv += tezina / _nCwr
         End If
-        Return ProracunajVodilicu(PrimaryLoad, _nCwr, LuValue, _lCwr, tezina * ekscentricitetDubineUtega * ls, tezina * ekscentricitetSirineUtega * lt, Fv, GgValue * IdValue, If(slucaj = 2, 1, _omegaRCwr))
+        Return ProracunajVodilicu(RailCwr, _nCwr, LuValue, _lCwr, tezina * ekscentricitetDubineUtega * ls, tezina * ekscentricitetSirineUtega * lt, Fv, GgValue * IdValue, If(slucaj = 2, 1, _omegaRCwr))
     End Function
 
     ''' <summary>

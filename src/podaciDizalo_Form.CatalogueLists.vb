@@ -31,7 +31,7 @@ Partial Public Class podaciDizalo_Form
     ''' selected profile stays selected.
     ''' </summary>
     Private Sub postaviPopisVodilica(ByVal vrsta As ComboBox, ByVal tip As ComboBox, ByVal tipNaVodilicama As ComboBox)
-        Dim katalog() As ModelData.LoadRecord = My.Application.vodiliceVrsta0
+        Dim katalog() As ModelData.RailProfile = My.Application.vodiliceVrsta0
         If vrsta.SelectedIndex = 1 Then katalog = My.Application.vodiliceVrsta1
         For Each popis As ComboBox In {tip, tipNaVodilicama}
             For i As Integer = 0 To katalog.Length - 1

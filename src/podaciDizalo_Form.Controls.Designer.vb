@@ -5346,7 +5346,7 @@ Partial Class podaciDizalo_Form
         Me.EditBox15.Name = "EditBox15"
         Me.EditBox15.Size = New System.Drawing.Size(150, 20)
         Me.EditBox15.TabIndex = 1
-        AddHandler Me.EditBox15.TextChanged, AddressOf Me.ApplyPrimaryTuning01
+        AddHandler Me.EditBox15.TextChanged, AddressOf Me.ApplyRailCrValue01
         AddHandler Me.EditBox15.Leave, AddressOf Me.ApplyFyAge
         '
         'EditBox14_Label
@@ -5363,7 +5363,7 @@ Partial Class podaciDizalo_Form
         Me.EditBox14.Name = "EditBox14"
         Me.EditBox14.Size = New System.Drawing.Size(150, 20)
         Me.EditBox14.TabIndex = 3
-        AddHandler Me.EditBox14.TextChanged, AddressOf Me.ApplyPrimaryTuning02
+        AddHandler Me.EditBox14.TextChanged, AddressOf Me.ApplyRailCrValue02
         AddHandler Me.EditBox14.Leave, AddressOf Me.ApplyFyAgf
         '
         'EditBox13_Label
@@ -5380,7 +5380,7 @@ Partial Class podaciDizalo_Form
         Me.EditBox13.Name = "EditBox13"
         Me.EditBox13.Size = New System.Drawing.Size(150, 20)
         Me.EditBox13.TabIndex = 5
-        AddHandler Me.EditBox13.TextChanged, AddressOf Me.ApplyPrimaryTuning03
+        AddHandler Me.EditBox13.TextChanged, AddressOf Me.ApplyRailCrValue03
         AddHandler Me.EditBox13.Leave, AddressOf Me.ApplyFyAgg
         '
         'EditBox12_Label
@@ -5397,7 +5397,7 @@ Partial Class podaciDizalo_Form
         Me.EditBox12.Name = "EditBox12"
         Me.EditBox12.Size = New System.Drawing.Size(150, 20)
         Me.EditBox12.TabIndex = 7
-        AddHandler Me.EditBox12.TextChanged, AddressOf Me.ApplyPrimaryTuning04
+        AddHandler Me.EditBox12.TextChanged, AddressOf Me.ApplyRailCrValue04
         AddHandler Me.EditBox12.Leave, AddressOf Me.ApplyFyAgh
         '
         'EditBox11_Label
@@ -5414,7 +5414,7 @@ Partial Class podaciDizalo_Form
         Me.EditBox11.Name = "EditBox11"
         Me.EditBox11.Size = New System.Drawing.Size(150, 20)
         Me.EditBox11.TabIndex = 9
-        AddHandler Me.EditBox11.TextChanged, AddressOf Me.ApplyPrimaryTuning05
+        AddHandler Me.EditBox11.TextChanged, AddressOf Me.ApplyRailCrValue05
         AddHandler Me.EditBox11.Leave, AddressOf Me.ApplyFyAgi
         '
         'EditBox10_Label
@@ -5431,7 +5431,7 @@ Partial Class podaciDizalo_Form
         Me.EditBox10.Name = "EditBox10"
         Me.EditBox10.Size = New System.Drawing.Size(150, 20)
         Me.EditBox10.TabIndex = 11
-        AddHandler Me.EditBox10.TextChanged, AddressOf Me.ApplyPrimaryTuning06
+        AddHandler Me.EditBox10.TextChanged, AddressOf Me.ApplyRailCrValue06
         AddHandler Me.EditBox10.Leave, AddressOf Me.ApplyFyAgj
         '
         'TextBox22_Label
@@ -5448,7 +5448,7 @@ Partial Class podaciDizalo_Form
         Me.TextBox22.Name = "TextBox22"
         Me.TextBox22.Size = New System.Drawing.Size(150, 20)
         Me.TextBox22.TabIndex = 13
-        AddHandler Me.TextBox22.TextChanged, AddressOf Me.ApplyPrimaryTuning07
+        AddHandler Me.TextBox22.TextChanged, AddressOf Me.ApplyRailCrValue07
         AddHandler Me.TextBox22.Leave, AddressOf Me.ApplyFyAgk
         '
         'EditBox9_Label
@@ -5465,7 +5465,7 @@ Partial Class podaciDizalo_Form
         Me.EditBox9.Name = "EditBox9"
         Me.EditBox9.Size = New System.Drawing.Size(150, 20)
         Me.EditBox9.TabIndex = 15
-        AddHandler Me.EditBox9.TextChanged, AddressOf Me.ApplyPrimaryTuning08
+        AddHandler Me.EditBox9.TextChanged, AddressOf Me.ApplyRailCrValue08
         AddHandler Me.EditBox9.Leave, AddressOf Me.ApplyFyAgl
         '
         'EditBox8_Label
@@ -5482,7 +5482,7 @@ Partial Class podaciDizalo_Form
         Me.EditBox8.Name = "EditBox8"
         Me.EditBox8.Size = New System.Drawing.Size(150, 20)
         Me.EditBox8.TabIndex = 17
-        AddHandler Me.EditBox8.TextChanged, AddressOf Me.ApplyPrimaryTuning09
+        AddHandler Me.EditBox8.TextChanged, AddressOf Me.ApplyRailCrValue09
         AddHandler Me.EditBox8.Leave, AddressOf Me.ApplyFyAgm
         '
         'EditBox7_Label
@@ -5499,7 +5499,7 @@ Partial Class podaciDizalo_Form
         Me.EditBox7.Name = "EditBox7"
         Me.EditBox7.Size = New System.Drawing.Size(150, 20)
         Me.EditBox7.TabIndex = 19
-        AddHandler Me.EditBox7.TextChanged, AddressOf Me.ApplyPrimaryTuning10
+        AddHandler Me.EditBox7.TextChanged, AddressOf Me.ApplyRailCrValue10
         AddHandler Me.EditBox7.Leave, AddressOf Me.ApplyFyAgn
         '
         'EditBox6_Label
@@ -5516,7 +5516,7 @@ Partial Class podaciDizalo_Form
         Me.EditBox6.Name = "EditBox6"
         Me.EditBox6.Size = New System.Drawing.Size(150, 20)
         Me.EditBox6.TabIndex = 21
-        AddHandler Me.EditBox6.TextChanged, AddressOf Me.ApplyPrimaryTuning11
+        AddHandler Me.EditBox6.TextChanged, AddressOf Me.ApplyRailCrValue11
         AddHandler Me.EditBox6.Leave, AddressOf Me.ApplyFyAgo
         '
         'EditBox5_Label
@@ -5533,7 +5533,7 @@ Partial Class podaciDizalo_Form
         Me.EditBox5.Name = "EditBox5"
         Me.EditBox5.Size = New System.Drawing.Size(150, 20)
         Me.EditBox5.TabIndex = 23
-        AddHandler Me.EditBox5.TextChanged, AddressOf Me.ApplyPrimaryTuning12
+        AddHandler Me.EditBox5.TextChanged, AddressOf Me.ApplyRailCrValue12
         AddHandler Me.EditBox5.Leave, AddressOf Me.ApplyFyAgp
         '
         'EditBox4_Label
@@ -5550,7 +5550,7 @@ Partial Class podaciDizalo_Form
         Me.EditBox4.Name = "EditBox4"
         Me.EditBox4.Size = New System.Drawing.Size(150, 20)
         Me.EditBox4.TabIndex = 25
-        AddHandler Me.EditBox4.TextChanged, AddressOf Me.ApplyPrimaryTuning13
+        AddHandler Me.EditBox4.TextChanged, AddressOf Me.ApplyRailCrValue13
         AddHandler Me.EditBox4.Leave, AddressOf Me.ApplyFyAgq
         '
         'EditBox3_Label
@@ -5567,7 +5567,7 @@ Partial Class podaciDizalo_Form
         Me.EditBox3.Name = "EditBox3"
         Me.EditBox3.Size = New System.Drawing.Size(150, 20)
         Me.EditBox3.TabIndex = 27
-        AddHandler Me.EditBox3.TextChanged, AddressOf Me.ApplyPrimaryTuning14
+        AddHandler Me.EditBox3.TextChanged, AddressOf Me.ApplyRailCrValue14
         AddHandler Me.EditBox3.Leave, AddressOf Me.ApplyFyAgr
         '
         'EditBox2_Label
@@ -5584,7 +5584,7 @@ Partial Class podaciDizalo_Form
         Me.EditBox2.Name = "EditBox2"
         Me.EditBox2.Size = New System.Drawing.Size(150, 20)
         Me.EditBox2.TabIndex = 29
-        AddHandler Me.EditBox2.TextChanged, AddressOf Me.ApplyPrimaryTuning15
+        AddHandler Me.EditBox2.TextChanged, AddressOf Me.ApplyRailCrValue15
         AddHandler Me.EditBox2.Leave, AddressOf Me.ApplyFyAgs
         '
         'EditBox1_Label
@@ -5601,7 +5601,7 @@ Partial Class podaciDizalo_Form
         Me.EditBox1.Name = "EditBox1"
         Me.EditBox1.Size = New System.Drawing.Size(150, 20)
         Me.EditBox1.TabIndex = 31
-        AddHandler Me.EditBox1.TextChanged, AddressOf Me.ApplyPrimaryTuning16
+        AddHandler Me.EditBox1.TextChanged, AddressOf Me.ApplyRailCrValue16
         AddHandler Me.EditBox1.Leave, AddressOf Me.ApplyFyAgt
         '
         'TextBox20_Label
@@ -5618,7 +5618,7 @@ Partial Class podaciDizalo_Form
         Me.TextBox20.Name = "TextBox20"
         Me.TextBox20.Size = New System.Drawing.Size(150, 20)
         Me.TextBox20.TabIndex = 33
-        AddHandler Me.TextBox20.TextChanged, AddressOf Me.ApplyPrimaryTuning17
+        AddHandler Me.TextBox20.TextChanged, AddressOf Me.ApplyRailCrValue17
         AddHandler Me.TextBox20.Leave, AddressOf Me.ApplyFyAgu
         '
         'TextBox19_Label
@@ -5635,7 +5635,7 @@ Partial Class podaciDizalo_Form
         Me.TextBox19.Name = "TextBox19"
         Me.TextBox19.Size = New System.Drawing.Size(150, 20)
         Me.TextBox19.TabIndex = 35
-        AddHandler Me.TextBox19.TextChanged, AddressOf Me.ApplyPrimaryTuning18
+        AddHandler Me.TextBox19.TextChanged, AddressOf Me.ApplyRailCrValue18
         AddHandler Me.TextBox19.Leave, AddressOf Me.ApplyFyAgv
         '
         'TextBox18_Label
@@ -5652,7 +5652,7 @@ Partial Class podaciDizalo_Form
         Me.TextBox18.Name = "TextBox18"
         Me.TextBox18.Size = New System.Drawing.Size(150, 20)
         Me.TextBox18.TabIndex = 37
-        AddHandler Me.TextBox18.TextChanged, AddressOf Me.ApplyPrimaryTuning19
+        AddHandler Me.TextBox18.TextChanged, AddressOf Me.ApplyRailCrValue19
         AddHandler Me.TextBox18.Leave, AddressOf Me.ApplyFyAgw
         '
         'TextBox17_Label
@@ -5669,7 +5669,7 @@ Partial Class podaciDizalo_Form
         Me.TextBox17.Name = "TextBox17"
         Me.TextBox17.Size = New System.Drawing.Size(150, 20)
         Me.TextBox17.TabIndex = 39
-        AddHandler Me.TextBox17.TextChanged, AddressOf Me.ApplyPrimaryTuning20
+        AddHandler Me.TextBox17.TextChanged, AddressOf Me.ApplyRailCrValue20
         AddHandler Me.TextBox17.Leave, AddressOf Me.ApplyFyAgx
         '
         'TextBox16_Label
@@ -5686,7 +5686,7 @@ Partial Class podaciDizalo_Form
         Me.TextBox16.Name = "TextBox16"
         Me.TextBox16.Size = New System.Drawing.Size(150, 20)
         Me.TextBox16.TabIndex = 41
-        AddHandler Me.TextBox16.TextChanged, AddressOf Me.ApplyPrimaryTuning21
+        AddHandler Me.TextBox16.TextChanged, AddressOf Me.ApplyRailCrValue21
         AddHandler Me.TextBox16.Leave, AddressOf Me.OnFyAgyChanged
         '
         'TextBox15_Label
@@ -5720,7 +5720,7 @@ Partial Class podaciDizalo_Form
         Me.TextBox14.Name = "TextBox14"
         Me.TextBox14.Size = New System.Drawing.Size(150, 20)
         Me.TextBox14.TabIndex = 45
-        AddHandler Me.TextBox14.TextChanged, AddressOf Me.ApplyPrimaryTuning22
+        AddHandler Me.TextBox14.TextChanged, AddressOf Me.ApplyRailCrValue22
         AddHandler Me.TextBox14.Leave, AddressOf Me.ApplyFyAha
         '
         'TextBox13_Label
@@ -5737,7 +5737,7 @@ Partial Class podaciDizalo_Form
         Me.TextBox13.Name = "TextBox13"
         Me.TextBox13.Size = New System.Drawing.Size(150, 20)
         Me.TextBox13.TabIndex = 47
-        AddHandler Me.TextBox13.TextChanged, AddressOf Me.ApplyPrimaryTuning23
+        AddHandler Me.TextBox13.TextChanged, AddressOf Me.ApplyRailCrValue23
         AddHandler Me.TextBox13.Leave, AddressOf Me.OnFyAhbChanged
         '
         'TextBox12_Label
@@ -5788,7 +5788,7 @@ Partial Class podaciDizalo_Form
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Size = New System.Drawing.Size(150, 20)
         Me.TextBox3.TabIndex = 53
-        AddHandler Me.TextBox3.TextChanged, AddressOf Me.ApplyPrimaryTuning24
+        AddHandler Me.TextBox3.TextChanged, AddressOf Me.ApplyRailCrValue24
         AddHandler Me.TextBox3.Leave, AddressOf Me.OnFyAheChanged
         '
         'TextBox4_Label
@@ -6300,7 +6300,7 @@ Partial Class podaciDizalo_Form
         Me.GetDataTextBox14.Name = "GetDataTextBox14"
         Me.GetDataTextBox14.Size = New System.Drawing.Size(150, 20)
         Me.GetDataTextBox14.TabIndex = 1
-        AddHandler Me.GetDataTextBox14.TextChanged, AddressOf Me.ApplySecondaryTuning01
+        AddHandler Me.GetDataTextBox14.TextChanged, AddressOf Me.ApplyRailCwrValue01
         AddHandler Me.GetDataTextBox14.Leave, AddressOf Me.ApplyGhAge
         '
         'GetDataTextBox13_Label
@@ -6317,7 +6317,7 @@ Partial Class podaciDizalo_Form
         Me.GetDataTextBox13.Name = "GetDataTextBox13"
         Me.GetDataTextBox13.Size = New System.Drawing.Size(150, 20)
         Me.GetDataTextBox13.TabIndex = 3
-        AddHandler Me.GetDataTextBox13.TextChanged, AddressOf Me.ApplySecondaryTuning02
+        AddHandler Me.GetDataTextBox13.TextChanged, AddressOf Me.ApplyRailCwrValue02
         AddHandler Me.GetDataTextBox13.Leave, AddressOf Me.ApplyGhAgf
         '
         'SetDataTextBox12_Label
@@ -6334,7 +6334,7 @@ Partial Class podaciDizalo_Form
         Me.SetDataTextBox12.Name = "SetDataTextBox12"
         Me.SetDataTextBox12.Size = New System.Drawing.Size(150, 20)
         Me.SetDataTextBox12.TabIndex = 5
-        AddHandler Me.SetDataTextBox12.TextChanged, AddressOf Me.ApplySecondaryTuning03
+        AddHandler Me.SetDataTextBox12.TextChanged, AddressOf Me.ApplyRailCwrValue03
         AddHandler Me.SetDataTextBox12.Leave, AddressOf Me.ApplyGhAgg
         '
         'GetDataTextBox11_Label
@@ -6351,7 +6351,7 @@ Partial Class podaciDizalo_Form
         Me.GetDataTextBox11.Name = "GetDataTextBox11"
         Me.GetDataTextBox11.Size = New System.Drawing.Size(150, 20)
         Me.GetDataTextBox11.TabIndex = 7
-        AddHandler Me.GetDataTextBox11.TextChanged, AddressOf Me.ApplySecondaryTuning04
+        AddHandler Me.GetDataTextBox11.TextChanged, AddressOf Me.ApplyRailCwrValue04
         AddHandler Me.GetDataTextBox11.Leave, AddressOf Me.ApplyGhAgh
         '
         'GetDataTextBox10_Label
@@ -6368,7 +6368,7 @@ Partial Class podaciDizalo_Form
         Me.GetDataTextBox10.Name = "GetDataTextBox10"
         Me.GetDataTextBox10.Size = New System.Drawing.Size(150, 20)
         Me.GetDataTextBox10.TabIndex = 9
-        AddHandler Me.GetDataTextBox10.TextChanged, AddressOf Me.ApplySecondaryTuning05
+        AddHandler Me.GetDataTextBox10.TextChanged, AddressOf Me.ApplyRailCwrValue05
         AddHandler Me.GetDataTextBox10.Leave, AddressOf Me.ApplyGhAgi
         '
         'DataTextBox09_Label
@@ -6385,7 +6385,7 @@ Partial Class podaciDizalo_Form
         Me.DataTextBox09.Name = "DataTextBox09"
         Me.DataTextBox09.Size = New System.Drawing.Size(150, 20)
         Me.DataTextBox09.TabIndex = 11
-        AddHandler Me.DataTextBox09.TextChanged, AddressOf Me.ApplySecondaryTuning06
+        AddHandler Me.DataTextBox09.TextChanged, AddressOf Me.ApplyRailCwrValue06
         AddHandler Me.DataTextBox09.Leave, AddressOf Me.ApplyGhAgj
         '
         'TextBox32_Label
@@ -6402,7 +6402,7 @@ Partial Class podaciDizalo_Form
         Me.TextBox32.Name = "TextBox32"
         Me.TextBox32.Size = New System.Drawing.Size(150, 20)
         Me.TextBox32.TabIndex = 13
-        AddHandler Me.TextBox32.TextChanged, AddressOf Me.ApplySecondaryTuning07
+        AddHandler Me.TextBox32.TextChanged, AddressOf Me.ApplyRailCwrValue07
         AddHandler Me.TextBox32.Leave, AddressOf Me.ApplyGhAgk
         '
         'DataTextBox08_Label
@@ -6419,7 +6419,7 @@ Partial Class podaciDizalo_Form
         Me.DataTextBox08.Name = "DataTextBox08"
         Me.DataTextBox08.Size = New System.Drawing.Size(150, 20)
         Me.DataTextBox08.TabIndex = 15
-        AddHandler Me.DataTextBox08.TextChanged, AddressOf Me.ApplySecondaryTuning08
+        AddHandler Me.DataTextBox08.TextChanged, AddressOf Me.ApplyRailCwrValue08
         AddHandler Me.DataTextBox08.Leave, AddressOf Me.ApplyGhAgl
         '
         'DataTextBox07_Label
@@ -6436,7 +6436,7 @@ Partial Class podaciDizalo_Form
         Me.DataTextBox07.Name = "DataTextBox07"
         Me.DataTextBox07.Size = New System.Drawing.Size(150, 20)
         Me.DataTextBox07.TabIndex = 17
-        AddHandler Me.DataTextBox07.TextChanged, AddressOf Me.ApplySecondaryTuning09
+        AddHandler Me.DataTextBox07.TextChanged, AddressOf Me.ApplyRailCwrValue09
         AddHandler Me.DataTextBox07.Leave, AddressOf Me.ApplyGhAgm
         '
         'DataTextBox06_Label
@@ -6453,7 +6453,7 @@ Partial Class podaciDizalo_Form
         Me.DataTextBox06.Name = "DataTextBox06"
         Me.DataTextBox06.Size = New System.Drawing.Size(150, 20)
         Me.DataTextBox06.TabIndex = 19
-        AddHandler Me.DataTextBox06.TextChanged, AddressOf Me.ApplySecondaryTuning10
+        AddHandler Me.DataTextBox06.TextChanged, AddressOf Me.ApplyRailCwrValue10
         AddHandler Me.DataTextBox06.Leave, AddressOf Me.ApplyGhAgn
         '
         'DataTextBox05_Label
@@ -6640,7 +6640,7 @@ Partial Class podaciDizalo_Form
         Me.DataBox15.Name = "DataBox15"
         Me.DataBox15.Size = New System.Drawing.Size(150, 20)
         Me.DataBox15.TabIndex = 41
-        AddHandler Me.DataBox15.TextChanged, AddressOf Me.ApplySecondaryTuning11
+        AddHandler Me.DataBox15.TextChanged, AddressOf Me.ApplyRailCwrValue11
         AddHandler Me.DataBox15.Leave, AddressOf Me.ApplyGhAgy
         '
         'DataBox14_Label
@@ -6674,7 +6674,7 @@ Partial Class podaciDizalo_Form
         Me.DataBox13.Name = "DataBox13"
         Me.DataBox13.Size = New System.Drawing.Size(150, 20)
         Me.DataBox13.TabIndex = 45
-        AddHandler Me.DataBox13.TextChanged, AddressOf Me.ApplySecondaryTuning12
+        AddHandler Me.DataBox13.TextChanged, AddressOf Me.ApplyRailCwrValue12
         AddHandler Me.DataBox13.Leave, AddressOf Me.ApplyGhAha
         '
         'DataBox12_Label
@@ -6691,7 +6691,7 @@ Partial Class podaciDizalo_Form
         Me.DataBox12.Name = "DataBox12"
         Me.DataBox12.Size = New System.Drawing.Size(150, 20)
         Me.DataBox12.TabIndex = 47
-        AddHandler Me.DataBox12.TextChanged, AddressOf Me.ApplySecondaryTuning13
+        AddHandler Me.DataBox12.TextChanged, AddressOf Me.ApplyRailCwrValue13
         AddHandler Me.DataBox12.Leave, AddressOf Me.ApplyGhAhb
         '
         'DataBox11_Label
@@ -6742,7 +6742,7 @@ Partial Class podaciDizalo_Form
         Me.DataBox2.Name = "DataBox2"
         Me.DataBox2.Size = New System.Drawing.Size(150, 20)
         Me.DataBox2.TabIndex = 53
-        AddHandler Me.DataBox2.TextChanged, AddressOf Me.ApplySecondaryTuning14
+        AddHandler Me.DataBox2.TextChanged, AddressOf Me.ApplyRailCwrValue14
         AddHandler Me.DataBox2.Leave, AddressOf Me.ApplyGhAhe
         '
         'DataBox3_Label

@@ -457,27 +457,27 @@ Partial Public Class podaciDizalo_Form
         Dim vrij = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         ' The three vodilica1 coordinates each call dep_vodilica_cr, so the update runs after
         ' every single coordinate change.
-        ModelData.SecondaryLoad.Value21 = vrij
+        ModelData.RailCr.Value21 = vrij
 
-        tbVodY.Text = ModelData.SecondaryLoad.Value21.ToString(nfBroj)
+        tbVodY.Text = ModelData.RailCr.Value21.ToString(nfBroj)
         dep_vodilica_cr()
     End Sub
 
 
     Private Sub OnFyAhbChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim vrij = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
-        ModelData.SecondaryLoad.Value24 = vrij
+        ModelData.RailCr.Value24 = vrij
 
-        TextBox13.Text = ModelData.SecondaryLoad.Value24.ToString(nfBroj)
+        TextBox13.Text = ModelData.RailCr.Value24.ToString(nfBroj)
         dep_vodilica_cr()
     End Sub
 
 
     Private Sub OnFyAheChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim vrij = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
-        ModelData.SecondaryLoad.Value27 = vrij
+        ModelData.RailCr.Value27 = vrij
 
-        TextBox3.Text = ModelData.SecondaryLoad.Value27.ToString(nfBroj)
+        TextBox3.Text = ModelData.RailCr.Value27.ToString(nfBroj)
         dep_vodilica_cr()
     End Sub
 

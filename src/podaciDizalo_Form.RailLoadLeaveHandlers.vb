@@ -8,7 +8,7 @@ Partial Public Class podaciDizalo_Form
   ''' entry after the store.
   ''' </summary>
   Private Sub ApplyFyAge(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.SecondaryLoad
+    With ModelData.RailCr
       ' The sender must be a Control. CType throws InvalidCastException for any other object type,
       ' so wire this handler only to control events.
       Dim z As Control = CType(a, Control)
@@ -21,7 +21,7 @@ Partial Public Class podaciDizalo_Form
       ' The text is rebuilt from ModelData.fy.age, not copied from the input, so this field always
       ' shows the stored value in the format returned by StringLookup.aeo for this key. The same
       ' key is used in every handler, so all fields on this screen share one format.
-      GetEditBox15().Text = ModelData.SecondaryLoad.Value01.ToString(StringLookup.aeo(-457088206))
+      GetEditBox15().Text = ModelData.RailCr.Value01.ToString(StringLookup.aeo(-457088206))
       ' Runs after the store so the calculation uses the value just entered.
       dep_vodilica_cr()
     End With
@@ -31,12 +31,12 @@ Partial Public Class podaciDizalo_Form
   ''' Same sequence as ApplyFyAge; writes agf and shows it in GetDeltOsBox.
   ''' </summary>
   Private Sub ApplyFyAgf(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.SecondaryLoad
+    With ModelData.RailCr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value02 = b
-      GetDeltOsBox().Text = ModelData.SecondaryLoad.Value02.ToString(StringLookup.aeo(-457088206))
+      GetDeltOsBox().Text = ModelData.RailCr.Value02.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -46,12 +46,12 @@ Partial Public Class podaciDizalo_Form
   ''' is not derivable from the names.
   ''' </summary>
   Private Sub ApplyFyAgg(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.SecondaryLoad
+    With ModelData.RailCr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value03 = b
-      GetEditBox13().Text = ModelData.SecondaryLoad.Value03.ToString(StringLookup.aeo(-457088206))
+      GetEditBox13().Text = ModelData.RailCr.Value03.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -60,12 +60,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agh and shows it in GetEditBox12.
   ''' </summary>
   Private Sub ApplyFyAgh(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.SecondaryLoad
+    With ModelData.RailCr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value04 = b
-      GetEditBox12().Text = ModelData.SecondaryLoad.Value04.ToString(StringLookup.aeo(-457088206))
+      GetEditBox12().Text = ModelData.RailCr.Value04.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -74,12 +74,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agi and shows it in GetEditBox11.
   ''' </summary>
   Private Sub ApplyFyAgi(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.SecondaryLoad
+    With ModelData.RailCr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value05 = b
-      GetEditBox11().Text = ModelData.SecondaryLoad.Value05.ToString(StringLookup.aeo(-457088206))
+      GetEditBox11().Text = ModelData.RailCr.Value05.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -88,12 +88,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agj and shows it in GetEditBox10.
   ''' </summary>
   Private Sub ApplyFyAgj(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.SecondaryLoad
+    With ModelData.RailCr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value06 = b
-      GetEditBox10().Text = ModelData.SecondaryLoad.Value06.ToString(StringLookup.aeo(-457088206))
+      GetEditBox10().Text = ModelData.RailCr.Value06.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -103,12 +103,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agk and shows it in GetDyzOsBox.
   ''' </summary>
   Private Sub ApplyFyAgk(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.SecondaryLoad
+    With ModelData.RailCr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value07 = b
-      GetDyzOsBox().Text = ModelData.SecondaryLoad.Value07.ToString(StringLookup.aeo(-457088206))
+      GetDyzOsBox().Text = ModelData.RailCr.Value07.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -117,12 +117,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agl and shows it in GetEditBox9.
   ''' </summary>
   Private Sub ApplyFyAgl(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.SecondaryLoad
+    With ModelData.RailCr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value08 = b
-      GetEditBox9().Text = ModelData.SecondaryLoad.Value08.ToString(StringLookup.aeo(-457088206))
+      GetEditBox9().Text = ModelData.RailCr.Value08.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -131,12 +131,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agm and shows it in GetStatikaOsBox.
   ''' </summary>
   Private Sub ApplyFyAgm(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.SecondaryLoad
+    With ModelData.RailCr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value09 = b
-      GetStatikaOsBox().Text = ModelData.SecondaryLoad.Value09.ToString(StringLookup.aeo(-457088206))
+      GetStatikaOsBox().Text = ModelData.RailCr.Value09.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -146,12 +146,12 @@ Partial Public Class podaciDizalo_Form
   ''' sequence.
   ''' </summary>
   Private Sub ApplyFyAha(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.SecondaryLoad
+    With ModelData.RailCr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value23 = b
-      TextBox14().Text = ModelData.SecondaryLoad.Value23.ToString(StringLookup.aeo(-457088206))
+      TextBox14().Text = ModelData.RailCr.Value23.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -160,12 +160,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agn and shows it in GetEditBox7.
   ''' </summary>
   Private Sub ApplyFyAgn(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.SecondaryLoad
+    With ModelData.RailCr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value10 = b
-      GetEditBox7().Text = ModelData.SecondaryLoad.Value10.ToString(StringLookup.aeo(-457088206))
+      GetEditBox7().Text = ModelData.RailCr.Value10.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -174,12 +174,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes ago and shows it in GetZrnOsBox.
   ''' </summary>
   Private Sub ApplyFyAgo(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.SecondaryLoad
+    With ModelData.RailCr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value11 = b
-      GetZrnOsBox().Text = ModelData.SecondaryLoad.Value11.ToString(StringLookup.aeo(-457088206))
+      GetZrnOsBox().Text = ModelData.RailCr.Value11.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -188,12 +188,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agp and shows it in GetEditBox5.
   ''' </summary>
   Private Sub ApplyFyAgp(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.SecondaryLoad
+    With ModelData.RailCr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value12 = b
-      GetEditBox5().Text = ModelData.SecondaryLoad.Value12.ToString(StringLookup.aeo(-457088206))
+      GetEditBox5().Text = ModelData.RailCr.Value12.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -202,12 +202,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agq and shows it in GetEditBox4.
   ''' </summary>
   Private Sub ApplyFyAgq(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.SecondaryLoad
+    With ModelData.RailCr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value13 = b
-      GetEditBox4().Text = ModelData.SecondaryLoad.Value13.ToString(StringLookup.aeo(-457088206))
+      GetEditBox4().Text = ModelData.RailCr.Value13.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -216,12 +216,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agr and shows it in GetBufzzBox.
   ''' </summary>
   Private Sub ApplyFyAgr(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.SecondaryLoad
+    With ModelData.RailCr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value14 = b
-      GetBufzzBox().Text = ModelData.SecondaryLoad.Value14.ToString(StringLookup.aeo(-457088206))
+      GetBufzzBox().Text = ModelData.RailCr.Value14.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -230,12 +230,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes ags and shows it in GetFrdsOsBox.
   ''' </summary>
   Private Sub ApplyFyAgs(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.SecondaryLoad
+    With ModelData.RailCr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value15 = b
-      GetFrdsOsBox().Text = ModelData.SecondaryLoad.Value15.ToString(StringLookup.aeo(-457088206))
+      GetFrdsOsBox().Text = ModelData.RailCr.Value15.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -244,12 +244,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agt and shows it in GetK0Box.
   ''' </summary>
   Private Sub ApplyFyAgt(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.SecondaryLoad
+    With ModelData.RailCr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value16 = b
-      GetK0Box().Text = ModelData.SecondaryLoad.Value16.ToString(StringLookup.aeo(-457088206))
+      GetK0Box().Text = ModelData.RailCr.Value16.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -258,12 +258,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agu and shows it in TextBox20.
   ''' </summary>
   Private Sub ApplyFyAgu(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.SecondaryLoad
+    With ModelData.RailCr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value17 = b
-      TextBox20().Text = ModelData.SecondaryLoad.Value17.ToString(StringLookup.aeo(-457088206))
+      TextBox20().Text = ModelData.RailCr.Value17.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -272,12 +272,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agv and shows it in TextBox19.
   ''' </summary>
   Private Sub ApplyFyAgv(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.SecondaryLoad
+    With ModelData.RailCr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value18 = b
-      TextBox19().Text = ModelData.SecondaryLoad.Value18.ToString(StringLookup.aeo(-457088206))
+      TextBox19().Text = ModelData.RailCr.Value18.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -286,12 +286,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agw and shows it in TextBox18.
   ''' </summary>
   Private Sub ApplyFyAgw(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.SecondaryLoad
+    With ModelData.RailCr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value19 = b
-      TextBox18().Text = ModelData.SecondaryLoad.Value19.ToString(StringLookup.aeo(-457088206))
+      TextBox18().Text = ModelData.RailCr.Value19.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -300,12 +300,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agx and shows it in TextBox17.
   ''' </summary>
   Private Sub ApplyFyAgx(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.SecondaryLoad
+    With ModelData.RailCr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value20 = b
-      TextBox17().Text = ModelData.SecondaryLoad.Value20.ToString(StringLookup.aeo(-457088206))
+      TextBox17().Text = ModelData.RailCr.Value20.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cr()
     End With
   End Sub
@@ -316,14 +316,14 @@ Partial Public Class podaciDizalo_Form
   ''' the model object and the recalculation call, or the wrong calculation reruns.
   ''' </summary>
   Private Sub ApplyGhAgy(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.PrimaryLoad
+    With ModelData.RailCwr
       Dim z As Control = CType(a, Control)
       ' Same bounds as the fy handlers: 0 to Double.MaxValue.
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value21 = b
       ' Redisplayed from ModelData.gh.agy after the store, with the shared format key.
-      DataBox15().Text = ModelData.PrimaryLoad.Value21.ToString(StringLookup.aeo(-457088206))
+      DataBox15().Text = ModelData.RailCwr.Value21.ToString(StringLookup.aeo(-457088206))
       ' Runs after the store so it sees the new agy.
       dep_vodilica_cwr()
     End With
@@ -333,12 +333,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes ahb and shows it in DataBox12.
   ''' </summary>
   Private Sub ApplyGhAhb(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.PrimaryLoad
+    With ModelData.RailCwr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value24 = b
-      DataBox12().Text = ModelData.PrimaryLoad.Value24.ToString(StringLookup.aeo(-457088206))
+      DataBox12().Text = ModelData.RailCwr.Value24.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -347,12 +347,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes ahe and shows it in DataBox2.
   ''' </summary>
   Private Sub ApplyGhAhe(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.PrimaryLoad
+    With ModelData.RailCwr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value27 = b
-      DataBox2().Text = ModelData.PrimaryLoad.Value27.ToString(StringLookup.aeo(-457088206))
+      DataBox2().Text = ModelData.RailCwr.Value27.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -362,12 +362,12 @@ Partial Public Class podaciDizalo_Form
   ''' different box.
   ''' </summary>
   Private Sub ApplyGhAge(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.PrimaryLoad
+    With ModelData.RailCwr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value01 = b
-      GetDataTextBox14().Text = ModelData.PrimaryLoad.Value01.ToString(StringLookup.aeo(-457088206))
+      GetDataTextBox14().Text = ModelData.RailCwr.Value01.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -376,12 +376,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agf and shows it in GetDataTextBox13.
   ''' </summary>
   Private Sub ApplyGhAgf(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.PrimaryLoad
+    With ModelData.RailCwr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value02 = b
-      GetDataTextBox13().Text = ModelData.PrimaryLoad.Value02.ToString(StringLookup.aeo(-457088206))
+      GetDataTextBox13().Text = ModelData.RailCwr.Value02.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -390,12 +390,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agg and shows it in GetKx7Box.
   ''' </summary>
   Private Sub ApplyGhAgg(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.PrimaryLoad
+    With ModelData.RailCwr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value03 = b
-      GetKx7Box().Text = ModelData.PrimaryLoad.Value03.ToString(StringLookup.aeo(-457088206))
+      GetKx7Box().Text = ModelData.RailCwr.Value03.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -404,12 +404,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agh and shows it in GetDataTextBox11.
   ''' </summary>
   Private Sub ApplyGhAgh(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.PrimaryLoad
+    With ModelData.RailCwr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value04 = b
-      GetDataTextBox11().Text = ModelData.PrimaryLoad.Value04.ToString(StringLookup.aeo(-457088206))
+      GetDataTextBox11().Text = ModelData.RailCwr.Value04.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -418,12 +418,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agi and shows it in GetDataTextBox10.
   ''' </summary>
   Private Sub ApplyGhAgi(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.PrimaryLoad
+    With ModelData.RailCwr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value05 = b
-      GetDataTextBox10().Text = ModelData.PrimaryLoad.Value05.ToString(StringLookup.aeo(-457088206))
+      GetDataTextBox10().Text = ModelData.RailCwr.Value05.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -432,12 +432,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agj and shows it in GetDataTextBox09.
   ''' </summary>
   Private Sub ApplyGhAgj(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.PrimaryLoad
+    With ModelData.RailCwr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value06 = b
-      GetDataTextBox09().Text = ModelData.PrimaryLoad.Value06.ToString(StringLookup.aeo(-457088206))
+      GetDataTextBox09().Text = ModelData.RailCwr.Value06.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -446,12 +446,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agk and shows it in GetDyzWr1Box.
   ''' </summary>
   Private Sub ApplyGhAgk(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.PrimaryLoad
+    With ModelData.RailCwr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value07 = b
-      GetDyzWr1Box().Text = ModelData.PrimaryLoad.Value07.ToString(StringLookup.aeo(-457088206))
+      GetDyzWr1Box().Text = ModelData.RailCwr.Value07.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -460,12 +460,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agl and shows it in GetDataTextBox08.
   ''' </summary>
   Private Sub ApplyGhAgl(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.PrimaryLoad
+    With ModelData.RailCwr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value08 = b
-      GetDataTextBox08().Text = ModelData.PrimaryLoad.Value08.ToString(StringLookup.aeo(-457088206))
+      GetDataTextBox08().Text = ModelData.RailCwr.Value08.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -474,12 +474,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agm and shows it in GetDataTextBox07.
   ''' </summary>
   Private Sub ApplyGhAgm(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.PrimaryLoad
+    With ModelData.RailCwr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value09 = b
-      GetDataTextBox07().Text = ModelData.PrimaryLoad.Value09.ToString(StringLookup.aeo(-457088206))
+      GetDataTextBox07().Text = ModelData.RailCwr.Value09.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -488,12 +488,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes aha and shows it in GetGlobStat1Box.
   ''' </summary>
   Private Sub ApplyGhAha(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.PrimaryLoad
+    With ModelData.RailCwr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value23 = b
-      GetGlobStat1Box().Text = ModelData.PrimaryLoad.Value23.ToString(StringLookup.aeo(-457088206))
+      GetGlobStat1Box().Text = ModelData.RailCwr.Value23.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -502,12 +502,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agn and shows it in GetDataTextBox06.
   ''' </summary>
   Private Sub ApplyGhAgn(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.PrimaryLoad
+    With ModelData.RailCwr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value10 = b
-      GetDataTextBox06().Text = ModelData.PrimaryLoad.Value10.ToString(StringLookup.aeo(-457088206))
+      GetDataTextBox06().Text = ModelData.RailCwr.Value10.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -516,12 +516,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes ago and shows it in GetDataTextBox05.
   ''' </summary>
   Private Sub ApplyGhAgo(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.PrimaryLoad
+    With ModelData.RailCwr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value11 = b
-      GetDataTextBox05().Text = ModelData.PrimaryLoad.Value11.ToString(StringLookup.aeo(-457088206))
+      GetDataTextBox05().Text = ModelData.RailCwr.Value11.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -530,12 +530,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agp and shows it in GetDataTextBox04.
   ''' </summary>
   Private Sub ApplyGhAgp(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.PrimaryLoad
+    With ModelData.RailCwr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value12 = b
-      GetDataTextBox04().Text = ModelData.PrimaryLoad.Value12.ToString(StringLookup.aeo(-457088206))
+      GetDataTextBox04().Text = ModelData.RailCwr.Value12.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -544,12 +544,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agq and shows it in GetDataTextBox03.
   ''' </summary>
   Private Sub ApplyGhAgq(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.PrimaryLoad
+    With ModelData.RailCwr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value13 = b
-      GetDataTextBox03().Text = ModelData.PrimaryLoad.Value13.ToString(StringLookup.aeo(-457088206))
+      GetDataTextBox03().Text = ModelData.RailCwr.Value13.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -558,12 +558,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes agr and shows it in GetDataTextBox02.
   ''' </summary>
   Private Sub ApplyGhAgr(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.PrimaryLoad
+    With ModelData.RailCwr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value14 = b
-      GetDataTextBox02().Text = ModelData.PrimaryLoad.Value14.ToString(StringLookup.aeo(-457088206))
+      GetDataTextBox02().Text = ModelData.RailCwr.Value14.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub
@@ -572,12 +572,12 @@ Partial Public Class podaciDizalo_Form
   ''' Writes ags and shows it in GetDataTextBox01.
   ''' </summary>
   Private Sub ApplyGhAgs(ByVal a As Object, ByVal e As System.EventArgs)
-    With ModelData.PrimaryLoad
+    With ModelData.RailCwr
       Dim z As Control = CType(a, Control)
       Dim b As Double = InputValidator.ValidateNumericControl(z, 0, Double.MaxValue, True, Double.MinValue)
       a = z
       .Value15 = b
-      GetDataTextBox01().Text = ModelData.PrimaryLoad.Value15.ToString(StringLookup.aeo(-457088206))
+      GetDataTextBox01().Text = ModelData.RailCwr.Value15.ToString(StringLookup.aeo(-457088206))
       dep_vodilica_cwr()
     End With
   End Sub

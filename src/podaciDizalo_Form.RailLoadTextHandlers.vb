@@ -69,200 +69,200 @@ Partial Class podaciDizalo_Form
         If (ModelData._isMetric) Then dep_v()
     End Sub
 
-    Private Sub ApplyPrimaryTuning01(ByVal sender As Object, ByVal e As System.EventArgs)
-        ' The 24 car-rail handlers differ only in which CarRailLoad field they write. All share
+    Private Sub ApplyRailCrValue01(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' The 24 car-rail handlers differ only in which RailCr field they write. All share
         ' the range 0 to Double.MaxValue, and every one reruns dep_vodilica_cr, so a single edit
         ' recomputes the whole car-rail result. A new car-rail field needs a handler of this same
         ' shape to stay consistent.
-        ModelData.SecondaryLoad.Value01 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value01 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cr()
     End Sub
 
-    Private Sub ApplyPrimaryTuning02(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value02 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCrValue02(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCr.Value02 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cr()
     End Sub
 
-    Private Sub ApplyPrimaryTuning03(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value03 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCrValue03(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCr.Value03 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cr()
     End Sub
 
-    Private Sub ApplyPrimaryTuning04(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value04 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCrValue04(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCr.Value04 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cr()
     End Sub
 
-    Private Sub ApplyPrimaryTuning05(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value05 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCrValue05(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCr.Value05 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cr()
     End Sub
 
-    Private Sub ApplyPrimaryTuning06(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value06 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCrValue06(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCr.Value06 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cr()
     End Sub
 
-    Private Sub ApplyPrimaryTuning07(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value07 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCrValue07(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCr.Value07 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cr()
     End Sub
 
-    Private Sub ApplyPrimaryTuning08(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value08 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCrValue08(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCr.Value08 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cr()
     End Sub
 
-    Private Sub ApplyPrimaryTuning09(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value09 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCrValue09(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCr.Value09 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cr()
     End Sub
 
-    Private Sub ApplyPrimaryTuning10(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value10 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCrValue10(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCr.Value10 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cr()
     End Sub
 
-    Private Sub ApplyPrimaryTuning11(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value11 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCrValue11(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCr.Value11 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cr()
     End Sub
 
-    Private Sub ApplyPrimaryTuning12(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value12 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCrValue12(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCr.Value12 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cr()
     End Sub
 
-    Private Sub ApplyPrimaryTuning13(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value13 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCrValue13(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCr.Value13 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cr()
     End Sub
 
-    Private Sub ApplyPrimaryTuning14(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value14 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCrValue14(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCr.Value14 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cr()
     End Sub
 
-    Private Sub ApplyPrimaryTuning15(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value15 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCrValue15(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCr.Value15 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cr()
     End Sub
 
-    Private Sub ApplyPrimaryTuning16(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value16 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCrValue16(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCr.Value16 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cr()
     End Sub
 
-    Private Sub ApplyPrimaryTuning17(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value17 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCrValue17(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCr.Value17 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cr()
     End Sub
 
-    Private Sub ApplyPrimaryTuning18(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value18 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCrValue18(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCr.Value18 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cr()
     End Sub
 
-    Private Sub ApplyPrimaryTuning19(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value19 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCrValue19(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCr.Value19 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cr()
     End Sub
 
-    Private Sub ApplyPrimaryTuning20(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value20 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCrValue20(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCr.Value20 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cr()
     End Sub
 
-    Private Sub ApplyPrimaryTuning21(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value21 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCrValue21(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCr.Value21 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cr()
     End Sub
 
-    Private Sub ApplyPrimaryTuning22(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value23 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCrValue22(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCr.Value23 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cr()
     End Sub
 
-    Private Sub ApplyPrimaryTuning23(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value24 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCrValue23(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCr.Value24 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cr()
     End Sub
 
-    Private Sub ApplyPrimaryTuning24(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value27 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCrValue24(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCr.Value27 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cr()
     End Sub
 
-    Private Sub ApplySecondaryTuning01(ByVal sender As Object, ByVal e As System.EventArgs)
-        ' These 14 counterweight-rail handlers are the counterpart for CounterweightRailLoad and
+    Private Sub ApplyRailCwrValue01(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' These 14 counterweight-rail handlers are the counterpart for RailCwr and
         ' use the same range. They rerun only dep_vodilica_cwr, so the car-rail results are not
         ' recalculated from here.
-        ModelData.PrimaryLoad.Value01 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value01 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cwr()
     End Sub
 
-    Private Sub ApplySecondaryTuning02(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.PrimaryLoad.Value02 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCwrValue02(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCwr.Value02 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cwr()
     End Sub
 
-    Private Sub ApplySecondaryTuning03(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.PrimaryLoad.Value03 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCwrValue03(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCwr.Value03 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cwr()
     End Sub
 
-    Private Sub ApplySecondaryTuning04(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.PrimaryLoad.Value04 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCwrValue04(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCwr.Value04 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cwr()
     End Sub
 
-    Private Sub ApplySecondaryTuning05(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.PrimaryLoad.Value05 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCwrValue05(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCwr.Value05 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cwr()
     End Sub
 
-    Private Sub ApplySecondaryTuning06(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.PrimaryLoad.Value06 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCwrValue06(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCwr.Value06 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cwr()
     End Sub
 
-    Private Sub ApplySecondaryTuning07(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.PrimaryLoad.Value07 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCwrValue07(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCwr.Value07 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cwr()
     End Sub
 
-    Private Sub ApplySecondaryTuning08(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.PrimaryLoad.Value08 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCwrValue08(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCwr.Value08 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cwr()
     End Sub
 
-    Private Sub ApplySecondaryTuning09(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.PrimaryLoad.Value09 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCwrValue09(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCwr.Value09 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cwr()
     End Sub
 
-    Private Sub ApplySecondaryTuning10(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.PrimaryLoad.Value10 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCwrValue10(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCwr.Value10 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cwr()
     End Sub
 
-    Private Sub ApplySecondaryTuning11(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.PrimaryLoad.Value21 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCwrValue11(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCwr.Value21 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cwr()
     End Sub
 
-    Private Sub ApplySecondaryTuning12(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.PrimaryLoad.Value23 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCwrValue12(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCwr.Value23 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cwr()
     End Sub
 
-    Private Sub ApplySecondaryTuning13(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.PrimaryLoad.Value24 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCwrValue13(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCwr.Value24 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cwr()
     End Sub
 
-    Private Sub ApplySecondaryTuning14(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.PrimaryLoad.Value27 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+    Private Sub ApplyRailCwrValue14(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.RailCwr.Value27 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If (ModelData._isMetric) Then dep_vodilica_cwr()
     End Sub
 

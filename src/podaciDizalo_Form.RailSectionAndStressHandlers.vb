@@ -11,60 +11,60 @@ Partial Public Class podaciDizalo_Form
     ''' 12.34568 and 2.50 as 2.5.
     ''' </summary>
     Private Sub ApplyAgtValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.PrimaryLoad.Value16 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value16 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         ' The DataBox receives the stored value, not the raw entry, so it always shows the value
         ' that was kept in ModelData.gh.
-        DataBox20.Text = ModelData.PrimaryLoad.Value16.ToString("0.#####")
+        DataBox20.Text = ModelData.RailCwr.Value16.ToString("0.#####")
         ' This recalculation runs whatever _isMetric is. The handlers further down recompute only
         ' in metric mode.
         dep_vodilica_cwr()
     End Sub
 
     Private Sub ApplyAguValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.PrimaryLoad.Value17 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
-        DataBox19.Text = ModelData.PrimaryLoad.Value17.ToString("0.#####")
+        ModelData.RailCwr.Value17 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        DataBox19.Text = ModelData.RailCwr.Value17.ToString("0.#####")
         dep_vodilica_cwr()
     End Sub
 
     Private Sub ApplyAgvValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.PrimaryLoad.Value18 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
-        DataBox18.Text = ModelData.PrimaryLoad.Value18.ToString("0.#####")
+        ModelData.RailCwr.Value18 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        DataBox18.Text = ModelData.RailCwr.Value18.ToString("0.#####")
         dep_vodilica_cwr()
     End Sub
 
     Private Sub ApplyAgwValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.PrimaryLoad.Value19 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
-        DataBox17.Text = ModelData.PrimaryLoad.Value19.ToString("0.#####")
+        ModelData.RailCwr.Value19 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        DataBox17.Text = ModelData.RailCwr.Value19.ToString("0.#####")
         dep_vodilica_cwr()
     End Sub
 
     Private Sub ApplyAgxValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.PrimaryLoad.Value20 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
-        DataBox16.Text = ModelData.PrimaryLoad.Value20.ToString("0.#####")
+        ModelData.RailCwr.Value20 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        DataBox16.Text = ModelData.RailCwr.Value20.ToString("0.#####")
         dep_vodilica_cwr()
     End Sub
 
     Private Sub ApplyAhjValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.PrimaryLoad.Value32 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
-        DataBox7.Text = ModelData.PrimaryLoad.Value32.ToString("0.#####")
+        ModelData.RailCwr.Value32 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        DataBox7.Text = ModelData.RailCwr.Value32.ToString("0.#####")
         dep_vodilica_cwr()
     End Sub
 
     Private Sub ApplyAgzValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.PrimaryLoad.Value22 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
-        DataBox14.Text = ModelData.PrimaryLoad.Value22.ToString("0.#####")
+        ModelData.RailCwr.Value22 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        DataBox14.Text = ModelData.RailCwr.Value22.ToString("0.#####")
         dep_vodilica_cwr()
     End Sub
 
     Private Sub ApplyAhcValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.PrimaryLoad.Value25 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
-        DataBox11.Text = ModelData.PrimaryLoad.Value25.ToString("0.#####")
+        ModelData.RailCwr.Value25 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        DataBox11.Text = ModelData.RailCwr.Value25.ToString("0.#####")
         dep_vodilica_cwr()
     End Sub
 
     Private Sub ApplyAhfValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.PrimaryLoad.Value28 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
-        DataBox3.Text = ModelData.PrimaryLoad.Value28.ToString("0.#####")
+        ModelData.RailCwr.Value28 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        DataBox3.Text = ModelData.RailCwr.Value28.ToString("0.#####")
         dep_vodilica_cwr()
     End Sub
 
@@ -74,7 +74,7 @@ Partial Public Class podaciDizalo_Form
     ''' adding a field.
     ''' </summary>
     Private Sub ApplyAhdFyAndRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value26 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value26 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         ' When _isMetric is False the value is still stored, but no dependent result is
         ' recomputed. Those results keep their previous values until another refresh runs.
         If ModelData._isMetric = True Then
@@ -83,35 +83,35 @@ Partial Public Class podaciDizalo_Form
     End Sub
 
     Private Sub ApplyAhdAndRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.PrimaryLoad.Value26 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value26 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_ixx_cwr()
         End If
     End Sub
 
     Private Sub ApplyAhgFyAndRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value29 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value29 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_iyy_cr()
         End If
     End Sub
 
     Private Sub ApplyAhgAndRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.PrimaryLoad.Value29 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value29 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_iyy_cwr()
         End If
     End Sub
 
     Private Sub ApplyAhhFyAndRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value30 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value30 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             NotifyRmCr()
         End If
     End Sub
 
     Private Sub ApplyAhhAndRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.PrimaryLoad.Value30 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value30 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             NotifyRmCwr()
         End If
@@ -120,14 +120,14 @@ Partial Public Class podaciDizalo_Form
     Private Sub ApplyAhiFyAndRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
         ' The lower bound here is 8.0 rather than the 0.0 used for the other section values. The
         ' gh handler for ahi uses the same bound.
-        ModelData.SecondaryLoad.Value31 = InputValidator.ValidateNumericControl(sender, 8.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value31 = InputValidator.ValidateNumericControl(sender, 8.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_A5_cr()
         End If
     End Sub
 
     Private Sub ApplyAhiAndRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.PrimaryLoad.Value31 = InputValidator.ValidateNumericControl(sender, 8.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value31 = InputValidator.ValidateNumericControl(sender, 8.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_A5_cwr()
         End If
@@ -138,28 +138,28 @@ Partial Public Class podaciDizalo_Form
     ''' reruns the same calculation.
     ''' </summary>
     Private Sub ApplyAhcFyAndRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value25 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value25 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_vodilica_cr()
         End If
     End Sub
 
     Private Sub ApplyAhfFyAndRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value28 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value28 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_vodilica_cr()
         End If
     End Sub
 
     Private Sub ApplyAgzFyAndRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value22 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value22 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_vodilica_cr()
         End If
     End Sub
 
     Private Sub ApplyAhjFyAndRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.SecondaryLoad.Value32 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value32 = InputValidator.ValidateNumericControl(sender, 0.0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric = True Then
             dep_vodilica_cr()
         End If

@@ -115,345 +115,345 @@ Partial Public Class podaciDizalo_Form
             Me.SetInputBox04.Text = ModelData.Measure01.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ' PrimaryLoad Value01 to Value32 pair with controls by position in this sequence, not
+        ' RailCwr Value01 to Value32 pair with controls by position in this sequence, not
         ' by name. Value01 to Value06 come from GetDataTextBox14 down to GetDataTextBox09,
         ' with SetDataTextBox12 at Value03. Value07 comes from SetTextBox32. Value08 to
         ' Value15 come from GetDataTextBox08 down to 01. Value16 to Value26 come from
         ' DataBox20 down to DataBox10. Value27 to Value32 come from DataBox2, 3, 1, 8, 9 and
         ' 7.
-        ModelData.PrimaryLoad.Value01 = InputValidator.ValidateNumericControl(Me.GetDataTextBox14, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value01 = InputValidator.ValidateNumericControl(Me.GetDataTextBox14, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetDataTextBox14.Enabled Then
-            Me.GetDataTextBox14.Text = ModelData.PrimaryLoad.Value01.ToString(StringLookup.GetString(-457088206))
+            Me.GetDataTextBox14.Text = ModelData.RailCwr.Value01.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value02 = InputValidator.ValidateNumericControl(Me.GetDataTextBox13, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value02 = InputValidator.ValidateNumericControl(Me.GetDataTextBox13, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetDataTextBox13.Enabled Then
-            Me.GetDataTextBox13.Text = ModelData.PrimaryLoad.Value02.ToString(StringLookup.GetString(-457088206))
+            Me.GetDataTextBox13.Text = ModelData.RailCwr.Value02.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value03 = InputValidator.ValidateNumericControl(Me.SetDataTextBox12, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value03 = InputValidator.ValidateNumericControl(Me.SetDataTextBox12, 0, Double.MaxValue, True, Double.MinValue)
         If Me.SetDataTextBox12.Enabled Then
-            Me.SetDataTextBox12.Text = ModelData.PrimaryLoad.Value03.ToString(StringLookup.GetString(-457088206))
+            Me.SetDataTextBox12.Text = ModelData.RailCwr.Value03.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value04 = InputValidator.ValidateNumericControl(Me.GetDataTextBox11, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value04 = InputValidator.ValidateNumericControl(Me.GetDataTextBox11, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetDataTextBox11.Enabled Then
-            Me.GetDataTextBox11.Text = ModelData.PrimaryLoad.Value04.ToString(StringLookup.GetString(-457088206))
+            Me.GetDataTextBox11.Text = ModelData.RailCwr.Value04.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value05 = InputValidator.ValidateNumericControl(Me.GetDataTextBox10, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value05 = InputValidator.ValidateNumericControl(Me.GetDataTextBox10, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetDataTextBox10.Enabled Then
-            Me.GetDataTextBox10.Text = ModelData.PrimaryLoad.Value05.ToString(StringLookup.GetString(-457088206))
+            Me.GetDataTextBox10.Text = ModelData.RailCwr.Value05.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value06 = InputValidator.ValidateNumericControl(Me.GetDataTextBox09, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value06 = InputValidator.ValidateNumericControl(Me.GetDataTextBox09, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetDataTextBox09.Enabled Then
-            Me.GetDataTextBox09.Text = ModelData.PrimaryLoad.Value06.ToString(StringLookup.GetString(-457088206))
+            Me.GetDataTextBox09.Text = ModelData.RailCwr.Value06.ToString(StringLookup.GetString(-457088206))
         End If
 
         ' Value07 comes from SetTextBox32, which sits outside the GetDataTextBox series around
         ' it. Both neighbours are numbered 09 and 08.
-        ModelData.PrimaryLoad.Value07 = InputValidator.ValidateNumericControl(Me.SetTextBox32, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value07 = InputValidator.ValidateNumericControl(Me.SetTextBox32, 0, Double.MaxValue, True, Double.MinValue)
         If Me.SetTextBox32.Enabled Then
-            Me.SetTextBox32.Text = ModelData.PrimaryLoad.Value07.ToString(StringLookup.GetString(-457088206))
+            Me.SetTextBox32.Text = ModelData.RailCwr.Value07.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value08 = InputValidator.ValidateNumericControl(Me.GetDataTextBox08, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value08 = InputValidator.ValidateNumericControl(Me.GetDataTextBox08, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetDataTextBox08.Enabled Then
-            Me.GetDataTextBox08.Text = ModelData.PrimaryLoad.Value08.ToString(StringLookup.GetString(-457088206))
+            Me.GetDataTextBox08.Text = ModelData.RailCwr.Value08.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value09 = InputValidator.ValidateNumericControl(Me.GetDataTextBox07, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value09 = InputValidator.ValidateNumericControl(Me.GetDataTextBox07, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetDataTextBox07.Enabled Then
-            Me.GetDataTextBox07.Text = ModelData.PrimaryLoad.Value09.ToString(StringLookup.GetString(-457088206))
+            Me.GetDataTextBox07.Text = ModelData.RailCwr.Value09.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value10 = InputValidator.ValidateNumericControl(Me.GetDataTextBox06, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value10 = InputValidator.ValidateNumericControl(Me.GetDataTextBox06, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetDataTextBox06.Enabled Then
-            Me.GetDataTextBox06.Text = ModelData.PrimaryLoad.Value10.ToString(StringLookup.GetString(-457088206))
+            Me.GetDataTextBox06.Text = ModelData.RailCwr.Value10.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value11 = InputValidator.ValidateNumericControl(Me.GetDataTextBox05, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value11 = InputValidator.ValidateNumericControl(Me.GetDataTextBox05, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetDataTextBox05.Enabled Then
-            Me.GetDataTextBox05.Text = ModelData.PrimaryLoad.Value11.ToString(StringLookup.GetString(-457088206))
+            Me.GetDataTextBox05.Text = ModelData.RailCwr.Value11.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value12 = InputValidator.ValidateNumericControl(Me.GetDataTextBox04, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value12 = InputValidator.ValidateNumericControl(Me.GetDataTextBox04, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetDataTextBox04.Enabled Then
-            Me.GetDataTextBox04.Text = ModelData.PrimaryLoad.Value12.ToString(StringLookup.GetString(-457088206))
+            Me.GetDataTextBox04.Text = ModelData.RailCwr.Value12.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value13 = InputValidator.ValidateNumericControl(Me.GetDataTextBox03, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value13 = InputValidator.ValidateNumericControl(Me.GetDataTextBox03, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetDataTextBox03.Enabled Then
-            Me.GetDataTextBox03.Text = ModelData.PrimaryLoad.Value13.ToString(StringLookup.GetString(-457088206))
+            Me.GetDataTextBox03.Text = ModelData.RailCwr.Value13.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value14 = InputValidator.ValidateNumericControl(Me.GetDataTextBox02, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value14 = InputValidator.ValidateNumericControl(Me.GetDataTextBox02, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetDataTextBox02.Enabled Then
-            Me.GetDataTextBox02.Text = ModelData.PrimaryLoad.Value14.ToString(StringLookup.GetString(-457088206))
+            Me.GetDataTextBox02.Text = ModelData.RailCwr.Value14.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value15 = InputValidator.ValidateNumericControl(Me.GetDataTextBox01, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value15 = InputValidator.ValidateNumericControl(Me.GetDataTextBox01, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetDataTextBox01.Enabled Then
-            Me.GetDataTextBox01.Text = ModelData.PrimaryLoad.Value15.ToString(StringLookup.GetString(-457088206))
+            Me.GetDataTextBox01.Text = ModelData.RailCwr.Value15.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value16 = InputValidator.ValidateNumericControl(Me.DataBox20, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value16 = InputValidator.ValidateNumericControl(Me.DataBox20, 0, Double.MaxValue, True, Double.MinValue)
         If Me.DataBox20.Enabled Then
-            Me.DataBox20.Text = ModelData.PrimaryLoad.Value16.ToString(StringLookup.GetString(-457088206))
+            Me.DataBox20.Text = ModelData.RailCwr.Value16.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value17 = InputValidator.ValidateNumericControl(Me.DataBox19, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value17 = InputValidator.ValidateNumericControl(Me.DataBox19, 0, Double.MaxValue, True, Double.MinValue)
         If Me.DataBox19.Enabled Then
-            Me.DataBox19.Text = ModelData.PrimaryLoad.Value17.ToString(StringLookup.GetString(-457088206))
+            Me.DataBox19.Text = ModelData.RailCwr.Value17.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value18 = InputValidator.ValidateNumericControl(Me.DataBox18, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value18 = InputValidator.ValidateNumericControl(Me.DataBox18, 0, Double.MaxValue, True, Double.MinValue)
         If Me.DataBox18.Enabled Then
-            Me.DataBox18.Text = ModelData.PrimaryLoad.Value18.ToString(StringLookup.GetString(-457088206))
+            Me.DataBox18.Text = ModelData.RailCwr.Value18.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value19 = InputValidator.ValidateNumericControl(Me.DataBox17, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value19 = InputValidator.ValidateNumericControl(Me.DataBox17, 0, Double.MaxValue, True, Double.MinValue)
         If Me.DataBox17.Enabled Then
-            Me.DataBox17.Text = ModelData.PrimaryLoad.Value19.ToString(StringLookup.GetString(-457088206))
+            Me.DataBox17.Text = ModelData.RailCwr.Value19.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value20 = InputValidator.ValidateNumericControl(Me.DataBox16, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value20 = InputValidator.ValidateNumericControl(Me.DataBox16, 0, Double.MaxValue, True, Double.MinValue)
         If Me.DataBox16.Enabled Then
-            Me.DataBox16.Text = ModelData.PrimaryLoad.Value20.ToString(StringLookup.GetString(-457088206))
+            Me.DataBox16.Text = ModelData.RailCwr.Value20.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value21 = InputValidator.ValidateNumericControl(Me.DataBox15, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value21 = InputValidator.ValidateNumericControl(Me.DataBox15, 0, Double.MaxValue, True, Double.MinValue)
         If Me.DataBox15.Enabled Then
-            Me.DataBox15.Text = ModelData.PrimaryLoad.Value21.ToString(StringLookup.GetString(-457088206))
+            Me.DataBox15.Text = ModelData.RailCwr.Value21.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value22 = InputValidator.ValidateNumericControl(Me.DataBox14, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value22 = InputValidator.ValidateNumericControl(Me.DataBox14, 0, Double.MaxValue, True, Double.MinValue)
         If Me.DataBox14.Enabled Then
-            Me.DataBox14.Text = ModelData.PrimaryLoad.Value22.ToString(StringLookup.GetString(-457088206))
+            Me.DataBox14.Text = ModelData.RailCwr.Value22.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value23 = InputValidator.ValidateNumericControl(Me.DataBox13, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value23 = InputValidator.ValidateNumericControl(Me.DataBox13, 0, Double.MaxValue, True, Double.MinValue)
         If Me.DataBox13.Enabled Then
-            Me.DataBox13.Text = ModelData.PrimaryLoad.Value23.ToString(StringLookup.GetString(-457088206))
+            Me.DataBox13.Text = ModelData.RailCwr.Value23.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value24 = InputValidator.ValidateNumericControl(Me.DataBox12, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value24 = InputValidator.ValidateNumericControl(Me.DataBox12, 0, Double.MaxValue, True, Double.MinValue)
         If Me.DataBox12.Enabled Then
-            Me.DataBox12.Text = ModelData.PrimaryLoad.Value24.ToString(StringLookup.GetString(-457088206))
+            Me.DataBox12.Text = ModelData.RailCwr.Value24.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value25 = InputValidator.ValidateNumericControl(Me.DataBox11, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value25 = InputValidator.ValidateNumericControl(Me.DataBox11, 0, Double.MaxValue, True, Double.MinValue)
         If Me.DataBox11.Enabled Then
-            Me.DataBox11.Text = ModelData.PrimaryLoad.Value25.ToString(StringLookup.GetString(-457088206))
+            Me.DataBox11.Text = ModelData.RailCwr.Value25.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value26 = InputValidator.ValidateNumericControl(Me.DataBox10, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value26 = InputValidator.ValidateNumericControl(Me.DataBox10, 0, Double.MaxValue, True, Double.MinValue)
         If Me.DataBox10.Enabled Then
-            Me.DataBox10.Text = ModelData.PrimaryLoad.Value26.ToString(StringLookup.GetString(-457088206))
+            Me.DataBox10.Text = ModelData.RailCwr.Value26.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ' The last six PrimaryLoad values follow the box order 2, 3, 1, 8, 9, 7, not ascending
-        ' numbers. SecondaryLoad's last six use TextBox3, 4, 2, 9, 10 and 8 in the same
+        ' The last six RailCwr values follow the box order 2, 3, 1, 8, 9, 7, not ascending
+        ' numbers. RailCr's last six use TextBox3, 4, 2, 9, 10 and 8 in the same
         ' positions.
-        ModelData.PrimaryLoad.Value27 = InputValidator.ValidateNumericControl(Me.DataBox2, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value27 = InputValidator.ValidateNumericControl(Me.DataBox2, 0, Double.MaxValue, True, Double.MinValue)
         If Me.DataBox2.Enabled Then
-            Me.DataBox2.Text = ModelData.PrimaryLoad.Value27.ToString(StringLookup.GetString(-457088206))
+            Me.DataBox2.Text = ModelData.RailCwr.Value27.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value28 = InputValidator.ValidateNumericControl(Me.DataBox3, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value28 = InputValidator.ValidateNumericControl(Me.DataBox3, 0, Double.MaxValue, True, Double.MinValue)
         If Me.DataBox3.Enabled Then
-            Me.DataBox3.Text = ModelData.PrimaryLoad.Value28.ToString(StringLookup.GetString(-457088206))
+            Me.DataBox3.Text = ModelData.RailCwr.Value28.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value29 = InputValidator.ValidateNumericControl(Me.DataBox1, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value29 = InputValidator.ValidateNumericControl(Me.DataBox1, 0, Double.MaxValue, True, Double.MinValue)
         If Me.DataBox1.Enabled Then
-            Me.DataBox1.Text = ModelData.PrimaryLoad.Value29.ToString(StringLookup.GetString(-457088206))
+            Me.DataBox1.Text = ModelData.RailCwr.Value29.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value30 = InputValidator.ValidateNumericControl(Me.DataBox8, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value30 = InputValidator.ValidateNumericControl(Me.DataBox8, 0, Double.MaxValue, True, Double.MinValue)
         If Me.DataBox8.Enabled Then
-            Me.DataBox8.Text = ModelData.PrimaryLoad.Value30.ToString(StringLookup.GetString(-457088206))
+            Me.DataBox8.Text = ModelData.RailCwr.Value30.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value31 = InputValidator.ValidateNumericControl(Me.DataBox9, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value31 = InputValidator.ValidateNumericControl(Me.DataBox9, 0, Double.MaxValue, True, Double.MinValue)
         If Me.DataBox9.Enabled Then
-            Me.DataBox9.Text = ModelData.PrimaryLoad.Value31.ToString(StringLookup.GetString(-457088206))
+            Me.DataBox9.Text = ModelData.RailCwr.Value31.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.PrimaryLoad.Value32 = InputValidator.ValidateNumericControl(Me.DataBox7, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value32 = InputValidator.ValidateNumericControl(Me.DataBox7, 0, Double.MaxValue, True, Double.MinValue)
         If Me.DataBox7.Enabled Then
-            Me.DataBox7.Text = ModelData.PrimaryLoad.Value32.ToString(StringLookup.GetString(-457088206))
+            Me.DataBox7.Text = ModelData.RailCwr.Value32.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ' SecondaryLoad follows the same positional pairing. Value01 to Value06 come from the
+        ' RailCr follows the same positional pairing. Value01 to Value06 come from the
         ' EditBox series 15 down to 10, and Value07 comes from SetTextBox22. Value08 to
         ' Value16 come from EditBox 9 down to 1. Value17 to Value26 come from TextBox20 down
         ' to TextBox11. Value27 to Value32 come from TextBox3, 4, 2, 9, 10 and 8. The Get and
         ' Set prefixes alternate and do not affect the pairing.
-        ModelData.SecondaryLoad.Value01 = InputValidator.ValidateNumericControl(Me.GetEditBox15, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value01 = InputValidator.ValidateNumericControl(Me.GetEditBox15, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetEditBox15.Enabled Then
-            Me.GetEditBox15.Text = ModelData.SecondaryLoad.Value01.ToString(StringLookup.GetString(-457088206))
+            Me.GetEditBox15.Text = ModelData.RailCr.Value01.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value02 = InputValidator.ValidateNumericControl(Me.SetEditBox14, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value02 = InputValidator.ValidateNumericControl(Me.SetEditBox14, 0, Double.MaxValue, True, Double.MinValue)
         If Me.SetEditBox14.Enabled Then
-            Me.SetEditBox14.Text = ModelData.SecondaryLoad.Value02.ToString(StringLookup.GetString(-457088206))
+            Me.SetEditBox14.Text = ModelData.RailCr.Value02.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value03 = InputValidator.ValidateNumericControl(Me.GetEditBox13, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value03 = InputValidator.ValidateNumericControl(Me.GetEditBox13, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetEditBox13.Enabled Then
-            Me.GetEditBox13.Text = ModelData.SecondaryLoad.Value03.ToString(StringLookup.GetString(-457088206))
+            Me.GetEditBox13.Text = ModelData.RailCr.Value03.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value04 = InputValidator.ValidateNumericControl(Me.GetEditBox12, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value04 = InputValidator.ValidateNumericControl(Me.GetEditBox12, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetEditBox12.Enabled Then
-            Me.GetEditBox12.Text = ModelData.SecondaryLoad.Value04.ToString(StringLookup.GetString(-457088206))
+            Me.GetEditBox12.Text = ModelData.RailCr.Value04.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value05 = InputValidator.ValidateNumericControl(Me.GetEditBox11, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value05 = InputValidator.ValidateNumericControl(Me.GetEditBox11, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetEditBox11.Enabled Then
-            Me.GetEditBox11.Text = ModelData.SecondaryLoad.Value05.ToString(StringLookup.GetString(-457088206))
+            Me.GetEditBox11.Text = ModelData.RailCr.Value05.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value06 = InputValidator.ValidateNumericControl(Me.GetEditBox10, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value06 = InputValidator.ValidateNumericControl(Me.GetEditBox10, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetEditBox10.Enabled Then
-            Me.GetEditBox10.Text = ModelData.SecondaryLoad.Value06.ToString(StringLookup.GetString(-457088206))
+            Me.GetEditBox10.Text = ModelData.RailCr.Value06.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ' Value07 comes from SetTextBox22. This matches PrimaryLoad, where Value07 also comes
+        ' Value07 comes from SetTextBox22. This matches RailCwr, where Value07 also comes
         ' from a SetTextBox and not from the numbered series.
-        ModelData.SecondaryLoad.Value07 = InputValidator.ValidateNumericControl(Me.SetTextBox22, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value07 = InputValidator.ValidateNumericControl(Me.SetTextBox22, 0, Double.MaxValue, True, Double.MinValue)
         If Me.SetTextBox22.Enabled Then
-            Me.SetTextBox22.Text = ModelData.SecondaryLoad.Value07.ToString(StringLookup.GetString(-457088206))
+            Me.SetTextBox22.Text = ModelData.RailCr.Value07.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value08 = InputValidator.ValidateNumericControl(Me.GetEditBox9, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value08 = InputValidator.ValidateNumericControl(Me.GetEditBox9, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetEditBox9.Enabled Then
-            Me.GetEditBox9.Text = ModelData.SecondaryLoad.Value08.ToString(StringLookup.GetString(-457088206))
+            Me.GetEditBox9.Text = ModelData.RailCr.Value08.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value09 = InputValidator.ValidateNumericControl(Me.SetEditBox8, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value09 = InputValidator.ValidateNumericControl(Me.SetEditBox8, 0, Double.MaxValue, True, Double.MinValue)
         If Me.SetEditBox8.Enabled Then
-            Me.SetEditBox8.Text = ModelData.SecondaryLoad.Value09.ToString(StringLookup.GetString(-457088206))
+            Me.SetEditBox8.Text = ModelData.RailCr.Value09.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value10 = InputValidator.ValidateNumericControl(Me.GetEditBox7, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value10 = InputValidator.ValidateNumericControl(Me.GetEditBox7, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetEditBox7.Enabled Then
-            Me.GetEditBox7.Text = ModelData.SecondaryLoad.Value10.ToString(StringLookup.GetString(-457088206))
+            Me.GetEditBox7.Text = ModelData.RailCr.Value10.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value11 = InputValidator.ValidateNumericControl(Me.SetEditBox6, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value11 = InputValidator.ValidateNumericControl(Me.SetEditBox6, 0, Double.MaxValue, True, Double.MinValue)
         If Me.SetEditBox6.Enabled Then
-            Me.SetEditBox6.Text = ModelData.SecondaryLoad.Value11.ToString(StringLookup.GetString(-457088206))
+            Me.SetEditBox6.Text = ModelData.RailCr.Value11.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value12 = InputValidator.ValidateNumericControl(Me.GetEditBox5, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value12 = InputValidator.ValidateNumericControl(Me.GetEditBox5, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetEditBox5.Enabled Then
-            Me.GetEditBox5.Text = ModelData.SecondaryLoad.Value12.ToString(StringLookup.GetString(-457088206))
+            Me.GetEditBox5.Text = ModelData.RailCr.Value12.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value13 = InputValidator.ValidateNumericControl(Me.GetEditBox4, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value13 = InputValidator.ValidateNumericControl(Me.GetEditBox4, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetEditBox4.Enabled Then
-            Me.GetEditBox4.Text = ModelData.SecondaryLoad.Value13.ToString(StringLookup.GetString(-457088206))
+            Me.GetEditBox4.Text = ModelData.RailCr.Value13.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value14 = InputValidator.ValidateNumericControl(Me.SetEditBox3, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value14 = InputValidator.ValidateNumericControl(Me.SetEditBox3, 0, Double.MaxValue, True, Double.MinValue)
         If Me.SetEditBox3.Enabled Then
-            Me.SetEditBox3.Text = ModelData.SecondaryLoad.Value14.ToString(StringLookup.GetString(-457088206))
+            Me.SetEditBox3.Text = ModelData.RailCr.Value14.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value15 = InputValidator.ValidateNumericControl(Me.SetEditBox2, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value15 = InputValidator.ValidateNumericControl(Me.SetEditBox2, 0, Double.MaxValue, True, Double.MinValue)
         If Me.SetEditBox2.Enabled Then
-            Me.SetEditBox2.Text = ModelData.SecondaryLoad.Value15.ToString(StringLookup.GetString(-457088206))
+            Me.SetEditBox2.Text = ModelData.RailCr.Value15.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value16 = InputValidator.ValidateNumericControl(Me.SetEditBox1, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value16 = InputValidator.ValidateNumericControl(Me.SetEditBox1, 0, Double.MaxValue, True, Double.MinValue)
         If Me.SetEditBox1.Enabled Then
-            Me.SetEditBox1.Text = ModelData.SecondaryLoad.Value16.ToString(StringLookup.GetString(-457088206))
+            Me.SetEditBox1.Text = ModelData.RailCr.Value16.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ' This is where SecondaryLoad switches to the TextBox20 down to TextBox11 series. It
-        ' starts at Value17, one position later than PrimaryLoad's DataBox20, which starts at
+        ' This is where RailCr switches to the TextBox20 down to TextBox11 series. It
+        ' starts at Value17, one position later than RailCwr's DataBox20, which starts at
         ' Value16.
-        ModelData.SecondaryLoad.Value17 = InputValidator.ValidateNumericControl(Me.TextBox20, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value17 = InputValidator.ValidateNumericControl(Me.TextBox20, 0, Double.MaxValue, True, Double.MinValue)
         If Me.TextBox20.Enabled Then
-            Me.TextBox20.Text = ModelData.SecondaryLoad.Value17.ToString(StringLookup.GetString(-457088206))
+            Me.TextBox20.Text = ModelData.RailCr.Value17.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value18 = InputValidator.ValidateNumericControl(Me.TextBox19, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value18 = InputValidator.ValidateNumericControl(Me.TextBox19, 0, Double.MaxValue, True, Double.MinValue)
         If Me.TextBox19.Enabled Then
-            Me.TextBox19.Text = ModelData.SecondaryLoad.Value18.ToString(StringLookup.GetString(-457088206))
+            Me.TextBox19.Text = ModelData.RailCr.Value18.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value19 = InputValidator.ValidateNumericControl(Me.TextBox18, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value19 = InputValidator.ValidateNumericControl(Me.TextBox18, 0, Double.MaxValue, True, Double.MinValue)
         If Me.TextBox18.Enabled Then
-            Me.TextBox18.Text = ModelData.SecondaryLoad.Value19.ToString(StringLookup.GetString(-457088206))
+            Me.TextBox18.Text = ModelData.RailCr.Value19.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value20 = InputValidator.ValidateNumericControl(Me.TextBox17, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value20 = InputValidator.ValidateNumericControl(Me.TextBox17, 0, Double.MaxValue, True, Double.MinValue)
         If Me.TextBox17.Enabled Then
-            Me.TextBox17.Text = ModelData.SecondaryLoad.Value20.ToString(StringLookup.GetString(-457088206))
+            Me.TextBox17.Text = ModelData.RailCr.Value20.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value21 = InputValidator.ValidateNumericControl(Me.TextBox16, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value21 = InputValidator.ValidateNumericControl(Me.TextBox16, 0, Double.MaxValue, True, Double.MinValue)
         If Me.TextBox16.Enabled Then
-            Me.TextBox16.Text = ModelData.SecondaryLoad.Value21.ToString(StringLookup.GetString(-457088206))
+            Me.TextBox16.Text = ModelData.RailCr.Value21.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value22 = InputValidator.ValidateNumericControl(Me.TextBox15, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value22 = InputValidator.ValidateNumericControl(Me.TextBox15, 0, Double.MaxValue, True, Double.MinValue)
         If Me.TextBox15.Enabled Then
-            Me.TextBox15.Text = ModelData.SecondaryLoad.Value22.ToString(StringLookup.GetString(-457088206))
+            Me.TextBox15.Text = ModelData.RailCr.Value22.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value23 = InputValidator.ValidateNumericControl(Me.TextBox14, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value23 = InputValidator.ValidateNumericControl(Me.TextBox14, 0, Double.MaxValue, True, Double.MinValue)
         If Me.TextBox14.Enabled Then
-            Me.TextBox14.Text = ModelData.SecondaryLoad.Value23.ToString(StringLookup.GetString(-457088206))
+            Me.TextBox14.Text = ModelData.RailCr.Value23.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value24 = InputValidator.ValidateNumericControl(Me.TextBox13, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value24 = InputValidator.ValidateNumericControl(Me.TextBox13, 0, Double.MaxValue, True, Double.MinValue)
         If Me.TextBox13.Enabled Then
-            Me.TextBox13.Text = ModelData.SecondaryLoad.Value24.ToString(StringLookup.GetString(-457088206))
+            Me.TextBox13.Text = ModelData.RailCr.Value24.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value25 = InputValidator.ValidateNumericControl(Me.TextBox12, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value25 = InputValidator.ValidateNumericControl(Me.TextBox12, 0, Double.MaxValue, True, Double.MinValue)
         If Me.TextBox12.Enabled Then
-            Me.TextBox12.Text = ModelData.SecondaryLoad.Value25.ToString(StringLookup.GetString(-457088206))
+            Me.TextBox12.Text = ModelData.RailCr.Value25.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value26 = InputValidator.ValidateNumericControl(Me.TextBox11, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value26 = InputValidator.ValidateNumericControl(Me.TextBox11, 0, Double.MaxValue, True, Double.MinValue)
         If Me.TextBox11.Enabled Then
-            Me.TextBox11.Text = ModelData.SecondaryLoad.Value26.ToString(StringLookup.GetString(-457088206))
+            Me.TextBox11.Text = ModelData.RailCr.Value26.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value27 = InputValidator.ValidateNumericControl(Me.TextBox3, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value27 = InputValidator.ValidateNumericControl(Me.TextBox3, 0, Double.MaxValue, True, Double.MinValue)
         If Me.TextBox3.Enabled Then
-            Me.TextBox3.Text = ModelData.SecondaryLoad.Value27.ToString(StringLookup.GetString(-457088206))
+            Me.TextBox3.Text = ModelData.RailCr.Value27.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value28 = InputValidator.ValidateNumericControl(Me.TextBox4, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value28 = InputValidator.ValidateNumericControl(Me.TextBox4, 0, Double.MaxValue, True, Double.MinValue)
         If Me.TextBox4.Enabled Then
-            Me.TextBox4.Text = ModelData.SecondaryLoad.Value28.ToString(StringLookup.GetString(-457088206))
+            Me.TextBox4.Text = ModelData.RailCr.Value28.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value29 = InputValidator.ValidateNumericControl(Me.TextBox2, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value29 = InputValidator.ValidateNumericControl(Me.TextBox2, 0, Double.MaxValue, True, Double.MinValue)
         If Me.TextBox2.Enabled Then
-            Me.TextBox2.Text = ModelData.SecondaryLoad.Value29.ToString(StringLookup.GetString(-457088206))
+            Me.TextBox2.Text = ModelData.RailCr.Value29.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value30 = InputValidator.ValidateNumericControl(Me.TextBox9, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value30 = InputValidator.ValidateNumericControl(Me.TextBox9, 0, Double.MaxValue, True, Double.MinValue)
         If Me.TextBox9.Enabled Then
-            Me.TextBox9.Text = ModelData.SecondaryLoad.Value30.ToString(StringLookup.GetString(-457088206))
+            Me.TextBox9.Text = ModelData.RailCr.Value30.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value31 = InputValidator.ValidateNumericControl(Me.TextBox10, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value31 = InputValidator.ValidateNumericControl(Me.TextBox10, 0, Double.MaxValue, True, Double.MinValue)
         If Me.TextBox10.Enabled Then
-            Me.TextBox10.Text = ModelData.SecondaryLoad.Value31.ToString(StringLookup.GetString(-457088206))
+            Me.TextBox10.Text = ModelData.RailCr.Value31.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.SecondaryLoad.Value32 = InputValidator.ValidateNumericControl(Me.TextBox8, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value32 = InputValidator.ValidateNumericControl(Me.TextBox8, 0, Double.MaxValue, True, Double.MinValue)
         If Me.TextBox8.Enabled Then
-            Me.TextBox8.Text = ModelData.SecondaryLoad.Value32.ToString(StringLookup.GetString(-457088206))
+            Me.TextBox8.Text = ModelData.RailCr.Value32.ToString(StringLookup.GetString(-457088206))
         End If
 
         ' UpdateDerivedFields runs at this point, after CategoryValue, BaseValues,

@@ -678,56 +678,56 @@ Partial Public Class podaciDizalo_Form
         ' any other sender, so these handlers only work when attached to control events.
         ctrl = a
         ' The accepted range starts at 0 and goes up to Double.MaxValue.
-        ModelData.SecondaryLoad.Value26 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value26 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
         a = ctrl
         ' The box is rewritten from the stored value using the shared format string. The text
         ' shown therefore matches what was stored, not what was typed.
-        TextBox11.Text = ModelData.SecondaryLoad.Value26.ToString(StringLookup.GetString(-457088206))
+        TextBox11.Text = ModelData.RailCr.Value26.ToString(StringLookup.GetString(-457088206))
         dep_ixx_cr()
     End Sub
 
     Private Sub OnValueChangedIxxCwr(ByVal a As Object, ByVal e As System.EventArgs)
         Dim ctrl As Control
         ctrl = a
-        ModelData.PrimaryLoad.Value26 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value26 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
         a = ctrl
-        DataBox10.Text = ModelData.PrimaryLoad.Value26.ToString(StringLookup.GetString(-457088206))
+        DataBox10.Text = ModelData.RailCwr.Value26.ToString(StringLookup.GetString(-457088206))
         dep_ixx_cwr()
     End Sub
 
     Private Sub OnValueChangedIyyCr(ByVal a As Object, ByVal e As System.EventArgs)
         Dim ctrl As Control
         ctrl = a
-        ModelData.SecondaryLoad.Value29 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value29 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
         a = ctrl
-        TextBox2.Text = ModelData.SecondaryLoad.Value29.ToString(StringLookup.GetString(-457088206))
+        TextBox2.Text = ModelData.RailCr.Value29.ToString(StringLookup.GetString(-457088206))
         dep_iyy_cr()
     End Sub
 
     Private Sub OnValueChangedIyyCwr(ByVal a As Object, ByVal e As System.EventArgs)
         Dim ctrl As Control
         ctrl = a
-        ModelData.PrimaryLoad.Value29 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value29 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
         a = ctrl
-        txt_iyy_cwr.Text = ModelData.PrimaryLoad.Value29.ToString(StringLookup.GetString(-457088206))
+        txt_iyy_cwr.Text = ModelData.RailCwr.Value29.ToString(StringLookup.GetString(-457088206))
         dep_iyy_cwr()
     End Sub
 
     Private Sub OnValueChangedRmCr(ByVal a As Object, ByVal e As System.EventArgs)
         Dim ctrl As Control
         ctrl = a
-        ModelData.SecondaryLoad.Value30 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value30 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
         a = ctrl
-        txt_Rm_cr.Text = ModelData.SecondaryLoad.Value30.ToString(StringLookup.GetString(-457088206))
+        txt_Rm_cr.Text = ModelData.RailCr.Value30.ToString(StringLookup.GetString(-457088206))
         NotifyRmCr()
     End Sub
 
     Private Sub OnValueChangedRmCwr(ByVal a As Object, ByVal e As System.EventArgs)
         Dim ctrl As Control
         ctrl = a
-        ModelData.PrimaryLoad.Value30 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value30 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
         a = ctrl
-        txt_Rm_cwr.Text = ModelData.PrimaryLoad.Value30.ToString(StringLookup.GetString(-457088206))
+        txt_Rm_cwr.Text = ModelData.RailCwr.Value30.ToString(StringLookup.GetString(-457088206))
         NotifyRmCwr()
     End Sub
 
@@ -735,9 +735,9 @@ Partial Public Class podaciDizalo_Form
         Dim ctrl As Control
         ctrl = a
         ' A5 has a lower bound of 8.0, unlike the other rail inputs here, which start at 0.
-        ModelData.SecondaryLoad.Value31 = InputValidator.ValidateNumericControl(ctrl, 8.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value31 = InputValidator.ValidateNumericControl(ctrl, 8.0, Double.MaxValue, True, Double.MinValue)
         a = ctrl
-        TextBox10.Text = ModelData.SecondaryLoad.Value31.ToString(StringLookup.GetString(-457088206))
+        TextBox10.Text = ModelData.RailCr.Value31.ToString(StringLookup.GetString(-457088206))
         dep_A5_cr()
     End Sub
 
@@ -745,9 +745,9 @@ Partial Public Class podaciDizalo_Form
         Dim ctrl As Control
         ctrl = a
         ' The counterweight rail A5 has the same 8.0 lower bound as the car rail.
-        ModelData.PrimaryLoad.Value31 = InputValidator.ValidateNumericControl(ctrl, 8.0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value31 = InputValidator.ValidateNumericControl(ctrl, 8.0, Double.MaxValue, True, Double.MinValue)
         a = ctrl
-        DataBox9.Text = ModelData.PrimaryLoad.Value31.ToString(StringLookup.GetString(-457088206))
+        DataBox9.Text = ModelData.RailCwr.Value31.ToString(StringLookup.GetString(-457088206))
         dep_A5_cwr()
     End Sub
 
@@ -756,36 +756,36 @@ Partial Public Class podaciDizalo_Form
         ctrl = a
         ' Guide load, guide force, rotation and safety gear mass all lead to the same
         ' dep_vodilica_cr follow-up.
-        ModelData.SecondaryLoad.Value25 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value25 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
         a = ctrl
-        TextBox12.Text = ModelData.SecondaryLoad.Value25.ToString(StringLookup.GetString(-457088206))
+        TextBox12.Text = ModelData.RailCr.Value25.ToString(StringLookup.GetString(-457088206))
         dep_vodilica_cr()
     End Sub
 
     Private Sub OnValueChangedVodilicaCrF(ByVal a As Object, ByVal e As System.EventArgs)
         Dim ctrl As Control
         ctrl = a
-        ModelData.SecondaryLoad.Value28 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value28 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
         a = ctrl
-        TextBox4.Text = ModelData.SecondaryLoad.Value28.ToString(StringLookup.GetString(-457088206))
+        TextBox4.Text = ModelData.RailCr.Value28.ToString(StringLookup.GetString(-457088206))
         dep_vodilica_cr()
     End Sub
 
     Private Sub OnValueChangedAgzCr(ByVal a As Object, ByVal e As System.EventArgs)
         Dim ctrl As Control
         ctrl = a
-        ModelData.SecondaryLoad.Value22 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value22 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
         a = ctrl
-        TextBox15.Text = ModelData.SecondaryLoad.Value22.ToString(StringLookup.GetString(-457088206))
+        TextBox15.Text = ModelData.RailCr.Value22.ToString(StringLookup.GetString(-457088206))
         dep_vodilica_cr()
     End Sub
 
     Private Sub OnValueChangedAjCr(ByVal a As Object, ByVal e As System.EventArgs)
         Dim ctrl As Control
         ctrl = a
-        ModelData.SecondaryLoad.Value32 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCr.Value32 = InputValidator.ValidateNumericControl(ctrl, 0, Double.MaxValue, True, Double.MinValue)
         a = ctrl
-        txt_m_Osigurac_cr.Text = ModelData.SecondaryLoad.Value32.ToString(StringLookup.GetString(-457088206))
+        txt_m_Osigurac_cr.Text = ModelData.RailCr.Value32.ToString(StringLookup.GetString(-457088206))
         dep_vodilica_cr()
     End Sub
     Private Sub OnSigmaPerm1Cr(ByVal a As Object, ByVal e As System.EventArgs)

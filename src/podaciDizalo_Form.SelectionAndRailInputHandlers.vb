@@ -6,85 +6,85 @@ Partial Public Class podaciDizalo_Form
     ''' only in metric. The handlers below follow the same pattern, each for its own RailInput slot.
     ''' </summary>
     Private Sub ReadAgoInput(sender As Object, e As System.EventArgs)
-        ModelData.PrimaryLoad.Value11 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value11 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric Then dep_vodilica_cwr()
 
     End Sub
 
     Private Sub ReadAgpInput(sender As Object, e As System.EventArgs)
-        ModelData.PrimaryLoad.Value12 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value12 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric Then dep_vodilica_cwr()
 
     End Sub
 
     Private Sub ReadAgqInput(sender As Object, e As System.EventArgs)
-        ModelData.PrimaryLoad.Value13 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value13 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric Then dep_vodilica_cwr()
 
     End Sub
 
     Private Sub ReadAgrInput(sender As Object, e As System.EventArgs)
-        ModelData.PrimaryLoad.Value14 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value14 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric Then dep_vodilica_cwr()
 
     End Sub
 
     Private Sub ReadAgsInput(sender As Object, e As System.EventArgs)
-        ModelData.PrimaryLoad.Value15 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value15 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric Then dep_vodilica_cwr()
 
     End Sub
 
     Private Sub ReadAgtInput(sender As Object, e As System.EventArgs)
-        ModelData.PrimaryLoad.Value16 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value16 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric Then dep_vodilica_cwr()
 
     End Sub
 
     Private Sub ReadAguInput(sender As Object, e As System.EventArgs)
-        ModelData.PrimaryLoad.Value17 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value17 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric Then dep_vodilica_cwr()
 
     End Sub
 
     Private Sub ReadAgvInput(sender As Object, e As System.EventArgs)
-        ModelData.PrimaryLoad.Value18 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value18 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric Then dep_vodilica_cwr()
 
     End Sub
 
     Private Sub ReadAgwInput(sender As Object, e As System.EventArgs)
-        ModelData.PrimaryLoad.Value19 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value19 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric Then dep_vodilica_cwr()
 
     End Sub
 
     Private Sub ReadAgxInput(sender As Object, e As System.EventArgs)
-        ModelData.PrimaryLoad.Value20 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value20 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric Then dep_vodilica_cwr()
 
     End Sub
 
     Private Sub ReadAhjInput(sender As Object, e As System.EventArgs)
-        ModelData.PrimaryLoad.Value32 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value32 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric Then dep_vodilica_cwr()
 
     End Sub
 
     Private Sub ReadAgzInput(sender As Object, e As System.EventArgs)
-        ModelData.PrimaryLoad.Value22 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value22 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric Then dep_vodilica_cwr()
 
     End Sub
 
     Private Sub ReadAhcInput(sender As Object, e As System.EventArgs)
-        ModelData.PrimaryLoad.Value25 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value25 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric Then dep_vodilica_cwr()
 
     End Sub
 
     Private Sub ReadAhfInput(sender As Object, e As System.EventArgs)
-        ModelData.PrimaryLoad.Value28 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.RailCwr.Value28 = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric Then dep_vodilica_cwr()
 
     End Sub

@@ -28,8 +28,8 @@ Partial Public Class podaciDizalo_Form
     ''' The catalogue entries of the car and the counterweight guide rail last loaded by
     ''' updateDimensions_cr and updateDimensions_cwr.
     ''' </summary>
-    Private vod As ModelData.LoadRecord
-    Private vod_n As ModelData.LoadRecord
+    Private vod As ModelData.RailProfile
+    Private vod_n As ModelData.RailProfile
 
     ''' <summary>
     ''' The direct drive of a hydraulic lift as it stands in the drive list.

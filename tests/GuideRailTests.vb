@@ -32,8 +32,8 @@ Public Class GuideRailTests
         ' 1 m/s, at which the safety gear lists offer every type these tests choose.
         TypeInto(prozor.v_TextBox, Number(1))
         ModelData.Recalculate()
-        ModelData.SecondaryLoad = New ModelData.LoadRecord("T89/B", 89, 62, 0, 15.88, 33.4, 10, 0, 0, 0, 0, 0, 0, 0, 0, 5000, 0, 0, 0, 0, 0, 1570, 12.32, 0, 596000, 14500, 19.5, 525000, 11800, 18.3, Rm, 26, 210000)
-        ModelData.PrimaryLoad = New ModelData.LoadRecord("T70-1/B", 70, 65, 0, 9, 34, 6, 0, 0, 0, 0, 0, 0, 0, 0, 5000, 0, 0, 0, 0, 0, 950, 7.46, 0, 371100, 8000, 19.8, 185900, 5310, 14, 370, 26, 210000)
+        ModelData.RailCr = New ModelData.RailProfile("T89/B", 89, 62, 0, 15.88, 33.4, 10, 0, 0, 0, 0, 0, 0, 0, 0, 5000, 0, 0, 0, 0, 0, 1570, 12.32, 0, 596000, 14500, 19.5, 525000, 11800, 18.3, Rm, 26, 210000)
+        ModelData.RailCwr = New ModelData.RailProfile("T70-1/B", 70, 65, 0, 9, 34, 6, 0, 0, 0, 0, 0, 0, 0, 0, 5000, 0, 0, 0, 0, 0, 950, 7.46, 0, 371100, 8000, 19.8, 185900, 5310, 14, 370, 26, 210000)
         ModelData.HuValue = 800
         ModelData.Q = 630
         ModelData.HaValue = 1100
@@ -212,7 +212,7 @@ Public Class GuideRailTests
         glavniProzor.TextBox10.Text = "5"
         ModelData.Recalculate()
         Dim prozor As izracunVodilice_Form = Vodilice()
-        Assert.Equal(0, ModelData.SecondaryLoad.Value31)
+        Assert.Equal(0, ModelData.RailCr.Value31)
         Assert.Equal(0, Broj(prozor.TextBox48))
         Assert.Equal(InputValidator.InvalidBackColor, prozor.InputBox23.BackColor)
         Assert.Equal(">", prozor.Label392.Text)

@@ -15,11 +15,11 @@ Friend Module Windows
     ''' the test assembly's own.
     ''' </summary>
     Friend Function ProgramForms() As Object
-        Return GetType(ModelData.LoadRecord).Assembly.GetType("Raldevan.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+        Return GetType(ModelData.RailProfile).Assembly.GetType("Raldevan.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
     End Function
 
     Friend Function ProgramApplication() As Object
-        Return GetType(ModelData.LoadRecord).Assembly.GetType("Raldevan.My.MyProject").GetProperty("Application", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+        Return GetType(ModelData.RailProfile).Assembly.GetType("Raldevan.My.MyProject").GetProperty("Application", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
     End Function
 
     ''' <summary>
@@ -319,8 +319,8 @@ Public Class MainWindowTests
     <Fact>
     Public Sub TheCataloguesFillTheRailAndRopeBoxes()
         Dim window As podaciDizalo_Form = ResetLift(0)
-        Dim railKind0 As ModelData.LoadRecord() = ProgramApplication().vodiliceVrsta0
-        Dim railKind1 As ModelData.LoadRecord() = ProgramApplication().vodiliceVrsta1
+        Dim railKind0 As ModelData.RailProfile() = ProgramApplication().vodiliceVrsta0
+        Dim railKind1 As ModelData.RailProfile() = ProgramApplication().vodiliceVrsta1
         window.SelectorTwo.SelectedIndex = 0
         ' The profile the window remembers from the catalogue, for when it is chosen again: the first.
         window.OptionTwo.Checked = False

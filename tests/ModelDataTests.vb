@@ -81,7 +81,7 @@ Public Class ModelDataTests
     Public Sub RailCataloguesHoldElevenProfilesEach()
         Assert.Equal(11, ProgramApplication().vodiliceVrsta0.Length)
         Assert.Equal(11, ProgramApplication().vodiliceVrsta1.Length)
-        Dim t89 As ModelData.LoadRecord = ProgramApplication().vodiliceVrsta0(3)
+        Dim t89 As ModelData.RailProfile = ProgramApplication().vodiliceVrsta0(3)
         Assert.Equal("T89/B", t89._recordName)
         Assert.Equal(89.0, t89.Value01)
         Assert.Equal(1570.0, t89.Value21)
@@ -90,8 +90,8 @@ Public Class ModelDataTests
 
     <Fact>
     Public Sub UpdateIminTakesTheSmallestRadiusOfGyration()
-        ModelData.SecondaryLoad = ProgramApplication().vodiliceVrsta0(3)
-        ModelData.PrimaryLoad = ProgramApplication().vodiliceVrsta1(0)
+        ModelData.RailCr = ProgramApplication().vodiliceVrsta0(3)
+        ModelData.RailCwr = ProgramApplication().vodiliceVrsta1(0)
         ModelData.UpdateImin()
         Assert.Equal(18.3, ModelData.IminCr)
         Assert.Equal(9.4, ModelData.IminCwr)
