@@ -46,18 +46,18 @@ Module InputValidator
 
     ''' <summary>
     ''' Reads the undercut angle β, entered in degrees, and returns it in radians. The accepted
-    ''' range is that of the β column of the Annex N table (ModelData._limitTable, 75° to 105°).
+    ''' range is that of the β column of the Annex N table (ModelData._betaTable, 75° to 105°).
     ''' </summary>
     Public Function ValidateComboValue(ByVal combo As ComboBox) As Double
-        Return ValidateNumericControl(combo, ModelData._limitTable(0), ModelData._limitTable(ModelData._limitTable.Length - 1), True, Double.MinValue) * Math.PI / 180
+        Return ValidateNumericControl(combo, ModelData._betaTable(0), ModelData._betaTable(ModelData._betaTable.Length - 1), True, Double.MinValue) * Math.PI / 180
     End Function
 
     ''' <summary>
     ''' Reads the groove angle γ, entered in degrees, and returns it in radians. The accepted
-    ''' range is that of the γ column of the Annex N table (ModelData._lowerBoundTable, 35° to 45°).
+    ''' range is that of the γ column of the Annex N table (ModelData._gammaTable, 35° to 45°).
     ''' </summary>
     Public Function ValidateSecondComboValue(ByVal combo As ComboBox) As Double
-        Return ValidateNumericControl(combo, ModelData._lowerBoundTable(0), ModelData._lowerBoundTable(ModelData._lowerBoundTable.Length - 1), True, Double.MinValue) * Math.PI / 180
+        Return ValidateNumericControl(combo, ModelData._gammaTable(0), ModelData._gammaTable(ModelData._gammaTable.Length - 1), True, Double.MinValue) * Math.PI / 180
     End Function
 
     ''' <summary>

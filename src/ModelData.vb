@@ -559,28 +559,30 @@ Module ModelData
     Public uk As Double
     Public ul As Double
     ''' <summary>
-    ''' Seven entries each, indexes 0 to 6, as are the six tables after it.
+    ''' The Annex N table of Neq(t): the V-groove angles γ (°) and their Neq(t), then the undercut
+    ''' angles β (°) and theirs. Seven entries each, indexes 0 to 6, as are the six tables after it.
     ''' </summary>
-    Public _lowerBoundTable() As Double = {35, 35, 36, 38, 40, 42, 45}
+    Public _gammaTable() As Double = {35, 35, 36, 38, 40, 42, 45}
     ''' <summary>
     ''' Falls across the table from 18.5 to 4, with the first two entries equal.
     ''' </summary>
-    Public _upperBoundTable() As Double = {18.5, 18.5, 15.2, 10.5, 7.1, 5.6, 4}
+    Public _gammaNeqtTable() As Double = {18.5, 18.5, 15.2, 10.5, 7.1, 5.6, 4}
     ''' <summary>
     ''' Rises in steps of 5, from 75 to 105.
     ''' </summary>
-    Public _limitTable() As Double = {75, 80, 85, 90, 95, 100, 105}
+    Public _betaTable() As Double = {75, 80, 85, 90, 95, 100, 105}
     ''' <summary>
     ''' Rises faster toward the end: 2.5 to 3 is a step of 0.5, while 10 to 15.2 is a step of 5.2.
     ''' </summary>
-    Public _ratioTable() As Double = {2.5, 3, 3.8, 5, 6.7, 10, 15.2}
+    Public _betaNeqtTable() As Double = {2.5, 3, 3.8, 5, 6.7, 10, 15.2}
     ''' <summary>
-    ''' These four start as all zeros and have the same length of seven as the tables above.
+    ''' The tables in use, copied from the four above for EN 81-1. These four start as all zeros and
+    ''' have the same length of seven as the tables above.
     ''' </summary>
-    Public _lowerBoundTableNeq() As Double = {0, 0, 0, 0, 0, 0, 0}
-    Public _upperBoundTableNeq() As Double = {0, 0, 0, 0, 0, 0, 0}
-    Public _limitTableNeq() As Double = {0, 0, 0, 0, 0, 0, 0}
-    Public _ratioTableNeq() As Double = {0, 0, 0, 0, 0, 0, 0}
+    Public _gammaTableInUse() As Double = {0, 0, 0, 0, 0, 0, 0}
+    Public _gammaNeqtTableInUse() As Double = {0, 0, 0, 0, 0, 0, 0}
+    Public _betaTableInUse() As Double = {0, 0, 0, 0, 0, 0, 0}
+    Public _betaNeqtTableInUse() As Double = {0, 0, 0, 0, 0, 0, 0}
     Public _value323 As Double
     Public _value324 As Double
     Public _value325 As Double
@@ -1854,9 +1856,9 @@ Module ModelData
             Case GrooveKind.SemiCircular
                 Return 1
             Case GrooveKind.VHardened
-                Return Interpolate(_lowerBoundTableNeq, _upperBoundTableNeq, Gamma * 180 / PI)
+                Return Interpolate(_gammaTableInUse, _gammaNeqtTableInUse, Gamma * 180 / PI)
         End Select
-        Return Interpolate(_limitTableNeq, _ratioTableNeq, Beta * 180 / PI)
+        Return Interpolate(_betaTableInUse, _betaNeqtTableInUse, Beta * 180 / PI)
     End Function
 
     ''' <summary>

@@ -511,10 +511,10 @@ Partial Public Class podaciDizalo_Form
         End If
 
         For i = 0 To 6
-            ModelData._lowerBoundTableNeq(i) = ModelData._lowerBoundTable(i)
-            ModelData._upperBoundTableNeq(i) = ModelData._upperBoundTable(i)
-            ModelData._limitTableNeq(i) = ModelData._limitTable(i)
-            ModelData._ratioTableNeq(i) = ModelData._ratioTable(i)
+            ModelData._gammaTableInUse(i) = ModelData._gammaTable(i)
+            ModelData._gammaNeqtTableInUse(i) = ModelData._gammaNeqtTable(i)
+            ModelData._betaTableInUse(i) = ModelData._betaTable(i)
+            ModelData._betaNeqtTableInUse(i) = ModelData._betaNeqtTable(i)
         Next i
 
     End Sub

@@ -195,7 +195,7 @@ Public Class TractionTests
 
     <Fact>
     Public Sub RopeSafetyTablesAreFilledFromTheStart()
-        For Each table As Double() In {ModelData._lowerBoundTableNeq, ModelData._upperBoundTableNeq, ModelData._limitTableNeq, ModelData._ratioTableNeq}
+        For Each table As Double() In {ModelData._gammaTableInUse, ModelData._gammaNeqtTableInUse, ModelData._betaTableInUse, ModelData._betaNeqtTableInUse}
             Array.Clear(table, 0, table.Length)
         Next
         MainWindow(afresh:=True)
