@@ -6,7 +6,7 @@ Imports System.Math
 ''' </summary>
 Module ModelData
 
-    Public _baseFactor As Double = 12
+    Public _sfMinEn81 As Double = 12
     Public _isMetric As Boolean
     Public _isLoaded As Boolean
     Public _value1 As Double
@@ -108,10 +108,10 @@ Module ModelData
     Public RailCwr As RailProfile
     Public _value45 As Double
     Public gj As UInteger
-    Public GkValue As UInteger
-    Public GlValue As Double
-    Public gm As Double
-    Public GnValue As Double
+    Public nr As UInteger
+    Public dr As Double
+    Public Frbl As Double
+    Public qs As Double
     Public _value50 As Double
     Public _value51 As Double
     Public _value52 As Double
@@ -1562,14 +1562,14 @@ Module ModelData
     ''' <summary>
     ''' Safety factor of the suspension ropes (EN 81-1 Annex N, EN 81-50 5.12): Sf = nr · Frbl / T,
     ''' T the larger static rope force at the sheave with the rated load at the lowest landing,
-    ''' against the smallest factor from Neq and Dt/dr and against 12 or 16 (_baseFactor).
+    ''' against the smallest factor from Neq and Dt/dr and against 12 or 16 (_sfMinEn81).
     ''' Neq = Neq(t) + Neq(p), Neq(t) from the groove table, Neq(p) = Kp · (Nps + 4 · Npr),
     ''' Kp = (Dt / Dp)⁴ with Dp the mean diameter of the pulleys the ropes pass (car side, counterweight
     ''' side and all), Npr the reverse bends entered for both sides and Nps the other pulleys. D/d
     ''' of the traction sheave goes against 40.
     ''' </summary>
     Public Sub CalculateRopeLoad()
-        Dim diameterRatio As Double = ip / GlValue
+        Dim diameterRatio As Double = ip / dr
         Dim carPulleys As Double = es + fa
         Dim cwtPulleys As Double = Count04 + fe
         Dim reverseBends As Double = EgValue + EiValue
@@ -1579,11 +1579,11 @@ Module ModelData
         Dim neqPulleys As Double = kpAll * (simpleBends + 4 * reverseBends)
         Dim neq As Double = neqGroove + neqPulleys
         Dim minimumFactor As Double = 10 ^ (2.6834 - Log10(695850000.0 * neq / diameterRatio ^ 8.567) / Log10(77.09 * diameterRatio ^ -2.894))
-        Dim safetyFactor As Double = GkValue * gm / StaticRopeForce()
+        Dim safetyFactor As Double = nr * Frbl / StaticRopeForce()
         With My.Forms.izracunPogonUzadTrakcija_Form
-            ShowChecked(.sfTextBox, safetyFactor, safetyFactor >= Max(minimumFactor, _baseFactor))
+            ShowChecked(.sfTextBox, safetyFactor, safetyFactor >= Max(minimumFactor, _sfMinEn81))
             ShowResult(.sfMinTextBox, minimumFactor)
-            .sfMinEn81TextBox.Text = _baseFactor.ToString
+            .sfMinEn81TextBox.Text = _sfMinEn81.ToString
             ShowResult(.neqTextBox, neq)
             ShowResult(.neqTTextBox, neqGroove)
             ShowResult(.neqPTextBox, neqPulleys)
@@ -1613,7 +1613,7 @@ Module ModelData
             Case Else
                 grooveShape = 4.5 / Sin(Gamma / 2)
         End Select
-        Dim pressure As Double = StaticRopeForce() / (GkValue * GlValue * ip) * grooveShape
+        Dim pressure As Double = StaticRopeForce() / (nr * dr * ip) * grooveShape
         Dim ropeSpeed As Double = vb * RopingRatio
         Dim permitted As Double = (12.5 + 4 * ropeSpeed) / (1 + ropeSpeed)
         With My.Forms.izracunPogonUzadTrakcija_Form
@@ -1658,8 +1658,8 @@ Module ModelData
         With My.Forms.izracunHidraulicniPogon_Form
             If .FaktorSigurnostiGroupBox.Enabled Then
                 Dim ratedLoad As Double = Q
-                Dim diameterRatio As Double = ji / GlValue
-                Dim safetyFactor As Double = GkValue * gm / ((HuValue + ratedLoad + hy + GkValue * GnValue * Z6) * StandardGravity)
+                Dim diameterRatio As Double = ji / dr
+                Dim safetyFactor As Double = nr * Frbl / ((HuValue + ratedLoad + hy + nr * qs * Z6) * StandardGravity)
                 ShowResult(.DDminTextBox, MinimumDiameterRatio)
                 ShowChecked(.DPhDrTextBox, diameterRatio, diameterRatio >= MinimumDiameterRatio)
                 ShowChecked(.SfHTextBox, safetyFactor, safetyFactor >= HydraulicSafetyFactor)
@@ -1675,7 +1675,7 @@ Module ModelData
     ''' (z3 and z4 are in use with the machine below or beside the well).
     ''' </summary>
     Public Sub CalculateSuspension()
-        Dim ropesPerMetre As Double = GkValue * GnValue
+        Dim ropesPerMetre As Double = nr * qs
         _ropeCarSideCarLow = ropesPerMetre * Z1
         _ropeCarSideCarHigh = ropesPerMetre * Z3
         _ropeCwtSideCarLow = ropesPerMetre * Z4
@@ -1719,8 +1719,8 @@ Module ModelData
     ''' </summary>
     Public Sub CalculateDeflection()
         Dim ratedLoad As Double = Q
-        Dim ropeSection As Double = PI * GlValue ^ 2 / 4
-        ShowResult(My.Forms.izracunPogonUzadTrakcija_Form.strTextBox2, ratedLoad * StandardGravity * Z1 * 1000 / (RopingRatio * GkValue * vi * ropeSection))
+        Dim ropeSection As Double = PI * dr ^ 2 / 4
+        ShowResult(My.Forms.izracunPogonUzadTrakcija_Form.strTextBox2, ratedLoad * StandardGravity * Z1 * 1000 / (RopingRatio * nr * vi * ropeSection))
     End Sub
 
     Public Sub CalculateRopeForceCwt()

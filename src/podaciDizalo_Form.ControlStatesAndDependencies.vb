@@ -202,18 +202,18 @@ Partial Public Class podaciDizalo_Form
     End Sub
 
     ''' <summary>
-    ''' Pgp equal to 2 gives 16; any other Pgp, including 0, gives 12.
+    ''' Two ropes (nr = 2) give 16; any other nr, including 0, gives 12.
     ''' </summary>
-    Private Sub UpdateDjValue()
-        If ModelData.GkValue = 2 Then
-            ModelData._baseFactor = 16
+    Private Sub UpdateSfMinEn81()
+        If ModelData.nr = 2 Then
+            ModelData._sfMinEn81 = 16
         Else
-            ModelData._baseFactor = 12
+            ModelData._sfMinEn81 = 12
         End If
         With izracunPogonUzadTrakcija_Form
             ' The value goes into the box on izracunPogonUzadTrakcija_Form, so that screen shows
             ' the value chosen here.
-            Call InputValidator.SetTextAndBackColor(.sfMinEn81TextBox, ModelData._baseFactor.ToString)
+            Call InputValidator.SetTextAndBackColor(.sfMinEn81TextBox, ModelData._sfMinEn81.ToString)
         End With
     End Sub
 

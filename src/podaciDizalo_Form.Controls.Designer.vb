@@ -3909,7 +3909,7 @@ Partial Class podaciDizalo_Form
         Me.broj_rebrastih_zubi_kod_trake_TextBox.Size = New System.Drawing.Size(150, 20)
         Me.broj_rebrastih_zubi_kod_trake_TextBox.TabIndex = 35
         AddHandler Me.broj_rebrastih_zubi_kod_trake_TextBox.TextChanged, AddressOf Me.ReadUIntTwoToFifty
-        AddHandler Me.broj_rebrastih_zubi_kod_trake_TextBox.Leave, AddressOf Me.ApplyGkValue
+        AddHandler Me.broj_rebrastih_zubi_kod_trake_TextBox.Leave, AddressOf Me.ApplyNr
         '
         'promjer_bubnja_troslojne_trake_TextBox_Label
         '
@@ -3926,7 +3926,7 @@ Partial Class podaciDizalo_Form
         Me.promjer_bubnja_troslojne_trake_TextBox.Size = New System.Drawing.Size(150, 20)
         Me.promjer_bubnja_troslojne_trake_TextBox.TabIndex = 37
         AddHandler Me.promjer_bubnja_troslojne_trake_TextBox.TextChanged, AddressOf Me.ReadDoubleHundredthToTen
-        AddHandler Me.promjer_bubnja_troslojne_trake_TextBox.Leave, AddressOf Me.ApplyGnValue
+        AddHandler Me.promjer_bubnja_troslojne_trake_TextBox.Leave, AddressOf Me.ApplyQs
         '
         'GetCheckBox01
         '
@@ -4223,7 +4223,7 @@ Partial Class podaciDizalo_Form
         Me.GetTextBox55.Size = New System.Drawing.Size(150, 20)
         Me.GetTextBox55.TabIndex = 4
         AddHandler Me.GetTextBox55.TextChanged, AddressOf Me.ReadDoubleZeroPointOneToThirty
-        AddHandler Me.GetTextBox55.Leave, AddressOf Me.ApplyGlValue
+        AddHandler Me.GetTextBox55.Leave, AddressOf Me.ApplyDr
         '
         'GetTextBox47_Label
         '

@@ -202,10 +202,10 @@ Partial Public Class podaciDizalo_Form
 
     End Sub
 
-    Private Sub ApplyGlValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ' GlValue is limited to 0.01 through 30.
-        ModelData.GlValue = InputValidator.ValidateNumericControl(sender, 1 / 100, 30, True, Double.MinValue)
-        GetTextBox55.Text = ModelData.GlValue.ToString(c.lokalizacija)
+    Private Sub ApplyDr(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' dr is limited to 0.01 through 30.
+        ModelData.dr = InputValidator.ValidateNumericControl(sender, 1 / 100, 30, True, Double.MinValue)
+        GetTextBox55.Text = ModelData.dr.ToString(c.lokalizacija)
         NotifyDr()
     End Sub
 
@@ -271,18 +271,18 @@ Partial Public Class podaciDizalo_Form
         NotifyGk()
     End Sub
 
-    Private Sub ApplyGkValue(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyNr(ByVal sender As Object, ByVal e As System.EventArgs)
         ' A whole number from 2 to 50. It is shown without culture formatting because it has no
         ' fractional part.
-        ModelData.GkValue = InputValidator.ValidateUIntControl(sender, 2, 50, True)
-        broj_rebrastih_zubi_kod_trake_TextBox.Text = ModelData.GkValue.ToString
+        ModelData.nr = InputValidator.ValidateUIntControl(sender, 2, 50, True)
+        broj_rebrastih_zubi_kod_trake_TextBox.Text = ModelData.nr.ToString
         dep_nr()
     End Sub
 
-    Private Sub ApplyGnValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ' GnValue is limited to 0.01 through 10.
-        ModelData.GnValue = InputValidator.ValidateNumericControl(sender, 1 / 100, 10, True, Double.MinValue)
-        promjer_bubnja_troslojne_trake_TextBox.Text = ModelData.GnValue.ToString(c.lokalizacija)
+    Private Sub ApplyQs(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' qs is limited to 0.01 through 10.
+        ModelData.qs = InputValidator.ValidateNumericControl(sender, 1 / 100, 10, True, Double.MinValue)
+        promjer_bubnja_troslojne_trake_TextBox.Text = ModelData.qs.ToString(c.lokalizacija)
         NotifyQs()
     End Sub
 

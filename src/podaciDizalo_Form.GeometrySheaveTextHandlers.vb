@@ -81,7 +81,7 @@ Partial Public Class podaciDizalo_Form
     Private Sub ReadDoubleZeroPointOneToThirty(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
         ' The accepted range is 0.01 to 30.
-        ModelData.GlValue = InputValidator.ValidateNumericControl(insertControl, 0.01, 30, True, Double.MinValue)
+        ModelData.dr = InputValidator.ValidateNumericControl(insertControl, 0.01, 30, True, Double.MinValue)
         If ModelData._isMetric Then NotifyDr()
     End Sub
 
@@ -131,13 +131,13 @@ Partial Public Class podaciDizalo_Form
 
     Private Sub ReadUIntTwoToFifty(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.GkValue = InputValidator.ValidateUIntControl(insertControl, 2, 50, True)
+        ModelData.nr = InputValidator.ValidateUIntControl(insertControl, 2, 50, True)
         If ModelData._isMetric Then dep_nr()
     End Sub
 
     Private Sub ReadDoubleHundredthToTen(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.GnValue = InputValidator.ValidateNumericControl(insertControl, 0.01, 10, True, Double.MinValue)
+        ModelData.qs = InputValidator.ValidateNumericControl(insertControl, 0.01, 10, True, Double.MinValue)
         If ModelData._isMetric Then NotifyQs()
     End Sub
 
@@ -395,7 +395,7 @@ Partial Public Class podaciDizalo_Form
 
     Private Sub ReadDoubleHundredthToMillionB(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.gm = InputValidator.ValidateNumericControl(insertControl, 0.01, 1000000, True, Double.MinValue)
+        ModelData.Frbl = InputValidator.ValidateNumericControl(insertControl, 0.01, 1000000, True, Double.MinValue)
         If ModelData._isMetric Then NotifyFrbl()
     End Sub
 

@@ -621,19 +621,19 @@ Partial Public Class podaciDizalo_Form
             Me.GetValueBox09.Text = ModelData.vi.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.gm = InputValidator.ValidateNumericControl(Me.GetTextBox47, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.Frbl = InputValidator.ValidateNumericControl(Me.GetTextBox47, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetTextBox47.Enabled Then
-            Me.GetTextBox47.Text = ModelData.gm.ToString(StringLookup.GetString(-457088206))
+            Me.GetTextBox47.Text = ModelData.Frbl.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.GnValue = InputValidator.ValidateNumericControl(Me.promjer_bubnja_troslojne_trake_TextBox, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.qs = InputValidator.ValidateNumericControl(Me.promjer_bubnja_troslojne_trake_TextBox, 0, Double.MaxValue, True, Double.MinValue)
         If Me.promjer_bubnja_troslojne_trake_TextBox.Enabled Then
-            Me.promjer_bubnja_troslojne_trake_TextBox.Text = ModelData.GnValue.ToString(StringLookup.GetString(-457088206))
+            Me.promjer_bubnja_troslojne_trake_TextBox.Text = ModelData.qs.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.GlValue = InputValidator.ValidateNumericControl(Me.GetTextBox55, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.dr = InputValidator.ValidateNumericControl(Me.GetTextBox55, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetTextBox55.Enabled Then
-            Me.GetTextBox55.Text = ModelData.GlValue.ToString(StringLookup.GetString(-457088206))
+            Me.GetTextBox55.Text = ModelData.dr.ToString(StringLookup.GetString(-457088206))
         End If
 
         ModelData.Count06 = InputValidator.ValidateUIntControl(Me.SetInputBox3, 0, UInteger.MaxValue, True)

@@ -383,8 +383,8 @@ Partial Public Class podaciDizalo_Form
 
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 1000000.0, True, Double.MinValue)
-        ModelData.gm = b
-        Me.GetTextBox47().Text = ModelData.gm.ToString(l)
+        ModelData.Frbl = b
+        Me.GetTextBox47().Text = ModelData.Frbl.ToString(l)
         NotifyFrbl()
 
     End Sub

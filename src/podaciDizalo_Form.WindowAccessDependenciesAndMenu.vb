@@ -302,10 +302,10 @@ Partial Public Class podaciDizalo_Form
     End Sub
 
     ''' <summary>
-    ''' The rope count also sets the minimum safety factor (UpdateDjValue).
+    ''' The rope count also sets the minimum safety factor (UpdateSfMinEn81).
     ''' </summary>
     Public Sub dep_nr()
-        UpdateDjValue()
+        UpdateSfMinEn81()
         ModelData.Recalculate(AddressOf ModelData.CalculateSuspension)
         ModelData.Recalculate(AddressOf ModelData.CalculateTraction)
         ModelData.Recalculate(AddressOf ModelData.CalculateEfficiency)

@@ -350,7 +350,7 @@ Public Class MainWindowTests
         window.GetComboBox51.SelectedIndex = 1
         Assert.Equal(rope._name, window.GetComboBox51.Text)
         Assert.Equal(rope._diameter.ToString(), window.GetTextBox55.Text)
-        Assert.Equal(rope._diameter, ModelData.GlValue)
+        Assert.Equal(rope._diameter, ModelData.dr)
         ModelData.Recalculate()
     End Sub
 

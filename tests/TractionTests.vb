@@ -30,11 +30,11 @@ Public Class TractionTests
         ModelData.Q = 630
         ModelData.LvValue = 1315
         ModelData.RopingRatio = 1
-        ModelData.GkValue = 5
-        ModelData._baseFactor = 12
-        ModelData.GnValue = 0.35
-        ModelData.GlValue = 10
-        ModelData.gm = 60000
+        ModelData.nr = 5
+        ModelData._sfMinEn81 = 12
+        ModelData.qs = 0.35
+        ModelData.dr = 10
+        ModelData.Frbl = 60000
         ModelData.ip = 400
         ModelData.Z1 = 30
         ModelData.Z2 = 30
@@ -278,7 +278,7 @@ Public Class TractionTests
         MainWindow().GetComboBox51.SelectedIndex = 3
         ModelData._isMetric = False
         ModelData.Recalculate()
-        Assert.Equal(rope._massPerMetre, ModelData.GnValue)
+        Assert.Equal(rope._massPerMetre, ModelData.qs)
         ' (1000 + 1.25 · 630 + 5 · qs · 30) · 9.81
         AssertShows((1787.5 + 150 * rope._massPerMetre) * 9.81, Window().t1Section1TextBox)
     End Sub
