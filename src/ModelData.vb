@@ -165,7 +165,7 @@ Module ModelData
     Public HrValue As Double
     Public HsValue As Double
     Public HtValues(3) As Double
-    Public HuValue As Double
+    Public P As Double
     Public hv As UInteger
     Public hw As Double
     Public hx As Double
@@ -317,7 +317,7 @@ Module ModelData
     Public ls As Double
     Public lt As Double
     Public LuValue As Double
-    Public LvValue As Double
+    Public G As Double
     Public LzValue As Double
     Public MaValue As Double
     Public IminCr As Double
@@ -1251,10 +1251,10 @@ Module ModelData
             yQ = yC + _pomakTeretaY(polozaj) * HbValue / 8
             sila = k * StandardGravity * Q
         End If
-        Dim tezina As Double = k * StandardGravity * HuValue
+        Dim tezina As Double = k * StandardGravity * P
         Dim Fv As Double = StandardGravity * RailCr.Value22 * _lCrt / 1000 + _fp
         If slucaj = 1 Then
-            Fv += k * StandardGravity * (HuValue + Q) / _nCr
+            Fv += k * StandardGravity * (P + Q) / _nCr
         End If
         Dim r As RezultatVodilice = ProracunajVodilicu(RailCr, _nCr, HeValue, _lCr, tezina * (xC - ho) + sila * (xQ - ho), tezina * (yC - hp) + sila * (yQ - hp), Fv, ig * IdValue, If(slucaj = 2, 1, _omegaRCr))
         r.xQ = xQ
@@ -1281,7 +1281,7 @@ Module ModelData
             Case Else
                 k = FaktorUdaraZahvatnog(glavni.SecondComboBox.SelectedItem)
         End Select
-        Dim tezina As Double = k * StandardGravity * LvValue
+        Dim tezina As Double = k * StandardGravity * G
         Dim Fv As Double = StandardGravity * RailCwr.Value22 * _lCwrt / 1000 + _fp
         If slucaj = 1 Then
             Fv += tezina / _nCwr
@@ -1659,7 +1659,7 @@ Module ModelData
             If .FaktorSigurnostiGroupBox.Enabled Then
                 Dim ratedLoad As Double = Q
                 Dim diameterRatio As Double = ji / dr
-                Dim safetyFactor As Double = nr * Frbl / ((HuValue + ratedLoad + hy + nr * qs * Z6) * StandardGravity)
+                Dim safetyFactor As Double = nr * Frbl / ((P + ratedLoad + hy + nr * qs * Z6) * StandardGravity)
                 ShowResult(.DDminTextBox, MinimumDiameterRatio)
                 ShowChecked(.DPhDrTextBox, diameterRatio, diameterRatio >= MinimumDiameterRatio)
                 ShowChecked(.SfHTextBox, safetyFactor, safetyFactor >= HydraulicSafetyFactor)
@@ -1777,13 +1777,13 @@ Module ModelData
     ''' car and load) opposes the motion.
     ''' </summary>
     Private Function CarSideForce(ByVal load As Double, ByVal carAtTop As Boolean, ByVal acceleration As Double, ByVal direction As Integer) As Double
-        Dim moving As Double = HuValue + load + _carPulleyMass
+        Dim moving As Double = P + load + _carPulleyMass
         Dim ropes As Double = _ropeCarSideCarLow
         If carAtTop Then
             moving = moving + MaValue + hy
             ropes = _ropeCarSideCarHigh
         End If
-        Dim friction As Double = direction * uk / 100 * (HuValue + load) * StandardGravity
+        Dim friction As Double = direction * uk / 100 * (P + load) * StandardGravity
         Return SideForce(moving, _carPulleyInertia + _tensionPulleyInertia / 2, (LzValue + _tensionPulleyMass) / 2, ropes, _carDeflectionInertia, acceleration, friction)
     End Function
 
@@ -1801,11 +1801,11 @@ Module ModelData
         If onBuffers Then
             Return SideForce(0, 0, 0, ropes, _cwtDeflectionInertia, acceleration, 0)
         End If
-        Dim moving As Double = LvValue + _cwtPulleyMass
+        Dim moving As Double = G + _cwtPulleyMass
         If Not carAtTop Then
             moving = moving + MaValue
         End If
-        Dim friction As Double = direction * ul / 100 * LvValue * StandardGravity
+        Dim friction As Double = direction * ul / 100 * G * StandardGravity
         Return SideForce(moving, _cwtPulleyInertia + _tensionPulleyInertia / 2, (LzValue + _tensionPulleyMass) / 2, ropes, _cwtDeflectionInertia, acceleration, friction)
     End Function
 
@@ -2079,7 +2079,7 @@ Module ModelData
         For i As Integer = 0 To k - 1
             masaUnutarnjih += kw(i)
         Next
-        Dim silaIzvijanja As Double = faktorPrekotlakaHidraulike * StandardGravity * (RopingRatio * (HuValue + Q) / Ntp + udioMaseKlipaHidraulike * kw(k) + masaUnutarnjih + MasaGlaveKlipaHidraulike())
+        Dim silaIzvijanja As Double = faktorPrekotlakaHidraulike * StandardGravity * (RopingRatio * (P + Q) / Ntp + udioMaseKlipaHidraulike * kw(k) + masaUnutarnjih + MasaGlaveKlipaHidraulike())
 
         ' A telescopic jack without guiding buckles as one equivalent ram.
         Dim ie As Double
@@ -2106,7 +2106,7 @@ Module ModelData
         For i As Integer = 0 To BrojStupnjevaKlipa() - 1
             masaKlipa += kw(i)
         Next
-        Return StandardGravity * (RopingRatio * (HuValue + q) / Ntp + masaKlipa + MasaGlaveKlipaHidraulike()) / (PI * ks(0) ^ 2 / 4)
+        Return StandardGravity * (RopingRatio * (P + q) / Ntp + masaKlipa + MasaGlaveKlipaHidraulike()) / (PI * ks(0) ^ 2 / 4)
     End Function
 
     ''' <summary>
@@ -2207,7 +2207,7 @@ Module ModelData
         Dim carAndLoad As Double = CarMassWithCable() + Q
         With My.Forms.opterecenjaGradevina_Form
             ShowResult(.FbCTextBox, 4 * StandardGravity * carAndLoad / ga)
-            ShowResult(.FbCwTextBox, 4 * StandardGravity * LvValue / gj)
+            ShowResult(.FbCwTextBox, 4 * StandardGravity * G / gj)
             ShowResult(.FcyrTextBox, StandardGravity * (RopingRatio * carAndLoad + jg + iy + OilDensity * jf))
         End With
     End Sub
@@ -2227,7 +2227,7 @@ Module ModelData
         If My.Forms.podaciDizalo_Form.GetOptionCombo28.SelectedIndex = 1 Then
             suspensionForce = IndirectFlag * StandardGravity * suspended
         Else
-            suspended += LvValue
+            suspended += G
             sheaveMass = suspended / RopingRatio
             suspensionForce = StandardGravity * (suspended - sheaveMass)
         End If
@@ -2251,7 +2251,7 @@ Module ModelData
     ''' metres at mtc kg/m, which hang from the car and from the shaft wall at mid-travel.
     ''' </summary>
     Private Function CarMassWithCable() As Double
-        Return HuValue + hv * hw * hx / 2
+        Return P + hv * hw * hx / 2
     End Function
 
 

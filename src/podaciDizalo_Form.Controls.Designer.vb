@@ -2939,7 +2939,7 @@ Partial Class podaciDizalo_Form
         Me.FourthTextBox.Size = New System.Drawing.Size(150, 20)
         Me.FourthTextBox.TabIndex = 33
         AddHandler Me.FourthTextBox.TextChanged, AddressOf Me.ReadNonNegativeDouble
-        AddHandler Me.FourthTextBox.Leave, AddressOf Me.ApplyHuValue
+        AddHandler Me.FourthTextBox.Leave, AddressOf Me.ApplyP
         '
         'EighthTextBox_Label
         '
@@ -3875,7 +3875,7 @@ Partial Class podaciDizalo_Form
         Me.ukupna_tezina_uzadi_powered_TextBox.Size = New System.Drawing.Size(150, 20)
         Me.ukupna_tezina_uzadi_powered_TextBox.TabIndex = 31
         AddHandler Me.ukupna_tezina_uzadi_powered_TextBox.TextChanged, AddressOf Me.ReadNonNegativeDoubleRangeG
-        AddHandler Me.ukupna_tezina_uzadi_powered_TextBox.Leave, AddressOf Me.ApplyLvValue
+        AddHandler Me.ukupna_tezina_uzadi_powered_TextBox.Leave, AddressOf Me.ApplyG
         '
         'tezina_vodilice_giide_TextBox_Label
         '

@@ -181,9 +181,9 @@ Partial Public Class podaciDizalo_Form
         NotifyLCwr()
     End Sub
 
-    Private Sub ApplyHuValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.HuValue = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
-        FourthTextBox.Text = ModelData.HuValue.ToString(c.lokalizacija)
+    Private Sub ApplyP(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.P = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+        FourthTextBox.Text = ModelData.P.ToString(c.lokalizacija)
         NotifyP()
     End Sub
 
@@ -227,9 +227,9 @@ Partial Public Class podaciDizalo_Form
         NotifyNprCw()
     End Sub
 
-    Private Sub ApplyLvValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.LvValue = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
-        ukupna_tezina_uzadi_powered_TextBox.Text = ModelData.LvValue.ToString(c.lokalizacija)
+    Private Sub ApplyG(ByVal sender As Object, ByVal e As System.EventArgs)
+        ModelData.G = InputValidator.ValidateNumericControl(sender, 0, Double.MaxValue, True, Double.MinValue)
+        ukupna_tezina_uzadi_powered_TextBox.Text = ModelData.G.ToString(c.lokalizacija)
         NotifyG()
     End Sub
 

@@ -60,7 +60,7 @@ Partial Public Class podaciDizalo_Form
         Dim insertControl = CType(sender, Control)
         ' The upper bound Double.MaxValue leaves only the lower bound of 0 in effect, and 0 itself
         ' is inside the range.
-        ModelData.HuValue = InputValidator.ValidateNumericControl(insertControl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.P = InputValidator.ValidateNumericControl(insertControl, 0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric Then NotifyP()
     End Sub
 
@@ -87,7 +87,7 @@ Partial Public Class podaciDizalo_Form
 
     Private Sub ReadNonNegativeDoubleRangeG(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.LvValue = InputValidator.ValidateNumericControl(insertControl, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.G = InputValidator.ValidateNumericControl(insertControl, 0, Double.MaxValue, True, Double.MinValue)
         If ModelData._isMetric Then NotifyG()
     End Sub
 

@@ -864,9 +864,9 @@ Partial Public Class podaciDizalo_Form
             Me.InputTextBox15.Text = ModelData.hw.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.HuValue = InputValidator.ValidateNumericControl(Me.FourthTextBox, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.P = InputValidator.ValidateNumericControl(Me.FourthTextBox, 0, Double.MaxValue, True, Double.MinValue)
         If Me.FourthTextBox.Enabled Then
-            Me.FourthTextBox.Text = ModelData.HuValue.ToString(StringLookup.GetString(-457088206))
+            Me.FourthTextBox.Text = ModelData.P.ToString(StringLookup.GetString(-457088206))
         End If
 
         ModelData.HrValue = InputValidator.ValidateNumericControl(Me.EighthTextBox, 0, Double.MaxValue, True, Double.MinValue)

@@ -18,7 +18,7 @@ Public Class BuildingLoadsTests
 
     Private Shared Sub SetUpElectricLift()
         ResetLift(0)
-        ModelData.HuValue = 800 : ModelData.Q = 630 : ModelData.LvValue = 1115
+        ModelData.P = 800 : ModelData.Q = 630 : ModelData.G = 1115
         ModelData.hv = 2 : ModelData.hw = 20 : ModelData.hx = 0.25
         ModelData.IaValue = 400 : ModelData.IbValue = 100 : ModelData.IcValue = 20
         ModelData.ga = 2 : ModelData.gj = 1

@@ -34,7 +34,7 @@ Public Class GuideRailTests
         ModelData.Recalculate()
         ModelData.RailCr = New ModelData.RailProfile("T89/B", 89, 62, 0, 15.88, 33.4, 10, 0, 0, 0, 0, 0, 0, 0, 0, 5000, 0, 0, 0, 0, 0, 1570, 12.32, 0, 596000, 14500, 19.5, 525000, 11800, 18.3, Rm, 26, 210000)
         ModelData.RailCwr = New ModelData.RailProfile("T70-1/B", 70, 65, 0, 9, 34, 6, 0, 0, 0, 0, 0, 0, 0, 0, 5000, 0, 0, 0, 0, 0, 950, 7.46, 0, 371100, 8000, 19.8, 185900, 5310, 14, 370, 26, 210000)
-        ModelData.HuValue = 800
+        ModelData.P = 800
         ModelData.Q = 630
         ModelData.HaValue = 1100
         ModelData.HbValue = 1400
@@ -58,7 +58,7 @@ Public Class GuideRailTests
         prozor.InputOption3.Checked = False
         prozor.InputOption4.Checked = False
         prozor.SecondComboBox.SelectedItem = prozor.sPostupnimDjelovanjem_msg
-        ModelData.LvValue = 1115
+        ModelData.G = 1115
         ModelData.LuValue = 2000
         ModelData.ls = 120
         ModelData.lt = 700

@@ -27,7 +27,7 @@ Public Class HydraulicTests
             .OptionCheck01.Checked = guided
         End With
         ModelData.Recalculate()
-        ModelData.HuValue = 800
+        ModelData.P = 800
         ModelData.Q = 630
         ModelData.RopingRatio = 1
         ModelData.Ntp = 1

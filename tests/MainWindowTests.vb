@@ -406,7 +406,7 @@ Public Class MainWindowTests
         Assert.Equal("40", window.PotrA_ctrl.Text)
         Assert.Equal(40.0, ModelData.jg)
 
-        ModelData.HuValue = 800 : ModelData.Q = 630 : ModelData.hv = 0 : ModelData.RopingRatio = 1 : ModelData.Ntp = 1
+        ModelData.P = 800 : ModelData.Q = 630 : ModelData.hv = 0 : ModelData.RopingRatio = 1 : ModelData.Ntp = 1
         ModelData.iy = 300 : ModelData.jf = 100 : ModelData.ks = {100, 0, 0} : ModelData.kw = {120, 0, 0}
         ModelData.RunCalculation(AddressOf ModelData.CalculateBuffers)
         ModelData.RunCalculation(AddressOf ModelData.CalculateHydraulics)

@@ -26,9 +26,9 @@ Public Class TractionTests
         ModelData._isMetric = False
         ChooseGroove(MainWindow().GetOptionButton01, 0, 40)
         MainWindow().GetCheckBox02.Checked = False
-        ModelData.HuValue = 1000
+        ModelData.P = 1000
         ModelData.Q = 630
-        ModelData.LvValue = 1315
+        ModelData.G = 1315
         ModelData.RopingRatio = 1
         ModelData.nr = 5
         ModelData._sfMinEn81 = 12
