@@ -118,14 +118,14 @@ Module ModelData
     Public _value53 As Double
     Public _value54 As Double
     Public _value55 As Double
-    Public DistanceMm4 As Double
-    Public DistanceMm3 As Double
-    Public DistanceMm2 As Double
-    Public DistanceMm1 As Double
-    Public DistanceMm5 As Double
-    Public DistanceMm6 As Double
+    Public Z1Mm As Double
+    Public Z2Mm As Double
+    Public Z3Mm As Double
+    Public Z4Mm As Double
+    Public Z5Mm As Double
+    Public Z6Mm As Double
     ''' <summary>
-    ''' Z1 to Z6 in metres (DistanceMm4, 3, 2, 1, 5 and 6 divided by 1000), and l1, l2 and l3 at
+    ''' Z1 to Z6 in metres (Z1Mm to Z6Mm divided by 1000), and l1, l2 and l3 at
     ''' indexes 0 to 2 of GroupValuesA.
     ''' </summary>
     Public Z1 As Double

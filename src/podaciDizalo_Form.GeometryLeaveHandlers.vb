@@ -289,40 +289,40 @@ Partial Public Class podaciDizalo_Form
     Private Sub ApplyGuValue(ByVal sender As Object, ByVal e As System.EventArgs)
         ' GuValue through GxValue share the range 0.01 to 1000000. Each one feeds its own
         ' ConvertZ*Mm step.
-        ModelData.DistanceMm4 = InputValidator.ValidateNumericControl(sender, 1 / 100, 1000000, True, Double.MinValue)
-        rastojanje_od_kraja_do_betona_TextBox.Text = ModelData.DistanceMm4.ToString(c.lokalizacija)
+        ModelData.Z1Mm = InputValidator.ValidateNumericControl(sender, 1 / 100, 1000000, True, Double.MinValue)
+        rastojanje_od_kraja_do_betona_TextBox.Text = ModelData.Z1Mm.ToString(c.lokalizacija)
         ConvertZ1Mm()
     End Sub
 
     Private Sub ApplyGvValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.DistanceMm3 = InputValidator.ValidateNumericControl(sender, 1 / 100, 1000000, True, Double.MinValue)
-        GetValueBox03.Text = ModelData.DistanceMm3.ToString(c.lokalizacija)
+        ModelData.Z2Mm = InputValidator.ValidateNumericControl(sender, 1 / 100, 1000000, True, Double.MinValue)
+        GetValueBox03.Text = ModelData.Z2Mm.ToString(c.lokalizacija)
         ConvertZ2Mm()
     End Sub
 
     Private Sub ApplyGwValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.DistanceMm2 = InputValidator.ValidateNumericControl(sender, 1 / 100, 1000000, True, Double.MinValue)
-        GetValueBox02.Text = ModelData.DistanceMm2.ToString(c.lokalizacija)
+        ModelData.Z3Mm = InputValidator.ValidateNumericControl(sender, 1 / 100, 1000000, True, Double.MinValue)
+        GetValueBox02.Text = ModelData.Z3Mm.ToString(c.lokalizacija)
         ConvertZ3Mm()
     End Sub
 
     Private Sub ApplyGxValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.DistanceMm1 = InputValidator.ValidateNumericControl(sender, 1 / 100, 1000000, True, Double.MinValue)
-        GetValueBox01.Text = ModelData.DistanceMm1.ToString(c.lokalizacija)
+        ModelData.Z4Mm = InputValidator.ValidateNumericControl(sender, 1 / 100, 1000000, True, Double.MinValue)
+        GetValueBox01.Text = ModelData.Z4Mm.ToString(c.lokalizacija)
         ConvertZ4Mm()
     End Sub
 
     Private Sub ApplyGyValue(ByVal sender As Object, ByVal e As System.EventArgs)
         ' The upper bound here is 300000, below the 1000000 allowed for GuValue through GxValue.
         ' The same limit applies to GzValue.
-        ModelData.DistanceMm5 = InputValidator.ValidateNumericControl(sender, 1 / 100, 300000, True, Double.MinValue)
-        GetValueBox08.Text = ModelData.DistanceMm5.ToString(c.lokalizacija)
+        ModelData.Z5Mm = InputValidator.ValidateNumericControl(sender, 1 / 100, 300000, True, Double.MinValue)
+        GetValueBox08.Text = ModelData.Z5Mm.ToString(c.lokalizacija)
         ConvertZ5Mm()
     End Sub
 
     Private Sub ApplyGzValue(ByVal sender As Object, ByVal e As System.EventArgs)
-        ModelData.DistanceMm6 = InputValidator.ValidateNumericControl(sender, 1 / 100, 300000, True, Double.MinValue)
-        GetValueBox07.Text = ModelData.DistanceMm6.ToString(c.lokalizacija)
+        ModelData.Z6Mm = InputValidator.ValidateNumericControl(sender, 1 / 100, 300000, True, Double.MinValue)
+        GetValueBox07.Text = ModelData.Z6Mm.ToString(c.lokalizacija)
         ConvertZ6Mm()
     End Sub
 

@@ -148,32 +148,32 @@ Partial Public Class podaciDizalo_Form
     ''' </summary>
     Private Sub ReadDoubleHundredthToMillion(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.DistanceMm4 = InputValidator.ValidateNumericControl(insertControl, 0.01, 1000000, True, Double.MinValue)
+        ModelData.Z1Mm = InputValidator.ValidateNumericControl(insertControl, 0.01, 1000000, True, Double.MinValue)
         If ModelData._isMetric Then ConvertZ1Mm()
     End Sub
     Private Sub ReadDoubleHundredthToMillionSecond(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.DistanceMm3 = InputValidator.ValidateNumericControl(insertControl, 0.01, 1000000, True, Double.MinValue)
+        ModelData.Z2Mm = InputValidator.ValidateNumericControl(insertControl, 0.01, 1000000, True, Double.MinValue)
         If ModelData._isMetric Then ConvertZ2Mm()
     End Sub
     Private Sub ReadDoubleHundredthToMillionThird(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.DistanceMm2 = InputValidator.ValidateNumericControl(insertControl, 0.01, 1000000, True, Double.MinValue)
+        ModelData.Z3Mm = InputValidator.ValidateNumericControl(insertControl, 0.01, 1000000, True, Double.MinValue)
         If ModelData._isMetric Then ConvertZ3Mm()
     End Sub
     Private Sub ReadDoubleHundredthToMillionFourth(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.DistanceMm1 = InputValidator.ValidateNumericControl(insertControl, 0.01, 1000000, True, Double.MinValue)
+        ModelData.Z4Mm = InputValidator.ValidateNumericControl(insertControl, 0.01, 1000000, True, Double.MinValue)
         If ModelData._isMetric Then ConvertZ4Mm()
     End Sub
     Private Sub ReadDoubleHundredthToThreeHundredThousand(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.DistanceMm5 = InputValidator.ValidateNumericControl(insertControl, 0.01, 300000, True, Double.MinValue)
+        ModelData.Z5Mm = InputValidator.ValidateNumericControl(insertControl, 0.01, 300000, True, Double.MinValue)
         If ModelData._isMetric Then ConvertZ5Mm()
     End Sub
     Private Sub ReadDoubleHundredthToThreeHundredThousandAlt(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim insertControl = CType(sender, Control)
-        ModelData.DistanceMm6 = InputValidator.ValidateNumericControl(insertControl, 0.01, 300000, True, Double.MinValue)
+        ModelData.Z6Mm = InputValidator.ValidateNumericControl(insertControl, 0.01, 300000, True, Double.MinValue)
         If ModelData._isMetric Then ConvertZ6Mm()
     End Sub
 

@@ -525,52 +525,52 @@ Partial Public Class podaciDizalo_Form
             Me.SetInputBox04.Text = ModelData.Measure01.ToString(StringLookup.GetString(-457088206))
         End If
 
-        ModelData.DistanceMm1 = InputValidator.ValidateNumericControl(Me.GetValueBox01, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.Z4Mm = InputValidator.ValidateNumericControl(Me.GetValueBox01, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetValueBox01.Enabled Then
-            Me.GetValueBox01.Text = ModelData.DistanceMm1.ToString(StringLookup.GetString(-457088206))
+            Me.GetValueBox01.Text = ModelData.Z4Mm.ToString(StringLookup.GetString(-457088206))
         End If
-        ' Distance1 is DistanceMm1 divided by 1000. For example, 2500 gives 2.5. The division
-        ' uses the stored model value, so Distance1 is updated even when the box is disabled
-        ' and its text is left alone. No control is read for Distance1 itself.
-        ModelData.Z4 = ModelData.DistanceMm1 / 1000
+        ' Z4 is Z4Mm divided by 1000. For example, 2500 gives 2.5. The division
+        ' uses the stored model value, so Z4 is updated even when the box is disabled
+        ' and its text is left alone. No control is read for Z4 itself.
+        ModelData.Z4 = ModelData.Z4Mm / 1000
 
-        ModelData.DistanceMm2 = InputValidator.ValidateNumericControl(Me.GetValueBox02, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.Z3Mm = InputValidator.ValidateNumericControl(Me.GetValueBox02, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetValueBox02.Enabled Then
-            Me.GetValueBox02.Text = ModelData.DistanceMm2.ToString(StringLookup.GetString(-457088206))
+            Me.GetValueBox02.Text = ModelData.Z3Mm.ToString(StringLookup.GetString(-457088206))
         End If
-        ' Distance2 is DistanceMm2 / 1000. For example, 750 gives 0.75.
-        ModelData.Z3 = ModelData.DistanceMm2 / 1000
+        ' Z3 is Z3Mm / 1000. For example, 750 gives 0.75.
+        ModelData.Z3 = ModelData.Z3Mm / 1000
 
-        ModelData.DistanceMm3 = InputValidator.ValidateNumericControl(Me.GetValueBox03, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.Z2Mm = InputValidator.ValidateNumericControl(Me.GetValueBox03, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetValueBox03.Enabled Then
-            Me.GetValueBox03.Text = ModelData.DistanceMm3.ToString(StringLookup.GetString(-457088206))
+            Me.GetValueBox03.Text = ModelData.Z2Mm.ToString(StringLookup.GetString(-457088206))
         End If
-        ' Distance3 is DistanceMm3 / 1000, computed straight after its source is stored.
-        ModelData.Z2 = ModelData.DistanceMm3 / 1000
+        ' Z2 is Z2Mm / 1000, computed straight after its source is stored.
+        ModelData.Z2 = ModelData.Z2Mm / 1000
 
-        ModelData.DistanceMm4 = InputValidator.ValidateNumericControl(Me.SetValueBox04, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.Z1Mm = InputValidator.ValidateNumericControl(Me.SetValueBox04, 0, Double.MaxValue, True, Double.MinValue)
         If Me.SetValueBox04.Enabled Then
-            Me.SetValueBox04.Text = ModelData.DistanceMm4.ToString(StringLookup.GetString(-457088206))
+            Me.SetValueBox04.Text = ModelData.Z1Mm.ToString(StringLookup.GetString(-457088206))
         End If
-        ' Distance4 is DistanceMm4 / 1000. Its source box is SetValueBox04, the only
+        ' Z1 is Z1Mm / 1000. Its source box is SetValueBox04, the only
         ' Set-prefixed box among the six distances.
-        ModelData.Z1 = ModelData.DistanceMm4 / 1000
+        ModelData.Z1 = ModelData.Z1Mm / 1000
 
-        ' DistanceMm5 comes from GetValueBox08 and DistanceMm6 from GetValueBox07. The box
+        ' Z5Mm comes from GetValueBox08 and Z6Mm from GetValueBox07. The box
         ' numbers run opposite to the value numbers.
-        ModelData.DistanceMm5 = InputValidator.ValidateNumericControl(Me.GetValueBox08, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.Z5Mm = InputValidator.ValidateNumericControl(Me.GetValueBox08, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetValueBox08.Enabled Then
-            Me.GetValueBox08.Text = ModelData.DistanceMm5.ToString(StringLookup.GetString(-457088206))
+            Me.GetValueBox08.Text = ModelData.Z5Mm.ToString(StringLookup.GetString(-457088206))
         End If
-        ' Distance5 is DistanceMm5 / 1000. For example, 1200 gives 1.2.
-        ModelData.Z5 = ModelData.DistanceMm5 / 1000
+        ' Z5 is Z5Mm / 1000. For example, 1200 gives 1.2.
+        ModelData.Z5 = ModelData.Z5Mm / 1000
 
-        ModelData.DistanceMm6 = InputValidator.ValidateNumericControl(Me.GetValueBox07, 0, Double.MaxValue, True, Double.MinValue)
+        ModelData.Z6Mm = InputValidator.ValidateNumericControl(Me.GetValueBox07, 0, Double.MaxValue, True, Double.MinValue)
         If Me.GetValueBox07.Enabled Then
-            Me.GetValueBox07.Text = ModelData.DistanceMm6.ToString(StringLookup.GetString(-457088206))
+            Me.GetValueBox07.Text = ModelData.Z6Mm.ToString(StringLookup.GetString(-457088206))
         End If
-        ' Distance6 is DistanceMm6 / 1000. A value of 0 is allowed and gives 0.
-        ModelData.Z6 = ModelData.DistanceMm6 / 1000
+        ' Z6 is Z6Mm / 1000. A value of 0 is allowed and gives 0.
+        ModelData.Z6 = ModelData.Z6Mm / 1000
 
         ' Count04 is part of Count20's upper bound near the end of this method. It must be
         ' read before that block.

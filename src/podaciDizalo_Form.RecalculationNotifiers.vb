@@ -245,7 +245,7 @@ Partial Public Class podaciDizalo_Form
     Sub ConvertZ1Mm()
         ' Z1Mm is held in millimetres and Z1 in metres, so 1500 mm gives 1.5. The conversion has
         ' to come before the queued calculations so that they read the new Z1.
-        ModelData.Z1 = ModelData.DistanceMm4 / 1000
+        ModelData.Z1 = ModelData.Z1Mm / 1000
         ModelData.Recalculate(AddressOf ModelData.CalculateCar)
         ModelData.Recalculate(AddressOf ModelData.CalculateSuspension)
         ModelData.Recalculate(AddressOf ModelData.CalculateTraction)
@@ -257,7 +257,7 @@ Partial Public Class podaciDizalo_Form
     Sub ConvertZ2Mm()
         ' Same conversion as Z1; for example, 250 mm gives 0.25. Z2 also queues the counterweight,
         ' which Z1 does not.
-        ModelData.Z2 = ModelData.DistanceMm3 / 1000
+        ModelData.Z2 = ModelData.Z2Mm / 1000
         ModelData.Recalculate(AddressOf ModelData.CalculateCar)
         ModelData.Recalculate(AddressOf ModelData.CalculateCounterweight)
         ModelData.Recalculate(AddressOf ModelData.CalculateSuspension)
@@ -265,26 +265,26 @@ Partial Public Class podaciDizalo_Form
     End Sub
     Sub ConvertZ3Mm()
         ' Same millimetre-to-metre conversion; Z3 queues car, suspension and traction only.
-        ModelData.Z3 = ModelData.DistanceMm2 / 1000
+        ModelData.Z3 = ModelData.Z3Mm / 1000
         ModelData.Recalculate(AddressOf ModelData.CalculateCar)
         ModelData.Recalculate(AddressOf ModelData.CalculateSuspension)
         ModelData.Recalculate(AddressOf ModelData.CalculateTraction)
     End Sub
     Sub ConvertZ4Mm()
         ' Same millimetre-to-metre conversion; Z4 queues car, suspension and traction only.
-        ModelData.Z4 = ModelData.DistanceMm1 / 1000
+        ModelData.Z4 = ModelData.Z4Mm / 1000
         ModelData.Recalculate(AddressOf ModelData.CalculateCar)
         ModelData.Recalculate(AddressOf ModelData.CalculateSuspension)
         ModelData.Recalculate(AddressOf ModelData.CalculateTraction)
     End Sub
     Sub ConvertZ5Mm()
         ' Same millimetre-to-metre conversion; Z5 queues only the car calculation.
-        ModelData.Z5 = ModelData.DistanceMm5 / 1000
+        ModelData.Z5 = ModelData.Z5Mm / 1000
         ModelData.Recalculate(AddressOf ModelData.CalculateCar)
     End Sub
     Sub ConvertZ6Mm()
         ' Same millimetre-to-metre conversion; Z6 queues only the pressure calculation.
-        ModelData.Z6 = ModelData.DistanceMm6 / 1000
+        ModelData.Z6 = ModelData.Z6Mm / 1000
         ModelData.Recalculate(AddressOf ModelData.CalculatePressure)
     End Sub
     Sub NotifyCC()
