@@ -2734,22 +2734,22 @@ Partial Class izracunVodilice_Form
         Me.MaximizeBox = False
         Me.Name = "izracunVodilice_Form"
         AddHandler Me.ConfirmButton.Click, AddressOf Me.HideForm
-        AddHandler Me.UnitCombo.SelectedIndexChanged, AddressOf Me.SyncFrontComboIndex
-        AddHandler Me.ModeCombo.SelectedIndexChanged, AddressOf Me.SyncRearComboIndex
-        AddHandler Me.SectionCombo.SelectedIndexChanged, AddressOf Me.SyncLeftComboIndex
-        AddHandler Me.MaterialCombo.SelectedIndexChanged, AddressOf Me.SyncRightComboIndex
-        AddHandler Me.WidthBox.TextChanged, AddressOf Me.RefreshFrontDistanceText
-        AddHandler Me.WidthBox.Leave, AddressOf Me.UpdateFrontDistance
-        AddHandler Me.DepthBox.TextChanged, AddressOf Me.RefreshFrontLengthText
-        AddHandler Me.DepthBox.Leave, AddressOf Me.UpdateFrontLength
-        AddHandler Me.HeightBox.TextChanged, AddressOf Me.RefreshRearCountText
-        AddHandler Me.HeightBox.Leave, AddressOf Me.UpdateRearCount
-        AddHandler Me.LoadBox.TextChanged, AddressOf Me.RefreshLoadCountText
-        AddHandler Me.LoadBox.Leave, AddressOf Me.UpdateLoadCount
-        AddHandler Me.ThicknessBox.TextChanged, AddressOf Me.RefreshLoadDistanceText
-        AddHandler Me.ThicknessBox.Leave, AddressOf Me.UpdateLoadDistance
-        AddHandler Me.SpanBox.TextChanged, AddressOf Me.RefreshLoadLengthText
-        AddHandler Me.SpanBox.Leave, AddressOf Me.UpdateLoadLength
+        AddHandler Me.UnitCombo.SelectedIndexChanged, AddressOf Me.SyncCarRailKindIndex
+        AddHandler Me.ModeCombo.SelectedIndexChanged, AddressOf Me.SyncCarRailProfileIndex
+        AddHandler Me.SectionCombo.SelectedIndexChanged, AddressOf Me.SyncCwtRailKindIndex
+        AddHandler Me.MaterialCombo.SelectedIndexChanged, AddressOf Me.SyncCwtRailProfileIndex
+        AddHandler Me.WidthBox.TextChanged, AddressOf Me.RefreshLCrText
+        AddHandler Me.WidthBox.Leave, AddressOf Me.UpdateLCr
+        AddHandler Me.DepthBox.TextChanged, AddressOf Me.RefreshLCrtText
+        AddHandler Me.DepthBox.Leave, AddressOf Me.UpdateLCrt
+        AddHandler Me.HeightBox.TextChanged, AddressOf Me.RefreshNCrText
+        AddHandler Me.HeightBox.Leave, AddressOf Me.UpdateNCr
+        AddHandler Me.LoadBox.TextChanged, AddressOf Me.RefreshNCwrText
+        AddHandler Me.LoadBox.Leave, AddressOf Me.UpdateNCwr
+        AddHandler Me.ThicknessBox.TextChanged, AddressOf Me.RefreshLCwrText
+        AddHandler Me.ThicknessBox.Leave, AddressOf Me.UpdateLCwr
+        AddHandler Me.SpanBox.TextChanged, AddressOf Me.RefreshLCwrtText
+        AddHandler Me.SpanBox.Leave, AddressOf Me.UpdateLCwrt
         AddHandler Me.ModulusBox.TextChanged, AddressOf Me.RefreshFpText
         AddHandler Me.ModulusBox.Leave, AddressOf Me.UpdateFpValue
         Me.FirstTabPage.ResumeLayout(False)

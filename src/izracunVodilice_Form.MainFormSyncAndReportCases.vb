@@ -43,23 +43,23 @@ Partial Public Class izracunVodilice_Form
     ''' order. Setting SelectedIndex on the main form's combo raises its own SelectedIndexChanged.
     ''' An index beyond that combo's item count throws.
     ''' </summary>
-    Private Sub SyncFrontComboIndex(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        My.Forms.podaciDizalo_Form.GetFrontCombo().SelectedIndex = GetUnitCombo().SelectedIndex
+    Private Sub SyncCarRailKindIndex(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        My.Forms.podaciDizalo_Form.GetCarRailKindCombo().SelectedIndex = GetUnitCombo().SelectedIndex
     End Sub
 
-    Private Sub SyncRearComboIndex(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        My.Forms.podaciDizalo_Form.GetRearCombo().SelectedIndex = GetModeCombo().SelectedIndex
+    Private Sub SyncCarRailProfileIndex(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        My.Forms.podaciDizalo_Form.GetCarRailProfileCombo().SelectedIndex = GetModeCombo().SelectedIndex
     End Sub
 
-    Private Sub SyncLeftComboIndex(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        My.Forms.podaciDizalo_Form.GetLeftCombo().SelectedIndex = GetSectionCombo().SelectedIndex
+    Private Sub SyncCwtRailKindIndex(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        My.Forms.podaciDizalo_Form.GetCwtRailKindCombo().SelectedIndex = GetSectionCombo().SelectedIndex
     End Sub
 
-    Private Sub SyncRightComboIndex(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        My.Forms.podaciDizalo_Form.GetRightCombo().SelectedIndex = GetMaterialCombo().SelectedIndex
+    Private Sub SyncCwtRailProfileIndex(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        My.Forms.podaciDizalo_Form.GetCwtRailProfileCombo().SelectedIndex = GetMaterialCombo().SelectedIndex
     End Sub
 
-    Private Sub UpdateFrontDistance(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateLCr(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Order matters here. The model field is set first, then this box is rewritten with the
         ' validated value. The main form's box is filled next, and the dependency call comes last,
         ' after both hold the new value.
@@ -69,7 +69,7 @@ Partial Public Class izracunVodilice_Form
         My.Forms.podaciDizalo_Form.NotifyLCr()
     End Sub
 
-    Private Sub UpdateFrontLength(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateLCrt(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' The bounds passed are 1 to 1000000 as unsigned integers.
         ModelData._lCrt = InputValidator.ValidateUIntControl(sender, 1UI, 1000000UI, True)
         GetDepthBox().Text = ModelData._lCrt.ToString()
@@ -77,7 +77,7 @@ Partial Public Class izracunVodilice_Form
         My.Forms.podaciDizalo_Form.NotifyLCrt()
     End Sub
 
-    Private Sub UpdateRearCount(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateNCr(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Only 2 to 10 is passed as the range for this count.
         ModelData._nCr = InputValidator.ValidateUIntControl(sender, 2UI, 10UI, True)
         GetHeightBox().Text = ModelData._nCr.ToString()
@@ -85,7 +85,7 @@ Partial Public Class izracunVodilice_Form
         My.Forms.podaciDizalo_Form.NotifyNCr()
     End Sub
 
-    Private Sub UpdateLoadCount(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateNCwr(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Same 2 to 10 range as the count above.
         ModelData._nCwr = InputValidator.ValidateUIntControl(sender, 2UI, 10UI, True)
         GetLoadBox().Text = ModelData._nCwr.ToString()
@@ -93,14 +93,14 @@ Partial Public Class izracunVodilice_Form
         My.Forms.podaciDizalo_Form.NotifyNCwr()
     End Sub
 
-    Private Sub UpdateLoadDistance(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateLCwr(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ModelData._lCwr = InputValidator.ValidateNumericControl(sender, ModelData._lCwrMin, ModelData._lCwrMax, True, ModelData._lCwrMax)
         GetLoadDistanceBox().Text = ModelData._lCwr.ToString()
         My.Forms.podaciDizalo_Form.GetLCwrTextBox().Text = GetLoadDistanceBox().Text
         My.Forms.podaciDizalo_Form.NotifyLCwr()
     End Sub
 
-    Private Sub UpdateLoadLength(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateLCwrt(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ModelData._lCwrt = InputValidator.ValidateUIntControl(sender, 1UI, 1000000UI, True)
         GetLoadLengthBox().Text = ModelData._lCwrt.ToString()
         My.Forms.podaciDizalo_Form.GetLCwrtTextBox().Text = GetLoadLengthBox().Text
@@ -117,43 +117,43 @@ Partial Public Class izracunVodilice_Form
     End Sub
 
     ''' <summary>
-    ''' Unlike UpdateFrontDistance, this does not rewrite the box. The main form receives the text
+    ''' Unlike UpdateLCr, this does not rewrite the box. The main form receives the text
     ''' as typed, while ModelData._lCr holds the validated result.
     ''' </summary>
-    Private Sub RefreshFrontDistanceText(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RefreshLCrText(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ModelData._lCr = InputValidator.ValidateNumericControl(sender, ModelData._lCrMin, ModelData._lCrMax, True, ModelData._lCrMax)
         My.Forms.podaciDizalo_Form.GetLCrTextBox().Text = GetWidthBox().Text
         My.Forms.podaciDizalo_Form.NotifyLCr()
     End Sub
 
     ''' <summary>
-    ''' Same pattern as RefreshFrontDistanceText. The depth box text is sent unchanged.
+    ''' Same pattern as RefreshLCrText. The depth box text is sent unchanged.
     ''' </summary>
-    Private Sub RefreshFrontLengthText(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RefreshLCrtText(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ModelData._lCrt = InputValidator.ValidateUIntControl(sender, 1UI, 1000000UI, True)
         My.Forms.podaciDizalo_Form.GetLCrtTextBox().Text = GetDepthBox().Text
         My.Forms.podaciDizalo_Form.NotifyLCrt()
     End Sub
 
-    Private Sub RefreshRearCountText(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RefreshNCrText(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ModelData._nCr = InputValidator.ValidateUIntControl(sender, 2UI, 10UI, True)
         My.Forms.podaciDizalo_Form.GetNCrTextBox().Text = GetHeightBox().Text
         My.Forms.podaciDizalo_Form.NotifyNCr()
     End Sub
 
-    Private Sub RefreshLoadCountText(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RefreshNCwrText(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ModelData._nCwr = InputValidator.ValidateUIntControl(sender, 2UI, 10UI, True)
         My.Forms.podaciDizalo_Form.GetNCwrTextBox().Text = GetLoadBox().Text
         My.Forms.podaciDizalo_Form.NotifyNCwr()
     End Sub
 
-    Private Sub RefreshLoadDistanceText(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RefreshLCwrText(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ModelData._lCwr = InputValidator.ValidateNumericControl(sender, ModelData._lCwrMin, ModelData._lCwrMax, True, ModelData._lCwrMax)
         My.Forms.podaciDizalo_Form.GetLCwrTextBox().Text = GetLoadDistanceBox().Text
         My.Forms.podaciDizalo_Form.NotifyLCwr()
     End Sub
 
-    Private Sub RefreshLoadLengthText(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RefreshLCwrtText(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ModelData._lCwrt = InputValidator.ValidateUIntControl(sender, 1UI, 1000000UI, True)
         My.Forms.podaciDizalo_Form.GetLCwrtTextBox().Text = GetLoadLengthBox().Text
         My.Forms.podaciDizalo_Form.NotifyLCwrt()

@@ -44,28 +44,28 @@ Partial Public Class podaciDizalo_Form
     ''' <summary>
     ''' The car rail kind, kept in step with the guide-rail window.
     ''' </summary>
-    Public Function GetFrontCombo() As ComboBox
+    Public Function GetCarRailKindCombo() As ComboBox
         Return SelectorTwo
     End Function
 
     ''' <summary>
     ''' The car rail profile.
     ''' </summary>
-    Public Function GetRearCombo() As ComboBox
+    Public Function GetCarRailProfileCombo() As ComboBox
         Return SelectorOne
     End Function
 
     ''' <summary>
     ''' The counterweight rail kind.
     ''' </summary>
-    Public Function GetLeftCombo() As ComboBox
+    Public Function GetCwtRailKindCombo() As ComboBox
         Return SelectorThree
     End Function
 
     ''' <summary>
     ''' The counterweight rail profile.
     ''' </summary>
-    Public Function GetRightCombo() As ComboBox
+    Public Function GetCwtRailProfileCombo() As ComboBox
         Return SelectorFour
     End Function
 
