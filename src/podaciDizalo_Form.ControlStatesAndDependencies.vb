@@ -227,7 +227,7 @@ Partial Public Class podaciDizalo_Form
         Call InputValidator.SetTextAndBackColor(ix_TextBox, ModelData.Ntp.ToString)
     End Sub
 
-    Private Sub UpdateMessageCheckboxes()
+    Private Sub UpdateRamStagesAndGuiding()
         ' The text is compared with both item_en and item_hr, so the match works in whichever
         ' language the combo shows.
         If GetOptionCombo27.Text = indirektni_msg.item_en Or GetOptionCombo27.Text = indirektni_msg.item_hr Then

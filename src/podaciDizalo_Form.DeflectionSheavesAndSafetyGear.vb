@@ -165,7 +165,7 @@ Partial Public Class podaciDizalo_Form
     ''' Only drive index 0 allows deflection pulleys. For any other index both options are unchecked
     ''' first, so the two setters below take their disabling branches.
     ''' </summary>
-    Private Sub InitializeToolSelection()
+    Private Sub UpdateDeflectionPulleyChoices()
         If GetOptionCombo28.SelectedIndex = 0 Then
             ChoiceGroup.Enabled = True
             ChoiceBox01.Enabled = True
