@@ -90,7 +90,7 @@ Partial Public Class podaciDizalo_Form
         If (ModelData._lCr < ModelData._lCrMin) Or (ModelData._lCr > ModelData._lCrMax) Then
             ModelData._lCr = ModelData._lCrMax
         End If
-        FieldFour.Text = ModelData._lCr.ToString(pogled)
+        FieldFour.Text = ModelData._lCr.ToString(nfBroj)
     End Sub
 
     ''' <summary>
@@ -103,7 +103,7 @@ Partial Public Class podaciDizalo_Form
         If (ModelData._lCwr < ModelData._lCwrMin) Or (ModelData._lCwr > ModelData._lCwrMax) Then
             ModelData._lCwr = ModelData._lCwrMax
         End If
-        FieldFive.Text = ModelData._lCwr.ToString(pogled)
+        FieldFive.Text = ModelData._lCwr.ToString(nfBroj)
     End Sub
 
     Private Sub UpdateDependentCheckbox()
@@ -385,7 +385,7 @@ Partial Public Class podaciDizalo_Form
 
             '*****************************************************************
             Call InputValidator.ApplyEnabledState(GetTextBox12, True, False)
-            Call InputValidator.SetTextAndBackColor(GetTextBox12, ModelData.C_cL.ToString(pogled))
+            Call InputValidator.SetTextAndBackColor(GetTextBox12, ModelData.C_cL.ToString(nfBroj))
             '------------------------------------------------------------
             GetLabel10.Enabled = True
             GetLabel11.Enabled = True
@@ -481,8 +481,8 @@ Partial Public Class podaciDizalo_Form
         ' boxes and show the stored values, which are still 0 after a switch from central.
         ModelData.hm = 0
         ModelData.hn = 0
-        InputBox23.Text = ModelData.hm.ToString(pogled)
-        InputBox22.Text = ModelData.hn.ToString(pogled)
+        InputBox23.Text = ModelData.hm.ToString(nfBroj)
+        InputBox22.Text = ModelData.hn.ToString(nfBroj)
         '------------------------------------------------------------
         Call InputValidator.ApplyEnabledState(InputBox23, False, False)
         InfoLabel29.Enabled = False
@@ -518,8 +518,8 @@ Partial Public Class podaciDizalo_Form
         InfoLabel28.Enabled = True
         '------------------------------------------------------------
 
-        InputBox23.Text = ModelData.hm.ToString(pogled)
-        InputBox22.Text = ModelData.hn.ToString(pogled)
+        InputBox23.Text = ModelData.hm.ToString(nfBroj)
+        InputBox22.Text = ModelData.hn.ToString(nfBroj)
 
         ModelData.oznaciDoKraja(AddressOf ModelData.sigmaPgp_ldg_sacr_podaci_fzg)
         ModelData.oznaciDoKraja(AddressOf ApplyModeSettings)
@@ -543,8 +543,8 @@ Partial Public Class podaciDizalo_Form
         InfoLabel28.Enabled = True
         '------------------------------------------------------------
 
-        InputBox23.Text = ModelData.hm.ToString(pogled)
-        InputBox22.Text = ModelData.hn.ToString(pogled)
+        InputBox23.Text = ModelData.hm.ToString(nfBroj)
+        InputBox22.Text = ModelData.hn.ToString(nfBroj)
 
         ModelData.oznaciDoKraja(AddressOf ModelData.sigmaPgp_ldg_sacr_podaci_fzg)
         ModelData.oznaciDoKraja(AddressOf ApplyModeSettings)
@@ -572,8 +572,8 @@ Partial Public Class podaciDizalo_Form
         InfoLabel28.Enabled = True
         '------------------------------------------------------------
 
-        InputBox23.Text = ModelData.hm.ToString(pogled)
-        InputBox22.Text = ModelData.hn.ToString(pogled)
+        InputBox23.Text = ModelData.hm.ToString(nfBroj)
+        InputBox22.Text = ModelData.hn.ToString(nfBroj)
 
         ModelData.oznaciDoKraja(AddressOf ApplyModeSettings)
         ModelData.oznaciDoKraja(AddressOf postaviSlikeUlaza)

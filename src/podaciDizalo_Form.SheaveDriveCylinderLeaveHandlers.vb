@@ -18,7 +18,7 @@ Partial Public Class podaciDizalo_Form
         ModelData.ls = b
         ' Rewriting the field from ModelData in format l shows the number the calculation actually
         ' uses, in one consistent format, rather than whatever text was typed.
-        Me.GetInputBox33().Text = ModelData.ls.ToString(l)
+        Me.GetInputBox33().Text = ModelData.ls.ToString(nfBroj)
         NotifyDCw()
 
     End Sub
@@ -30,7 +30,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 4000.0, True, Double.MinValue)
         ModelData.lt = b
-        Me.GetInputBox28().Text = ModelData.lt.ToString(l)
+        Me.GetInputBox28().Text = ModelData.lt.ToString(nfBroj)
         NotifyWCw()
 
     End Sub
@@ -55,7 +55,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 1500.0, True, Double.MinValue)
         ModelData.hw = b
-        Me.InputTextBox15().Text = ModelData.hw.ToString(l)
+        Me.InputTextBox15().Text = ModelData.hw.ToString(nfBroj)
         NotifyLtc()
 
     End Sub
@@ -67,7 +67,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 20.0, True, Double.MinValue)
         ModelData.hx = b
-        Me.InputTextBox14().Text = ModelData.hx.ToString(l)
+        Me.InputTextBox14().Text = ModelData.hx.ToString(nfBroj)
         NotifyMtc()
 
     End Sub
@@ -79,7 +79,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 1000000.0, True, Double.MinValue)
         ModelData.du = b
-        Me.showD_Ctrl.Text = ModelData.du.ToString(l)
+        Me.showD_Ctrl.Text = ModelData.du.ToString(nfBroj)
         dep_bigH()
 
     End Sub
@@ -93,7 +93,7 @@ Partial Public Class podaciDizalo_Form
         ' is called with it.
         b = InputValidator.ValidateNumericControl(a, 20.0, 520.0, True, Double.MinValue)
         ModelData.ir = b
-        Me.GetInputBox15().Text = ModelData.ir.ToString(l)
+        Me.GetInputBox15().Text = ModelData.ir.ToString(nfBroj)
         ' iq is recomputed from the new ir before dep_alfa runs, so the recalculation never works
         ' with an iq that still belongs to the previous ir.
         ModelData.iq = ModelData.vp(ModelData.ir)
@@ -112,7 +112,7 @@ Partial Public Class podaciDizalo_Form
         ModelData.ul = b / 100.0
         ' The text is rebuilt from the stored fraction times 100, so 0.05 shows as 5 again. The
         ' field therefore reflects what was stored, not the raw typed text.
-        Me.FieldSix().Text = (ModelData.ul * 100.0).ToString(l)
+        Me.FieldSix().Text = (ModelData.ul * 100.0).ToString(nfBroj)
         dep_FRcw_CheckBox()
 
     End Sub
@@ -126,7 +126,7 @@ Partial Public Class podaciDizalo_Form
         ' Same percent-to-fraction rule as ul. Typing 12.5 stores 0.125, and uk stays between 0
         ' and 0.2.
         ModelData.uk = b / 100.0
-        Me.FieldOne().Text = (ModelData.uk * 100.0).ToString(l)
+        Me.FieldOne().Text = (ModelData.uk * 100.0).ToString(nfBroj)
         dep_FRc_CheckBox()
 
     End Sub
@@ -154,7 +154,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 2000.0, True, Double.MinValue)
         ModelData.fj = b
-        Me.GetInputBox52().Text = ModelData.fj.ToString(l)
+        Me.GetInputBox52().Text = ModelData.fj.ToString(nfBroj)
         NotifyPtd()
 
     End Sub
@@ -166,7 +166,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 300.0, True, Double.MinValue)
         ModelData.fk = b
-        Me.GetInputBox54().Text = ModelData.fk.ToString(l)
+        Me.GetInputBox54().Text = ModelData.fk.ToString(nfBroj)
         NotifyPtd()
 
     End Sub
@@ -178,7 +178,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 200.0, True, Double.MinValue)
         ModelData.fl = b
-        Me.GetInputBox48().Text = ModelData.fl.ToString(l)
+        Me.GetInputBox48().Text = ModelData.fl.ToString(nfBroj)
         NotifyPtd()
 
     End Sub
@@ -205,7 +205,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 2000.0, True, Double.MinValue)
         ModelData.ff = b
-        Me.InputTextBox09().Text = ModelData.ff.ToString(l)
+        Me.InputTextBox09().Text = ModelData.ff.ToString(nfBroj)
         NotifyPCw()
 
     End Sub
@@ -217,7 +217,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 300.0, True, Double.MinValue)
         ModelData.fg = b
-        Me.InputTextBox10().Text = ModelData.fg.ToString(l)
+        Me.InputTextBox10().Text = ModelData.fg.ToString(nfBroj)
         NotifyPCw()
 
     End Sub
@@ -229,7 +229,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 200.0, True, Double.MinValue)
         ModelData.fh = b
-        Me.InputTextBox08().Text = ModelData.fh.ToString(l)
+        Me.InputTextBox08().Text = ModelData.fh.ToString(nfBroj)
         NotifyPCw()
 
     End Sub
@@ -257,7 +257,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 2000.0, True, Double.MinValue)
         ModelData.fb = b
-        Me.InputTextBox04().Text = ModelData.fb.ToString(l)
+        Me.InputTextBox04().Text = ModelData.fb.ToString(nfBroj)
         NotifyPC()
 
     End Sub
@@ -269,7 +269,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 300.0, True, Double.MinValue)
         ModelData.fc = b
-        Me.InputTextBox05().Text = ModelData.fc.ToString(l)
+        Me.InputTextBox05().Text = ModelData.fc.ToString(nfBroj)
         NotifyPC()
 
     End Sub
@@ -281,7 +281,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 200.0, True, Double.MinValue)
         ModelData.fd = b
-        Me.InputTextBox03().Text = ModelData.fd.ToString(l)
+        Me.InputTextBox03().Text = ModelData.fd.ToString(nfBroj)
         NotifyPC()
 
     End Sub
@@ -309,7 +309,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 2000.0, True, Double.MinValue)
         ModelData.et = b
-        Me.InputBox05().Text = ModelData.et.ToString(l)
+        Me.InputBox05().Text = ModelData.et.ToString(nfBroj)
         NotifyDpC()
 
     End Sub
@@ -321,7 +321,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 300.0, True, Double.MinValue)
         ModelData.eu = b
-        Me.InputBox06().Text = ModelData.eu.ToString(l)
+        Me.InputBox06().Text = ModelData.eu.ToString(nfBroj)
         NotifyDpC()
 
     End Sub
@@ -333,7 +333,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 200.0, True, Double.MinValue)
         ModelData.ev = b
-        Me.InputBox07().Text = ModelData.ev.ToString(l)
+        Me.InputBox07().Text = ModelData.ev.ToString(nfBroj)
         NotifyDpC()
 
     End Sub
@@ -346,7 +346,7 @@ Partial Public Class podaciDizalo_Form
         ' The upper bound is Double.MaxValue, so in effect only the lower bound of 0 limits hy.
         b = InputValidator.ValidateNumericControl(a, 0.0, Double.MaxValue, True, Double.MinValue)
         ModelData.hy = b
-        Me.InputTextBox12().Text = ModelData.hy.ToString(l)
+        Me.InputTextBox12().Text = ModelData.hy.ToString(nfBroj)
         NotifyGl()
 
     End Sub
@@ -360,7 +360,7 @@ Partial Public Class podaciDizalo_Form
         ' single dependent result.
         b = InputValidator.ValidateNumericControl(a, 0.01, 4.0, True, Double.MinValue)
         ModelData.dp = b
-        Me.GetInputBox34().Text = ModelData.dp.ToString(l)
+        Me.GetInputBox34().Text = ModelData.dp.ToString(nfBroj)
         NotifyA() '--- da se pokrene sve vezano za proracun          ------------------- 
 
     End Sub
@@ -372,7 +372,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 2000.0, True, Double.MinValue)
         ModelData.ip = b
-        Me.GetTextBox21().Text = ModelData.ip.ToString(l)
+        Me.GetTextBox21().Text = ModelData.ip.ToString(nfBroj)
         NotifyDTs()
 
     End Sub
@@ -384,7 +384,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 1000000.0, True, Double.MinValue)
         ModelData.Frbl = b
-        Me.GetTextBox47().Text = ModelData.Frbl.ToString(l)
+        Me.GetTextBox47().Text = ModelData.Frbl.ToString(nfBroj)
         NotifyFrbl()
 
     End Sub
@@ -398,7 +398,7 @@ Partial Public Class podaciDizalo_Form
         ' fields.
         b = InputValidator.ValidateNumericControl(a, 0.0, 1.0, True, Double.MinValue)
         ModelData.hz = b
-        Me.stepen_iskoristenja_Ctrl.Text = ModelData.hz.ToString(l)
+        Me.stepen_iskoristenja_Ctrl.Text = ModelData.hz.ToString(nfBroj)
         NotifyEta()
 
     End Sub
@@ -410,7 +410,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 5000.0, True, Double.MinValue)
         ModelData.ik = b
-        Me.GetTextBox31().Text = ModelData.ik.ToString(l)
+        Me.GetTextBox31().Text = ModelData.ik.ToString(nfBroj)
         NotifyN()
 
     End Sub
@@ -422,7 +422,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 100000.0, True, Double.MinValue)
         ModelData.vi = b
-        Me.GetValueBox09().Text = ModelData.vi.ToString(l)
+        Me.GetValueBox09().Text = ModelData.vi.ToString(nfBroj)
         NotifyEyg()
 
     End Sub
@@ -435,7 +435,7 @@ Partial Public Class podaciDizalo_Form
         ' ig may be 0, unlike most decimal fields here, whose lower bound is 0.01.
         b = InputValidator.ValidateNumericControl(a, 0.0, 5.0, True, Double.MinValue)
         ModelData.ig = b
-        Me.h_zas_Ctrl.Text = ModelData.ig.ToString(l)
+        Me.h_zas_Ctrl.Text = ModelData.ig.ToString(nfBroj)
         NotifyK3C()
 
     End Sub
@@ -447,7 +447,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 300.0, True, Double.MinValue)
         ModelData.jf = b
-        Me.DataTextBox6().Text = ModelData.jf.ToString(l)
+        Me.DataTextBox6().Text = ModelData.jf.ToString(nfBroj)
         dep_Voil()
 
     End Sub
@@ -459,7 +459,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 3000.0, True, Double.MinValue)
         ModelData.iy = b
-        Me.DataTextBox7().Text = ModelData.iy.ToString(l)
+        Me.DataTextBox7().Text = ModelData.iy.ToString(nfBroj)
         dep_m_cyrt()
 
     End Sub
@@ -472,7 +472,7 @@ Partial Public Class podaciDizalo_Form
         ' jg may be 0, with an upper bound of 5000.
         b = InputValidator.ValidateNumericControl(a, 0.0, 5000.0, True, Double.MinValue)
         ModelData.jg = b
-        Me.PotrA_ctrl.Text = ModelData.jg.ToString(l)
+        Me.PotrA_ctrl.Text = ModelData.jg.ToString(nfBroj)
         NotifyPrh()
 
     End Sub
@@ -528,7 +528,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 2000.0, True, Double.MinValue)
         ModelData.ex = b
-        Me.GetTextBox112().Text = ModelData.ex.ToString(l)
+        Me.GetTextBox112().Text = ModelData.ex.ToString(nfBroj)
         NotifyDpCw()
 
     End Sub
@@ -540,7 +540,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 300.0, True, Double.MinValue)
         ModelData.ey = b
-        Me.InputBox01().Text = ModelData.ey.ToString(l)
+        Me.InputBox01().Text = ModelData.ey.ToString(nfBroj)
         NotifyDpCw()
 
     End Sub
@@ -552,7 +552,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 200.0, True, Double.MinValue)
         ModelData.ez = b
-        Me.InputBox022().Text = ModelData.ez.ToString(l)
+        Me.InputBox022().Text = ModelData.ez.ToString(nfBroj)
         NotifyDpCw()
 
     End Sub
@@ -564,7 +564,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 1000.0, True, Double.MinValue)
         ModelData.iz = b
-        Me.InputBox02().Text = ModelData.iz.ToString(l)
+        Me.InputBox02().Text = ModelData.iz.ToString(nfBroj)
         NotifyDCyl()
 
     End Sub
@@ -578,12 +578,12 @@ Partial Public Class podaciDizalo_Form
         ' that already passed this check.
         b = InputValidator.ValidateNumericControl(a, 0.01, 20.0, True, Double.MinValue)
         ModelData.jb = b
-        Me.InputBox012().Text = ModelData.jb.ToString(l)
+        Me.InputBox012().Text = ModelData.jb.ToString(nfBroj)
         ' The value is copied to the matching field on izracunHidraulicniPogon_Form. My.Forms
         ' creates that form's default instance if none exists yet, so this works even when the
         ' second form was never opened. The copy happens before NotifyEdnCyl, so both forms
         ' already show the new value when recalculation starts.
-        My.Forms.izracunHidraulicniPogon_Form.EdnCylTextBox.Text = ModelData.jb.ToString(l)
+        My.Forms.izracunHidraulicniPogon_Form.EdnCylTextBox.Text = ModelData.jb.ToString(nfBroj)
         NotifyEdnCyl()
 
     End Sub
@@ -596,7 +596,7 @@ Partial Public Class podaciDizalo_Form
         ' As with hy, the upper bound is Double.MaxValue, so only the lower bound of 0 limits ja.
         b = InputValidator.ValidateNumericControl(a, 0.0, Double.MaxValue, True, Double.MinValue)
         ModelData.ja = b
-        Me.GetTextBox16().Text = ModelData.ja.ToString(l)
+        Me.GetTextBox16().Text = ModelData.ja.ToString(nfBroj)
         NotifyDinCyl()
 
     End Sub
@@ -608,7 +608,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 1000.0, True, Double.MinValue)
         ModelData.jk = b
-        Me.GetTextBox3().Text = ModelData.jk.ToString(l)
+        Me.GetTextBox3().Text = ModelData.jk.ToString(nfBroj)
         NotifyRmCyl()
 
     End Sub
@@ -620,7 +620,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 1000.0, True, Double.MinValue)
         ModelData.jl = b
-        Me.GetTextBox2().Text = ModelData.jl.ToString(l)
+        Me.GetTextBox2().Text = ModelData.jl.ToString(nfBroj)
         NotifyRp02Cyl()
 
     End Sub
@@ -632,7 +632,7 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 1000000.0, True, Double.MinValue)
         ModelData.jm = b
-        Me.GetTextBox1().Text = ModelData.jm.ToString(l)
+        Me.GetTextBox1().Text = ModelData.jm.ToString(nfBroj)
         NotifyECyl()
 
     End Sub
@@ -645,10 +645,10 @@ Partial Public Class podaciDizalo_Form
         ' jn and the other mirrored fields jo, jp, jq, jr, jy and jz share the 0.01 to 50 range.
         b = InputValidator.ValidateNumericControl(a, 0.01, 50.0, True, Double.MinValue)
         ModelData.jn = b
-        Me.GetTextBox15().Text = ModelData.jn.ToString(l)
+        Me.GetTextBox15().Text = ModelData.jn.ToString(nfBroj)
         ' Mirrored to U1TextBox on the second form before NotifyU1 runs, the same way as
         ' jb.
-        My.Forms.izracunHidraulicniPogon_Form.U1TextBox.Text = ModelData.jn.ToString(l)
+        My.Forms.izracunHidraulicniPogon_Form.U1TextBox.Text = ModelData.jn.ToString(nfBroj)
         NotifyU1() '--- da se pokrene sve vezano za proracun          ------------------- 
 
     End Sub
@@ -660,9 +660,9 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 50.0, True, Double.MinValue)
         ModelData.jo = b
-        Me.GetTextBox14().Text = ModelData.jo.ToString(l)
+        Me.GetTextBox14().Text = ModelData.jo.ToString(nfBroj)
         ' Mirrored to R1TextBox before NotifyR1 runs, the same way as jb.
-        My.Forms.izracunHidraulicniPogon_Form.R1TextBox.Text = ModelData.jo.ToString(l)
+        My.Forms.izracunHidraulicniPogon_Form.R1TextBox.Text = ModelData.jo.ToString(nfBroj)
         NotifyR1()
 
     End Sub
@@ -674,9 +674,9 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 50.0, True, Double.MinValue)
         ModelData.jp = b
-        Me.GetTextBox13().Text = ModelData.jp.ToString(l)
+        Me.GetTextBox13().Text = ModelData.jp.ToString(nfBroj)
         ' Mirrored to H1TextBox before NotifyH1 runs, the same way as jb.
-        My.Forms.izracunHidraulicniPogon_Form.H1TextBox.Text = ModelData.jp.ToString(l)
+        My.Forms.izracunHidraulicniPogon_Form.H1TextBox.Text = ModelData.jp.ToString(nfBroj)
         NotifyH1()
 
     End Sub
@@ -688,9 +688,9 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 50.0, True, Double.MinValue)
         ModelData.jq = b
-        Me.GetTextBox122().Text = ModelData.jq.ToString(l)
+        Me.GetTextBox122().Text = ModelData.jq.ToString(nfBroj)
         ' Mirrored to S1TextBox before NotifyS1 runs, the same way as jb.
-        My.Forms.izracunHidraulicniPogon_Form.S1TextBox.Text = ModelData.jq.ToString(l)
+        My.Forms.izracunHidraulicniPogon_Form.S1TextBox.Text = ModelData.jq.ToString(nfBroj)
         NotifyS1()
 
     End Sub
@@ -702,9 +702,9 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 50.0, True, Double.MinValue)
         ModelData.jr = b
-        Me.GetTextBox6().Text = ModelData.jr.ToString(l)
+        Me.GetTextBox6().Text = ModelData.jr.ToString(nfBroj)
         ' Mirrored to E1TextBox before NotifyE1 runs, the same way as jb.
-        My.Forms.izracunHidraulicniPogon_Form.E1TextBox.Text = ModelData.jr.ToString(l)
+        My.Forms.izracunHidraulicniPogon_Form.E1TextBox.Text = ModelData.jr.ToString(nfBroj)
         NotifyE1()
 
     End Sub
@@ -716,9 +716,9 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 50.0, True, Double.MinValue)
         ModelData.jy = b
-        Me.GetTextBox11().Text = ModelData.jy.ToString(l)
+        Me.GetTextBox11().Text = ModelData.jy.ToString(nfBroj)
         ' Mirrored to R2TextBox before NotifyR2 runs, the same way as jb.
-        My.Forms.izracunHidraulicniPogon_Form.R2TextBox.Text = ModelData.jy.ToString(l)
+        My.Forms.izracunHidraulicniPogon_Form.R2TextBox.Text = ModelData.jy.ToString(nfBroj)
         NotifyR2()
 
     End Sub
@@ -730,9 +730,9 @@ Partial Public Class podaciDizalo_Form
         Dim b As Double
         b = InputValidator.ValidateNumericControl(a, 0.01, 50.0, True, Double.MinValue)
         ModelData.jz = b
-        Me.GetTextBox10().Text = ModelData.jz.ToString(l)
+        Me.GetTextBox10().Text = ModelData.jz.ToString(nfBroj)
         ' Mirrored to H2TextBox before NotifyH2 runs, the same way as jb.
-        My.Forms.izracunHidraulicniPogon_Form.H2TextBox.Text = ModelData.jz.ToString(l)
+        My.Forms.izracunHidraulicniPogon_Form.H2TextBox.Text = ModelData.jz.ToString(nfBroj)
         NotifyH2()
 
     End Sub

@@ -3,20 +3,9 @@ Partial Public Class podaciDizalo_Form
 
     ''' <summary>
     ''' The format of the numbers written back into the boxes: the key podaciDizalo_Form.ReadAllInputs.vb
-    ''' formats with. l, pogled and X1 are the same format under the names other parts of the form
-    ''' read it by.
+    ''' formats with.
     ''' </summary>
     Private ReadOnly nfBroj As String = StringLookup.GetString(-457088206)
-    Private ReadOnly l As String = nfBroj
-    Private ReadOnly pogled As String = nfBroj
-    Private ReadOnly X1 As String = nfBroj
-
-    ''' <summary>
-    ''' The same number format under the name podaciDizalo_Form.GeometryLeaveHandlers.vb reads it by.
-    ''' </summary>
-    Private NotInheritable Class c
-        Public Shared ReadOnly lokalizacija As String = StringLookup.GetString(-457088206)
-    End Class
 
     ''' <summary>
     ''' The Tag marker that leaves a control out of the report, the same key the other report
