@@ -192,24 +192,29 @@ Partial Public Class podaciDizalo_Form
 
             If RadioButton3.Checked = True Then
 
-                ' For the enabled group only the labels are switched on in this block. Values come
-                ' from the same handlers, called again with this form's text boxes as the sender.
+                ' The enabled group's boxes and labels are switched on again. Values come from the
+                ' same handlers, called again with this form's text boxes as the sender.
+                .U1TextBox.Enabled = True
                 .U1Label.Enabled = True
                 .U1UnitLabel.Enabled = True
                 Call ApplyJnInputMirrored(Me.GetTextBox15, New System.EventArgs)
 
+                .R1TextBox.Enabled = True
                 .R1Label.Enabled = True
                 .R1UnitLabel.Enabled = True
                 Call ApplyJoInputMirrored(Me.GetTextBox14, New System.EventArgs)
 
+                .H1TextBox.Enabled = True
                 .H1Label.Enabled = True
                 .H1UnitLabel.Enabled = True
                 Call ApplyJpInputMirrored(Me.GetTextBox13, New System.EventArgs)
 
+                .S1TextBox.Enabled = True
                 .S1Label.Enabled = True
                 .S1UnitLabel.Enabled = True
                 Call ApplyJqInputMirrored(Me.TextBox122, New System.EventArgs)
 
+                .E1TextBox.Enabled = True
                 .E1Label.Enabled = True
                 .E1UnitLabel.Enabled = True
                 Call ApplyJrInputMirrored(Me.GetTextBox6, New System.EventArgs)
@@ -247,7 +252,7 @@ Partial Public Class podaciDizalo_Form
             ElseIf Me.RadioButton2.Checked = True Then
 
                 ' RadioButton2 on the hydraulic form: everything is disabled except the U3, R3 and
-                ' E3 labels.
+                ' E3 boxes and labels.
                 Call InputValidator.ApplyEnabledState(.U1TextBox, False, True)
                 .U1Label.Enabled = False
                 .U1UnitLabel.Enabled = False
@@ -284,14 +289,17 @@ Partial Public Class podaciDizalo_Form
                 .E2Label.Enabled = False
                 .E2UnitLabel.Enabled = False
 
+                .U3TextBox.Enabled = True
                 .U3Label.Enabled = True
                 .U3UnitLabel.Enabled = True
                 Call OnKhValueChanged(Me.GetTextBox8, New System.EventArgs)
 
+                .R3TextBox.Enabled = True
                 .R3Label.Enabled = True
                 .R3UnitLabel.Enabled = True
                 Call OnKiValueChanged(Me.TextBox72, New System.EventArgs)
 
+                .E3TextBox.Enabled = True
                 .E3Label.Enabled = True
                 .E3UnitLabel.Enabled = True
                 Call OnKjValueChanged(Me.GetTextBox42, New System.EventArgs)
@@ -301,7 +309,7 @@ Partial Public Class podaciDizalo_Form
             ElseIf Me.RadioButton1.Checked = True Then
 
                 ' RadioButton1 on the hydraulic form: the U1 to E1 and U3 to E3 groups are
-                ' disabled, and the R2, BigR2, H2 and E2 labels are enabled.
+                ' disabled, and the R2, BigR2, H2 and E2 boxes and labels are enabled.
                 Call InputValidator.ApplyEnabledState(.U1TextBox, False, True)
                 .U1Label.Enabled = False
                 .U1UnitLabel.Enabled = False
@@ -322,18 +330,22 @@ Partial Public Class podaciDizalo_Form
                 .E1Label.Enabled = False
                 .E1UnitLabel.Enabled = False
 
+                .R2TextBox.Enabled = True
                 .R2Label.Enabled = True
                 .R2UnitLabel.Enabled = True
                 Call ApplyJyInputMirrored(Me.GetTextBox11, New System.EventArgs)
 
+                .BigR2TextBox.Enabled = True
                 .BigR2Label.Enabled = True
                 .BigR2UnitLabel.Enabled = True
                 Call OnKaValueChanged(Me.GetTextBox9, New System.EventArgs)
 
+                .H2TextBox.Enabled = True
                 .H2Label.Enabled = True
                 .H2UnitLabel.Enabled = True
                 Call ApplyJzInputMirrored(Me.GetTextBox10, New System.EventArgs)
 
+                .E2TextBox.Enabled = True
                 .E2Label.Enabled = True
                 .E2UnitLabel.Enabled = True
                 Call OnKbValueChanged(Me.TextBox5, New System.EventArgs)

@@ -214,6 +214,11 @@ Public Class MainWindowTests
         Assert.False(window.GetTextBox11.Enabled)
         Assert.False(window.GetTextBox8.Enabled)
         Assert.NotSame(sketch, window.PictureBox1.Image)
+        ' Back from another base, the hydraulic window shows the chosen group's boxes enabled again.
+        window.GetRadioButton1.Checked = True
+        window.GetRadioButton3.Checked = True
+        Dim hydraulics As izracunHidraulicniPogon_Form = ProgramForms().izracunHidraulicniPogon_Form
+        Assert.True(hydraulics.U1TextBox.Enabled)
 
         ChooseLiftType(0)
         ' From the semicircular groove to the V-groove, then to the undercut one.
