@@ -245,9 +245,9 @@ Partial Public Class izracunVodilice_Form
         ' else here sets them.
         If SettingsStore.language = "RomanianCyrillic" Or SettingsStore.language = "RomanianLatin" Then
             nazivniPrednji_msg = "Радна ширина багера спереди:"
-            nazivniDesni_msg = "Радна ширина багера с леве стране:"
+            nazivniDesni_msg = "Радна ширина багера с десне стране:"
             nazivniStraznji_msg = "Радна ширина багера позади:"
-            nazivniLijevi_msg = "Радна ширина багера с десне стране:"
+            nazivniLijevi_msg = "Радна ширина багера с леве стране:"
             djelovanjeSigurnosnog_msg = "Делање серурносне ударне силе"
             normalanRad_msg = "Нормалан рад"
             normalanRadUkrcavanje_msg = "Нормалан рад-чекање на укрцавање"

@@ -12,6 +12,19 @@ Public Class GuideRailWindowTests
     End Sub
 
     <Fact>
+    Public Sub TheLeftAndRightWorkingRangesAreNamedSoInEachLanguage()
+        Dim window As izracunVodilice_Form = GuideRailWindow()
+        For Each language As String In {"", "RomanianCyrillic"}
+            SettingsStore.language = language
+            window.initLanguage()
+            Assert.Contains(If(language = "", "Lijevi", "леве"), window.nazivniLijevi_msg)
+            Assert.Contains(If(language = "", "Desni", "десне"), window.nazivniDesni_msg)
+        Next
+        SettingsStore.language = String.Empty
+        window.initLanguage()
+    End Sub
+
+    <Fact>
     Public Sub AnInputOfTheGuideRailWindowShowsOnTheMainWindowAndIsValidatedThere()
         Dim window As podaciDizalo_Form = ResetLift(0)
         Dim guideRails As izracunVodilice_Form = GuideRailWindow()
