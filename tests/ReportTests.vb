@@ -114,6 +114,8 @@ Public Class ReportTests
     Public Sub PreviewBuildsTheReportFromEveryWindowOnA4()
         Dim main As podaciDizalo_Form = MainWindow()
         main.GetOptionCombo28.SelectedIndex = 0
+        ' Nothing queued may run while the preview waits and overwrite a value typed below.
+        ModelData.Recalculate()
         ' A value in a box of every window the report lists for an electric lift.
         Dim boxes As New Dictionary(Of String, TextBox) From {
             {"podaciDizalo", main.DataTextBox12},
